@@ -1,0 +1,54 @@
+Partial Class SKYD010_MainF0
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gcb指示書入力_S3 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb食品作成_S3 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb規格作成_S3 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gmrGrid2_合計 As GrapeCity.Win.MultiRow.GcMultiRow
+    Friend WithEvents cntButtons2 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gcbアレルギー表示_S3 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb行挿入_S2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb行移動_S2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb行削除_S2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents cntBody3 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gcbB3マグネシウム As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3カルシウム As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3脂質 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3蛋白2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3蛋白1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3エネルギー As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gclB3エネルギー As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcbB3繊維2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3繊維1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3塩分 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンC As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンB2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンB1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3レチノール当量 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3亜鉛 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3鉄 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gclB3繊維2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3繊維1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3塩分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンC As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンB2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンB1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3レチノール当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3亜鉛 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3鉄 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3マグネシウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3カルシウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3脂質 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3蛋白2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3蛋白1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents cntBody4 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gccB4βカロテン当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4レチノール As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4リン As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4ナトリウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4灰分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4炭水化物 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4水分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4βカロテン当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4レチノール As GrapeCity.Win.Buttons.GcLabel
+End Class

@@ -1,0 +1,57 @@
+Partial Class SKYD020_MainF0
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cntBody3 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gcbB3マグネシウム As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3カルシウム As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3脂質 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3蛋白2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3蛋白1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3エネルギー As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gclB3エネルギー As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcbB3繊維2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3繊維1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3塩分 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンC As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンB2 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3ビタミンB1 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3レチノール当量 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3亜鉛 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbB3鉄 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gclB3繊維2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3繊維1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3塩分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンC As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンB2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3ビタミンB1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3レチノール当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3亜鉛 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3鉄 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3マグネシウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3カルシウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3脂質 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3蛋白2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gclB3蛋白1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents cntBody4 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gccB4βカロテン当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4レチノール As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4リン As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4ナトリウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4灰分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4炭水化物 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB4水分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4βカロテン当量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4レチノール As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4リン As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4ナトリウム As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4灰分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4炭水化物 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB4水分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcb栄養価対象 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcf対象名_S3 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents cntBody2 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents cmb主食区分 As GrapeCity.Win.Editors.GcComboBox
+    Friend WithEvents DropDownButton6 As GrapeCity.Win.Editors.DropDownButton
+    Friend WithEvents gcc主食区分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gctB1献立名称2 As GrapeCity.Win.Editors.GcTextBox
+End Class

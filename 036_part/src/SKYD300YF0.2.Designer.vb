@@ -1,0 +1,49 @@
+Partial Class SKYD300YF0
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GcShortcut1 As GrapeCity.Win.Editors.GcShortcut
+    Friend WithEvents GcStylePlus1 As GrapeCity.Win.Components.GcStylePlus
+    Friend WithEvents cntHead1 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gcf献立実施日 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf献立実施月 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf献立実施年 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents cntButtons As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents linライン1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcc操作案内 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf操作案内1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcb取消 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbExcel出力 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb終了 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents TitleContainerCtrl1 As ItsV8Tools.TitleContainerCtrl
+    Friend WithEvents gcn献立実施日 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcn献立コード As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcn献立実施月 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gct献立名2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gct献立名1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gmrGrid As GrapeCity.Win.MultiRow.GcMultiRow
+    Friend WithEvents gcn学校コード As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcb印刷 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcbプレビュー As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcn連番 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcn献立区分 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcn食事区分 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcn献立実施年 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gct食事区分名 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf献立区分 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gct学校名 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcn実施人員 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents lbf注意書2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents lbf注意書1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents lbf学校指示ガイド2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents lbf学校指示ガイド1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf残菜合計 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcn残菜合計 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents chk合計作成 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcn印刷範囲TO As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gcf印刷範囲 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcn印刷範囲FR As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents linライン2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcf操作案内2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcb切替 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb再計算 As GrapeCity.Win.Buttons.GcButton
+End Class

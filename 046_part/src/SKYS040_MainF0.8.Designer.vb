@@ -1,0 +1,57 @@
+Partial Class SKYS040_MainF0
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gcfアレルギー17 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー16 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー15 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー14 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー13 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー12 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー11 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー10 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー9 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー8 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcf準ずるもの As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcfアレルギー7 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー6 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー5 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー4 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー3 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー2 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcfアレルギー1 As GrapeCity.Win.Buttons.GcCheckBox
+    Friend WithEvents gcf特定原材料 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gbf一般情報 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbf発注サイクル As System.Windows.Forms.GroupBox
+    Friend WithEvents gbf各種区分設定 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbf栄養成分 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbf消費税 As System.Windows.Forms.GroupBox
+    Friend WithEvents gccB成分名1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB繊維 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名15 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名27 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名16 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名26 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名19 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBたんぱく As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB成分名20 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分1 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccBビタミン類 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分20 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名6 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分7 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名23 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分14 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名7 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分16 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名8 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分13 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名24 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分15 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名11 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分12 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名12 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分11 As GrapeCity.Win.Editors.GcNumber
+    Friend WithEvents gccB成分名13 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcnB成分10 As GrapeCity.Win.Editors.GcNumber
+End Class

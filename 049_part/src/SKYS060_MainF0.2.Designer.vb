@@ -1,0 +1,54 @@
+Partial Class SKYS060_MainF0
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GcShortcut1 As GrapeCity.Win.Editors.GcShortcut
+    Friend WithEvents GcStylePlus1 As GrapeCity.Win.Components.GcStylePlus
+    Friend WithEvents GcLabel2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabel1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents cntButtons1 As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents GcNumberValidator1 As GrapeCity.Win.Editors.GcNumberValidator
+    Friend WithEvents gcb一覧表示 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents cntHead As GrapeCity.Win.Containers.GcContainer
+    Friend WithEvents gccH食品コード As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcb登録 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb削除 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb前表示 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb次表示 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb取消 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb終了 As GrapeCity.Win.Buttons.GcButton
+    Friend WithEvents gcb画面印刷 As ItsV8Tools.FormPrintButtom
+    Friend WithEvents gctH食品コード As GrapeCity.Win.Editors.GcTextBox
+    Friend WithEvents gccH食品名 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrH食品名 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB食品規格 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB学年 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gbf供給形態 As System.Windows.Forms.GroupBox
+    Friend WithEvents gccB供給形態_学年別 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccB供給形態_低高 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccB供給形態_低中高 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gbf米パン区分 As System.Windows.Forms.GroupBox
+    Friend WithEvents gccB米パン区分_その他 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccB米パン区分_小麦粉製品 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccB米パン区分_パン As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccB米パン区分_米飯 As GrapeCity.Win.Buttons.GcRadioButton
+    Friend WithEvents gccBかける1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける3 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける6 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける5 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBかける4 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB個数 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB供給量1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール1 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール3 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール4 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール5 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccBイコール6 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB供給量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gccB小麦粉重量 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB供給量5 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents gcrB供給量4 As GrapeCity.Win.Buttons.GcLabel
+End Class
