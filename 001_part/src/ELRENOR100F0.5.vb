@@ -132,7 +132,7 @@ Partial Public Class ELRENOR100F0
                                 dec料理重量 = decKIKAKU * decKOSU
                             End If
 
-                            If dec料理重量 <> 0 Then dec料理重量 = (dec料理重量 / (100 - dec歩留率)) * 100
+                            If dec料理重量 <> 0 And dec歩留率 <> 100 Then dec料理重量 = (dec料理重量 / (100 - dec歩留率)) * 100
 
                             obj明細(i, int明細数) = dec料理重量
 
@@ -279,10 +279,7 @@ Partial Public Class ELRENOR100F0
             End If
 
             If intKOUKO_RCODE <> 0 Then
-                ' VB's Or evaluates both sides, so Substring runs even when the cooking code is
-                ' 210. An RCODE shorter than three characters throws here and ends the row through
-                ' the Catch below.
-                If intKOUKO_RCODE.ToString.Substring(0, 3) = "210" Or intKOUKO_CYORI = 210 Then
+                If intKOUKO_RCODE.ToString.StartsWith("210") Or intKOUKO_CYORI = 210 Then
                     'RCODE = 210(コッペパン・ミルク・バター） 
                     '製造表No.153か154（小学校給食）の時、人数を５６人にしてから量を加算するが、ミルクの量は456人
                     decSYOYO = decSYOYO - dec小学校給食

@@ -90,7 +90,7 @@ Public Class CKSM161A_EC0 : Implements System.IDisposable
         Try
             strOrgName = System.IO.Path.Combine(Common.FilePath, Common.v8ExcelOrgName)
             strExcelName = System.IO.Path.Combine(Common.KONPath, Common.v8ExcelName)
-            Dim typApp As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typApp As Type = CreateObject("Excel.Application").GetType()
 
             If PobjEXCEL.StartUp() <> SysConst.Returns.COMP Then
                 Return SysConst.Returns.ERR

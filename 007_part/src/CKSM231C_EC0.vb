@@ -136,7 +136,7 @@ Public Class CKSM231C_EC0
             strExcelName = Path.Combine(Common.KONPath, Common.v8ExcelName)
             ' This returns Nothing when Excel is not registered. Fnc_CHK_ExcelFile reports that
             ' case.
-            objExcelApp = System.Type.GetTypeFromProgID("Excel.Application")
+            objExcelApp = CreateObject("Excel.Application").GetType()
 
             'ExcelのOpen
             If PobjEXCEL.StartUp() <> SysConst.Returns.Success Then Return SysConst.Returns.Failure

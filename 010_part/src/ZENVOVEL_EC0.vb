@@ -98,7 +98,7 @@ Public Class ZENVOVEL_EC0
             strOrgExcelPath = System.IO.Path.Combine(Common.FilePath, Common.v8ExcelOrgName)
             strExcelPath = System.IO.Path.Combine(Common.KONPath, Common.v8ExcelName)
 
-            Dim typExcel As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typExcel As Type = CreateObject("Excel.Application").GetType()
 
             If PobjEXCEL.StartUp <> SysConst.Returns.Successful Then Return SysConst.Returns.System_error
 

@@ -171,7 +171,7 @@ Public Class ISHIS040_EC0
 
             ' GetTypeFromProgID returns Nothing when Excel is not registered, and
             ' Fnc_CHK_ExcelFile turns that into a message.
-            Dim typClass As Type = Type.GetTypeFromProgID("Excel.Application")   'ExcelClass
+            Dim typClass As Type = CreateObject("Excel.Application").GetType()   'ExcelClass
             If PobjEXCEL.StartUp <> Returns.Success Then Return Returns.SYSTEM_ERROR
 
             '拡張子変換

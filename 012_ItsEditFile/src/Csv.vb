@@ -417,13 +417,13 @@ Public Class Csv
                 '残りのデータレコード分同様に処理
                 '（以降の行を作成するのでゼロ始まりではなく第２行目より：
                 lngDataCnt = 1
-                ' Every row after the first begins with a line break from AppendLine, which on
-                ' Windows is CR LF, two characters. That is why the opening quote for these rows
-                ' is inserted at index 2 rather than 0, so it lands after the break. The count
-                ' starts at 1 because the first row was already built above.
+                ' Every row after the first begins with a CR LF line break, two characters. That
+                ' is why the opening quote for these rows is inserted at index 2 rather than 0, so
+                ' it lands after the break. The count starts at 1 because the first row was
+                ' already built above.
                 For intRowCnt = 1 To (objDataTable.Rows.Count - 1)
                     '行コントロール付加
-                    PstrCSVDataRow.AppendLine()
+                    PstrCSVDataRow.Append(vbCrLf)
                     '先頭項目のデータを入力
                     PstrCSVDataRow.Append(objDataTable.Rows(intRowCnt).Item(0).ToString())
 

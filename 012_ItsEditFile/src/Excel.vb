@@ -19,12 +19,16 @@ Public Class Excel
         [On] = 1
     End Enum
     ''' <summary>
-    ''' OnlyCurrently releases one reference through ReleaseComObject, All every reference
-    ''' through FinalReleaseComObject.
+    ''' OnlyCurrently (also Release, Release_Only, One) releases one reference through
+    ''' ReleaseComObject, All (also FinalRelease) every reference through FinalReleaseComObject.
     ''' </summary>
     Public Enum ReleaseCOM As Integer
         OnlyCurrently = 0
         All = 1
+        Release = OnlyCurrently
+        Release_Only = OnlyCurrently
+        One = OnlyCurrently
+        FinalRelease = All
     End Enum
     ''' <summary>
     ''' Excel2003以前保存形式
@@ -204,8 +208,8 @@ Public Class Excel
 
         Try
             '----- ｴｸｾﾙｱﾌﾟﾘｹｰｼｮﾝの初期化
-            ' BASE POINT : Type.GetTypeFromProgIDメソッドからExcel使用不可の場合に Nothing を返します。
-            objType = Type.GetTypeFromProgID("Excel.Application")
+            ' BASE POINT : CreateObject で ProgID "Excel.Application" の型を得ます。Excel使用不可の場合は例外になります。
+            objType = CreateObject("Excel.Application").GetType()
 
             If StartUp() <> SysConst.Returns.Normal Then
                 SysMsg.MessageID = SysMsg.ID.F1001
@@ -826,9 +830,9 @@ Public Class Excel
             End If
 
             '----- ｴｸｾﾙｱﾌﾟﾘｹｰｼｮﾝの初期化
-            ' BASE POINT : Type.GetTypeFromProgIDメソッドからExcel使用不可の場合に Nothing を返します。
+            ' BASE POINT : CreateObject で ProgID "Excel.Application" の型を得ます。Excel使用不可の場合は例外になります。
 
-            objType = Type.GetTypeFromProgID("Excel.Application")
+            objType = CreateObject("Excel.Application").GetType()
 
             Try
                 ' エクセルインストール判定

@@ -349,9 +349,9 @@ Public Class Xml
                     End If
                 End If
                 ' The check function finishes its success path without a Return, so it yields the
-                ' default (zero) value of SysConst.Returns. This test relies on the False member's
-                ' value, so renumbering that enum changes which outcome stops the import.
-                If Fnc_CHK_Schema(strSearchFile, strChkSchemaName) <> SysConst.Returns.[False] Then
+                ' default (zero) value of SysConst.Returns; a difference returns False and stops the
+                ' import.
+                If Fnc_CHK_Schema(strSearchFile, strChkSchemaName) = SysConst.Returns.[False] Then
                     Return SysConst.Returns.[False]
                 End If
             End If

@@ -198,9 +198,9 @@ public class KMMM601_EC0 : System.IDisposable
                 return SysConst.Returns.Fatal;
             }
 
-            // GetTypeFromProgID returns null when Excel is not registered, which is checked inside
-            // the try below.
-            System.Type objExcelType = System.Type.GetTypeFromProgID("Excel.Application");
+            // CreateObject throws when Excel is not registered, which the outer catch reports as
+            // Fatal; the null check inside the try below stays.
+            System.Type objExcelType = Microsoft.VisualBasic.Interaction.CreateObject("Excel.Application", "").GetType();
             objExcel = new object();
 
             try

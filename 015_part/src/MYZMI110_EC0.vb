@@ -119,7 +119,7 @@ Public Class MYZMI110_EC0
             strExcelOutPath = Path.Combine(Common.KONPath, Common.v8ExcelName)
 
             ' ＣＯＭコンポーネントの生成 ---------------------------------------------
-            Dim typClassType As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As Type = CreateObject("Excel.Application").GetType()
 
             ' A failed start returns -1 before any file is touched.
             If PobjEXCEL.StartUp <> SysConst.Returns.Success Then

@@ -143,6 +143,14 @@ Public Class MYZMI120_EC0
     ''' Values are passed as indexes into Common.v8ExcelSheetName. Page1_1 and Page1_2 share 6, so
     ''' both parts are written to the same sheet, and Page3 serves all three Page3 blocks.
     ''' </summary>
+    ''' <summary>
+    ''' 処理区分 as the screen sets it (MYZMI120F0 対象区分): the center totals name the output file.
+    ''' </summary>
+    Private Enum Constｼｮﾘｶﾌﾞﾝ
+        小 = 0
+        中 = 1
+    End Enum
+
     Private Enum シート名INDEX
         X日目_1日目 = 1
         X日目_2日目 = 2
@@ -657,7 +665,7 @@ Public Class MYZMI120_EC0
             '厚生労働省様式原本Excelファイル名
             '排他チェック
             '１．Excelファイルがインストールされているか
-            Dim typClassType As System.Type = System.Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As System.Type = CreateObject("Excel.Application").GetType()
             '２．出力予定ファイル名とエクセルの拡張子が異なる場合は上書き禁止にする
             If PobjEXCEL.StartUp() Then Return Returns.ProcError
 

@@ -253,7 +253,7 @@ Public Class MYZMI130_EC0
             strExcelName = IO.Path.Combine(KONPath, v8ExcelName)
 
             'Excelオブジェクト生成
-            Dim typClassType As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As Type = CreateObject("Excel.Application").GetType()
 
             '原本ファイル選択
             If PobjEXCEL.StartUp <> Returns.Succeed Then

@@ -256,7 +256,7 @@ Partial Public Class MYZMI150F0
             If FLG_終了確認不要 = True Then
                 Call Sub_Dispose()
 
-            ElseIf ItsCustom.AskMsg.MessageDsp(12, ItsAppBase.Common.ProgramName) <> DialogResult.OK Then
+            ElseIf ItsCustom.AskMsg.MessageDsp(ItsCustom.AskMsg.種別.終了確認, ItsAppBase.Common.ProgramName) <> DialogResult.OK Then
                 e.Cancel = True
                 gct食品コードFR.Focus()
 
@@ -451,7 +451,7 @@ Partial Public Class MYZMI150F0
 #Region "検索"
     Private Sub Sub_ACT_検索()
         Dim Return_Search As ItsAppBase.SysConst.Returns_Search = ItsAppBase.SysConst.Returns_Search.Sql_Error
-        Dim FDFODMSTA As ItsEntity.FDFODMST = Nothing
+        Dim FDFODMSTA As New ItsEntity.FDFODMST
 
         ' The branch is chosen by ActiveControl, not by the double-clicked sender. A result is
         ' written only on Nml, so a cancelled search leaves the text unchanged.
@@ -541,7 +541,7 @@ Partial Public Class MYZMI150F0
 #Region "取消"
     Private Sub Sub_ACT_取消()
         ' The fields are reset only when the user answers OK.
-        If ItsCustom.AskMsg.MessageDsp(11, ItsAppBase.Common.ProgramName) = DialogResult.OK Then
+        If ItsCustom.AskMsg.MessageDsp(ItsCustom.AskMsg.種別.取消確認, ItsAppBase.Common.ProgramName) = DialogResult.OK Then
             '初期値に戻す
             Call Sub_CLR_Body()
 

@@ -87,7 +87,7 @@ Public Class MYZMI150_EC0
 
             ' This is Nothing when Excel is not registered. Fnc_CHK_ExcelFile reports that before
             ' any file is touched.
-            Dim typClassType As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As Type = CreateObject("Excel.Application").GetType()
 
             ' 起動
             If PobjEXCEL.StartUp() <> SysConst.Returns.Success Then

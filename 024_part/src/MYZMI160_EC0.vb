@@ -126,7 +126,7 @@ Public Class MYZMI160_EC0
             strOrgFileName = IO.Path.Combine(ItsAppBase.Common.FilePath, ItsAppBase.Common.v8ExcelOrgName)
             strExcelFileName = IO.Path.Combine(ItsAppBase.Common.KONPath, ItsAppBase.Common.v8ExcelName)
 
-            objExcel = System.Type.GetTypeFromProgID("Excel.Application")
+            objExcel = CreateObject("Excel.Application").GetType()
             If PobjEXCEL.StartUp() <> ItsAppBase.SysConst.Returns.Success Then
                 Return ItsAppBase.SysConst.Returns.Fault
             End If

@@ -86,7 +86,7 @@ Public Class CALDARIX_EC0
             strExcelFullName = IO.Path.Combine(KONPath, v8ExcelName) '      EXCEL出力フルパス
 
             'Excelの型取得
-            Dim typClassType As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As Type = CreateObject("Excel.Application").GetType()
 
             'Excelオブジェクトの生成
             If PobjEXCEL.StartUp <> Returns.OK Then

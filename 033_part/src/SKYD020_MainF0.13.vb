@@ -134,6 +134,26 @@ Partial Class SKYD020_MainF0
         新規行 = -1
     End Enum
 
+    ''' <summary>
+    ''' 報告書区分の種類（調理形態は料理コードの上 3 桁の区分）
+    ''' </summary>
+    Private Enum Enm報告書種類区分 As Integer
+        調理形態 = 4
+        献立分類 = 15
+    End Enum
+
+    ''' <summary>
+    ''' 明細の対象の繰返し（gcn個数1～4 など）の最後の番号
+    ''' </summary>
+    Private Enum Enm繰返数 As Integer
+        P = 4
+    End Enum
+
+    Private Enum _Enm_KeySel As Integer
+        no = 0
+        Yes = 1
+    End Enum
+
     Private Enum Enm読込区分 As Integer
         カレントコード = 0
         前コード = 1

@@ -316,7 +316,7 @@ Public Partial Class SKYD020_MainF0
             '動的に処理ボタン制御が行われるため意味をなさないコード(閉じない)
             If cntHead.Contains(Me.ActiveControl) Or cntButtons3.Contains(Me.ActiveControl) Then
             Else
-                If Penm処理区分 = ProcessMode1.Add Then
+                If Penm処理区分 = Enm処理区分.新規 Then
                     gcnH参照コード.Value = Nothing
                 End If
                 cntHead.Enabled = False

@@ -374,7 +374,7 @@ Partial Public Class SKYD020_MainF0
                         Dim drv As DataRowView = DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView)
                         ' Food rows go on to the staple mark. Every other row type goes to the
                         ' direct-delivery check, which skips the staple mark.
-                        If ObjToInt(drv("KONRSKBN")) = Enm食品区分.食品 Then
+                        If ObjToInt(drv("KONRSKBN")) = Enm料理区分.食品 Then
                             gmrGrid1_料理食品一覧.CurrentCellPosition = New MD.CellPosition(RowIndex, "chk主食マーク")
                         Else
                             gmrGrid1_料理食品一覧.CurrentCellPosition = New MD.CellPosition(RowIndex, "chk直送区分")
@@ -681,7 +681,7 @@ Partial Public Class SKYD020_MainF0
                             End If
                     End Select
                 ElseIf e.CellName = "chk直送区分" AndAlso
-                        ObjToInt(dr("KONRSKBN")) = Enm食品区分.料理 Then
+                        ObjToInt(dr("KONRSKBN")) = Enm料理区分.料理 Then
                     ' The direct-delivery value of a dish row is copied to the rows below it, up
                     ' to the last food of that dish. If lastIdx is not past the dish row, nothing
                     ' is copied.

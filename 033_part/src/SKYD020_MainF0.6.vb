@@ -394,7 +394,7 @@ Partial Public Class SKYD020_MainF0
                         gmrGrid1_料理食品一覧.CurrentCell.Value = data食品.FODKEY
                         If Fnc_CHK_G食品コード(index, True) = SysConst.Returns.Success Then
                             '主食、直送
-                            If SysValope.ObjToInt(DirectCast(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row, DataRow)("KONRSKBN")) = Enm料理区分.献立行 Then
+                            If SysValope.ObjToInt(DirectCast(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row, DataRow)("KONRSKBN")) = Enm料理区分.食品 Then
                                 gmrGrid1_料理食品一覧.CurrentCellPosition = New CellPosition(index, "chk主食マーク")
                             Else
                                 gmrGrid1_料理食品一覧.CurrentCellPosition = New CellPosition(index, "chk直送区分")
@@ -458,7 +458,7 @@ Partial Public Class SKYD020_MainF0
             r = DirectCast(gr.DataBoundItem, DataRowView)
 
             Select Case SysValope.ObjToInt(r("KONRSKBN"))
-                Case Enm料理区分.献立行
+                Case Enm料理区分.食品
 
                     Dim strSCD As String = SysValope.ObjToStr(r("KONSCD"))
                     Using objMaster As New Master

@@ -259,7 +259,7 @@ Partial Public Class SKYD020_MainF0
         If intKonTBNRCD <> 0 Then
             Using tcMAster As New Master
                 Using objFDHOUKOK As New FDHOUKOK
-                    If tcMAster.GetFDHOUKOK(_Enm_FHOUKOK.献立分類, intKonTBNRCD, objFDHOUKOK) = Returns.RetOK Then
+                    If tcMAster.GetFDHOUKOK(Enm報告書種類区分.献立分類, intKonTBNRCD, objFDHOUKOK) = Returns.RetOK Then
                         gcfB1献立分類名.Text = objFDHOUKOK.HOUNAME
                     Else
                         ' The placeholder name is shown even when no message is wanted, and the

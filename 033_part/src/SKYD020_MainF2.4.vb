@@ -155,6 +155,7 @@ Partial Public Class SKYD020_MainF2
     ''' <param name="m">処理する Message。このメッセージは、ウィンドウプロシージャに送信されるので、値を変更しないでください</param>
     ''' <returns></returns>
     Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+        Const WM_SYSKEYDOWN As Integer = &H104
 
         ''コントロールに到達する前にキーイベントを処理する
         ''F10 を戻るボタンへ割り当て

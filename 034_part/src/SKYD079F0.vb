@@ -1308,10 +1308,10 @@ Partial Public Class SKYD079F0
             '実行処理
             If olbj_csv.ExportCsv(strFileName, dttCsvData,
                                       CstrDelimiter,
-                                      ItsEditFile.Csv.DoubleQuotation.No,
-                                      ItsEditFile.Csv.FirstLine.ColumnHeader,
-                                      ItsEditFile.Csv.MsgDsp.MessageWindow,
-                                      ItsEditFile.Csv.SaveMode.Write) <> ItsAppBase.SysConst.Returns.OK Then
+                                      ItsEditFile.Csv.DoubleQuotation.Off,
+                                      ItsEditFile.Csv.FirstLine.ColumnName,
+                                      ItsEditFile.Csv.MsgDsp.On,
+                                      ItsEditFile.Csv.SaveMode.OverWrite) <> ItsAppBase.SysConst.Returns.OK Then
                 Return ItsAppBase.SysConst.Returns.NG
             End If
 

@@ -17,14 +17,6 @@ Partial Public Class SKYD100F0
     '****************************************************************************************
     '*	機能　　：　献立作成・原単位作成　各処理分岐
     '****************************************************************************************
-    ''' <summary>
-    ''' Row範囲 and Col範囲 are the range anchor, with -1 meaning none is set. Both are reset to -1
-    ''' whenever range mode ends.
-    ''' </summary>
-    Private Col範囲 As Integer
-    Private dec退避 As Decimal
-    Private FLG_Gridチェック済 As Boolean
-
     '料理名入力中
     Private Sub gmrGrid_Enter(sender As Object, e As EventArgs) Handles gmrGrid.Enter
         Try
@@ -598,7 +590,7 @@ Partial Public Class SKYD100F0
 
                 Call Sub_印刷Data作成(dtp)
 
-                If Not (Fnc_Print(enm印刷区分, dtp)) Then Exit Sub
+                If Fnc_Print(enm印刷区分, dtp) <> SysConst.Returns.Ｔ正常 Then Exit Sub
 
             Finally
                 ' This runs even when Fnc_Print fails and the Exit Sub above is taken.

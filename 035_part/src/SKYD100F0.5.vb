@@ -11,6 +11,7 @@ Partial Public Class SKYD100F0
         朝 = 1
         昼 = 2
         晩 = 3
+        給食_２ = 2
     End Enum
 #End Region
 

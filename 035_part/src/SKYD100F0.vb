@@ -26,6 +26,10 @@ Partial Public Class SKYD100F0
     Private Err_Obj As Object    'エラー要素用
     Private m_FormStyle As enmFormStyle '1行目のフォーム属性
     Private dtm指定日付 As DateTime = #1/1/1900#         '指定日
+    ''' <summary>
+    ''' Row範囲 and Col範囲 are the range anchor, with -1 meaning none is set. Both are reset to -1
+    ''' whenever range mode ends.
+    ''' </summary>
     Private Row範囲 As Integer = 0, Col範囲 As Integer = 0
     Private str退避 As String = String.Empty, dec退避 As Decimal = 0
     Private FLG_起動エラー As Boolean = False, FLG_Gridチェック済 As Boolean

@@ -14,8 +14,6 @@ Partial Public Class SKYD300YF0
 
     'Windows フォーム デザイナーで必要です。
 
-    Public Property W印刷設定 As ItsEntity.W印刷設定
-
     ''' <summary>
     ''' Reads 率, so it uses current rates only when Sub_CALC_率 has run first.
     ''' </summary>

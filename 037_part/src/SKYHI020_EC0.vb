@@ -182,7 +182,7 @@ Public Class SKYHI020_EC0
 
             ' Returns Nothing when Excel is not registered; Fnc_CHK_ExcelFile turns that into a
             ' message.
-            Dim typClassType As Type = Type.GetTypeFromProgID("Excel.Application")
+            Dim typClassType As Type = CreateObject("Excel.Application").GetType()
 
             If PobjEXCEL.StartUp() <> SysConst.Returns.ProcOK Then
                 Return SysConst.Returns.ProcErr

@@ -617,6 +617,115 @@ Partial Public Class LANBENOF0
         If Fnc_CHK_連番TO() <> SysConst.Returns.Success Then Return SysConst.Returns.Err
         Return SysConst.Returns.Success
     End Function
+
+    ''' <summary>
+    ''' 試案コード（スケジュールNo）チェック：処理年月の日程がある試案か。flgGet日付 のとき摘要日・印刷範囲に試案の初日と末日を入れ、試案コード決定とする
+    ''' </summary>
+    Private Function Fnc_CHK_スケジュールNO(ByVal flgGet日付 As Boolean) As SysConst.Returns
+        Dim int試案コード As Integer = SysValope.ObjToInt(gcnスケジュールNo.Value)
+        If int試案コード = 0 Then
+            gcnスケジュールNo.Focus()
+            Return SysConst.Returns.Failure
+        End If
+
+        Using objDA As New DataAccess, objParam As New DataParam_SQLServer, dttGetData As New DataTable
+            objParam.Add_In("@i試案コード", int試案コード)
+            objParam.Add_In("@i年月", String.Concat(CStr(m_year2), m_month2.ToString("00")))
+            If objDA.SP_GetData("LANBENOS300Check試案コード", objParam, dttGetData) <> SysConst.Returns.Success Then
+                gcnスケジュールNo.Focus()
+                Return SysConst.Returns.Err
+            End If
+
+            If flgGet日付 Then
+                Dim dtmFR As Date = CDate(dttGetData.Rows(0)("SIAYMD"))
+                Dim dtmTO As Date = CDate(dttGetData.Rows(dttGetData.Rows.Count - 1)("SIAYMD"))
+                gcn摘要日年FR.Value = dtmFR.Year
+                gcn摘要日月FR.Value = dtmFR.Month
+                gcn摘要日日FR.Value = dtmFR.Day
+                gcn摘要日年TO.Value = dtmTO.Year
+                gcn摘要日月TO.Value = dtmTO.Month
+                gcn摘要日日TO.Value = dtmTO.Day
+                gcn印刷範囲日FR.Value = dtmFR.Day
+                gcn印刷範囲日TO.Value = dtmTO.Day
+                Call Sub_Enabled_Control(実行モード.試案コード決定)
+            End If
+        End Using
+
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 印刷範囲FRチェック：摘要日FRの年月と合わせて日付になり、摘要範囲内にあること
+    ''' </summary>
+    Private Function Fnc_CHK_印刷範囲FR() As SysConst.Returns
+        Dim dtm印刷FR As Date
+        If SysValope.V8IntTryToDate(SysValope.ObjToInt(gcn摘要日年FR.Value), SysValope.ObjToInt(gcn摘要日月FR.Value), SysValope.ObjToInt(gcn印刷範囲日FR.Value), dtm印刷FR) <> SysConst.Returns.Success _
+            OrElse Fnc_CHK_摘要範囲(dtm印刷FR) <> SysConst.Returns.Success Then
+            SysMsg.MessageID = SysMsg.ID.C_メッセージID_IllegalOut
+            SysMsg.MessageItem2 = CstrTitleText
+            SysMsg.MessageDsp()
+            gcn印刷範囲日FR.Focus()
+            Return SysConst.Returns.Err
+        End If
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 印刷範囲TOチェック：摘要日TOの年月と合わせて日付になり、摘要範囲内で印刷範囲FR以降であること
+    ''' </summary>
+    Private Function Fnc_CHK_印刷範囲TO() As SysConst.Returns
+        Dim dtm印刷FR As Date, dtm印刷TO As Date
+        If SysValope.V8IntTryToDate(SysValope.ObjToInt(gcn摘要日年TO.Value), SysValope.ObjToInt(gcn摘要日月TO.Value), SysValope.ObjToInt(gcn印刷範囲日TO.Value), dtm印刷TO) <> SysConst.Returns.Success _
+            OrElse Fnc_CHK_摘要範囲(dtm印刷TO) <> SysConst.Returns.Success Then
+            SysMsg.MessageID = SysMsg.ID.C_メッセージID_IllegalOut
+            SysMsg.MessageItem2 = CstrTitleText
+            SysMsg.MessageDsp()
+            gcn印刷範囲日TO.Focus()
+            Return SysConst.Returns.Err
+        End If
+        If SysValope.V8IntTryToDate(SysValope.ObjToInt(gcn摘要日年FR.Value), SysValope.ObjToInt(gcn摘要日月FR.Value), SysValope.ObjToInt(gcn印刷範囲日FR.Value), dtm印刷FR) = SysConst.Returns.Success _
+            AndAlso dtm印刷TO < dtm印刷FR Then
+            SysMsg.MessageID = SysMsg.ID.C_メッセージID_IllegalThanTo
+            SysMsg.MessageItem2 = CstrTitleText
+            SysMsg.MessageDsp()
+            gcn印刷範囲日TO.Focus()
+            Return SysConst.Returns.Err
+        End If
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 日付が摘要日FR～TOの範囲にあるか
+    ''' </summary>
+    Private Function Fnc_CHK_摘要範囲(ByVal dtm日付 As Date) As SysConst.Returns
+        Dim dtm摘要FR As Date, dtm摘要TO As Date
+        If SysValope.V8IntTryToDate(SysValope.ObjToInt(gcn摘要日年FR.Value), SysValope.ObjToInt(gcn摘要日月FR.Value), SysValope.ObjToInt(gcn摘要日日FR.Value), dtm摘要FR) <> SysConst.Returns.Success _
+            OrElse SysValope.V8IntTryToDate(SysValope.ObjToInt(gcn摘要日年TO.Value), SysValope.ObjToInt(gcn摘要日月TO.Value), SysValope.ObjToInt(gcn摘要日日TO.Value), dtm摘要TO) <> SysConst.Returns.Success _
+            OrElse dtm日付 < dtm摘要FR OrElse dtm日付 > dtm摘要TO Then
+            Return SysConst.Returns.Err
+        End If
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 連番TOチェック：未入力（0）は 99、FRより小さいときはエラー
+    ''' </summary>
+    Private Function Fnc_CHK_連番TO() As SysConst.Returns
+        Dim intFR As Integer = SysValope.ObjToInt(gcn連番FR.Value)
+        Dim intTO As Integer = SysValope.ObjToInt(gcn連番TO.Value)
+        If intTO = 0 Then
+            gcn連番TO.Value = 99
+            intTO = SysValope.ObjToInt(gcn連番TO.Value)
+        End If
+        If intTO < intFR Then
+            SysMsg.MessageID = SysMsg.ID.C_メッセージID_IllegalThanTo
+            SysMsg.MessageItem2 = CstrTitleText
+            SysMsg.MessageDsp()
+            gcn連番TO.Focus()
+            Return SysConst.Returns.Err
+        End If
+        Return SysConst.Returns.Success
+    End Function
 #End Region
 
 End Class

@@ -83,6 +83,65 @@ Partial Public Class LANBENOF0
 
 #End Region
 
+#Region "DB読込"
+    ''' <summary>
+    ''' 対象データ（日毎の献立）取得
+    ''' </summary>
+    Private Function Fnc_DB_Get対象データ(ByRef dttData As DataTable) As SysConst.Returns
+        Using dacCom As New DataAccess, prmCom As New DataParam_SQLServer
+            Sub_DB_SetParam(prmCom)
+            ' Sub_DB_SetParam clears the list, so the count goes in after it.
+            prmCom.Add_Out("@s件数", 0, SqlDbType.Int)
+            Select Case dacCom.SP_GetData("LANBENOS000Get対象データ", prmCom, dttData)
+                Case SysConst.Returns.Success
+                    If ObjToInt(prmCom.Item("@s件数").Value) = 0 Then
+                        Return SysConst.Returns.Failure
+                    End If
+                Case SysConst.Returns.Failure
+                    Return SysConst.Returns.Failure
+                Case Else
+                    Return SysConst.Returns.Err
+            End Select
+        End Using
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 対象データ詳細（日毎・対象毎の料理と食品）取得
+    ''' </summary>
+    Private Function Fnc_DB_Get対象データ_詳細(ByRef dttData As DataTable) As SysConst.Returns
+        Using dacCom As New DataAccess, prmCom As New DataParam_SQLServer
+            Sub_DB_SetParam(prmCom)
+            Select Case dacCom.SP_GetData("LANBENOS100Get対象データ_詳細", prmCom, dttData)
+                Case SysConst.Returns.Success
+                Case SysConst.Returns.Failure
+                    Return SysConst.Returns.Failure
+                Case Else
+                    Return SysConst.Returns.Err
+            End Select
+        End Using
+        Return SysConst.Returns.Success
+    End Function
+
+    ''' <summary>
+    ''' 試案コード取得
+    ''' </summary>
+    Private Sub Sub_Get試案コード(str年月 As String, int年月区分 As Integer, ByRef int試案コード As Integer)
+        Using clsDataAccess As New DataAccess, clsDataParam As New DataParam_SQLServer, dttGetData As New DataTable
+            clsDataParam.Add_In("@i年月", str年月)
+            clsDataParam.Add_In("@i年月区分", int年月区分)
+            Select Case clsDataAccess.SP_GetData("LANBENOS200Get試案コード", clsDataParam, dttGetData)
+                Case SysConst.Returns.Success
+                    int試案コード = ObjToInt(dttGetData.Rows(0)("SIACODE"))
+                ' No data yields 0. Any other result leaves the caller's value unchanged.
+                Case SysConst.Returns.Failure
+                    int試案コード = 0
+                Case Else
+            End Select
+        End Using
+    End Sub
+#End Region
+
 #Region "帳票印刷"
     ' ************************************************************************************************
     '　機能： 引数で指定された区分による帳票印刷を行う。
@@ -538,6 +597,44 @@ Partial Public Class LANBENOF0
 
     End Sub
 
+#End Region
+
+#Region "数量・食数"
+    ''' <summary>
+    ''' 数量と食数の区分２（学年別人数・教員数）と入力できる対象数・教員数を 0 にし、食数を計算し直す
+    ''' </summary>
+    Private Sub Sub_SET_数量()
+        For Each gcnWork As GrapeCity.Win.Editors.GcNumber In {gcn予定数量0_2, gcn予定数量1_2, gcn予定数量2_2, gcn予定数量3_2, gcn予定数量4_2, gcn予定数量5_2,
+                                                              gcn対象数0, gcn教員数0, gcn教員数2, gcn対象数4, gcn教員数4, gcn対象数5, gcn教員数5}
+            gcnWork.Value = 0
+        Next
+        Call Sub_SET_計算()
+    End Sub
+
+    ''' <summary>
+    ''' 食数計の計算：児童の対象数は学年別人数の計（区分３は２学年ずつの計）、食数計 = 対象数 + 教員数、合計は各列の計
+    ''' </summary>
+    Private Sub Sub_SET_計算()
+        Dim dec学年() As Decimal = {ObjToDec(gcn予定数量0_2.Value), ObjToDec(gcn予定数量1_2.Value), ObjToDec(gcn予定数量2_2.Value),
+                                    ObjToDec(gcn予定数量3_2.Value), ObjToDec(gcn予定数量4_2.Value), ObjToDec(gcn予定数量5_2.Value)}
+        gcn予定数量1_3.Value = dec学年(0) + dec学年(1)
+        gcn予定数量3_3.Value = dec学年(2) + dec学年(3)
+        gcn予定数量5_3.Value = dec学年(4) + dec学年(5)
+        gcn対象数2.Value = dec学年.Sum()
+
+        Dim gcn対象数() As GrapeCity.Win.Editors.GcNumber = {gcn対象数0, gcn対象数1, gcn対象数2, gcn対象数3, gcn対象数4, gcn対象数5}
+        Dim gcn教員数() As GrapeCity.Win.Editors.GcNumber = {gcn教員数0, gcn教員数1, gcn教員数2, gcn教員数3, gcn教員数4, gcn教員数5}
+        Dim gcn食数計() As GrapeCity.Win.Editors.GcNumber = {gcn食数計0, gcn食数計1, gcn食数計2, gcn食数計3, gcn食数計4, gcn食数計5}
+        Dim dec対象計 As Decimal = 0, dec教員計 As Decimal = 0
+        For i As Integer = 0 To 5
+            dec対象計 += ObjToDec(gcn対象数(i).Value)
+            dec教員計 += ObjToDec(gcn教員数(i).Value)
+            gcn食数計(i).Value = ObjToDec(gcn対象数(i).Value) + ObjToDec(gcn教員数(i).Value)
+        Next
+        gcn合計対象数.Value = dec対象計
+        gcn合計教員数.Value = dec教員計
+        gcn合計食数計.Value = dec対象計 + dec教員計
+    End Sub
 #End Region
 
 #Region "DataTable"

@@ -98,7 +98,7 @@ Public Class ELRENOR230C_EC0
         Try
             strOrgExcelName = System.IO.Path.Combine(FilePath, v8ExcelOrgName)
             strExcelName = System.IO.Path.Combine(KONPath, v8ExcelName)
-            objXLAPP = Type.GetTypeFromProgID("Excel.Application")
+            objXLAPP = CreateObject("Excel.Application").GetType()
 
             If PobjEXCEL.StartUp <> Returns.Success Then Return Returns.Err
             Dim strExt = PobjEXCEL.ExcelFileExtension

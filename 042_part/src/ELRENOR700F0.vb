@@ -179,6 +179,7 @@ Public Class ELRENOR700F0
         End Try
     End Sub
     Protected Overrides Function ProcessKeyPreview(ByRef m As System.Windows.Forms.Message) As Boolean
+        Const WM_SYSKEYDOWN As Integer = &H104
         ' F10 arrives as WM_SYSKEYDOWN because Windows treats it as a system key. It closes the
         ' form, and FormClosing then asks for confirmation.
         If m.WParam = CType(Keys.F10, IntPtr) AndAlso Not isF10_Processed AndAlso m.Msg = WM_SYSKEYDOWN Then

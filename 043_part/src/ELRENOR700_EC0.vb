@@ -219,7 +219,7 @@ Public Class ELRENOR700_EC0
 
             ' This is Nothing when Excel is not registered. Fnc_CHK_ExcelFile rejects that before
             ' Activator.CreateInstance is reached.
-            typClassType = System.Type.GetTypeFromProgID("Excel.Application")
+            typClassType = CreateObject("Excel.Application").GetType()
 
             'Excel(EXE)の起動
             If Me.PobjEXCEL.StartUp() <> Returns.RTN_SUCCESS Then Return Returns.RTN_ERROR

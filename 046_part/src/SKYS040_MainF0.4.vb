@@ -897,6 +897,178 @@ Partial Public Class SKYS040_MainF0
 
     End Function
 #End Region
+#Region "Fnc_CHK_B報告区分_月報"
+    Private Function Fnc_CHK_B報告区分_月報(ByVal BlnMsg As Boolean) As Returns
+
+        Dim int報告区分月報 As Integer
+        Dim blnError As Boolean = False
+        int報告区分月報 = ObjToInt(gcnB月報.Value)
+
+        gcrB月報名.Text = String.Empty
+
+        Try
+            '値チェック
+            If int報告区分月報 = 0 Then
+                '正常終了
+                Return Returns.RTN_SUCCESS
+            End If
+
+            '名称表示チェック
+            Using objFDHOUKOK As New FDHOUKOK
+                Using myDbAccess As New Master
+                    If myDbAccess.GetFDHOUKOK(3, int報告区分月報, objFDHOUKOK) = Returns.RTN_SUCCESS Then
+                        gcrB月報名.Text = objFDHOUKOK.HOUNAME
+                        '正常終了
+                        Return Returns.RTN_SUCCESS
+                    End If
+                    gcrB月報名.Text = Cst名称表示エラー12
+                    If BlnMsg = True Then
+                        gcnB月報.Focus()
+                        SysMsg.MessageID = 1904
+                        SysMsg.MessageItem1 = CSTERR05
+                        SysMsg.MessageItem2 = CstrPGNAME
+                        SysMsg.MessageDsp()
+                    End If
+                    blnError = True
+
+                    Return Returns.RTN_ERROR
+                End Using
+            End Using
+        Finally
+            Call Sub_SET_CtrlColor(gcnB月報, blnError)
+        End Try
+
+    End Function
+#End Region
+#Region "Fnc_CHK_B報告区分_他月報"
+    Private Function Fnc_CHK_B報告区分_他月報(ByVal BlnMsg As Boolean) As Returns
+
+        Dim int報告区分他月報 As Integer
+        Dim blnError As Boolean = False
+        int報告区分他月報 = ObjToInt(gcnB他月報.Value)
+
+        gcrB他月報名.Text = String.Empty
+
+        Try
+            '値チェック
+            If int報告区分他月報 = 0 Then
+                '正常終了
+                Return Returns.RTN_SUCCESS
+            End If
+
+            '名称表示チェック
+            Using objFDHOUKOK As New FDHOUKOK
+                Using myDbAccess As New Master
+                    If myDbAccess.GetFDHOUKOK(5, int報告区分他月報, objFDHOUKOK) = Returns.RTN_SUCCESS Then
+                        gcrB他月報名.Text = objFDHOUKOK.HOUNAME
+                        '正常終了
+                        Return Returns.RTN_SUCCESS
+                    End If
+                    gcrB他月報名.Text = Cst名称表示エラー12
+                    If BlnMsg = True Then
+                        gcnB他月報.Focus()
+                        SysMsg.MessageID = 1904
+                        SysMsg.MessageItem1 = CSTERR05
+                        SysMsg.MessageItem2 = CstrPGNAME
+                        SysMsg.MessageDsp()
+                    End If
+                    blnError = True
+
+                    Return Returns.RTN_ERROR
+                End Using
+            End Using
+        Finally
+            Call Sub_SET_CtrlColor(gcnB他月報, blnError)
+        End Try
+
+    End Function
+#End Region
+#Region "Fnc_CHK_B発注数指示"
+    Private Function Fnc_CHK_B発注数指示(ByVal BlnMsg As Boolean) As Returns
+
+        Dim int発注数指示 As Integer
+        Dim blnError As Boolean = False
+        int発注数指示 = ObjToInt(gcnB発注数指示.Value)
+
+        gcrB発注数指示名.Text = String.Empty
+
+        Try
+            '値チェック
+            If int発注数指示 = 0 Then
+                '正常終了
+                Return Returns.RTN_SUCCESS
+            End If
+
+            '名称表示チェック
+            Using objFDHOUKOK As New FDHOUKOK
+                Using myDbAccess As New Master
+                    If myDbAccess.GetFDHOUKOK(36, int発注数指示, objFDHOUKOK) = Returns.RTN_SUCCESS Then
+                        gcrB発注数指示名.Text = objFDHOUKOK.HOUNAME
+                        '正常終了
+                        Return Returns.RTN_SUCCESS
+                    End If
+                    gcrB発注数指示名.Text = Cst名称表示エラー12
+                    If BlnMsg = True Then
+                        gcnB発注数指示.Focus()
+                        SysMsg.MessageID = 1904
+                        SysMsg.MessageItem1 = CSTERR51
+                        SysMsg.MessageItem2 = CstrPGNAME
+                        SysMsg.MessageDsp()
+                    End If
+                    blnError = True
+
+                    Return Returns.RTN_ERROR
+                End Using
+            End Using
+        Finally
+            Call Sub_SET_CtrlColor(gcnB発注数指示, blnError)
+        End Try
+
+    End Function
+#End Region
+#Region "Fnc_CHK_B発注群"
+    Private Function Fnc_CHK_B発注群(ByVal BlnMsg As Boolean) As Returns
+
+        Dim int発注群 As Integer
+        Dim blnError As Boolean = False
+        int発注群 = ObjToInt(gcnB発注群.Value)
+
+        gcrB発注群名.Text = String.Empty
+
+        Try
+            '値チェック
+            If int発注群 = 0 Then
+                '正常終了
+                Return Returns.RTN_SUCCESS
+            End If
+
+            '名称表示チェック
+            Using objFDHOUKOK As New FDHOUKOK
+                Using myDbAccess As New Master
+                    If myDbAccess.GetFDHOUKOK(6, int発注群, objFDHOUKOK) = Returns.RTN_SUCCESS Then
+                        gcrB発注群名.Text = objFDHOUKOK.HOUNAME
+                        '正常終了
+                        Return Returns.RTN_SUCCESS
+                    End If
+                    gcrB発注群名.Text = Cst名称表示エラー12
+                    If BlnMsg = True Then
+                        gcnB発注群.Focus()
+                        SysMsg.MessageID = 1904
+                        SysMsg.MessageItem1 = CSTERR05
+                        SysMsg.MessageItem2 = CstrPGNAME
+                        SysMsg.MessageDsp()
+                    End If
+                    blnError = True
+
+                    Return Returns.RTN_ERROR
+                End Using
+            End Using
+        Finally
+            Call Sub_SET_CtrlColor(gcnB発注群, blnError)
+        End Try
+
+    End Function
+#End Region
 
 #End Region
 

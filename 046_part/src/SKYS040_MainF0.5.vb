@@ -3,6 +3,20 @@ Option Compare Text
 Partial Public Class SKYS040_MainF0
     Inherits System.Windows.Forms.Form
 
+    Private Sub Sub_Set_ComboBox_個数表示()
+        Dim dsCmb As DataSet = Fnc_Cmb_CreateDataSet_個数表示()
+        cmbB個数表示.AutoGenerateColumns = False
+        cmbB個数表示.DataSource = dsCmb
+        cmbB個数表示.DataMember = "CmbTable"
+        Dim Ocolumn1 As New GrapeCity.Win.Editors.ListColumn("選択肢")
+        Ocolumn1.DataPropertyName = "選択肢"
+        Ocolumn1.AutoWidth = True
+        cmbB個数表示.ListColumns.Add(Ocolumn1)
+        cmbB個数表示.TextFormat = "[0]"
+        cmbB個数表示.SelectedIndex = -1
+        cmbB個数表示.DropDown.Direction = GrapeCity.Win.Editors.DropDownDirection.Down
+    End Sub
+
     Private Sub Sub_Set_ComboBox_基礎食品群()
         Dim dsCmb As DataSet = Fnc_Cmb_CreateDataSet_基礎食品群()
 
@@ -482,7 +496,7 @@ Partial Public Class SKYS040_MainF0
             gcb一覧表示_S3.Enabled = False
             ' Delete and the spec, blend and per-grade supply create buttons need an existing
             ' record, so they are enabled only in update mode.
-            If Penm処理区分 = ItsAppBase.Program.ExecuteMode.PROCCESING_UPDATE Then
+            If Penm処理区分 = ItsAppBase.Program.ExecuteMode.Update Then
                 gcb削除.Enabled = True
                 gcb食品規格作成_S3.Enabled = True
                 gcb食品配合作成_S3.Enabled = True

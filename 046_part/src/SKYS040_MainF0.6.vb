@@ -492,4 +492,137 @@ Partial Public Class SKYS040_MainF0
 
     End Sub
 
+    '----------------------------------------------------------------------*
+    '　ＤＢ　アレルギー名称取得
+    '----------------------------------------------------------------------*
+    Private Function Fnc_DB_Getアレルギー名称() As Returns
+        Using lclsDA As New DataAccess, lclsParam As New DataParam_SQLServer, ldttDT As New DataTable
+            If lclsDA.SP_GetData("SKYS040S300Getアレルギー名称", lclsParam, ldttDT) <> Returns.RTN_SUCCESS Then
+                Return Returns.RTN_ERROR
+            End If
+            Call Sub_SET_Body名称(ldttDT)
+        End Using
+        Return Returns.Processed
+    End Function
+
+    '----------------------------------------------------------------------*
+    '　ＤＢ　食品情報読込
+    '----------------------------------------------------------------------*
+    Private Function Fnc_DB_Read食品情報(ByVal int読込区分 As Enm読込区分, ByVal str食品コード As String) As Returns
+        '参照コードの読込では画面の食品コードを書き換えない
+        Dim blnHset As Boolean = int読込区分 <> Enm読込区分.カレントコード OrElse str食品コード.TrimEnd = gctH食品コード.Text.TrimEnd
+        Using lclsDA As New DataAccess, lclsParam As New DataParam_SQLServer, ldttDT As New DataTable
+            lclsParam.Add_In("@i読込区分", int読込区分)
+            lclsParam.Add_In("@i食品コード", str食品コード.TrimEnd)
+            Select Case lclsDA.SP_GetData("SKYS040S000Get食品情報", lclsParam, ldttDT)
+                Case Returns.RTN_SUCCESS
+                    Call Sub_SET_Display(blnHset, ldttDT)
+                    Call Sub_SET_Bアレルギー(ldttDT)
+                Case Returns.RTN_NODATA
+                    Return Returns.RTN_NOTEXISTS
+                Case Else
+                    Return Returns.RTN_ERROR
+            End Select
+        End Using
+        Return Returns.RTN_SUCCESS
+    End Function
+
+    '----------------------------------------------------------------------*
+    '　ＤＢ　食品情報登録
+    '----------------------------------------------------------------------*
+    Private Function Fnc_DB_Set食品情報() As Returns
+        '基礎食品群：コンボの並び順 → FODEIYOS（Sub_SET_Display の逆）
+        Dim int基礎食品群() As Integer = If(Pstr区分4 = "1", {1, 5, 3, 7, 2, 6, 4, 0}, {1, 2, 3, 4, 0})
+        Dim intFODEIYOS As Integer = 0
+        If cmbB基礎食品群.SelectedIndex >= 0 AndAlso cmbB基礎食品群.SelectedIndex < int基礎食品群.Length Then intFODEIYOS = int基礎食品群(cmbB基礎食品群.SelectedIndex)
+        Dim dttアレルギー As New DataTable
+        dttアレルギー.Columns.Add("ARENO", GetType(Integer))
+        dttアレルギー.Columns.Add("FODARERUGI", GetType(Integer))
+        For intIndex As Integer = 1 To 27
+            Dim intValue As Integer
+            Call Sub_GET_アレルギー値(intIndex, intValue)
+            dttアレルギー.Rows.Add(Pobjアレルギー(intIndex).項目番号, intValue)
+        Next
+        Using lclsDA As New DataAccess, lclsParam As New DataParam_SQLServer
+            With lclsParam
+                .Add_In("@iFODKEY", gctH食品コード.Text.TrimEnd)
+                .Add_In("@iFODNAME", gctB食品名.Text.TrimEnd)
+                .Add_In("@iFODKANA", gctBカナ名.Text.TrimEnd)
+                .Add_In("@iFODRAKNM", gctB略名1.Text.TrimEnd)
+                .Add_In("@iFODHIRARYAK", gctB略名2.Text.TrimEnd)
+                .Add_In("@iFODHIRAGANA", gctBひらがな名.Text.TrimEnd)
+                .Add_In("@iFODHACYUMEI", gctB発注用食品名.Text.TrimEnd)
+                .Add_In("@iFODCOPY5TEI", gctH参照コード.Text.TrimEnd)
+                .Add_In("@iFODMEIKANAME", gctBメーカー名.Text.TrimEnd)
+                .Add_In("@iFODHNAME1", gctBコメント1.Text.TrimEnd)
+                .Add_In("@iFODHNAME2", gctBコメント2.Text.TrimEnd)
+                .Add_In("@iFODHNAME3", gctBコメント3.Text.TrimEnd)
+                .Add_In("@iFODHNAME4", gctBコメント4.Text.TrimEnd)
+                .Add_In("@iFODHACCD", SysValope.ObjToInt(gcnB仕入先コード.Value))
+                .Add_In("@iFODKENKY", SysValope.ObjToInt(gcnB週報.Value))
+                .Add_In("@iFODHOKEN", SysValope.ObjToInt(gcnB月報.Value))
+                .Add_In("@iFODETC1", SysValope.ObjToInt(gcnB他月報.Value))
+                .Add_In("@iFODSZEIKBN", If(gccB消費税_内税.Checked, FODSZEIKBN.v内税, If(gccB消費税_非課税.Checked, FODSZEIKBN.v非課税, FODSZEIKBN.v外税)))
+                .Add_In("@iFODYTANI", If(gccB容量単位_ml.Checked, FODYTANI.vミリリットル, FODYTANI.vグラム))
+                .Add_In("@iFODEIYOS", intFODEIYOS)
+                .Add_In("@iFODYOBIS2", If(gcfB終売区分.Checked, 1, 0))
+                .Add_In("@iFODCTL", If(gcfB調味料区分.Checked, 9, 0))
+                .Add_In("@iFODZAIKB", If(gcfB在庫区分.Checked, 1, 0))
+                .Add_In("@iFODYOBIS1", SysValope.ObjToInt(gcnB発注数指示.Value))
+                .Add_In("@iFODHACYUKBN", If(gccB発注サイクル_週単位.Checked, GetConst.v発注サイクル._週単位, If(gccB発注サイクル_月単位.Checked, GetConst.v発注サイクル._月単位, If(gccB発注サイクル_上下旬.Checked, GetConst.v発注サイクル._上下旬, GetConst.v発注サイクル._日単位))))
+                .Add_In("@iFODTIME_HOUR", SysValope.ObjToInt(gcnB納入予定時.Value))
+                .Add_In("@iFODTIME_MINUTE", SysValope.ObjToInt(gcnB納入予定分.Value))
+                .Add_In("@iFODNISSU", SysValope.ObjToInt(gcnB納入予定日.Value))
+                .Add_In("@iFODHGUNCD", SysValope.ObjToInt(gcnB発注群.Value))
+                .Add_In("@iFODKSDSP", If(cmbB個数表示.SelectedIndex < 0, 0, DirectCast(cmbB個数表示.DataSource, DataSet).Tables("CmbTable").Rows(cmbB個数表示.SelectedIndex).Item("HOUCODE")))
+                .Add_In("@iFODYOBIS3", If(cmbB産地区分.SelectedIndex < 0, 0, DirectCast(cmbB産地区分.DataSource, DataSet).Tables("CmbTable").Rows(cmbB産地区分.SelectedIndex).Item("HOUCODE")))
+                .Add_In("@iFODYOBII1", If(cmbB見積区分.SelectedIndex < 0, 0, DirectCast(cmbB見積区分.DataSource, DataSet).Tables("CmbTable").Rows(cmbB見積区分.SelectedIndex).Item("HOUCODE")))
+                .Add_In("@iFODYOBII2", If(gcfB見本品添付.Checked, 1, 0))
+                .Add_In("@iFODGRTAN", SysValope.ObjToDec(gcnBグラム単価.Value))
+                .Add_In("@iFODSEIBN1", SysValope.ObjToDec(gcnB成分1.Value))
+                .Add_In("@iFODSEIBN2", SysValope.ObjToDec(gcnB成分2.Value))
+                .Add_In("@iFODSEIBN3", SysValope.ObjToDec(gcnB成分24.Value))
+                .Add_In("@iFODSEIBN4", SysValope.ObjToDec(gcnB成分23.Value))
+                .Add_In("@iFODSEIBN5", SysValope.ObjToDec(gcnB成分3.Value))
+                .Add_In("@iFODSEIBN7", SysValope.ObjToDec(gcnB成分4.Value))
+                .Add_In("@iFODSEIBN9", SysValope.ObjToDec(gcnB成分5.Value))
+                .Add_In("@iFODSEIBN10", SysValope.ObjToDec(gcnB成分6.Value))
+                .Add_In("@iFODSEIBN11", SysValope.ObjToDec(gcnB成分7.Value))
+                .Add_In("@iFODSEIBN12", SysValope.ObjToDec(gcnB成分8.Value))
+                .Add_In("@iFODSEIBN13", SysValope.ObjToDec(gcnB成分9.Value))
+                .Add_In("@iFODSEIBN14", SysValope.ObjToDec(gcnB成分10.Value))
+                .Add_In("@iFODSEIBN15", SysValope.ObjToDec(gcnB成分11.Value))
+                .Add_In("@iFODSEIBN16", SysValope.ObjToDec(gcnB成分12.Value))
+                .Add_In("@iFODSEIBN17", SysValope.ObjToDec(gcnB成分13.Value))
+                .Add_In("@iFODSEIBN18", SysValope.ObjToDec(gcnB成分14.Value))
+                .Add_In("@iFODSEIBN19", SysValope.ObjToDec(gcnB成分15.Value))
+                .Add_In("@iFODSEIBN20", SysValope.ObjToDec(gcnB成分16.Value))
+                .Add_In("@iFODSEIBN21", SysValope.ObjToDec(gcnB成分17.Value))
+                .Add_In("@iFODSEIBN22", SysValope.ObjToDec(gcnB成分18.Value))
+                .Add_In("@iFODSEIBN23", SysValope.ObjToDec(gcnB廃棄率.Value))
+                .Add_In("@iFODSEIBN24", SysValope.ObjToDec(gcnB成分19.Value))
+                .Add_In("@iFODSEIBN25", SysValope.ObjToDec(gcnB成分20.Value))
+                .Add_In("@iFODSEIBN26", SysValope.ObjToDec(gcnB成分21.Value))
+                .Add_In("@iDATA", dttアレルギー)
+            End With
+            If lclsDA.SP_Execute("SKYS040S100Set食品情報", lclsParam) <> Returns.RTN_SUCCESS Then
+                Return Returns.RTN_ERROR
+            End If
+        End Using
+        Return Returns.RTN_SUCCESS
+    End Function
+
+    '----------------------------------------------------------------------*
+    '　ＤＢ　食品情報削除
+    '----------------------------------------------------------------------*
+    Private Function Fnc_DB_Delete食品情報() As Returns
+        Using lclsDA As New DataAccess, lclsParam As New DataParam_SQLServer
+            lclsParam.Add_In("@iFODKEY", gctH食品コード.Text.TrimEnd)
+            If lclsDA.SP_Execute("SKYS040S200Delete食品情報", lclsParam) <> Returns.RTN_SUCCESS Then
+                Return Returns.RTN_ERROR
+            End If
+        End Using
+        Return Returns.RTN_SUCCESS
+    End Function
+
 End Class

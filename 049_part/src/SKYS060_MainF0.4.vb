@@ -6,7 +6,6 @@ Imports ItsAppBase.Program
 Imports ItsAppBase.SysConst
 Imports ItsControls
 Imports ItsCustom
-Imports ItsCustom.AskMsg
 Imports ItsEntity
 Imports ItsSearch
 
@@ -164,11 +163,11 @@ Partial Public Class SKYS060_MainF0
                     cntBody.Enabled = False
                 Case Else
                     'メッセージ表示
-                    If Penm処理区分 = ExecuteMode.Ins_Execute Or
+                    If Penm処理区分 = ExecuteMode.InsertMode Or
                    Penm処理区分 = ExecuteMode.Ins_Continue Then
                         MessageID = ID.Insert
                         MessageDsp()
-                    ElseIf Penm処理区分 = ExecuteMode.Upd_Execute Then
+                    ElseIf Penm処理区分 = ExecuteMode.UpdateMode Then
                         MessageID = ID.Update
                         MessageDsp()
                     End If
@@ -226,7 +225,7 @@ Partial Public Class SKYS060_MainF0
 
         Try
             '取消時、EXIT 判断
-            If AskMsg.MessageDsp(種別.Cancel, Common.ProgramName) = DialogResult.OK Then
+            If AskMsg.MessageDsp(AskMsg.種別.Cancel, Common.ProgramName) = DialogResult.OK Then
                 If RET <> SysConst.Returns.Succeed Then
                     Exit Sub
                 End If

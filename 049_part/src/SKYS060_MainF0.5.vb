@@ -77,6 +77,11 @@ Partial Public Class SKYS060_MainF0
         ''' </summary>
         ''' <remarks></remarks>
         次コード = 2
+
+        ''' <summary>
+        ''' 初期読込（メッセージなしで当該コードを読む）
+        ''' </summary>
+        初期読込 = 3
     End Enum
 
     ''' <summary>
@@ -191,8 +196,8 @@ Partial Public Class SKYS060_MainF0
             gcb取消.Enabled = True
             gcb終了.Enabled = True
             gcb画面印刷.Enabled = True
-            ' Delete is offered only in Delete mode, even when the body has focus.
-            If Me.Penm処理区分 = Program.ExecuteMode.Delete Then
+            ' Delete is offered only for a stored record (update mode), even when the body has focus.
+            If Me.Penm処理区分 = Program.ExecuteMode.UpdateMode Then
                 gcb削除.Enabled = True
             Else
                 gcb削除.Enabled = False

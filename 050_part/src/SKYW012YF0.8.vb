@@ -185,7 +185,7 @@ Partial Public Class SKYW012YF0
         仕入先順
     End Enum
 
-    Private Const CdtmErr_日付 As DateTime = #1/1/1900#
+    Private Const Pdtm最小日付 As DateTime = #1/1/1900#
     ''' <summary>
     ''' The two bounds together give an inclusive range. A 規格容量 of 1 or 1000 gets the zero check,
     ''' but 0.5 or 1001 does not.

@@ -104,19 +104,6 @@ Partial Public Class SKYW012YF0
     End Sub
 #End Region 'コンストラクタ
 
-#Region " 実行区分 "
-    ''' <summary>
-    ''' 実行区分
-    ''' </summary>
-    Private Enum 実行区分
-        未設定
-        使用日順
-        食品順
-        見積分類順
-        仕入先順
-    End Enum
-#End Region '実行区分
-
 #Region " 実行区分設定 "
     ''' <summary>
     ''' 実行区分設定時

@@ -1307,7 +1307,7 @@ Public Class SKYX110F0
                 dr(入札単価列名.食品CD) = ""
                 dr(入札単価列名.規格容量) = 0
                 dr(入札単価列名.一個容量) = 0
-                dr(入札単価列名.地区CD) = 0
+                dr(入札単価列名.地区CD) = SysValope.ObjToInt(Me.gcnH地区CD.Value)
                 dr(入札単価列名.食品名称) = ""
                 dr(入札単価列名.規格名称) = ""
                 dr(入札単価列名.単価) = 0

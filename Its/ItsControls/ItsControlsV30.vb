@@ -1,0 +1,5 @@
+' ItsControlsV30 の名前空間（001・032・033 の Imports が参照する。型は使われないので中身は持たない）
+Namespace ItsControlsV30.ItsControls
+    Friend Module 名前空間
+    End Module
+End Namespace

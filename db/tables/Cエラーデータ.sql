@@ -1,0 +1,8 @@
+-- エラーデータ (error log written by Master.ErrorDataEntry).
+CREATE TABLE Cエラーデータ (
+  SEQNO INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  区分 INT NOT NULL DEFAULT 0,
+  画面名 VARCHAR(100) NOT NULL DEFAULT '',
+  発生日時 DATETIME NOT NULL,
+  メッセージ VARCHAR(1000) NOT NULL DEFAULT ''
+);

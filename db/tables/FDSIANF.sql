@@ -1,0 +1,12 @@
+-- 献立試案HD / 献立試案日別ファイル (FDSIANF.csv): the trial's daily schedule, one menu per day/meal/target.
+-- SIASYOKB 食事区分 (1 朝, 2 昼, 3 夕), SIATAIKB 対象区分 (1..4), SIAKONKB 献立選択区分, SIAKCODE = KONKCODE (FDKONFLHD).
+-- The "予定日" procedures read SIAYMD ORDER BY SIAYMD ASC.
+CREATE TABLE FDSIANF (
+  SIACODE INT NOT NULL,
+  SIAYMD DATE NOT NULL,
+  SIASYOKB INT NOT NULL,
+  SIATAIKB INT NOT NULL,
+  SIAKONKB INT NOT NULL,
+  SIAKCODE INT NOT NULL,
+  PRIMARY KEY (SIACODE, SIAYMD, SIASYOKB, SIATAIKB, SIAKONKB)
+);

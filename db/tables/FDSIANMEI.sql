@@ -1,0 +1,5 @@
+-- 献立試案名 (FDSIANMEI.csv): menu trial names. SIANCODE = 試案コード yyyyMM + digit (e.g. 2027011).
+CREATE TABLE FDSIANMEI (
+  SIANCODE INT NOT NULL PRIMARY KEY,
+  SIANNAME VARCHAR(60) NOT NULL DEFAULT ''
+);

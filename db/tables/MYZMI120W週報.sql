@@ -1,0 +1,35 @@
+-- 週報 (MYZMI120) work data: the menu rows of the chosen days and school that MYZMI120S000 builds and the
+-- Page/X日目 reads (MYZMI120S100..S700) return. 料理食品区分 0 = dish (or stand-alone food) row, 1 = food of a dish;
+-- 調理形態INDEX = the line of the row's dish on Page1_1 (0 米飯, 1 パン, 12 牛乳, 15 煮物, 16 焼物, 17 汁物); 分類 = FODKENKY.
+CREATE TABLE MYZMI120W週報 (
+  行番号 INT NOT NULL,
+  予定日 DATE NOT NULL,
+  学校コード INT NOT NULL DEFAULT 0,
+  合計人数 INT NOT NULL DEFAULT 0,
+  料理コード INT NOT NULL DEFAULT 0,
+  料理名 VARCHAR(60) NOT NULL DEFAULT '',
+  食品コード VARCHAR(7) NOT NULL DEFAULT '',
+  食品名 VARCHAR(40) NOT NULL DEFAULT '',
+  産地区分名 VARCHAR(20) NOT NULL DEFAULT '',
+  純使用量 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  廃棄率 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  購入金額 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  残食率 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  エネルギー DECIMAL(12,4) NOT NULL DEFAULT 0,
+  たんぱく質 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  脂質 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  ナトリウム DECIMAL(12,4) NOT NULL DEFAULT 0,
+  カルシウム DECIMAL(12,4) NOT NULL DEFAULT 0,
+  マグネシウム DECIMAL(12,4) NOT NULL DEFAULT 0,
+  鉄 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  亜鉛 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  ビタミンA DECIMAL(12,4) NOT NULL DEFAULT 0,
+  ビタミンB1 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  ビタミンB2 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  ビタミンC DECIMAL(12,4) NOT NULL DEFAULT 0,
+  食物繊維 DECIMAL(12,4) NOT NULL DEFAULT 0,
+  料理食品区分 INT NOT NULL DEFAULT 0,
+  調理形態INDEX INT NOT NULL DEFAULT -1,
+  分類 INT NOT NULL DEFAULT 0,
+  PRIMARY KEY (行番号)
+);
