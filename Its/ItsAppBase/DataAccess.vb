@@ -93,7 +93,8 @@ Namespace ItsAppBase
             cmd.Connection = cn
             cmd.Transaction = tran
             cmd.CommandType = CommandType.StoredProcedure
-            cmd.CommandText = spName
+            ' 名前は ` で囲む（「(」を含むプロシージャ名もある）
+            cmd.CommandText = "`" & spName & "`"
             Return cmd
         End Function
 

@@ -78,6 +78,7 @@ Namespace ItsAppBase
             C_完了 = 1
             NG_NORECORD = 1
             ZeroCount = 1
+            Sql_Error_NoData = 1
             該当データなし = 1
             Err_Empty = 1
             NoMasterError = 1
@@ -131,7 +132,6 @@ Namespace ItsAppBase
             Fault = 43
             ProcError = 44
             RC_EXCEPTION = 45
-            Sql_Error_NoData = 46
             ChkNG = 47
             DBError = 48
             Error_Failure = 49
@@ -168,7 +168,7 @@ Namespace ItsAppBase
             Ups = 81
             UserError = 82
             ValueFalse = 83
-            WarningAlert = 84
+            WarningAlert = 1 ' 該当データなし: 001 が RC_NOTEXISTS と同じ意味で比べる
             処理 = 86
         End Enum
 

@@ -1,0 +1,59 @@
+-- MYZMI130 予定及び実施献立表 (part 018): the trial's name, and its days of one month for one target group with
+-- each day's foods (grams per person, planned quantity for the day's pupils), menu name and totals.
+-- Nutrients per 100 g (FODSEIBN): EIYO1 energy 1, 2 protein 3+4, 3 fat 5+6, 4 salt 20, 5 Ca 10, 6 Mg 25, 7 Fe 12,
+-- 8 Zn 26, 9 VitA 16, 10 B1 17, 11 B2 18, 12 C 19, 13 fiber 22; NEDAN = price per person (grams x FODGRTAN).
+DROP PROCEDURE IF EXISTS MYZMI130S000Get献立試案日別ファイル;
+DROP PROCEDURE IF EXISTS MYZMI130S100Get対象データ;
+DELIMITER //
+CREATE PROCEDURE MYZMI130S000Get献立試案日別ファイル(IN i試案コード INT, IN i指定年 INT, IN i指定月 INT)
+BEGIN
+  SELECT m.SIANNAME FROM FDSIANMEI m
+  WHERE m.SIANCODE = i試案コード
+    AND EXISTS (SELECT 1 FROM FDSIANF f WHERE f.SIACODE = m.SIANCODE AND YEAR(f.SIAYMD) = i指定年 AND MONTH(f.SIAYMD) = i指定月);
+END //
+-- i食品名区分 0 略名 / 1 ひらがな / 2 正式名; iｱﾚﾙｷﾞｰ表示区分 0 = the food's allergens follow its name.
+CREATE PROCEDURE MYZMI130S100Get対象データ(IN i試案コード INT, IN i作成年 INT, IN i作成月 INT, IN i対象区分 INT,
+  IN i食品名区分 INT, IN iｱﾚﾙｷﾞｰ表示区分 INT)
+BEGIN
+  WITH 日 AS (
+    SELECT f.SIAYMD, f.SIAKCODE,
+           (SELECT COALESCE(SUM(h.SDKNINZU11 + h.SDKNINZU12 + h.SDKNINZU13 + h.SDKNINZU14 + h.SDKNINZU15 + h.SDKNINZU16), 0)
+            FROM FDSYUKAH h WHERE h.SDKYMD = f.SIAYMD AND h.SDKTAIKB = f.SIATAIKB AND h.SDKSYOKB = f.SIASYOKB) AS 人数
+    FROM FDSIANF f
+    WHERE f.SIACODE = i試案コード AND YEAR(f.SIAYMD) = i作成年 AND MONTH(f.SIAYMD) = i作成月
+      AND f.SIATAIKB = i対象区分 AND f.SIASYOKB = 2 AND f.SIAKONKB = 0),
+  行 AS (
+    SELECT t.SIMYMD, t.SIMRCODE, t.SIMSCODE, t.SIMGSUU, fo.*,
+           ROW_NUMBER() OVER (PARTITION BY t.SIMYMD ORDER BY t.SIMRCODE = 0, t.SIMRCODE, t.SIMSCODE) AS 行番号
+    FROM FDSIANTR t JOIN FDFODMST fo ON fo.FODKEY = t.SIMSCODE
+    WHERE t.SIMCODE = i試案コード AND t.SIMTAIKB = i対象区分 AND t.SIMSYOKB = 2 AND t.SIMKONKB = 0
+      AND YEAR(t.SIMYMD) = i作成年 AND MONTH(t.SIMYMD) = i作成月),
+  計 AS (
+    SELECT SIMYMD, SUM(SIMGSUU * FODSEIBN1 / 100) AS E1, SUM(SIMGSUU * (FODSEIBN3 + FODSEIBN4) / 100) AS E2,
+           SUM(SIMGSUU * (FODSEIBN5 + FODSEIBN6) / 100) AS E3, SUM(SIMGSUU * FODSEIBN20 / 100) AS E4,
+           SUM(SIMGSUU * FODSEIBN10 / 100) AS E5, SUM(SIMGSUU * FODSEIBN25 / 100) AS E6, SUM(SIMGSUU * FODSEIBN12 / 100) AS E7,
+           SUM(SIMGSUU * FODSEIBN26 / 100) AS E8, SUM(SIMGSUU * FODSEIBN16 / 100) AS E9, SUM(SIMGSUU * FODSEIBN17 / 100) AS E10,
+           SUM(SIMGSUU * FODSEIBN18 / 100) AS E11, SUM(SIMGSUU * FODSEIBN19 / 100) AS E12, SUM(SIMGSUU * FODSEIBN22 / 100) AS E13,
+           SUM(SIMGSUU * FODGRTAN) AS 値段, COUNT(*) AS 行数
+    FROM 行 GROUP BY SIMYMD)
+  SELECT CASE i対象区分 WHEN 1 THEN p.PARTAISYORYAK1 WHEN 2 THEN p.PARTAISYORYAK2 WHEN 3 THEN p.PARTAISYORYAK3 ELSE p.PARTAISYORYAK4 END AS 対象区分名,
+         CONCAT(i作成年, '年', i作成月, '月') AS 作成年月, COALESCE(m.SIANNAME, '') AS 試案名, p.PARCNAME AS センター名,
+         d.SIAYMD AS 日付, ELT(DAYOFWEEK(d.SIAYMD), '日曜', '月曜', '火曜', '水曜', '木曜', '金曜', '土曜') AS 曜日,
+         '' AS CALMSG, COALESCE(k.KONMEISYO1, '') AS 献立名, d.人数, c.行数,
+         CONCAT(CASE i食品名区分 WHEN 0 THEN r.FODRAKNM WHEN 1 THEN r.FODHIRAGANA ELSE r.FODNAME END,
+                IF(iｱﾚﾙｷﾞｰ表示区分 = 0, COALESCE((SELECT CONCAT('(', GROUP_CONCAT(o.HOUNAME ORDER BY a.ARENO SEPARATOR '・'), ')')
+                  FROM FDFODARE a JOIN FDHOUKOK o ON o.HOUKBN = 50 AND o.HOUCODE = a.ARENO
+                  WHERE a.FODKEY = r.FODKEY AND a.FODARERUGI = 1), ''), '')) AS 材料名,
+         r.SIMGSUU AS 一人分, ROUND(r.SIMGSUU * d.人数 / 1000, 2) AS 予定量, 'kg' AS 単位,
+         ROUND(c.E1) AS EIYO1, ROUND(c.E2, 1) AS EIYO2, ROUND(c.E3, 1) AS EIYO3, ROUND(c.E4, 1) AS EIYO4, ROUND(c.E5) AS EIYO5,
+         ROUND(c.E6) AS EIYO6, ROUND(c.E7, 1) AS EIYO7, ROUND(c.E8, 1) AS EIYO8, ROUND(c.E9) AS EIYO9, ROUND(c.E10, 2) AS EIYO10,
+         ROUND(c.E11, 2) AS EIYO11, ROUND(c.E12) AS EIYO12, ROUND(c.E13, 1) AS EIYO13, ROUND(c.値段, 2) AS NEDAN
+  FROM 日 d
+  JOIN 行 r ON r.SIMYMD = d.SIAYMD
+  JOIN 計 c ON c.SIMYMD = d.SIAYMD
+  JOIN FDPARAF p ON p.PARKEY = 0
+  LEFT JOIN FDSIANMEI m ON m.SIANCODE = i試案コード
+  LEFT JOIN FDKONFLHD k ON k.KONKCODE = d.SIAKCODE
+  ORDER BY d.SIAYMD, r.行番号;
+END //
+DELIMITER ;

@@ -1,0 +1,59 @@
+Imports System.Reflection
+Imports ItsAppBase
+Imports Xunit
+
+' The tests share one database and ItsAppBase's program state: run them one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Helpers every test file uses.</summary>
+Public Module TestSupport
+
+    ''' <summary>Common.Startup for a program ID, as the program's *BE does before it opens its form.</summary>
+    Public Sub 起動(ByVal strProgramID As String)
+        Assert.Equal(SysConst.Returns.OK, Common.Startup(strProgramID))
+    End Sub
+
+End Module
+
+''' <summary>
+''' Answers the modal dialogs (message boxes, sub-forms shown with ShowDialog) the code opens while it is alive,
+''' and records each one's text: for a message box "title|message", for another form its title.
+''' Use: <c>Using dlg As New ダイアログ応答(DialogResult.OK) … End Using</c>, then read <c>dlg.表示</c>.
+''' </summary>
+Public NotInheritable Class ダイアログ応答
+    Implements IDisposable
+
+    Public ReadOnly 表示 As New List(Of String)
+    ''' <summary>Called with each dialog before it is closed (e.g. to fill a sub-form); may be Nothing.</summary>
+    Public 操作 As Action(Of Form)
+    Private ReadOnly 応答 As DialogResult
+    Private ReadOnly tmr As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK)
+        応答 = result
+        AddHandler tmr.Tick, AddressOf 閉じる
+        tmr.Start()
+    End Sub
+
+    ''' <summary>The last text recorded, or an empty string.</summary>
+    Public ReadOnly Property 最後 As String
+        Get
+            Return If(表示.Count = 0, String.Empty, 表示(表示.Count - 1))
+        End Get
+    End Property
+
+    Private Sub 閉じる(sender As Object, e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToArray
+            If Not frm.Modal OrElse frm.DialogResult <> DialogResult.None Then Continue For
+            ' Mono's message box keeps its message in a private field.
+            Dim fld As FieldInfo = frm.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            表示.Add(If(fld Is Nothing, frm.Text, frm.Text & "|" & CStr(fld.GetValue(frm))))
+            If 操作 IsNot Nothing Then 操作(frm)
+            frm.DialogResult = 応答
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr.Dispose()
+    End Sub
+End Class
