@@ -6,10 +6,9 @@ Namespace ItsControls
     Public Module ControlSettings
 
         ''' <summary>
-        ''' 画面の初期設定：キーを画面で先に受け、画面中央に表示する
+        ''' 画面の初期設定：画面中央に表示する（キーの先取りは各画面が処理中だけ KeyPreview で行う）
         ''' </summary>
         Public Sub SetIniForm(ByVal frm As Form, ByVal objStyle As GrapeCity.Win.Components.GcStylePlus)
-            frm.KeyPreview = True
             frm.StartPosition = FormStartPosition.CenterScreen
         End Sub
 

@@ -731,7 +731,8 @@ Namespace GrapeCity.Win.MultiRow
                     ColumnHeadersHeight = value.ColumnHeaders(0).Height
                 End If
                 If value.Row.Height > 0 Then RowTemplate.Height = value.Row.Height
-                For Each c As Cell In value.Row.Cells.OrderBy(Function(x) x.Location.Y).ThenBy(Function(x) x.Location.X)
+                ' Columns in the template's cell order (a cell index is its place in Row.Cells), shown by location.
+                For Each c As Cell In value.Row.Cells
                     Dim col As DataGridViewColumn = c.CreateColumn()
                     col.Name = c.Name
                     col.Tag = c
@@ -749,6 +750,9 @@ Namespace GrapeCity.Win.MultiRow
                     End If
                     c.Column = col
                     Columns.Add(col)
+                Next
+                For Each c As Cell In value.Row.Cells.OrderBy(Function(x) x.Location.Y).ThenBy(Function(x) x.Location.X)
+                    c.Column.DisplayIndex = Columns.Count - 1
                 Next
             End Set
         End Property
@@ -844,9 +848,16 @@ Namespace GrapeCity.Win.MultiRow
         End Property
 
         Public Shadows Property EditMode As EditMode
+        ''' <summary>Commits the edited value without validating the cell (the screens call it from CellValidating).</summary>
         Public Overloads Function CommitEdit() As Boolean
-            Return MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            _committing = True
+            Try
+                Return MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            Finally
+                _committing = False
+            End Try
         End Function
+        Private _committing As Boolean
 
         Public Shadows Function HitTest(x As Integer, y As Integer) As Global.GrapeCity.Win.MultiRow.HitTestInfo
             Dim h = MyBase.HitTest(x, y)
@@ -931,6 +942,7 @@ Namespace GrapeCity.Win.MultiRow
 
 #Region "events"
         Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
+            If _committing Then Return
             MyBase.OnCellValidating(e)
             Dim a As New CellValidatingEventArgs(Me, e)
             RaiseEvent CellValidating(Me, a)

@@ -1,0 +1,54 @@
+Imports ItsEntity
+Imports ItsAppBase
+Imports ItsPrintBase
+
+Public Class NGSM600NBE
+
+	<System.STAThread()> _
+	Public Shared Sub Main(ByVal strCommand() As String)
+
+		Try
+			Application.EnableVisualStyles()
+			Application.SetCompatibleTextRenderingDefault(False)
+
+			Using F0 As New NGSM600NF0
+
+				Dim pPARAM As String = String.Empty
+				If strCommand.Length > 0 Then
+					pPARAM = strCommand(0)
+				End If
+
+				If Common.Startup(F0, pPARAM) <> SysConst.Returns.Success Then
+					Exit Sub
+				End If
+
+				Try
+
+					'起動プログラムID取得
+					Dim strPrgID As String = Common.GetProgramID(pPARAM)
+
+					Using obj As New W印刷設定
+						If PrintCommon.Startup(PrintCommon.ReportType.プレビュー, strPrgID, obj) <> SysConst.Returns.Success Then
+							Exit Sub
+						End If
+						F0.W印刷設定 = obj
+
+						F0.コマンドライン引数 = strCommand
+
+						Application.Run(F0)
+					End Using
+
+				Finally
+					Common.Finished()
+					Application.Exit()
+				End Try
+
+			End Using
+
+		Catch ex As Exception
+			Common.ErrMsgDsp(ex)
+		End Try
+
+	End Sub
+
+End Class
