@@ -546,15 +546,12 @@ Public Class ELRENOR700_EC0
         Catch ex As Exception
 
             'システムエラー発生によるエラーメッセージの表示
-            With SysMsg
-                .MessageID = SysMsg.ID.E1007
-                .MessageItem1 = ex.TargetSite.ToString _
-                                & Chars.CrLf & ex.Source & Chars.CrLf & ex.Message
+            SysMsg.MessageID = SysMsg.ID.E1007
+            SysMsg.MessageItem1 = ex.TargetSite.ToString _
+                            & Chars.CrLf & ex.Source & Chars.CrLf & ex.Message
 
-                .MessageItem2 = "例外発生"
-                .MessageDsp()
-
-            End With
+            SysMsg.MessageItem2 = "例外発生"
+            SysMsg.MessageDsp()
 
             'アプリケーションログの出力
             Call Common.OutAppLog(ex)

@@ -132,7 +132,7 @@ Namespace ItsAppBase
             Fault = 43
             ProcError = 44
             RC_EXCEPTION = 45
-            ChkNG = 47
+            ChkNG = 1
             DBError = 48
             Error_Failure = 49
             ErrWarning = 50

@@ -42,7 +42,9 @@ Namespace ItsCustom.AskMsg
 
         Private ReadOnly P文言 As New Dictionary(Of 種別, String) From {
             {種別.終了確認, "終了します。よろしいですか？"},
-            {種別.取消確認, "入力内容を取り消します。よろしいですか？"}}
+            {種別.取消確認, "入力内容を取り消します。よろしいですか？"},
+            {CType(11, 種別), "入力内容を取り消します。よろしいですか？"},
+            {CType(12, 種別), "終了します。よろしいですか？"}}
 
         Public Function MessageDsp(ByVal enm種別 As 種別, ByVal strタイトル As String) As DialogResult
             Return MessageBox.Show(P文言(enm種別), strタイトル, MessageBoxButtons.OKCancel, MessageBoxIcon.Question)

@@ -234,10 +234,17 @@ Namespace GrapeCity.Win.Editors
         Private Function Display() As String
             If Not _value.HasValue Then Return ""
             If _value.Value = 0 AndAlso Not Focused AndAlso AlternateText.DisplayZero.Text IsNot Nothing Then Return AlternateText.DisplayZero.Text
-            Dim fmt As String = If(Fields.IntegerPart.GroupSizes IsNot Nothing AndAlso Fields.IntegerPart.GroupSizes.Length > 0 AndAlso Fields.IntegerPart.GroupSizes(0) > 0, "#,##0", "0")
+            ' MinDigits pads the integer part with zeros (a 7-digit code 10002 reads 0010002).
+            Dim fmt As String = If(Fields.IntegerPart.GroupSizes IsNot Nothing AndAlso Fields.IntegerPart.GroupSizes.Length > 0 AndAlso Fields.IntegerPart.GroupSizes(0) > 0, "#,##0", New String("0"c, Math.Max(1, Fields.IntegerPart.MinDigits)))
             If Fields.DecimalPart.MaxDigits > 0 Then fmt &= "." & New String("0"c, Fields.DecimalPart.MinDigits) & New String("#"c, Math.Max(0, Fields.DecimalPart.MaxDigits - Fields.DecimalPart.MinDigits))
             Return _value.Value.ToString(fmt).TrimEnd("."c)
         End Function
+
+        ' Enter shows the typed number in its edit format, so KeyDown handlers read the padded text.
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If e.KeyCode = Keys.Enter AndAlso Fields.IntegerPart.MinDigits > 1 Then _setting = True : Text = Display() : _setting = False
+            MyBase.OnKeyDown(e)
+        End Sub
 
         Private Function Parse(s As String, ByRef d As Decimal?) As Boolean
             s = s.Replace(",", "").Trim()

@@ -103,6 +103,16 @@ Namespace GrapeCity.Win.MultiRow
                 Return Me
             End Get
         End Property
+        ''' <summary>For a grid row, a style whose colours go to that row.</summary>
+        Public Shadows Property DefaultCellStyle As CellStyle
+            Get
+                If GridRow Is Nothing Then Return MyBase.DefaultCellStyle
+                Return New CellStyle With {.Target = GridRow.DefaultCellStyle}
+            End Get
+            Set(value As CellStyle)
+                MyBase.DefaultCellStyle = value
+            End Set
+        End Property
     End Class
 
     Public Class CellCollection
@@ -470,8 +480,9 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
     End Class
 
+    ''' <summary>A CancelEventArgs, as the code casts the validating arguments to one to cancel.</summary>
     Public Class CellEventArgs
-        Inherits EventArgs
+        Inherits System.ComponentModel.CancelEventArgs
         Public ReadOnly Property RowIndex As Integer
         Public ReadOnly Property CellIndex As Integer
         Public ReadOnly Property CellName As String
@@ -486,7 +497,6 @@ Namespace GrapeCity.Win.MultiRow
 
     Public Class CellValidatingEventArgs
         Inherits CellEventArgs
-        Public Property Cancel As Boolean
         Public ReadOnly Property FormattedValue As Object
         Friend Sub New(g As GcMultiRow, e As DataGridViewCellValidatingEventArgs)
             MyBase.New(g, e.RowIndex, e.ColumnIndex)
@@ -496,7 +506,6 @@ Namespace GrapeCity.Win.MultiRow
 
     Public Class CellBeginEditEventArgs
         Inherits CellEventArgs
-        Public Property Cancel As Boolean
         Public ReadOnly Property BeginEditReason As BeginEditReason
         Friend Sub New(g As GcMultiRow, e As DataGridViewCellCancelEventArgs, reason As BeginEditReason)
             MyBase.New(g, e.RowIndex, e.ColumnIndex)
@@ -813,13 +822,18 @@ Namespace GrapeCity.Win.MultiRow
             End Get
         End Property
 
+        ' A column-header cell made current (CellScope.ColumnHeader): kept until the grid's own current cell changes.
+        Private _headerPosition As CellPosition, _headerBase As DataGridViewCell
         Public Property CurrentCellPosition As CellPosition
             Get
                 Dim c As DataGridViewCell = MyBase.CurrentCell
+                If _headerPosition IsNot Nothing AndAlso c Is _headerBase Then Return _headerPosition
                 If c Is Nothing Then Return New CellPosition(-1, -1, Nothing)
                 Return New CellPosition(c.RowIndex, c.ColumnIndex, c.OwningColumn.Name)
             End Get
             Set(value As CellPosition)
+                _headerPosition = If(value IsNot Nothing AndAlso value.Scope = CellScope.ColumnHeader, value, Nothing)
+                _headerBase = MyBase.CurrentCell
                 If value Is Nothing OrElse value.Scope <> CellScope.Row OrElse value.RowIndex < 0 OrElse value.RowIndex >= GridRows.Count Then Return
                 MyBase.CurrentCell = If(value.CellName Is Nothing, GridRows(value.RowIndex).Cells(value.CellIndex), GridRows(value.RowIndex).Cells(value.CellName))
             End Set

@@ -3,7 +3,7 @@ using Microsoft.VisualBasic;
 using System.Windows.Forms;
 
 using ItsAppBase;
-using ItsAppBase.SysConst;
+using static ItsAppBase.SysConst;
 using ItsCustomV3;
 using ItsCustomV3.CtrlFree;
 using ItsCustomV3.BaseClass;

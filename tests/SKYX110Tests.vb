@@ -1,0 +1,154 @@
+Imports System.Reflection
+Imports GrapeCity.Win.MultiRow
+Imports ItsAppBase
+Imports Xunit
+
+''' <summary>SKYX110 入札単価 (part 051) on the bid prices of district 1, January 2027 (db/data/22_orders.sql). Each test
+''' leaves the prices as it found them.</summary>
+Public Class SKYX110Tests
+
+#Region "helpers"
+    Private Shared Function 部品(Of T)(ByVal obj As Object, ByVal name As String) As T
+        Const flg As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = obj.GetType.GetProperty(name, flg)
+        If p IsNot Nothing Then Return CType(p.GetValue(obj), T)
+        Return CType(obj.GetType.GetField(name, flg).GetValue(obj), T)
+    End Function
+
+    Private Shared Sub 押す(ByVal frm As Form, ByVal name As String)
+        部品(Of Button)(frm, name).PerformClick()
+    End Sub
+
+    Private Shared Function 明細(ByVal frm As SKYX110F0) As GcMultiRow
+        Return 部品(Of GcMultiRow)(frm, "gmrGrid")
+    End Function
+
+    ''' <summary>The form as SKYX110BE opens it, shown, with district 1 of 2027/01 entered and read (Enter on the last
+    ''' header field, 発注群).</summary>
+    Private Shared Function 画面() As SKYX110F0
+        起動("SKYX110")
+        Dim frm As New SKYX110F0
+        frm.Show()
+        Application.DoEvents()
+        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象年").Value = 2027
+        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象月").Value = 1
+        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnH地区CD").Value = 1
+        frm.GetType.GetMethod("Head_Controls_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(frm, {部品(Of Control)(frm, "chk発注群"), New KeyEventArgs(Keys.Enter)})
+        Return frm
+    End Function
+
+    ''' <summary>The prices of district 1, January 2027, as the screen reads them: food code → price.</summary>
+    Private Shared Function 単価一覧() As Dictionary(Of String, Decimal)
+        Dim d As New Dictionary(Of String, Decimal)
+        Using da As New DataAccess, prm As New DataParam_SQLServer, dt As New DataTable
+            prm.Add_In("@i対象年月", #1/1/2027#)
+            prm.Add_In("@i地区CD", 1)
+            prm.Add_In("@i発注群", 0)
+            da.SP_GetData("SKYX110S000Get入札単価マスタ", prm, dt)
+            For Each r As DataRow In dt.Rows
+                d(r("NTANFCODE").ToString & "/" & CDec(r("NTANYORYO")).ToString("0")) = CDec(r("NTANTANKA"))
+            Next
+        End Using
+        Return d
+    End Function
+#End Region
+
+    ''' <summary>Read shows the district's prices; a changed price is saved after the confirmation, and saving again
+    ''' with the old price restores it.</summary>
+    <Fact>
+    Public Sub 読込と登録_地区の単価を読み変えた単価を保存する()
+        Dim before As Dictionary(Of String, Decimal) = 単価一覧()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            Assert.Equal(before.Count, 明細(frm).RowCount)
+            Assert.Equal("0000001", 明細(frm).Rows(0).Cells("gct食品コード").Value)
+            明細(frm).Rows(0).Cells("gcn単価").Value = 4600D
+            押す(frm, "gcb更新")
+            Assert.Contains("更新しますか？", dlg.最後)
+        End Using
+        Assert.Equal(4600D, 単価一覧()("0000001/10000"))
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            明細(frm).Rows(0).Cells("gcn単価").Value = before("0000001/10000")
+            押す(frm, "gcb更新")
+        End Using
+        Assert.Equal(before, 単価一覧())
+    End Sub
+
+    ''' <summary>An inserted row (food 0000002, spec 40) is saved in the district read; deleting it (after OK) and saving
+    ''' removes it again.</summary>
+    <Fact>
+    Public Sub 挿入と行削除_足した行を保存し消した行を取り除く()
+        Dim before As Dictionary(Of String, Decimal) = 単価一覧()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            明細(frm).CurrentCellPosition = New CellPosition(0, "gcn単価")
+            押す(frm, "gcb挿入")
+            Assert.Equal(before.Count + 1, 明細(frm).RowCount)
+            With 明細(frm).Rows(0)
+                .Cells("gcn入札区分").Value = 1
+                .Cells("gct食品コード").Value = "0000002"
+                .Cells("gcn規格容量").Value = 40D
+                .Cells("gcn単価").Value = 37D
+                .Cells("gcn業者CD").Value = 1
+                .Cells("gcn産地区分").Value = 2
+            End With
+            押す(frm, "gcb更新")
+        End Using
+        Assert.Equal(37D, 単価一覧()("0000002/40"))
+
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            Dim i As Integer = Enumerable.Range(0, 明細(frm).RowCount).First(Function(n) CStr(明細(frm).Rows(n).Cells("gct食品コード").Value) = "0000002" AndAlso CDec(明細(frm).Rows(n).Cells("gcn規格容量").Value) = 40D)
+            明細(frm).CurrentCellPosition = New CellPosition(i, "gcn単価")
+            押す(frm, "gcb削除")
+            Assert.Contains("この行を削除します。", dlg.最後)
+            Assert.Equal(before.Count, 明細(frm).RowCount)
+            押す(frm, "gcb更新")
+        End Using
+        Assert.Equal(before, 単価一覧())
+    End Sub
+
+    ''' <summary>A spec capacity the food does not have stops the save with the screen's message; nothing is written.</summary>
+    <Fact>
+    Public Sub 登録_登録のない規格容量は保存しない()
+        Dim before As Dictionary(Of String, Decimal) = 単価一覧()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            明細(frm).Rows(0).Cells("gcn規格容量").Value = 777D
+            明細(frm).Rows(0).Cells("gcn単価").Value = 1D
+            押す(frm, "gcb更新")
+            Assert.Contains("入力した規格容量は登録されていません。", dlg.最後)
+        End Using
+        Assert.Equal(before, 単価一覧())
+    End Sub
+
+    ''' <summary>F5 on the bid-kind cell opens the code list of kind 32 and takes the chosen code and name.</summary>
+    <Fact>
+    Public Sub 検索_入札区分を一覧から入れる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            明細(frm).Focus()
+            明細(frm).CurrentCellPosition = New CellPosition(0, "gct入札区分名")
+            押す(frm, "gcb検索")
+            Assert.NotEmpty(dlg.表示)
+            Assert.Equal("月間見積", 明細(frm).Rows(0).Cells("gct入札区分名").Value)
+        End Using
+    End Sub
+
+    ''' <summary>取消 asks first: Cancel keeps the rows, OK empties the grid; 終了 asks before the form closes.</summary>
+    <Fact>
+    Public Sub 取消と終了_確認の後に消去し閉じる()
+        Using frm As SKYX110F0 = 画面()
+            Dim n As Integer = 明細(frm).RowCount
+            Using dlg As New ダイアログ応答(DialogResult.Cancel)
+                押す(frm, "gcb再試")
+                Assert.Equal(n, 明細(frm).RowCount)
+                押す(frm, "gcb終了")
+                Assert.True(frm.Visible)
+            End Using
+            Using dlg As New ダイアログ応答(DialogResult.OK)
+                押す(frm, "gcb再試")
+                Assert.Equal(0, 明細(frm).RowCount)
+                押す(frm, "gcb終了")
+                Assert.False(frm.Visible)
+            End Using
+        End Using
+    End Sub
+
+End Class
