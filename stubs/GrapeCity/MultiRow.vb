@@ -491,7 +491,7 @@ Namespace GrapeCity.Win.MultiRow
             Me.RowIndex = rowIndex : Me.CellIndex = cellIndex : Me.CellName = cellName : Me.Scope = scope
         End Sub
         Friend Sub New(g As GcMultiRow, rowIndex As Integer, columnIndex As Integer)
-            Me.New(rowIndex, columnIndex, If(columnIndex >= 0 AndAlso columnIndex < g.Columns.Count, g.Columns(columnIndex).Name, Nothing), If(rowIndex < 0, CellScope.ColumnHeader, CellScope.Row))
+            Me.New(rowIndex, columnIndex, If(columnIndex >= 0 AndAlso columnIndex < g.Columns.Count, If(rowIndex < 0, g.HeaderCellName(columnIndex), g.Columns(columnIndex).Name), Nothing), If(rowIndex < 0, CellScope.ColumnHeader, CellScope.Row))
         End Sub
     End Class
 
@@ -771,6 +771,20 @@ Namespace GrapeCity.Win.MultiRow
         End Function
 
         ''' <summary>The cell object of one grid cell: a copy of its template cell, kept with the grid cell.</summary>
+        ''' <summary>The template's column-header cell over a column (the lowest one that spans the column's cell), else the column name.</summary>
+        Friend Function HeaderCellName(columnIndex As Integer) As String
+            Dim c As Cell = TryCast(Columns(columnIndex).Tag, Cell)
+            Dim best As Cell = Nothing
+            If c IsNot Nothing AndAlso _template IsNot Nothing Then
+                For Each sec As ColumnHeaderSection In _template.ColumnHeaders
+                    For Each h As Cell In sec.Cells
+                        If h.Location.X <= c.Location.X AndAlso c.Location.X < h.Location.X + h.Size.Width AndAlso (best Is Nothing OrElse h.Location.Y > best.Location.Y) Then best = h
+                    Next
+                Next
+            End If
+            Return If(best Is Nothing, Columns(columnIndex).Name, best.Name)
+        End Function
+
         Friend Function CellOf(c As DataGridViewCell) As Cell
             If c Is Nothing Then Return Nothing
             Dim cell As Cell = TryCast(c.Tag, Cell)
@@ -987,6 +1001,18 @@ Namespace GrapeCity.Win.MultiRow
             Dim c As DataGridViewCell = MyBase.CurrentCell
             If c IsNot Nothing AndAlso TypeOf c Is DataGridViewCheckBoxCell Then RaiseEvent CellEditedFormattedValueChanged(Me, New CellEditedFormattedValueChangedEventArgs(Me, c.RowIndex, c.ColumnIndex))
         End Sub
+        ''' <summary>Mono toggles a check box on a click without a dirty-state change: report the toggle here then.</summary>
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            Dim c As DataGridViewCell = MyBase.CurrentCell
+            If c IsNot Nothing AndAlso TypeOf c Is DataGridViewCheckBoxCell AndAlso Not IsCurrentCellDirty Then RaiseEvent CellEditedFormattedValueChanged(Me, New CellEditedFormattedValueChangedEventArgs(Me, c.RowIndex, c.ColumnIndex))
+            ' MultiRow raises CellClick on a check box cell after its toggle, with the new value; Mono raises it on mouse
+            ' down, before the toggle here: for those cells CellClick is raised here, the toggle ended into the value.
+            If 行のチェック(e) Then EndEdit() : RaiseEvent CellClick(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+        End Sub
+        Private Function 行のチェック(e As DataGridViewCellEventArgs) As Boolean
+            Return e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf GridRows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewCheckBoxCell
+        End Function
         Protected Overrides Sub OnCellEnter(e As DataGridViewCellEventArgs)
             MyBase.OnCellEnter(e)
             RaiseEvent CellEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
@@ -997,7 +1023,12 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellClick(e)
-            RaiseEvent CellClick(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            If e.RowIndex >= 0 AndAlso Not 行のチェック(e) Then RaiseEvent CellClick(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+        End Sub
+        ''' <summary>A click on a column header reaches CellClick (header scope) from here, once, on Mono too.</summary>
+        Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+            MyBase.OnColumnHeaderMouseClick(e)
+            RaiseEvent CellClick(Me, New CellEventArgs(Me, -1, e.ColumnIndex))
         End Sub
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)

@@ -1,0 +1,71 @@
+-- SKYS050 食品配合作成 / 食品配合表 (part 048): the blend (FDBUNKAI) of a food, rows GYONO 0..49.
+-- The grid always holds 50 rows, so the read returns 50 rows (empty lines where no child food is set).
+
+DROP PROCEDURE IF EXISTS SKYS050S000Get食品分解;
+DROP PROCEDURE IF EXISTS SKYS050S100Set食品分解;
+DROP PROCEDURE IF EXISTS SKYS050S200Delete食品分解;
+DROP PROCEDURE IF EXISTS SKYS050S300Checkアレルギー;
+DROP PROCEDURE IF EXISTS SKYS050S400Get食品配合表;
+
+DELIMITER //
+
+-- 食品分解: i読込区分 0 = this food (any food of the master), 1 / 2 = the previous / next food that has a blend.
+-- o件数 = the number of blend lines; no rows when the food does not exist.
+CREATE PROCEDURE SKYS050S000Get食品分解(IN i読込区分 INT, IN i食品コード VARCHAR(7), OUT o件数 INT)
+BEGIN
+  DECLARE v_code CHAR(7);
+  IF i読込区分 = 1 THEN
+    SELECT MAX(BUNSCODE) INTO v_code FROM FDBUNKAI WHERE BUNSCODE < i食品コード;
+  ELSEIF i読込区分 = 2 THEN
+    SELECT MIN(BUNSCODE) INTO v_code FROM FDBUNKAI WHERE BUNSCODE > i食品コード;
+  ELSE
+    SET v_code = i食品コード;
+  END IF;
+  SELECT COUNT(*) INTO o件数 FROM FDBUNKAI WHERE BUNSCODE = v_code AND BUNKOCODE <> '';
+  SELECT f.FODKEY AS BUNSCODE, f.FODNAME, COALESCE(b.BUNKOCODE, '') AS BUNKOCODE, COALESCE(c.FODNAME, '') AS BUNNAME,
+         COALESCE(b.BUNGANYUU, 0) AS BUNGANYUU
+    FROM seq_0_to_49 s
+    JOIN FDFODMST f ON f.FODKEY = v_code
+    LEFT JOIN FDBUNKAI b ON b.BUNSCODE = f.FODKEY AND b.GYONO = s.seq
+    LEFT JOIN FDFODMST c ON c.FODKEY = b.BUNKOCODE
+   ORDER BY s.seq;
+END //
+
+-- 食品分解登録: replaces the blend of a food with the set lines of iDATA (BUNKOCODE, BUNGANYUU, GYONO, SETFLG) and
+-- marks the food as blended (FODBUNKA).
+CREATE PROCEDURE SKYS050S100Set食品分解(IN iH食品コード VARCHAR(7), IN iDATA LONGTEXT)
+BEGIN
+  DELETE FROM FDBUNKAI WHERE BUNSCODE = iH食品コード;
+  INSERT INTO FDBUNKAI (BUNSCODE, GYONO, BUNKOCODE, BUNGANYUU)
+  SELECT iH食品コード, d.GYONO, d.BUNKOCODE, d.BUNGANYUU
+    FROM JSON_TABLE(iDATA, '$[*]' COLUMNS (BUNKOCODE VARCHAR(7) PATH '$.BUNKOCODE', BUNGANYUU DECIMAL(9,3) PATH '$.BUNGANYUU',
+         GYONO INT PATH '$.GYONO', SETFLG INT PATH '$.SETFLG')) d
+   WHERE d.SETFLG = 1;
+  UPDATE FDFODMST SET FODBUNKA = IF(EXISTS (SELECT 1 FROM FDBUNKAI WHERE BUNSCODE = iH食品コード), 1, 0) WHERE FODKEY = iH食品コード;
+END //
+
+-- 食品分解削除
+CREATE PROCEDURE SKYS050S200Delete食品分解(IN i食品コード VARCHAR(7))
+BEGIN
+  DELETE FROM FDBUNKAI WHERE BUNSCODE = i食品コード;
+  UPDATE FDFODMST SET FODBUNKA = 0 WHERE FODKEY = i食品コード;
+END //
+
+-- アレルギー: 1 when the food carries any allergen (FDFODARE), else 0.
+CREATE PROCEDURE SKYS050S300Checkアレルギー(IN i食品コード VARCHAR(7), OUT oアレルギー INT)
+BEGIN
+  SET oアレルギー = IF(EXISTS (SELECT 1 FROM FDFODARE WHERE FODKEY = i食品コード AND FODARERUGI = 1), 1, 0);
+END //
+
+-- 食品配合表: the blend lines of every food whose code lies in the range (read by SKYS050_EC0).
+CREATE PROCEDURE SKYS050S400Get食品配合表(IN i食品コードFR VARCHAR(7), IN i食品コードTO VARCHAR(7))
+BEGIN
+  SELECT b.BUNSCODE, COALESCE(f.FODNAME, '') AS FODNAME, b.BUNKOCODE, COALESCE(c.FODNAME, '') AS BUNNAME, b.BUNGANYUU
+    FROM FDBUNKAI b
+    LEFT JOIN FDFODMST f ON f.FODKEY = b.BUNSCODE
+    LEFT JOIN FDFODMST c ON c.FODKEY = b.BUNKOCODE
+   WHERE b.BUNSCODE BETWEEN i食品コードFR AND i食品コードTO
+   ORDER BY b.BUNSCODE, b.GYONO;
+END //
+
+DELIMITER ;
