@@ -9,7 +9,7 @@ Public Class KMMM601BE
             System.Windows.Forms.Application.EnableVisualStyles()
             System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(False)
 
-            Dim frmMn As New KMMM601F0
+            Dim frmMn As New OKYM601F0
             Using frmMn
 
                 Dim strMenuId As String = String.Empty

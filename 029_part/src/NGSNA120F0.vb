@@ -666,7 +666,8 @@ Public Class NGSNA120F0
                     intReturn = Fnc_DB_Get対象データ(dttData)
                     Select Case intReturn
                         Case SysConst.Returns.Success
-                            Using objEX As New NGSNA120_EC0()
+                            Using objEX As New ISHIS040_EC0()
+                                objEX.購入先印字する = Not grb印字しない.Checked
                                 Dim lngReturn As SysConst.Returns = objEX.Export(dttData)
                                 Select Case lngReturn
                                     Case SysConst.Returns.Success

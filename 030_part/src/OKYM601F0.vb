@@ -400,8 +400,8 @@ Public Class OKYM601F0
             Dim i As Integer
             Dim strファイル名 As String = gctファイル名.Text
             Using dttData As System.Data.DataTable = New System.Data.DataTable
-                Using c As New OKYM601_EC0
-                    Select Case c.Import(strファイル名, Pstrシート名, 3, dttData)
+                Using c As New ItsEditFile.Excel
+                    Select Case c.ImportExcel(strファイル名, Pstrシート名, 3, dttData)
                         Case Returns.Fin
                             ' The zero-based row index is added before the table goes to the
                             ' procedure; a table of 3 rows gets "0", "1", "2".
@@ -741,7 +741,7 @@ Public Class OKYM601F0
         Using Csv As New ItsEditFile.Csv
             ' Values are written without quotes, with a header line, overwriting any existing
             ' file.
-            If Csv.ExportCsv(strFileName, dttCsvData, CstrDelimiter, ItsEditFile.Csv.DoubleQuotation.Off, ItsEditFile.Csv.FirstLine.Header, ItsEditFile.Csv.MsgDsp.Off, ItsEditFile.Csv.SaveMode.OverWrite) <> Returns.Fin Then
+            If Csv.ExportCsv(strFileName, dttCsvData, CstrDelimiter, ItsEditFile.Csv.DoubleQuotation.Off, ItsEditFile.Csv.FirstLine.ColumnName, ItsEditFile.Csv.MsgDsp.Off, ItsEditFile.Csv.SaveMode.OverWrite) <> Returns.Fin Then
                 Return Returns.Err
             End If
         End Using

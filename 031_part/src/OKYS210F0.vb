@@ -639,7 +639,7 @@ Partial Public Class OKYS210F0
         Using Csv As New ItsEditFile.Csv
 
             If Csv.ImportCsv(strFileName, dttCsvData, CstrDelimiter,
-                                      ItsEditFile.Csv.FirstLine.ENABLED_FIRST_LINE) <> Returns.Complete Then
+                                      ItsEditFile.Csv.FirstLine.ColumnName) <> Returns.Complete Then
                 Return Returns.Hantei
             End If
         End Using
