@@ -739,7 +739,8 @@ Namespace GrapeCity.Win.MultiRow
                     ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                     ColumnHeadersHeight = value.ColumnHeaders(0).Height
                 End If
-                If value.Row.Height > 0 Then RowTemplate.Height = value.Row.Height
+                ' Mono draws no cell text in a row lower than about 20 px (e.g. 9 pt text in a 16 px row): those rows get 20 px.
+                If value.Row.Height > 0 Then RowTemplate.Height = Math.Max(value.Row.Height, 20)
                 ' Columns in the template's cell order (a cell index is its place in Row.Cells), shown by location.
                 For Each c As Cell In value.Row.Cells
                     Dim col As DataGridViewColumn = c.CreateColumn()

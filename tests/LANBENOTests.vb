@@ -1,0 +1,160 @@
+Imports System.IO
+Imports System.Reflection
+Imports ClosedXML.Excel
+Imports ItsAppBase
+Imports Xunit
+
+''' <summary>LANBENO 献立使用材料表 (part 039) on menu trial 2027011 (db/data/20_trials.sql), days 12-18 January 2027.</summary>
+Public Class LANBENOTests
+
+#Region "helpers"
+    Private Shared Function 部品(Of T)(ByVal obj As Object, ByVal name As String) As T
+        Const flg As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = obj.GetType.GetProperty(name, flg)
+        If p IsNot Nothing Then Return CType(p.GetValue(obj), T)
+        Return CType(obj.GetType.GetField(name, flg).GetValue(obj), T)
+    End Function
+
+    Private Shared Function 呼ぶ(ByVal obj As Object, ByVal name As String, ParamArray args As Object()) As Object
+        Dim m As MethodInfo = obj.GetType.GetMethods(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic) _
+            .First(Function(x) x.Name = name AndAlso x.GetParameters.Length = args.Length)
+        Return m.Invoke(obj, args)
+    End Function
+
+    Private Shared Function 数値(ByVal frm As LANBENOF0, ByVal name As String) As GrapeCity.Win.Editors.GcNumber
+        Return 部品(Of GrapeCity.Win.Editors.GcNumber)(frm, name)
+    End Function
+
+    Private Shared Sub Enter(ByVal frm As LANBENOF0, ByVal name As String)
+        呼ぶ(frm, "Body1_Controls_KeyDown", 部品(Of Control)(frm, name), New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>The form as LANBENOBE opens it (print settings filled), shown: the trial of the processing month is
+    ''' proposed; Enter on it fixes it and fills the days of the trial.</summary>
+    Private Shared Function 画面() As LANBENOF0
+        起動("LANBENO")
+        Dim frm As New LANBENOF0
+        Dim prm As New ItsEntity.W印刷設定
+        ItsPrintBase.PrintCommon.Startup(ItsPrintBase.PrintCommon.ReportType.プレビュー, Common.GetProgramID("LANBENO"), prm)
+        frm.W印刷設定 = prm
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Pupils of grades 1-6 (児童), 20 staff, and 120 生徒 (the trial's 中学校 target), as typed; leaving a
+    ''' field works out the meal counts.</summary>
+    Private Shared Sub 人数(ByVal frm As LANBENOF0)
+        Dim int学年() As Integer = {60, 62, 58, 65, 61, 64}
+        For i As Integer = 0 To 5
+            数値(frm, "gcn予定数量" & i & "_2").Value = int学年(i)
+        Next
+        数値(frm, "gcn教員数2").Value = 20
+        数値(frm, "gcn対象数4").Value = 120
+        呼ぶ(frm, "Body2_Controls_Leave", 数値(frm, "gcn対象数4"), EventArgs.Empty)
+    End Sub
+#End Region
+
+    ''' <summary>The proposed trial is the processing month's; Enter fixes it with the first and last day; the search
+    ''' picks a trial the same way; an unknown trial gets the screen's message.</summary>
+    <Fact>
+    Public Sub 試案コードと検索_処理月の試案を出し日付を入れ未登録はメッセージ()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Assert.Equal(2027011D, 数値(frm, "gcnスケジュールNo").Value)
+            Assert.False(数値(frm, "gcn印刷範囲日FR").Enabled)
+
+            数値(frm, "gcnスケジュールNo").Value = 2027012
+            Enter(frm, "gcnスケジュールNo")
+            Assert.Contains("試案番号が未登録か、摘要年月が一致しません。", dlg.最後)
+
+            frm.ActiveControl = 数値(frm, "gcnスケジュールNo")
+            呼ぶ(frm, "Body_Controls_DoubleClick", 数値(frm, "gcnスケジュールNo"), EventArgs.Empty)
+            Assert.Contains("献立試案一覧", dlg.最後)
+            Assert.Equal(2027011D, 数値(frm, "gcnスケジュールNo").Value)
+            Assert.Equal(12D, 数値(frm, "gcn摘要日日FR").Value)
+            Assert.Equal(18D, 数値(frm, "gcn摘要日日TO").Value)
+            Assert.Equal(18D, 数値(frm, "gcn印刷範囲日TO").Value)
+            Assert.True(数値(frm, "gcn印刷範囲日FR").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>The counts: 児童 = the grades' sum, 食数計 = 対象数 + 教員数, and the totals.</summary>
+    <Fact>
+    Public Sub 食数計算_学年の計と教員数から食数計と合計を出す()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            Assert.Equal(370D, 数値(frm, "gcn対象数2").Value)
+            Assert.Equal(390D, 数値(frm, "gcn食数計2").Value)
+            Assert.Equal(120D, 数値(frm, "gcn食数計4").Value)
+            Assert.Equal(510D, 数値(frm, "gcn合計食数計").Value)
+        End Using
+    End Sub
+
+    ''' <summary>Preview shows the materials table, print writes its pages; print range From above To, or outside the
+    ''' trial's days, gets the screen's message and prints nothing.</summary>
+    <Fact>
+    Public Sub 印刷_プレビューと印刷_範囲の誤りはメッセージ()
+        Dim strPage As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "print", "LANBENO_1.png")
+        File.Delete(strPage)
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日FR").Value = 13
+            数値(frm, "gcn印刷範囲日TO").Value = 12
+            部品(Of Button)(frm, "gcb印刷").PerformClick()
+            Assert.Contains("開始が終了より後になっています。", dlg.最後)
+            数値(frm, "gcn印刷範囲日TO").Value = 20
+            部品(Of Button)(frm, "gcb印刷").PerformClick()
+            Assert.Contains("範囲の指定が正しくありません。", dlg.最後)
+            Assert.False(File.Exists(strPage))
+
+            数値(frm, "gcn印刷範囲日TO").Value = 13
+            部品(Of Button)(frm, "gcbプレビュー").PerformClick()
+            Assert.Contains("献立使用材料表", dlg.最後)
+            部品(Of Button)(frm, "gcb印刷").PerformClick()
+            Assert.True(File.Exists(strPage))
+        End Using
+    End Sub
+
+    ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
+    ''' target (kg) and the amount.</summary>
+    <Fact>
+    Public Sub EXCEL表_対象別の使用量を書く()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日TO").Value = 12
+            部品(Of Control)(frm, "gct印刷ｾﾝﾀｰ名").Text = "中央学校給食センター"
+            Dim strFile As String = Path.Combine(Common.KONPath, "献立使用材料表.xlsx")
+            File.Delete(strFile)
+            部品(Of Button)(frm, "gcbEXCEL表").PerformClick()
+
+            Using wb As New XLWorkbook(strFile)
+                Dim ws As IXLWorksheet = wb.Worksheet("献立使用材料表")
+                Assert.Equal("中央学校給食センター", ws.Cell("B2").GetString)
+                Assert.Equal("小学校", ws.Cell("F3").GetString)
+                Assert.Equal(390, ws.Cell("F4").GetValue(Of Integer))
+                Assert.Equal("ごはん", ws.Cell("B8").GetString)
+                Assert.Equal("精白米", ws.Cell("C9").GetString)
+                ' 80 g for 390 小学校 and 100 g for 120 中学校.
+                Assert.Equal(31.2D, ws.Cell("F9").GetValue(Of Decimal))
+                Assert.Equal(12D, ws.Cell("G9").GetValue(Of Decimal))
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>F9 asks, then clears the selection and proposes the trial again; F10 asks before closing.</summary>
+    <Fact>
+    Public Sub 取消と終了_確認してから消し閉じる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            部品(Of Button)(frm, "gcb取消").PerformClick()
+            Assert.Null(数値(frm, "gcn摘要日日FR").Value)
+            Assert.False(数値(frm, "gcn印刷範囲日FR").Enabled)
+            部品(Of Button)(frm, "gcb終了").PerformClick()
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
+End Class

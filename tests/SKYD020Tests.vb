@@ -1,0 +1,286 @@
+Imports System.IO
+Imports ClosedXML.Excel
+Imports GrapeCity.Win.MultiRow
+Imports ItsAppBase
+Imports Xunit
+
+''' <summary>SKYD020 献立作成 (part 033) on the sample menus 1-2 and dishes 1-4 (db/data/41_SKYD020.sql, 40_SKYD010.sql).</summary>
+Public Class SKYD020Tests
+
+#Region "helpers"
+    ''' <summary>The form as SKYD020_MainBE opens it, shown; with a code it opens that menu as a calling screen does.</summary>
+    Private Shared Function 画面(Optional ByVal int献立コード As Integer = 0) As SKYD020_MainF0
+        起動("SKYD020")
+        Dim frm As New SKYD020_MainF0 With {.IN_献立コード = int献立コード}
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Shared Sub 押す(ByVal frm As Form, ByVal name As String)
+        部品(Of Button)(frm, name).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function 明細(ByVal frm As SKYD020_MainF0) As DataTable
+        Return DirectCast(部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧").DataSource, DataTable)
+    End Function
+
+    ''' <summary>Focus on a row of the menu grid (the buttons for its rows are enabled there).</summary>
+    Private Shared Sub 明細へ(ByVal frm As SKYD020_MainF0, ByVal intRow As Integer)
+        Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+        grd.Focus()
+        grd.CurrentCellPosition = New CellPosition(intRow, "gct食品コード")
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function 文字(ByVal frm As Form, ByVal name As String) As String
+        Return 部品(Of Control)(frm, name).Text
+    End Function
+
+    ''' <summary>The written workbook (Common.KONPath / v8ExcelName).</summary>
+    Private Shared Function 出力() As XLWorkbook
+        Return New XLWorkbook(Path.Combine(Common.KONPath, Common.v8ExcelName))
+    End Function
+#End Region
+
+    ''' <summary>A menu opened by its code fills the names, the dish and food rows and the totals; F1 / F2 read the
+    ''' next and the previous menu; F11 rebuilds the name from the rows; the kanji / hiragana button swaps the names.</summary>
+    <Fact>
+    Public Sub 読込と前後と献立名_献立を読み次前で替え名前を作り直しひらがなにする()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            Assert.Equal("ごはん　肉じゃが", 文字(frm, "gctB1献立名称1"))
+            Assert.Equal(9, 明細(frm).Rows.Count)
+            Assert.Equal("料理", 明細(frm).Rows(2)("KONRSKBNMEI"))
+            Assert.Equal(425D, SysValope.ObjToDec(部品(Of GcMultiRow)(frm, "gmrGrid2_合計").Rows(0).Cells("gcn献立重量1").Value))
+
+            押す(frm, "gcb次表示_S2")
+            Assert.Equal("食パン　さばの塩焼き", 文字(frm, "gctB1献立名称1"))
+            押す(frm, "gcb前表示_S2")
+            Assert.Equal("ごはん　肉じゃが", 文字(frm, "gctB1献立名称1"))
+
+            押す(frm, "gcb献立名再構築_S1")
+            Assert.StartsWith("ごはん", 文字(frm, "gctB1献立名称1"))
+            Assert.Contains("牛乳", 文字(frm, "gctB1献立名称1") & 文字(frm, "gctB1献立名称2"))
+
+            押す(frm, "gcb漢字名ひらがな名_S2")
+            Assert.StartsWith("ごはん", 文字(frm, "gctB1献立名称1"))
+            Assert.Contains("ぎゅうにゅう", 文字(frm, "gctB1献立名称1") & 文字(frm, "gctB1献立名称2"))
+        End Using
+    End Sub
+
+    ''' <summary>F6 saves a changed menu and F7 deletes it; an unknown menu class is refused with the screen's message.</summary>
+    <Fact>
+    Public Sub 登録と削除_献立を保存して消し未登録の献立分類は断る()
+        Using bk As New 退避("FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(2)
+            部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnB1献立分類コード").Value = 9
+            押す(frm, "gcb登録_S1")
+            Assert.Contains("未登録の献立分類コードです。", dlg.最後)
+            Assert.Equal(2, CInt(SQL("SELECT KONSUUJI1 FROM FDKONFLHD WHERE KONKCODE = 2")))
+
+            部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnB1献立分類コード").Value = 3
+            押す(frm, "gcb登録_S1")
+            Assert.Equal(3, CInt(SQL("SELECT KONSUUJI1 FROM FDKONFLHD WHERE KONKCODE = 2")))
+            Assert.Equal(7L, CLng(SQL("SELECT COUNT(*) FROM FDKONFLMS WHERE KONKCODE = 2")))
+
+            Dim frm2 As SKYD020_MainF0 = 画面(2)
+            押す(frm2, "gcb削除_S4")
+            Assert.Equal(0L, CLng(SQL("SELECT COUNT(*) FROM FDKONFLHD WHERE KONKCODE = 2")))
+            Assert.Equal(0L, CLng(SQL("SELECT COUNT(*) FROM FDKONFLMS WHERE KONKCODE = 2")))
+            frm2.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>The intake analysis (F2) shows grams per food class against the rice standard of the target group,
+    ''' and the allergy sub-form ticks the allergens of the menu's foods (乳 of the milk, 豚肉 of the pork).</summary>
+    <Fact>
+    Public Sub 分析とアレルギー_食品分類の摂取量と基準を示しアレルギーを示す()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is SKYD020_MainF2 Then
+                               lst.Add(文字(f, "gcf米摂取量0_S7") & "/" & 文字(f, "gcf米基準値0") & "/" & 文字(f, "gcf米充足率0"))
+                               押す(f, "gcb表示対象切替")
+                               lst.Add(文字(f, "gcf対象区分名") & ":" & 文字(f, "gcf米摂取量0_S7"))
+                           ElseIf TypeOf f Is SKYD020_MainF1 Then
+                               For i As Integer = 1 To 27
+                                   If 部品(Of CheckBox)(f, "gcfアレルギー" & i).Checked Then lst.Add(部品(Of CheckBox)(f, "gcfアレルギー" & i).Text)
+                               Next
+                           End If
+                       End Sub
+            明細へ(frm, 1)
+            押す(frm, "gcb分析_S3")
+            押す(frm, "gcbアレルギー表示_S3")
+            Assert.Equal({"100.00/90.00/111.1%", "小学校:80.00", "乳", "豚肉"}, lst.ToArray)
+        End Using
+    End Sub
+
+    ''' <summary>The graph job writes the menu's nutrients against the target in the graph sheet; the composition
+    ''' preview saves the menu and writes its rows, totals and standard in the composition sheet.</summary>
+    <Fact>
+    Public Sub グラフと構成プレビュー_栄養価と献立構成票をExcelに書く()
+        Using bk As New 退避("FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            明細へ(frm, 1)
+            押す(frm, "gcbグラフ表示_S3")
+            Using wb As XLWorkbook = 出力()
+                Dim ws As IXLWorksheet = wb.Worksheet("グラフ")
+                Assert.Equal("ごはん　肉じゃが　牛乳", ws.Cell("B2").GetString)
+                Assert.Equal("職員", ws.Cell("B3").GetString)
+                Assert.Equal("エネルギー", ws.Cell("A5").GetString)
+                Assert.Equal(559.95D, CDec(ws.Cell("B5").GetDouble))
+                Assert.Equal(830D, CDec(ws.Cell("C5").GetDouble))
+                Assert.Equal("■■■■■■", ws.Cell("E5").GetString)
+            End Using
+
+            明細へ(frm, 1)
+            押す(frm, "gcb構成プレビュー_S3")
+            Using wb As XLWorkbook = 出力()
+                Dim ws As IXLWorksheet = wb.Worksheet("献立構成票")
+                Assert.Equal("職員", ws.Cell("B3").GetString)
+                Assert.Equal("ごはん", ws.Cell("A6").GetString)
+                Assert.Equal("精白米", ws.Cell("B7").GetString)
+                Assert.Equal(100D, CDec(ws.Cell("C7").GetDouble))
+                Assert.Equal("合計", ws.Cell("B15").GetString)
+                Assert.Equal(559.95D, CDec(ws.Cell("D15").GetDouble))
+                Assert.Equal(830D, CDec(ws.Cell("D16").GetDouble))
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>The food rows of a dish row are registered as a new dish and the dish screen of part 032 opens on it;
+    ''' the name is in use, so F5 asks for code and name (the proposed 0000005 has no dish class).</summary>
+    <Fact>
+    Public Sub 料理登録_料理行の食品を新しい料理にして料理作成を開く()
+        Dim lst As New List(Of String)
+        Using bk As New 退避("FDRYOMSTHD", "FDRYOMSTMS", "FDKOUTEI"), dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           lst.Add(f.GetType.Name)
+                           If TypeOf f Is SKYD020_MainF5 Then
+                               部品(Of GrapeCity.Win.Editors.GcNumber)(f, "gcn新料理コード").Value = 10002
+                               部品(Of Control)(f, "gct新料理名").Text = "肉じゃが（献立）"
+                               押す(f, "gcb更新")
+                           End If
+                       End Sub
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            明細へ(frm, 2)
+            grd.CurrentCellPosition = New CellPosition(2, "gct料理名")
+            Application.DoEvents()
+            押す(frm, "gcb料理登録_S3")
+            Assert.Contains("SKYD020_MainF5", lst)
+            Assert.Contains("SKYD010_MainF0", lst)
+            Assert.Equal("肉じゃが（献立）", SQL("SELECT RYOMEISYO FROM FDRYOMSTHD WHERE RYORCODE = 10002"))
+            Assert.Equal(4L, CLng(SQL("SELECT COUNT(*) FROM FDRYOMSTMS WHERE RYORCODE = 10002")))
+            Assert.Equal("野菜を洗って切る", SQL("SELECT KOUTEI1 FROM FDKOUTEI WHERE KOUTEIRCODE = 10002"))
+        End Using
+    End Sub
+
+    ''' <summary>Notes for the instruction sheet (sub-form F3) and the cautions (F6) are saved with the menu by F6.</summary>
+    <Fact>
+    Public Sub 指示書と注意点_下処理と注意事項を入れて献立を保存する()
+        Using bk As New 退避("FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is SKYD020_MainF3 Then
+                               部品(Of GcMultiRow)(f, "gmrGrid")(3, "gct下処理").Value = "角切り"
+                               押す(f, "gcb戻る")
+                           ElseIf TypeOf f Is SKYD020_MainF6 Then
+                               部品(Of Control)(f, "gct注意事項").Text = "熱に注意"
+                               押す(f, "gcb戻る")
+                           End If
+                       End Sub
+            明細へ(frm, 1)
+            押す(frm, "gcb指示書入力_S3")
+            明細へ(frm, 1)
+            押す(frm, "gcb注意点_S3")
+            明細へ(frm, 1)
+            押す(frm, "gcb登録_S1")
+            Assert.Equal("角切り", SQL("SELECT KONSITASYORI FROM FDKONFLMS WHERE KONKCODE = 1 AND KONRSNO = 4"))
+            Assert.Equal("熱に注意", SQL("SELECT KONYOBIS1 FROM FDKONFLHD WHERE KONKCODE = 1"))
+        End Using
+    End Sub
+
+    ''' <summary>The dish search by food (sub-form F4) lists the dishes that use じゃがいも and puts the one chosen into the
+    ''' dish row, which then asks for its rate.</summary>
+    <Fact>
+    Public Sub 料理検索食品指定_食品を使う料理を選んで料理行に入れる()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(2)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is SKYD020_MainF4 Then
+                               部品(Of Control)(f, "gct食品コード").Text = "0000009"
+                               呼ぶ(f, "Head_Controls_KeyDown", 部品(Of Control)(f, "gct食品コード"), New KeyEventArgs(Keys.Enter))
+                               Dim lstBox As Object = 部品(Of Object)(f, "gcl料理")
+                               For Each r As DataRow In DirectCast(lstBox.DataSource, DataTable).Rows
+                                   lst.Add(CStr(r("選択肢")))
+                               Next
+                               lstBox.SelectedIndex = 0
+                               呼ぶ(f, "ListBox_DoubleClick", lstBox, EventArgs.Empty)
+                           End If
+                       End Sub
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            grd.Focus()
+            grd.CurrentCellPosition = New CellPosition(1, "gcn料理コード")
+            Application.DoEvents()
+            押す(frm, "gcb料理検索食品指定_S3")
+            IO.File.WriteAllText("/tmp/h28/dbg.txt", 部品(Of Button)(frm, "gcb料理検索食品指定_S3").Enabled & "|" & String.Join("|", dlg.表示) & "|" & String.Join("|", lst))
+            Assert.Equal({"0000002  肉じゃが"}, lst.ToArray)
+            Assert.Equal(2, CInt(明細(frm).Rows(1)("KONRCD")))
+            Assert.True(部品(Of Control)(frm, "gcnB料理掛率").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>A row is inserted above the current one and deleted again (the delete asks first).</summary>
+    <Fact>
+    Public Sub 行操作_行を挿入して削除する()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            明細へ(frm, 7)
+            押す(frm, "gcb行挿入_S2")
+            Assert.Equal(10, 明細(frm).Rows.Count)
+            Assert.Equal(String.Empty, 明細(frm).Rows(7)("KONSCD"))
+            Assert.Equal("0000003", 明細(frm).Rows(8)("KONSCD"))
+            明細へ(frm, 7)
+            押す(frm, "gcb行削除_S2")
+            Assert.Equal(9, 明細(frm).Rows.Count)
+            Assert.Equal("0000003", 明細(frm).Rows(7)("KONSCD"))
+        End Using
+    End Sub
+
+End Class
+
+''' <summary>
+''' As ダイアログ応答, but each answer (and 操作) runs after the timer's tick has returned, so a dialog that asks again
+''' while it closes (the sub-forms' close confirmation) is answered by a later tick.
+''' </summary>
+Friend NotInheritable Class ダイアログ後応答
+    Implements IDisposable
+
+    Public ReadOnly 表示 As New List(Of String)
+    Public 操作 As Action(Of Form)
+    Private ReadOnly 応答 As DialogResult
+    Private ReadOnly 処理中 As New HashSet(Of Form)
+    Private ReadOnly tmr As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK)
+        応答 = result
+        AddHandler tmr.Tick, AddressOf 閉じる
+        tmr.Start()
+    End Sub
+
+    Private Sub 閉じる(sender As Object, e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToArray
+            If Not frm.Modal OrElse frm.DialogResult <> DialogResult.None OrElse 処理中.Contains(frm) Then Continue For
+            Dim fld As Reflection.FieldInfo = frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            表示.Add(If(fld Is Nothing, frm.Text, frm.Text & "|" & CStr(fld.GetValue(frm))))
+            処理中.Add(frm)
+            Dim f As Form = frm
+            f.BeginInvoke(New MethodInvoker(Sub()
+                                                If 操作 IsNot Nothing AndAlso fld Is Nothing Then 操作(f)
+                                                If f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = 応答
+                                                処理中.Remove(f)
+                                            End Sub))
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr.Dispose()
+    End Sub
+End Class

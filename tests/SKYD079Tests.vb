@@ -1,0 +1,214 @@
+Imports System.IO
+Imports System.IO.Compression
+Imports ItsAppBase
+Imports Xunit
+
+''' <summary>SKYD079 献立スケジュールデータ交換 (part 034): export (SKYD079F0, "SKYD079,0") of the trial 2027011 of
+''' db/data/20_trials.sql with its menus, dishes and foods, and import (SKYD079F1, "SKYD079,1") of samples/CSdl.zip,
+''' that trial exported.</summary>
+Public Class SKYD079Tests
+
+#Region "helpers"
+    Private Shared Function 明細(ByVal frm As Form) As GrapeCity.Win.MultiRow.GcMultiRow
+        Return 部品(Of GrapeCity.Win.MultiRow.GcMultiRow)(frm, "gmrGrid")
+    End Function
+
+    ''' <summary>The screen as SKYD079BE opens it for the start parameter ("0" export, other import), shown.</summary>
+    Private Shared Function 画面(Of T As {Form, New})(ByVal strParam As String) As T
+        起動("SKYD079," & strParam)
+        Dim frm As New T
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>A fresh folder for output files.</summary>
+    Private Shared Function 作業フォルダ() As String
+        Dim str As String = Path.Combine(Path.GetTempPath, "SKYD079Tests_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(str)
+        Return str
+    End Function
+
+    ''' <summary>Ticks a check box cell of the import list as a click does.</summary>
+    Private Shared Sub チェック(ByVal frm As SKYD079F1, ByVal intRow As Integer, ByVal strCell As String)
+        Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+        grd.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(intRow, strCell)
+        grd.Rows(intRow).Cells(strCell).Value = True
+        呼ぶ(frm, "gmrGrid_CellEditedFormattedValueChanged", grd, New GrapeCity.Win.MultiRow.CellEventArgs(intRow, grd.Rows(intRow).Cells(strCell).CellIndex, strCell, GrapeCity.Win.MultiRow.CellScope.Row))
+    End Sub
+
+    ''' <summary>The import screen with a copy of samples/CSdl.zip read in (Enter in the file name).</summary>
+    Private Shared Function 取込画面(ByVal strZip As String) As SKYD079F1
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", "CSdl.zip"), strZip, True)
+        Dim frm As SKYD079F1 = 画面(Of SKYD079F1)("1")
+        部品(Of Control)(frm, "gctファイル名").Text = strZip
+        呼ぶ(frm, "Body_Controls_KeyDown", 部品(Of Control)(frm, "gctファイル名"), New KeyEventArgs(Keys.Enter))
+        Return frm
+    End Function
+#End Region
+
+    ''' <summary>F0: the lists of each kind, select all (header click), clear all, and the export (F6) of the trial to
+    ''' a zip of the twelve tables with what the trial uses.</summary>
+    <Fact>
+    Public Sub 抽出_試案と使う献立料理食品を12のCSVにしてzipに書く()
+        Dim strDir As String = 作業フォルダ()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD079F0 = 画面(Of SKYD079F0)("0")
+            Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+            Assert.Equal(1, grd.RowCount)
+            Assert.Equal("2027011", grd.Rows(0).Cells("gctコード").Value)
+            クリック(部品(Of Control)(frm, "rdo食品"))
+            Assert.Equal(12, grd.RowCount)
+            クリック(部品(Of Control)(frm, "rdo献立"))
+            Assert.Equal(2, grd.RowCount)
+
+            ' The 追加 header ticks every row, a second click clears them.
+            Dim 見出し As New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc追加_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader)
+            呼ぶ(frm, "gmrGrid_CellClick", grd, 見出し)
+            Assert.True(CBool(grd.Rows(1).Cells("chk追加").Value))
+            呼ぶ(frm, "gmrGrid_CellClick", grd, 見出し)
+            Assert.False(CBool(grd.Rows(1).Cells("chk追加").Value))
+
+            クリック(部品(Of Control)(frm, "rdo献立スケジュール"))
+            呼ぶ(frm, "gmrGrid_CellClick", grd, 見出し)
+            Dim strZip As String = Path.Combine(strDir, "CSdl.zip")
+            部品(Of Control)(frm, "gctファイル名").Text = strZip
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            Assert.Contains("正常に終了しました。", dlg.最後)
+        End Using
+
+        Using zip As ZipArchive = ZipFile.OpenRead(Path.Combine(strDir, "CSdl.zip"))
+            Assert.Equal(12, zip.Entries.Count)
+            Dim 行 = Function(name As String) New StreamReader(zip.GetEntry(name).Open).ReadToEnd.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            ' The trial's 10 school days, its 2 menus, their 4 dishes, the 10 foods used and egg, a part of bread's blend
+            ' (not the unused 0000006).
+            Assert.Equal(11, 行("FDSIANF.csv").Length)
+            Assert.StartsWith("2027011,2027/01/12,", 行("FDSIANF.csv")(1))
+            Assert.Equal(3, 行("FDKONFLHD.csv").Length)
+            Assert.Equal(5, 行("FDRYOMSTHD.csv").Length)
+            Assert.Equal(12, 行("FDFODMST.csv").Length)
+            Assert.DoesNotContain(行("FDFODMST.csv"), Function(s) s.StartsWith("0000006,"))
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
+    ''' <summary>F0 mistakes (no row ticked, a folder that does not exist), then 取消 (F9) and 終了 (F10).</summary>
+    <Fact>
+    Public Sub 抽出_未選択と存在しないフォルダは画面のメッセージで止まる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD079F0 = 画面(Of SKYD079F0)("0")
+            部品(Of Control)(frm, "gctファイル名").Text = Path.Combine(Path.GetTempPath, "SKYD079_nosuch", "CSdl.zip")
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            Assert.Single(dlg.表示)
+            呼ぶ(frm, "gmrGrid_CellClick", 明細(frm), New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc追加_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader))
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            Assert.Contains("指定されたファイルへのパスが見つかりません。", dlg.最後)
+            Assert.False(Directory.Exists(Path.Combine(Path.GetTempPath, "SKYD079_nosuch")))
+
+            ' F9 clears the ticks and reads the list again; F10 asks and closes.
+            部品(Of Button)(frm, "gcb取消").PerformClick()
+            Assert.False(CBool(明細(frm).Rows(0).Cells("chk追加").Value))
+            部品(Of Button)(frm, "gcb終了").PerformClick()
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>F1: the trial that the database already holds is added under a new code (search + numbering); then the trial and a menu
+    ''' whose name differs in the database are replaced by the file's (the list switches from schedules to menus).</summary>
+    <Fact>
+    Public Sub 取込_既存の試案は新コードで追加し違う献立は置換する()
+        Dim strDir As String = 作業フォルダ()
+        Using bk As New 退避("FDSIANF", "FDSIANTR", "FDSIANMEI", "FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK)
+            Using frm As SKYD079F1 = 取込画面(Path.Combine(strDir, "CSdl.zip"))
+                Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+                ' Only the schedule level: the trial is listed against the master that holds it.
+                For Each strChk As String In {"chk献立", "chk料理", "chk食品"}
+                    クリック(部品(Of Control)(frm, strChk))
+                Next
+                Assert.Equal(1, grd.RowCount)
+                Assert.Equal("2027011", grd.Rows(0).Cells("gctDBコード").Value)
+                ' Double-click on 新コード: the trial search (its first row, 2027011) and the numbering give 2027012.
+                grd.Focus()
+                grd.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(0, "gct新コード")
+                呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New GrapeCity.Win.MultiRow.CellEventArgs(0, grd.Rows(0).Cells("gct新コード").CellIndex, "gct新コード", GrapeCity.Win.MultiRow.CellScope.Row))
+                Assert.Equal("2027012", grd.Rows(0).Cells("gct新コード").Value)
+                チェック(frm, 0, "chk追加")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("正常に終了しました。", dlg.最後)
+            End Using
+            Assert.Equal(10L, CLng(SQL("SELECT COUNT(*) FROM FDSIANF WHERE SIACODE = @p0", 2027012)))
+            ' The zip is written back with the trial under its new code.
+            Using zip As ZipArchive = ZipFile.OpenRead(Path.Combine(strDir, "CSdl.zip"))
+                Assert.StartsWith("2027012,", New StreamReader(zip.GetEntry("FDSIANMEI.csv").Open).ReadToEnd.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)(1))
+            End Using
+            Assert.Equal("令和9年1月　献立", SQL("SELECT SIANNAME FROM FDSIANMEI WHERE SIANCODE = @p0", 2027012))
+
+            ' Schedules and menus: 置換 of the trial switches the list to its two menus; menu 1, renamed in the
+            ' database, comes back as the file has it with 置換, menu 2 is left (中止).
+            SQL("UPDATE FDKONFLHD SET KONMEISYO1 = @p0 WHERE KONKCODE = 1", "変更後")
+            Using frm As SKYD079F1 = 取込画面(Path.Combine(strDir, "CSdl.zip"))
+                Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+                For Each strChk As String In {"chk料理", "chk食品"}
+                    クリック(部品(Of Control)(frm, strChk))
+                Next
+                チェック(frm, 0, "chk置換")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Equal(2, grd.RowCount)
+                Assert.Equal("1", grd.Rows(0).Cells("gctコード").Value)
+                Assert.StartsWith("変更後", CStr(grd.Rows(0).Cells("gctDB名称").Value))
+                チェック(frm, 0, "chk置換")
+                チェック(frm, 1, "chk中止")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("正常に終了しました。", dlg.最後)
+            End Using
+            Assert.Equal("ごはん　肉じゃが", SQL("SELECT KONMEISYO1 FROM FDKONFLHD WHERE KONKCODE = 1"))
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
+    ''' <summary>F1 mistakes (a zip without the tables, a row with no mark, 追加 of a code the master holds without a new
+    ''' code, every row 中止 by the header), then 取消 (F9, the unzip folder goes) and 終了 (F10).</summary>
+    <Fact>
+    Public Sub 取込_違うzipと未選択行と新コード無しは画面のメッセージで止まる()
+        Dim strDir As String = 作業フォルダ()
+        Using dlg As New ダイアログ応答(DialogResult.OK)
+            Dim strOther As String = Path.Combine(strDir, "other.zip")
+            File.WriteAllText(Path.Combine(strDir, "memo.txt"), "x")
+            Using zip As ZipArchive = ZipFile.Open(strOther, ZipArchiveMode.Create)
+                zip.CreateEntryFromFile(Path.Combine(strDir, "memo.txt"), "memo.txt")
+            End Using
+            Using frm As SKYD079F1 = 画面(Of SKYD079F1)("1")
+                部品(Of Control)(frm, "gctファイル名").Text = strOther
+                呼ぶ(frm, "Body_Controls_KeyDown", 部品(Of Control)(frm, "gctファイル名"), New KeyEventArgs(Keys.Enter))
+                Assert.Contains("エラー", dlg.最後)
+                Assert.Equal(0, 明細(frm).RowCount)
+            End Using
+
+            Using frm As SKYD079F1 = 取込画面(Path.Combine(strDir, "CSdl.zip"))
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("追加・中止・置換のいずれかにチェックをつけてください。", dlg.最後)
+                チェック(frm, 0, "chk追加")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("新コードを入力してください。", dlg.最後)
+
+                ' A click on the 中止 header marks every row 中止; with nothing to add or replace the import stops.
+                呼ぶ(frm, "gmrGrid_CellClick", 明細(frm), New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc中止_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader))
+                Assert.True(CBool(明細(frm).Rows(0).Cells("chk中止").Value))
+                Assert.False(CBool(明細(frm).Rows(0).Cells("chk追加").Value))
+                Dim intMsg As Integer = dlg.表示.Count
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Equal(intMsg + 1, dlg.表示.Count)
+                Assert.DoesNotContain("データ追加処理します。", dlg.最後)
+
+                ' F9 clears the list and removes the unzip folder; F10 asks and closes.
+                Dim strWork As String = Path.Combine(Directory.GetParent(Directory.GetParent(Common.FilePath).ToString).ToString, "WORK", "SKYD079")
+                Assert.True(Directory.Exists(strWork))
+                部品(Of Button)(frm, "gcb取消").PerformClick()
+                Assert.Equal(0, 明細(frm).RowCount)
+                Assert.False(Directory.Exists(strWork))
+                部品(Of Button)(frm, "gcb終了").PerformClick()
+                Assert.False(frm.Visible)
+            End Using
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
+End Class
