@@ -2,7 +2,6 @@ Option Strict On
 Option Explicit On
 
 Imports ItsAppBase
-Imports SKYNY030_E
 
 Public Class SKYNY030BE
 

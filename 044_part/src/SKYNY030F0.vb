@@ -1187,7 +1187,7 @@ Public Class SKYNY030F0
             End With
 
             '読込処理
-            Using Form As New SKYNY030_EC0
+            Using Form As New ItsEditFile.Excel
 
                 '-- Excelシートの取込処理 --
                 'Excelファイルパス

@@ -451,15 +451,13 @@ Public Class SKYNY050F0
             Select Case Fnc_CLR_Title_INIT()
                 Case Is <> Returns.Err_Nml                                          '処理時エラー
 
-                    With SysMsg
 
-                        .MessageID = ID.情報コード_1006
-                        .MessageItem1 = "処理できません。" & Chars.CrLf & "管理情報の入札運用パターンを設定して再実行して下さい。"
+                        SysMsg.MessageID = ID.情報コード_1006
+                        SysMsg.MessageItem1 = "処理できません。" & Chars.CrLf & "管理情報の入札運用パターンを設定して再実行して下さい。"
 
-                        .MessageItem2 = ProgramName
-                        .MessageDsp()
+                        SysMsg.MessageItem2 = ProgramName
+                        SysMsg.MessageDsp()
 
-                    End With
                     ' This flag lets FormClosing close without asking for confirmation.
                     FLG_起動エラー = True
                     Call Me.Close()
@@ -740,6 +738,44 @@ Public Class SKYNY050F0
     End Sub
 
     ''' <summary>
+    ''' Controls - KeyDown(入力コントロール)処理: Enter commits the reason and moves on; the arrows
+    ''' leave the cell (Left and Right only at the ends of the text).
+    ''' </summary>
+    Private Sub editingControl_KeyDown(sender As Object, e As KeyEventArgs)
+        Try
+            If e.KeyCode = Keys.Enter Then
+                FLG_Gridチェック済 = True
+                e.Handled = True
+                gmrGrid.CommitEdit()
+                SelectionActions.MoveToNextCell.Execute(gmrGrid)
+
+            ElseIf TypeOf sender Is GrapeCity.Win.MultiRow.InputMan.GcTextBoxEditingControl Then
+                Dim editingControl As GrapeCity.Win.MultiRow.InputMan.GcTextBoxEditingControl = DirectCast(sender, GrapeCity.Win.MultiRow.InputMan.GcTextBoxEditingControl)
+                Select Case e.KeyCode
+                    Case Keys.Up
+                        e.Handled = True
+                        SelectionActions.MoveUp.Execute(gmrGrid)
+                    Case Keys.Down
+                        e.Handled = True
+                        SelectionActions.MoveDown.Execute(gmrGrid)
+                    Case Keys.Left
+                        If editingControl.SelectionStart <> 0 Then Exit Select
+                        e.Handled = True
+                        gmrGrid.EndEdit()
+                        SelectionActions.MoveLeft.Execute(gmrGrid)
+                    Case Keys.Right
+                        If editingControl.SelectionStart <> editingControl.TextLength Then Exit Select
+                        e.Handled = True
+                        gmrGrid.EndEdit()
+                        SelectionActions.MoveRight.Execute(gmrGrid)
+                End Select
+            End If
+        Catch ex As Exception
+            Call ErrMsgDsp(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' In check-box cells, Enter or Right moves on without toggling. From the last supplier column
     ''' (suffix equal to the supplier count, e.g. "chkチェック03" with 3 suppliers), it wraps to the
     ''' reason cell of the next row, or of row 0 after the last row. In bulk mode the cursor stays
@@ -816,21 +852,17 @@ Public Class SKYNY050F0
             Case Returns.Err_Nml
             Case Returns.Err_Empty
                 '該当データなし
-                With SysMsg
-                    .MessageID = ID.エラー_5901
-                    .MessageItem1 = "該当データがありません。"
-                    .MessageItem2 = ProgramName
-                    .MessageDsp()
+                    SysMsg.MessageID = ID.エラー_5901
+                    SysMsg.MessageItem1 = "該当データがありません。"
+                    SysMsg.MessageItem2 = ProgramName
+                    SysMsg.MessageDsp()
                     PobjTopControl.Focus()
                     Exit Sub
-                End With
             Case Else
                 '処理時エラー
-                With SysMsg
-                    .MessageID = ID.エラー_2013
-                    .MessageItem1 = "読込"
-                    .MessageDsp()
-                End With
+                    SysMsg.MessageID = ID.エラー_2013
+                    SysMsg.MessageItem1 = "読込"
+                    SysMsg.MessageDsp()
                 Exit Sub
         End Select
 
@@ -887,42 +919,34 @@ Public Class SKYNY050F0
 
         gmrGrid.CommitEdit()
         If gmrGrid.Rows.Count = 0 Then
-            With SysMsg
-                .MessageID = ID.エラー_5901
-                .MessageItem1 = "該当データがありません。"
-                .MessageItem2 = ProgramName
-                .MessageDsp()
+                SysMsg.MessageID = ID.エラー_5901
+                SysMsg.MessageItem1 = "該当データがありません。"
+                SysMsg.MessageItem2 = ProgramName
+                SysMsg.MessageDsp()
                 PobjTopControl.Focus()
                 Exit Sub
-            End With
         End If
         If FLG_Fkey Then
-            With SysMsg
-                .MessageID = ID.確認_2903
-                .MessageItem1 = "登録します。"
-                .MessageItem2 = ProgramName
-                bytRslt = .MessageDsp
+                SysMsg.MessageID = ID.確認_2903
+                SysMsg.MessageItem1 = "登録します。"
+                SysMsg.MessageItem2 = ProgramName
+                bytRslt = SysMsg.MessageDsp
 
-            End With
 
         Else
             If Fnc_CHK_Body() <> Returns.Err_Nml Then
-                With SysMsg
-                    .MessageID = ID.警告_2904
-                    .MessageItem1 = "選択確定していない食品があります。"
-                    .MessageItem2 = ProgramName
-                    bytRslt = .MessageDsp()
+                    SysMsg.MessageID = ID.警告_2904
+                    SysMsg.MessageItem1 = "選択確定していない食品があります。"
+                    SysMsg.MessageItem2 = ProgramName
+                    bytRslt = SysMsg.MessageDsp()
 
-                End With
 
             Else
-                With SysMsg
-                    .MessageID = ID.確認_2903
-                    .MessageItem1 = "登録します。"
-                    .MessageItem2 = ProgramName
-                    bytRslt = .MessageDsp
+                    SysMsg.MessageID = ID.確認_2903
+                    SysMsg.MessageItem1 = "登録します。"
+                    SysMsg.MessageItem2 = ProgramName
+                    bytRslt = SysMsg.MessageDsp
 
-                End With
 
             End If
         End If
@@ -939,10 +963,8 @@ Public Class SKYNY050F0
                     '見積開示データの作成
                     If Fnc_DB_Set開示データ(dttDA_DATA, CommDA) <> Returns.Err_Nml Then
                         '登録処理時エラー
-                        With SysMsg
-                            .MessageID = ID.エラー_2009
-                            .MessageDsp()
-                        End With
+                            SysMsg.MessageID = ID.エラー_2009
+                            SysMsg.MessageDsp()
                     End If
                 Catch ex As Exception
 
@@ -982,14 +1004,12 @@ Public Class SKYNY050F0
 
         Sub_SET_Buttom()
         'メッセージ
-        With SysMsg
-            .MessageID = ID.エラー_5901
-            .MessageItem1 = "一括選定処理を行います。" & _
+            SysMsg.MessageID = ID.エラー_5901
+            SysMsg.MessageItem1 = "一括選定処理を行います。" & _
                             Chars.CrLf & Chars.CrLf & _
                             "一括選定する業者の1行目のチェックボックスにチェックを付けてください。"
-            .MessageItem2 = ProgramName
-            .MessageDsp()
-        End With
+            SysMsg.MessageItem2 = ProgramName
+            SysMsg.MessageDsp()
 
         gmrGrid.Enabled = True
         cntHead.Enabled = False
@@ -1027,12 +1047,11 @@ Public Class SKYNY050F0
         ' False skips the confirmation; this is used after a save.
         If blnMsg Then
             ' 確認メッセージ表示
-            With SysMsg
 
-                .MessageID = ID.確認_2903
-                .MessageItem1 = "処理の取消を行います。"
-                .MessageItem2 = ProgramName
-                If .MessageDsp() <> Windows.Forms.DialogResult.OK Then
+                SysMsg.MessageID = ID.確認_2903
+                SysMsg.MessageItem1 = "処理の取消を行います。"
+                SysMsg.MessageItem2 = ProgramName
+                If SysMsg.MessageDsp() <> Windows.Forms.DialogResult.OK Then
 
                     '  その他の場合は中止
 
@@ -1040,7 +1059,6 @@ Public Class SKYNY050F0
 
                 End If
 
-            End With
         End If
         Sub_CLR_Body()
         Sub_CLR_Head()
