@@ -11,7 +11,11 @@ Public Module TestSupport
     ''' <summary>Common.Startup for a program ID, as the program's *BE does before it opens its form.</summary>
     Public Sub 起動(ByVal strProgramID As String)
         Assert.Equal(SysConst.Returns.OK, Common.Startup(strProgramID))
+        ' A dialog nothing answers would hang the whole run: a late answer closes it with Cancel.
+        If 保険 Is Nothing Then 保険 = New ダイアログ応答(DialogResult.Cancel, 10000)
     End Sub
+
+    <ThreadStatic> Private 保険 As ダイアログ応答
 
 End Module
 
@@ -28,9 +32,11 @@ Public NotInheritable Class ダイアログ応答
     Public 操作 As Action(Of Form)
     Private ReadOnly 応答 As DialogResult
     Private ReadOnly tmr As New Timer With {.Interval = 50}
+    Private 前回 As Form() = {}
 
-    Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK)
+    Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal 待ち As Integer = 50)
         応答 = result
+        tmr.Interval = 待ち
         AddHandler tmr.Tick, AddressOf 閉じる
         tmr.Start()
     End Sub
@@ -43,8 +49,14 @@ Public NotInheritable Class ダイアログ応答
     End Property
 
     Private Sub 閉じる(sender As Object, e As EventArgs)
-        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToArray
-            If Not frm.Modal OrElse frm.DialogResult <> DialogResult.None Then Continue For
+        Dim 開いている = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToArray
+        ' The late answer closes only what was already open at its previous tick.
+        If tmr.Interval > 50 Then
+            Dim 新しい = 開いている.Except(前回).ToArray
+            前回 = 開いている
+            開いている = 開いている.Except(新しい).ToArray
+        End If
+        For Each frm As Form In 開いている
             ' Mono's message box keeps its message in a private field.
             Dim fld As FieldInfo = frm.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             表示.Add(If(fld Is Nothing, frm.Text, frm.Text & "|" & CStr(fld.GetValue(frm))))
