@@ -241,4 +241,25 @@ Public Class SKYD010Tests
         End Using
     End Sub
 
+
+    ''' <summary>A double click on the dish class opens its list and takes the code picked there; F3 opens the food
+    ''' screen (part 046) on the current row's food.</summary>
+    <Fact>
+    Public Sub 検索と食品作成_料理分類を一覧から選び行の食品の食品画面を開く()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD010_MainF0 = 画面(2)
+            dlg.操作 = Sub(f As Form) If TypeOf f Is SKYS040_MainF0 Then lst.Add(CStr(部品(Of Object)(f, "IN_食品コード")))
+            Dim ctl As Control = 部品(Of Control)(frm, "gcnB1料理分類コード")
+            ctl.Focus()
+            呼ぶ(frm, "Body1_Controls_DoubleClick", ctl, EventArgs.Empty)
+            Assert.Equal(1D, 部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnB1料理分類コード").Value)
+            Assert.Equal("ごはん", 文字(frm, "gcfB1料理分類名"))
+
+            明細へ(frm)
+            部品(Of GcMultiRow)(frm, "gmrGrid1_食品一覧").CurrentCellPosition = New CellPosition(1, "gct食品コード")
+            押す(frm, "gcb食品作成_S3")
+            Assert.Equal({"0000009"}, lst.ToArray)
+        End Using
+    End Sub
+
 End Class

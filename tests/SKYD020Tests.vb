@@ -199,7 +199,7 @@ Public Class SKYD020Tests
     End Sub
 
     ''' <summary>The dish search by food (sub-form F4) lists the dishes that use じゃがいも and puts the one chosen into the
-    ''' dish row, which then asks for its rate.</summary>
+    ''' dish row, which then asks for its rate; with the allergen display on (PARKBN3) each dish shows its allergens.</summary>
     <Fact>
     Public Sub 料理検索食品指定_食品を使う料理を選んで料理行に入れる()
         Dim lst As New List(Of String)
@@ -221,8 +221,7 @@ Public Class SKYD020Tests
             grd.CurrentCellPosition = New CellPosition(1, "gcn料理コード")
             Application.DoEvents()
             押す(frm, "gcb料理検索食品指定_S3")
-            IO.File.WriteAllText("/tmp/h28/dbg.txt", 部品(Of Button)(frm, "gcb料理検索食品指定_S3").Enabled & "|" & String.Join("|", dlg.表示) & "|" & String.Join("|", lst))
-            Assert.Equal({"0000002  肉じゃが"}, lst.ToArray)
+            Assert.Equal({"0000002  肉じゃが  [豚肉]"}, lst.ToArray)
             Assert.Equal(2, CInt(明細(frm).Rows(1)("KONRCD")))
             Assert.True(部品(Of Control)(frm, "gcnB料理掛率").Enabled)
         End Using
@@ -241,6 +240,51 @@ Public Class SKYD020Tests
             押す(frm, "gcb行削除_S2")
             Assert.Equal(9, 明細(frm).Rows.Count)
             Assert.Equal("0000003", 明細(frm).Rows(7)("KONSCD"))
+        End Using
+    End Sub
+
+    ''' <summary>F3 / F4 and the spec button open the dish (part 032), food (046) and spec (047) screens on the current
+    ''' row: the dish row passes its dish code, the food row its food code.</summary>
+    <Fact>
+    Public Sub 料理作成と食品作成と規格作成_行の料理と食品の画面を開く()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is SKYD010_Main.SKYD010_MainF0 Then
+                               lst.Add("料理:" & CStr(部品(Of Object)(f, "IN_料理コード")))
+                           ElseIf TypeOf f Is SKYS040_MainF0 OrElse TypeOf f Is SKYS041_MainF0 Then
+                               lst.Add(f.GetType.Name & ":" & CStr(部品(Of Object)(f, "IN_食品コード")))
+                           End If
+                       End Sub
+            明細へ(frm, 2)
+            押す(frm, "gcb料理作成_S3")
+            明細へ(frm, 3)
+            押す(frm, "gcb食品作成_S3")
+            明細へ(frm, 3)
+            押す(frm, "gcb規格作成_S3")
+            Assert.Equal({"料理:2", "SKYS040_MainF0:0000005", "SKYS041_MainF0:0000005"}, lst.ToArray)
+        End Using
+    End Sub
+
+    ''' <summary>The list (F5) opens the menu picked there, F12 switches the target group of the nutrients, F9 clears
+    ''' back to the code and F10 asks before closing.</summary>
+    <Fact>
+    Public Sub 一覧と対象切替と取消と終了_献立を一覧から開き表示対象を替え取り消して閉じる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面()
+            部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnH献立コード").Value = 2
+            部品(Of Control)(frm, "gcnH献立コード").Focus()
+            押す(frm, "gcb一覧表示_S1")
+            Assert.Equal("食パン　さばの塩焼き", 文字(frm, "gctB1献立名称1"))
+            明細へ(frm, 1)
+            Assert.Equal("【職員】", 文字(frm, "gcf対象名_S3"))
+            押す(frm, "gcb栄養価対象")
+            Assert.Equal("【小学校】", 文字(frm, "gcf対象名_S3"))
+            押す(frm, "gcb取消_S4")
+            Assert.True(部品(Of Control)(frm, "cntHead").Enabled)
+            Assert.Equal(String.Empty, 文字(frm, "gctB1献立名称1"))
+            押す(frm, "gcb終了_S4")
+            Assert.Contains("終了します。よろしいですか？", dlg.最後)
+            Assert.False(frm.Visible)
         End Using
     End Sub
 

@@ -33,6 +33,7 @@ Public NotInheritable Class ダイアログ応答
     Private ReadOnly 応答 As DialogResult
     Private ReadOnly tmr As New Timer With {.Interval = 50}
     Private 前回 As Form() = {}
+    Private ReadOnly 処理中 As New HashSet(Of Form)
 
     Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal 待ち As Integer = 50)
         応答 = result
@@ -56,12 +57,18 @@ Public NotInheritable Class ダイアログ応答
             前回 = 開いている
             開いている = 開いている.Except(新しい).ToArray
         End If
-        For Each frm As Form In 開いている
+        For Each frm As Form In 開いている.Except(処理中).ToArray
             ' Mono's message box keeps its message in a private field.
             Dim fld As FieldInfo = frm.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             表示.Add(If(fld Is Nothing, frm.Text, frm.Text & "|" & CStr(fld.GetValue(frm))))
-            If 操作 IsNot Nothing Then 操作(frm)
-            frm.DialogResult = 応答
+            ' Answered after this tick returns, so that a dialog asking again while it closes gets a later tick.
+            処理中.Add(frm)
+            Dim f As Form = frm
+            f.BeginInvoke(New MethodInvoker(Sub()
+                                                If 操作 IsNot Nothing Then 操作(f)
+                                                If f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = 応答
+                                                処理中.Remove(f)
+                                            End Sub))
         Next
     End Sub
 

@@ -212,7 +212,7 @@ Public Class SKYD010_MainF2
             If FLG_終了確認不要 Then
                 Sub_Dispose()
             Else
-                If MessageDsp(種別.終了, Text) = System.Windows.Forms.DialogResult.OK Then
+                If ItsCustom.AskMsg.MessageDsp(種別.終了, Text) = System.Windows.Forms.DialogResult.OK Then
                     Sub_Dispose()
                 Else
                     e.Cancel = True

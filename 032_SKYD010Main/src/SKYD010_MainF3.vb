@@ -467,7 +467,7 @@ Partial Public Class SKYD010_MainF3
                 Case GridCell名.切り方
                     Using _E As New ItsEntity.FDHOUKOK
                         Using _S As New ItsSearch.Search
-                            enmResult = _S.search報告書区分一覧(SysConst.Search.料理指示, _E)
+                            enmResult = _S.search報告書区分一覧(SysConst.Kind.料理指示, _E)
                         End Using
                         ' Only a completed search writes the code. A cancelled search leaves the
                         ' cell unchanged.

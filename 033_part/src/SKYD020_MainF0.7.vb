@@ -424,7 +424,7 @@ Partial Public Class SKYD020_MainF0
             Exit Sub
         End If
 
-        If AskMsg.MessageDsp(9, Me.Text) = DialogResult.OK Then
+        If AskMsg.MessageDsp(AskMsg.種別.取消確認, Me.Text) = DialogResult.OK Then
             ' 初期化処理
             Call Sub_CLR_Head(False) ' ヘッダー初期化
             Call Sub_CLR_Body() ' ボディ初期化

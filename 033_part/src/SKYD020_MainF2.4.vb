@@ -1,6 +1,7 @@
 Option Strict On
 Option Explicit On
 
+Imports ItsAppBase
 Imports ItsAppBase.Common
 Imports ItsEntity
 Imports ItsCustom

@@ -300,7 +300,7 @@ Public Class SKYD020_MainF3
                 If FLG_終了確認不要 Then
                     Call Sub_Dispose()
                 Else
-                    If MessageDsp(種別.Q_終了, Me.Text) = Windows.Forms.DialogResult.OK Then
+                    If ItsCustom.AskMsg.MessageDsp(種別.Q_終了, Me.Text) = Windows.Forms.DialogResult.OK Then
                         Call Sub_Dispose()
                     Else
                         e.Cancel = True

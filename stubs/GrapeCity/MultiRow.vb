@@ -133,6 +133,8 @@ Namespace GrapeCity.Win.MultiRow
         Friend Grid As GcMultiRow
         Friend GridCell As DataGridViewCell
         Friend Column As DataGridViewColumn
+        ''' <summary>For an input cell in a column-header section: the editor the grid shows for it.</summary>
+        Friend Editor As GcNumberEditingControl
         Private _value As Object
         Private _readOnly, _visible As Boolean
         Private _enabled As Boolean = True
@@ -152,12 +154,15 @@ Namespace GrapeCity.Win.MultiRow
         Public Property Value As Object
             Get
                 If GridCell IsNot Nothing Then Return GridCell.Value
+                If Editor IsNot Nothing Then Return Editor.Value
                 If Column IsNot Nothing AndAlso TypeOf Me Is HeaderCell Then Return Column.HeaderText
                 Return _value
             End Get
             Set(v As Object)
                 If GridCell IsNot Nothing Then
                     GridCell.Value = If(v Is Nothing, DBNull.Value, v)
+                ElseIf Editor IsNot Nothing Then
+                    Editor.Value = If(v Is Nothing OrElse IsDBNull(v), CType(Nothing, Decimal?), CDec(v))
                 ElseIf Column IsNot Nothing AndAlso TypeOf Me Is HeaderCell Then
                     Column.HeaderText = If(v Is Nothing, "", v.ToString())
                 Else
@@ -502,6 +507,10 @@ Namespace GrapeCity.Win.MultiRow
             MyBase.New(g, e.RowIndex, e.ColumnIndex)
             FormattedValue = e.FormattedValue
         End Sub
+        Friend Sub New(rowIndex As Integer, cellIndex As Integer, cellName As String, scope As CellScope, formattedValue As Object)
+            MyBase.New(rowIndex, cellIndex, cellName, scope)
+            Me.FormattedValue = formattedValue
+        End Sub
     End Class
 
     Public Class CellBeginEditEventArgs
@@ -728,6 +737,10 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(value As Template)
                 _template = value
+                For Each h As Cell In _見出し入力
+                    h.Editor.Dispose() : h.Editor = Nothing
+                Next
+                _見出し入力.Clear() : _見出し上段.Clear()
                 Columns.Clear()
                 If value Is Nothing Then Return
                 Dim headers As New List(Of Cell)
@@ -752,7 +765,8 @@ Namespace GrapeCity.Win.MultiRow
                     col.Visible = c.Visible
                     col.SortMode = DataGridViewColumnSortMode.NotSortable
                     If c.Style IsNot Nothing Then c.Style.ApplyTo(col.DefaultCellStyle)
-                    Dim h As Cell = headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X)
+                    Dim h As Cell = If(headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X),
+                        headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width))
                     If h IsNot Nothing Then
                         Dim text As Object = h.Value
                         h.Column = col
@@ -764,8 +778,72 @@ Namespace GrapeCity.Win.MultiRow
                 For Each c As Cell In value.Row.Cells.OrderBy(Function(x) x.Location.Y).ThenBy(Function(x) x.Location.X)
                     c.Column.DisplayIndex = Columns.Count - 1
                 Next
+                For Each h As GcNumberCell In headers.OfType(Of GcNumberCell)()
+                    見出し入力を作る(h)
+                Next
+                見出し入力配置()
             End Set
         End Property
+
+#Region "input cells in the column header"
+        ' An input cell of a column-header section is an editor over its place in the header; it is the current
+        ' cell (CellScope.ColumnHeader) while it has the focus, and raises the grid's events for it.
+        Private ReadOnly _見出し入力 As New List(Of Cell)
+        Private ReadOnly _見出し上段 As New Dictionary(Of DataGridViewColumn, Integer)
+
+        Private Sub 見出し入力を作る(h As GcNumberCell)
+            Dim ed As New GcNumberEditingControl With {.Fields = h.Fields, .MaxValue = h.MaxValue, .MinValue = h.MinValue, .HighlightText = h.HighlightText,
+                .Value = CType(h.Value, Decimal?), .ReadOnly = h.ReadOnly, .TabStop = False, .Tag = h,
+                .TextAlign = If(h.Style.TextAlign = MultiRowContentAlignment.MiddleRight, HorizontalAlignment.Right, HorizontalAlignment.Left)}
+            h.Editor = ed
+            _見出し入力.Add(h)
+            ' The header text of the column it sits in is drawn in the part above it.
+            Dim c As Cell = 見出しの下の列(h)
+            If c IsNot Nothing Then _見出し上段(c.Column) = h.Location.Y
+            Controls.Add(ed)
+            AddHandler ed.Enter, Sub()
+                                     _headerPosition = New CellPosition(CellScope.ColumnHeader, 0, h.Name) : _headerBase = MyBase.CurrentCell
+                                     RaiseEvent EditingControlShowing(Me, New EditingControlShowingEventArgs(ed, ColumnHeadersDefaultCellStyle))
+                                 End Sub
+            AddHandler ed.Validating, Sub(s, e)
+                                          Dim pos = _headerPosition, base = _headerBase
+                                          _headerPosition = New CellPosition(CellScope.ColumnHeader, 0, h.Name) : _headerBase = MyBase.CurrentCell
+                                          Dim a As New CellValidatingEventArgs(0, h.CellIndex, h.Name, CellScope.ColumnHeader, ed.Text)
+                                          RaiseEvent CellValidating(Me, a)
+                                          e.Cancel = a.Cancel
+                                          If pos Is Nothing OrElse pos.CellName <> h.Name Then _headerPosition = pos : _headerBase = base
+                                      End Sub
+        End Sub
+
+        ''' <summary>Places each header editor over its cell's place in the header (below the column of the same left edge).</summary>
+        Private Sub 見出し入力配置()
+            If _見出し入力 Is Nothing Then Return
+            For Each h As Cell In _見出し入力
+                Dim c As Cell = 見出しの下の列(h)
+                If c Is Nothing Then Continue For
+                Dim r As Rectangle = GetColumnDisplayRectangle(c.Column.Index, False)
+                h.Editor.Visible = r.Width > 0
+                h.Editor.SetBounds(r.X + h.Location.X - c.Location.X, r.Y + h.Location.Y, h.Size.Width, h.Size.Height)
+            Next
+        End Sub
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            見出し入力配置()
+        End Sub
+        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            見出し入力配置()
+        End Sub
+
+        Private Function 見出しの下の列(h As Cell) As Cell
+            Return _template.Row.Cells.FirstOrDefault(Function(x) x.Location.X <= h.Location.X AndAlso h.Location.X < x.Location.X + x.Size.Width)
+        End Function
+
+        ''' <summary>The header input cell that has the focus, if any.</summary>
+        Private Function 見出しの入力中() As Cell
+            Return _見出し入力.FirstOrDefault(Function(h) h.Editor.Focused)
+        End Function
+#End Region
 
         Friend Function RowOf(r As DataGridViewRow) As Row
             Return New Row With {.Grid = Me, .GridRow = r}
@@ -827,7 +905,9 @@ Namespace GrapeCity.Win.MultiRow
                 Return CellOf(MyBase.CurrentCell)
             End Get
             Set(value As Cell)
+                _headerPosition = Nothing
                 MyBase.CurrentCell = If(value Is Nothing, Nothing, value.GridCell)
+                If 見出しの入力中() IsNot Nothing Then Focus()
             End Set
         End Property
 
@@ -849,6 +929,8 @@ Namespace GrapeCity.Win.MultiRow
             Set(value As CellPosition)
                 _headerPosition = If(value IsNot Nothing AndAlso value.Scope = CellScope.ColumnHeader, value, Nothing)
                 _headerBase = MyBase.CurrentCell
+                Dim h As Cell = If(_headerPosition Is Nothing, Nothing, _見出し入力.FirstOrDefault(Function(x) x.Name = value.CellName))
+                If h IsNot Nothing Then h.Editor.Focus()
                 If value Is Nothing OrElse value.Scope <> CellScope.Row OrElse value.RowIndex < 0 OrElse value.RowIndex >= GridRows.Count Then Return
                 MyBase.CurrentCell = If(value.CellName Is Nothing, GridRows(value.RowIndex).Cells(value.CellIndex), GridRows(value.RowIndex).Cells(value.CellName))
             End Set
@@ -902,6 +984,14 @@ Namespace GrapeCity.Win.MultiRow
 
         ''' <summary>Next/previous stopping cell; with wrap, continues on the next/previous row.</summary>
         Friend Sub MoveCell(dir As Integer, wrap As Boolean)
+            Dim h As Cell = 見出しの入力中()
+            If h IsNot Nothing Then
+                ' In the header, the next/previous input cell by tab order.
+                Dim hs = _見出し入力.Where(Function(x) Not x.Editor.ReadOnly).OrderBy(Function(x) x.TabIndex).ToList()
+                Dim n As Integer = hs.IndexOf(h) + dir
+                If n >= 0 AndAlso n < hs.Count Then hs(n).Editor.Focus()
+                Return
+            End If
             Dim c As DataGridViewCell = MyBase.CurrentCell
             If c Is Nothing OrElse Not EndEdit() Then Return
             Dim r As Integer = c.RowIndex, i As Integer = c.ColumnIndex
@@ -922,7 +1012,7 @@ Namespace GrapeCity.Win.MultiRow
 
         Friend Sub MoveRow(dir As Integer)
             Dim c As DataGridViewCell = MyBase.CurrentCell
-            If c Is Nothing OrElse Not EndEdit() Then Return
+            If c Is Nothing OrElse 見出しの入力中() IsNot Nothing OrElse Not EndEdit() Then Return
             Dim r As Integer = c.RowIndex + dir
             If r >= 0 AndAlso r < GridRows.Count Then MyBase.CurrentCell = GridRows(r).Cells(c.ColumnIndex)
         End Sub
@@ -942,15 +1032,22 @@ Namespace GrapeCity.Win.MultiRow
                     _editReason = BeginEditReason.KeyDown
                     a.Execute(Me)
                     _editReason = BeginEditReason.Programmatic
+                    Return True
                 End If
-                Return True
+                ' While editing, a key none of whose actions applies goes on to the editing control (its KeyDown).
+                Return Not IsCurrentCellInEditMode
             End If
             Return ShortcutKeyManager.Removed.Contains(keyData)
         End Function
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-            If RunKey(keyData) Then Return True
+            ' In a header input cell only Tab keys act on the grid; other keys go to the editor (its KeyDown).
+            If (見出しの入力中() Is Nothing OrElse (keyData And Keys.KeyCode) = Keys.Tab) AndAlso RunKey(keyData) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If 見出しの入力中() IsNot Nothing OrElse (IsCurrentCellInEditMode AndAlso ShortcutKeyManager.Bindings.ContainsKey(keyData)) Then Return False
+            Return MyBase.ProcessDialogKey(keyData)
         End Function
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
@@ -1045,6 +1142,12 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then RaiseEvent CellPainting(Me, New CellPaintingEventArgs(Me, e))
+            Dim h As Integer
+            If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
+                e.PaintBackground(e.ClipBounds, False)
+                TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width, h), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                e.Handled = True
+            End If
             MyBase.OnCellPainting(e)
         End Sub
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
