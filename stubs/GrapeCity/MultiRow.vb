@@ -1111,6 +1111,11 @@ Namespace GrapeCity.Win.MultiRow
         Private Function 行のチェック(e As DataGridViewCellEventArgs) As Boolean
             Return e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf GridRows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewCheckBoxCell
         End Function
+        ''' <summary>A click focuses the grid: Mono leaves the focus elsewhere when the grid is already its form's active control.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            If Not Focused AndAlso Not IsCurrentCellInEditMode Then Focus()
+            MyBase.OnMouseDown(e)
+        End Sub
         Protected Overrides Sub OnCellEnter(e As DataGridViewCellEventArgs)
             MyBase.OnCellEnter(e)
             RaiseEvent CellEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
