@@ -3,7 +3,7 @@
 -- menus 1-2 (written through the screen's own save procedure).
 
 INSERT INTO Cプログラム管理 (PROGRAMID, プログラム名, 画面タイトル, Excel原本名, Excel出力名, Excelシート名, レポートファイル) VALUES
-('SKYD020', '献立作成', '献立作成', 'SKYD020.xlsx', 'SKYD020献立.xlsx', 'グラフ,献立構成票', '');
+('SKYD020', '献立作成', '献立作成', 'SKYD020原本.xlsx', 'SKYD020.xlsx', 'グラフ,献立構成票', '');
 
 INSERT INTO FDHOUKOK (HOUKBN, HOUCODE, HOUNAME) VALUES (15, 1, '通常献立'), (15, 2, '行事献立'), (15, 3, '選択献立');
 
