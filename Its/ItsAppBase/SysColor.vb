@@ -1,5 +1,4 @@
 ' 画面の標準色
-Imports System.Drawing
 
 Namespace ItsAppBase
     Public Module SysColor
