@@ -262,4 +262,49 @@ Public Class SKYD010Tests
         End Using
     End Sub
 
+    ''' <summary>A nutrient button lists the foods by that nutrient, largest first (ｴﾈﾙｷﾞｰ: 精白米 first, 蛋白(動物性): 鶏肉 first; Cancel keeps the row),
+    ''' and the food picked there replaces the current row's food; in the instruction notes (F3) the 切り方 search (F5)
+    ''' puts the method picked (2 切る) into the row and appends its name to the prep text, which F6 saves.</summary>
+    <Fact>
+    Public Sub 栄養素順食品リストと切り方検索_一覧から食品と切り方を選ぶ()
+        Dim lst As New List(Of String)
+        Using bk As New 退避("FDRYOMSTHD", "FDRYOMSTMS", "FDKOUTEI"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD010_MainF0 = 画面(2)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is ItsSearch.SearchListF0 Then
+                               Dim dgv As DataGridView = 部品(Of DataGridView)(f, "dgv一覧")
+                               Dim dt As DataTable = DirectCast(dgv.DataSource, DataTable)
+                               lst.Add(f.Text & ":" & CStr(dt.Rows(0)(0)))
+                               Dim strCode As String = If(f.Text = "区分一覧", "2", "0000008")
+                               For Each r As DataGridViewRow In dgv.Rows
+                                   If CStr(r.Cells(0).Value) = strCode Then dgv.CurrentCell = r.Cells(0)
+                               Next
+                               If f.Text.StartsWith("蛋白") Then f.DialogResult = DialogResult.Cancel
+                           ElseIf TypeOf f Is SKYD010_MainF3 Then
+                               Dim grd As GcMultiRow = 部品(Of GcMultiRow)(f, "gmrGrid")
+                               grd.Focus()
+                               grd.CurrentCellPosition = New CellPosition(0, "gcn切り方")
+                               Application.DoEvents()
+                               押す(f, "gcb検索")
+                               lst.Add(CStr(grd(0, "gcn切り方").Value))
+                               押す(f, "gcb戻る")
+                           End If
+                       End Sub
+            明細へ(frm)
+            部品(Of GcMultiRow)(frm, "gmrGrid1_食品一覧").CurrentCellPosition = New CellPosition(1, "gct食品コード")
+            押す(frm, "gcbB3エネルギー")
+            Assert.Equal("0000008", 明細(frm).Rows(1)("RYOSCODE"))
+            Assert.Equal("にんじん", 明細(frm).Rows(1)("FODNAME"))
+            明細へ(frm)
+            部品(Of GcMultiRow)(frm, "gmrGrid1_食品一覧").CurrentCellPosition = New CellPosition(1, "gct食品コード")
+            押す(frm, "gcbB3蛋白1")
+            Assert.Equal("0000008", 明細(frm).Rows(1)("RYOSCODE"))
+
+            押す(frm, "gcb指示書入力_S3")
+            Assert.Equal({"ｴﾈﾙｷﾞｰ順食品リスト:0000001", "蛋白(動物性)順食品リスト:0000006", "区分一覧:1", "2"}, lst.ToArray)
+            明細へ(frm)
+            押す(frm, "gcb登録_S1")
+            Assert.Equal("一口大切る", SQL("SELECT RYOSITASYORI FROM FDRYOMSTMS WHERE RYORCODE = 2 AND RYORSNO = 1"))
+        End Using
+    End Sub
+
 End Class

@@ -288,6 +288,56 @@ Public Class SKYD020Tests
         End Using
     End Sub
 
+    ''' <summary>In row-move mode (F2 行移動) a click on the milk row and one on the ごはん dish row moves the milk below that
+    ''' dish's food row; the numbers follow the new order.</summary>
+    <Fact>
+    Public Sub 行移動_単品の行を料理の後ろへ移す()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            明細へ(frm, 7)
+            押す(frm, "gcb行移動_S2")
+            For Each intRow As Integer In {7, 0}
+                Dim rct As Rectangle = grd.GetCellDisplayRectangle(3, intRow, False)
+                呼ぶ(frm, "gmrGrid_MouseDown", grd, New MouseEventArgs(MouseButtons.Left, 1, rct.X + 2, rct.Y + 2, 0))
+            Next
+            Assert.Equal({"", "0000001", "0000003", "", "0000005"}, Enumerable.Range(0, 5).Select(Function(i) CStr(明細(frm).Rows(i)("KONSCD"))).ToArray)
+            Assert.Equal(3, CInt(明細(frm).Rows(2)("KONRSNO")))
+            Assert.True(部品(Of Control)(frm, "gcb行移動_S2").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>A double click on a food code in the grid opens the food list and takes the food picked there (鶏卵 for the
+    ''' milk); a nutrient button on a dish row lists the dishes by that nutrient (ｴﾈﾙｷﾞｰ: ごはん first) and puts the one
+    ''' picked (さばの塩焼き) into the row, which then asks for its rate.</summary>
+    <Fact>
+    Public Sub コード検索と栄養素順リスト_一覧から食品と料理を選んで行に入れる()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           If TypeOf f Is ItsSearch.SearchListF0 Then
+                               Dim dgv As DataGridView = 部品(Of DataGridView)(f, "dgv一覧")
+                               lst.Add(f.Text & ":" & CStr(DirectCast(dgv.DataSource, DataTable).Rows(0)(0)))
+                               Dim strCode As String = If(f.Text = "食品一覧", "0000004", "4")
+                               For Each r As DataGridViewRow In dgv.Rows
+                                   If CStr(r.Cells(0).Value) = strCode Then dgv.CurrentCell = r.Cells(0)
+                               Next
+                           End If
+                       End Sub
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            明細へ(frm, 7)
+            呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New CellEventArgs(7, 0, "gct食品コード", CellScope.Row))
+            Assert.Equal("0000004", 明細(frm).Rows(7)("KONSCD"))
+
+            明細へ(frm, 2)
+            grd.CurrentCellPosition = New CellPosition(2, "gcn料理コード")
+            Application.DoEvents()
+            押す(frm, "gcbB3エネルギー")
+            Assert.Equal({"食品一覧:0000001", "ｴﾈﾙｷﾞｰ順料理リスト:1"}, lst.ToArray)
+            Assert.Equal(4, CInt(明細(frm).Rows(2)("KONRCD")))
+            Assert.True(部品(Of Control)(frm, "gcnB料理掛率").Enabled)
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>
