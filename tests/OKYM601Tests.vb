@@ -124,6 +124,17 @@ Public Class OKYM601Tests
         End Using
     End Sub
 
+    ''' <summary>A double-click on the file name opens the file dialog; the book chosen there fills the file name.</summary>
+    <Fact>
+    Public Sub ファイル選択_開くで選んだブックがファイル名になる()
+        Dim strBook As String = 本(Tuple.Create("A表", {({"x"})}))
+        Using dlg As New ダイアログ応答, frm As OKYM601F0 = 画面()
+            dlg.操作 = Sub(f) If f.Text = "開く" OrElse f.Text = "Open" Then ファイル指定(f, strBook)
+            呼ぶ(frm, "Body_Controls_DoubleClick", 部品(Of Control)(frm, "gctファイル名"), EventArgs.Empty)
+            Assert.Equal(strBook, 部品(Of Control)(frm, "gctファイル名").Text)
+        End Using
+    End Sub
+
     ''' <summary>取消 restores the default file and the check; 終了 asks before the form closes.</summary>
     <Fact>
     Public Sub 取消と終了()

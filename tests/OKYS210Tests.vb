@@ -105,6 +105,26 @@ Public Class OKYS210Tests
         End Using
     End Sub
 
+    ''' <summary>A double-click on the file name opens the file dialog; the CSV chosen there fills the file name and,
+    ''' confirmed, its period.</summary>
+    <Fact>
+    Public Sub ファイル選択_開くで選んだCSVを読み期間を出す()
+        Dim strCsv As String = Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString("N") & ".csv")
+        File.WriteAllText(strCsv, "商品コード,商品名,規格名,変更日,新単価,旧単価,終売区分" & vbCrLf &
+                          "K0001,精白米,10kg袋,2027/03/01,4600,4500,0" & vbCrLf &
+                          "K0004,鶏卵,M玉10個,2027/03/10,260,240,0" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+        Dim 帳票 As New List(Of DataTable)
+        Using dlg As ダイアログ応答 = 応答(帳票), frm As OKYS210F0 = 画面()
+            dlg.操作 = Sub(f) If f.Text = "開く" OrElse f.Text = "Open" Then ファイル指定(f, strCsv)
+            呼ぶ(frm, "Body_Controls_DoubleClick", 部品(Of Control)(frm, "gctファイル名"), EventArgs.Empty)
+            Assert.Equal(strCsv, 部品(Of Control)(frm, "gctファイル名").Text)
+            Assert.Contains("選択した単価連動ファイルを読み込みます。", dlg.最後)
+            Assert.Equal(#3/1/2027#, 日付(frm, "gcd変更日FR").Value)
+            Assert.Equal(#3/10/2027#, 日付(frm, "gcd変更日TO").Value)
+        End Using
+        File.Delete(strCsv)
+    End Sub
+
     ''' <summary>終了 asks before the form closes: Cancel keeps it open.</summary>
     <Fact>
     Public Sub 終了_確認で取消すと閉じない()

@@ -45,6 +45,20 @@ Public Class SKYD079Tests
         呼ぶ(frm, "Body_Controls_KeyDown", 部品(Of Control)(frm, "gctファイル名"), New KeyEventArgs(Keys.Enter))
         Return frm
     End Function
+
+    ''' <summary>The codes of the list.</summary>
+    Private Shared Function コード(ByVal grd As GrapeCity.Win.MultiRow.GcMultiRow) As String()
+        Return Enumerable.Range(0, grd.RowCount).Select(Function(i) CStr(grd.Rows(i).Cells("gctコード").Value)).ToArray
+    End Function
+
+    ''' <summary>A click on the 追加 check box of a row, as the grid raises it (begin edit, then the value changes).</summary>
+    Private Shared Sub 追加クリック(ByVal frm As SKYD079F0, ByVal intRow As Integer)
+        Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+        grd.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(intRow, "chk追加")
+        呼ぶ(frm, "gmrGrid_CellBeginEdit", grd, Nothing)
+        grd.Rows(intRow).Cells("chk追加").Value = Not CBool(grd.Rows(intRow).Cells("chk追加").Value)
+        呼ぶ(frm, "gmrGrid_CellEditedFormattedValueChanged", grd, New GrapeCity.Win.MultiRow.CellEventArgs(intRow, grd.Rows(intRow).Cells("chk追加").CellIndex, "chk追加", GrapeCity.Win.MultiRow.CellScope.Row))
+    End Sub
 #End Region
 
     ''' <summary>F0: the lists of each kind, select all (header click), clear all, and the export (F6) of the trial to
@@ -89,6 +103,24 @@ Public Class SKYD079Tests
             Assert.DoesNotContain(行("FDFODMST.csv"), Function(s) s.StartsWith("0000006,"))
         End Using
         Directory.Delete(strDir, True)
+    End Sub
+
+    ''' <summary>F0: with several rows selected (Shift), a click on the first one's 追加 clears the others too.</summary>
+    <Fact>
+    Public Sub 抽出_複数行を選んで先頭行のチェックを外すと選んだ行が揃って外れる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD079F0 = 画面(Of SKYD079F0)("0")
+            Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+            クリック(部品(Of Control)(frm, "rdo食品"))
+            呼ぶ(frm, "gmrGrid_CellClick", grd, New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc追加_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader))
+            CType(grd, DataGridView).ClearSelection()
+            For i As Integer = 1 To 3
+                CType(grd, DataGridView).Rows(i).Cells(0).Selected = True
+            Next
+            ' Leaving the cell records the selected rows 1-3.
+            呼ぶ(frm, "gmrGrid_CellValidating", grd, Nothing)
+            追加クリック(frm, 1)
+            Assert.Equal({True, False, False, False, True}, Enumerable.Range(0, 5).Select(Function(i) CBool(grd.Rows(i).Cells("chk追加").Value)).ToArray)
+        End Using
     End Sub
 
     ''' <summary>F0 mistakes (no row ticked, a folder that does not exist), then 取消 (F9) and 終了 (F10).</summary>
@@ -164,6 +196,59 @@ Public Class SKYD079Tests
         Directory.Delete(strDir, True)
     End Sub
 
+    ''' <summary>F1: the zip chosen in the open dialog (double-click on the file name) is read; 開始 on the menus
+    ''' lists their dishes, on the dishes their foods, where the food search (double-click on 新コード) and the numbering
+    ''' give a free code; with dishes left out the menus go straight to all their foods.</summary>
+    <Fact>
+    Public Sub 取込_開くで選んだzipの献立から料理と食品へ切り替え食品を検索する()
+        Dim strDir As String = 作業フォルダ()
+        Dim strZip As String = Path.Combine(strDir, "CSdl.zip")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", "CSdl.zip"), strZip, True)
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD079F1 = 画面(Of SKYD079F1)("1")
+            Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+            dlg.操作 = Sub(f) If f.Text = "開く" OrElse f.Text = "Open" Then ファイル指定(f, strZip)
+            呼ぶ(frm, "Body_Controls_DoubleClick", 部品(Of Control)(frm, "gctファイル名"), EventArgs.Empty)
+            dlg.操作 = Nothing
+            Assert.Equal(strZip, 部品(Of Control)(frm, "gctファイル名").Text)
+            Assert.Equal(1, grd.RowCount)
+
+            ' Menus, dishes, foods: both menus 置換 → their dishes; two dishes 置換 → their foods.
+            クリック(部品(Of Control)(frm, "chk献立スケジュール"))
+            Assert.Equal(2, grd.RowCount)
+            チェック(frm, 0, "chk置換")
+            チェック(frm, 1, "chk置換")
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            Assert.Equal(4, grd.RowCount)
+            チェック(frm, 0, "chk置換")
+            チェック(frm, 1, "chk置換")
+            チェック(frm, 2, "chk中止")
+            チェック(frm, 3, "chk中止")
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            ' Dishes 1 and 2 and the menus' own foods (bread, milk), not those of the stopped dishes 3 and 4.
+            Assert.Equal({"0000001", "0000002", "0000003", "0000005", "0000007", "0000008", "0000009"}, コード(grd))
+            grd.Focus()
+            grd.CurrentCellPosition = New GrapeCity.Win.MultiRow.CellPosition(0, "gct新コード")
+            呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New GrapeCity.Win.MultiRow.CellEventArgs(0, grd.Rows(0).Cells("gct新コード").CellIndex, "gct新コード", GrapeCity.Win.MultiRow.CellScope.Row))
+            ' The food search (its first row, 0000001) and the numbering give the first code the master lacks.
+            Assert.Equal("0000013", grd.Rows(0).Cells("gct新コード").Value)
+
+            ' Menus and foods only: every food of the menus, their dishes' too (dish 4's fish).
+            部品(Of Button)(frm, "gcb取消").PerformClick()
+            部品(Of Control)(frm, "gctファイル名").Text = strZip
+            呼ぶ(frm, "Body_Controls_KeyDown", 部品(Of Control)(frm, "gctファイル名"), New KeyEventArgs(Keys.Enter))
+            For Each strChk As String In {"chk献立スケジュール", "chk料理"}
+                クリック(部品(Of Control)(frm, strChk))
+            Next
+            チェック(frm, 0, "chk置換")
+            チェック(frm, 1, "chk置換")
+            部品(Of Button)(frm, "gcb開始").PerformClick()
+            Assert.Equal(10, grd.RowCount)
+            Assert.Contains("0000012", コード(grd))
+            部品(Of Button)(frm, "gcb取消").PerformClick()
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
     ''' <summary>F1 mistakes (a zip without the tables, a row with no mark, 追加 of a code the master holds without a new
     ''' code, every row 中止 by the header), then 取消 (F9, the unzip folder goes) and 終了 (F10).</summary>
     <Fact>
@@ -212,3 +297,18 @@ Public Class SKYD079Tests
     End Sub
 
 End Class
+
+''' <summary>Fills an open-file dialog (Mono's) with a file name and presses 開く (shared by the tests of parts 030,
+''' 031 and 034).</summary>
+Friend Module ファイルダイアログ
+    Friend Sub ファイル指定(ByVal f As Form, ByVal strFile As String)
+        Dim ctls As New List(Of Control)
+        Dim 集める As Action(Of Control) = Sub(c)
+                                             ctls.Add(c)
+                                             For Each x As Control In c.Controls : 集める(x) : Next
+                                         End Sub
+        集める(f)
+        ctls.OfType(Of ComboBox).Last(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = strFile
+        ctls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "開く").PerformClick()
+    End Sub
+End Module
