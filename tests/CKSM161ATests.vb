@@ -86,6 +86,19 @@ Public Class CKSM161ATests
         End Using
     End Sub
 
+    ''' <summary>作成日 From after To is told in words, and nothing is written.</summary>
+    <Fact>
+    Public Sub 入力チェック_作成日の開始が終了より後()
+        Using dlg As New ダイアログ応答, frm As CKSM161AF0 = 画面()
+            File.Delete(出力())
+            数値(frm, "gcn期間日FR").Value = 20
+            数値(frm, "gcn期間日TO").Value = 10
+            押す(frm, "gcb作成")
+            Assert.Equal({"個人別献立表(アレルギー表示)作成|入力内容に誤りがあります。"}, dlg.表示.ToArray)
+            Assert.False(File.Exists(出力()))
+        End Using
+    End Sub
+
     ''' <summary>Double-click on school To opens the school list and takes the chosen school.</summary>
     <Fact>
     Public Sub 検索_学校一覧から選んだ学校を入れる()

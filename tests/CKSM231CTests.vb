@@ -79,7 +79,7 @@ Public Class CKSM231CTests
             数値(frm, "gcn期間日FR").Value = 1
             数値(frm, "gcn期間日TO").Value = 5
             押す(frm, "gcbExcel")
-            Assert.Single(dlg.表示)
+            Assert.Equal({"対象別献立指示書|該当データがありません。"}, dlg.表示.ToArray)
             Assert.False(File.Exists(出力()))
         End Using
     End Sub

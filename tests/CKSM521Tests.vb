@@ -88,7 +88,7 @@ Public Class CKSM521Tests
                 数値(frm, "gcn終了仕入先コード").Value = 9999999
                 数値(frm, "gcn開始月").Value = 2
                 押す(frm, "gcbEXCEL表")
-                Assert.Contains("データがありませんでした。", dlg.最後)
+                Assert.Equal("食品検収簿|データがありませんでした。", dlg.最後)
                 Assert.False(File.Exists(出力()))
             End Using
             SQL("UPDATE FDPARAF SET PARHACPTN = 1")

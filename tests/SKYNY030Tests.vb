@@ -117,16 +117,16 @@ Public Class SKYNY030Tests
     Public Sub 入力チェックと検索_未登録や未入力のコードを断り一覧で選ぶ()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYNY030F0 = 画面()
             コード(frm, "gcnH見積分類", 9)
-            Assert.Contains("見積分類", dlg.最後)
+            Assert.Equal("見積開示データ取込|見積分類の値が正しくありません。", dlg.最後)
             Assert.Equal("", 部品(Of Control)(frm, "gcfH見積分類名").Text)
             コード(frm, "gcnH見積分類", 2)
             Assert.Equal("肉・魚", 部品(Of Control)(frm, "gcfH見積分類名").Text)
             コード(frm, "gcnH応札業者", 0)
-            Assert.Contains("応札業者", dlg.最後)
+            Assert.Equal("見積開示データ取込|応札業者を入力してください。", dlg.最後)
             Dim n As Integer = dlg.表示.Count
             コード(frm, "gcnH応札業者", 99)
             Assert.True(dlg.表示.Count > n)
-            Assert.Contains("応札業者", dlg.最後)
+            Assert.Equal("見積開示データ取込|応札業者の値が正しくありません。", dlg.最後)
             Assert.Equal(0, 明細(frm).RowCount)
 
             For Each strName As String In {"gcnH見積分類", "gcnH応札業者"}

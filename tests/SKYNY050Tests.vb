@@ -49,7 +49,7 @@ Public Class SKYNY050Tests
     Public Sub 読込_業者ごとの列に単価と選定を示し入札のない分類は知らせる()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYNY050F0 = 画面()
             見積分類(frm, 9)
-            Assert.Contains("見積分類", dlg.最後)
+            Assert.Equal("見積開示確定|見積分類が存在しません。", dlg.最後)
             見積分類(frm, 1)
             Assert.Contains("該当データがありません。", dlg.最後)
 

@@ -37,6 +37,16 @@ Public Class SKYW012YTests
     End Function
 #End Region
 
+    ''' <summary>読込 asks about the range first: Cancel reads nothing.</summary>
+    <Fact>
+    Public Sub 読込_範囲の確認でキャンセルすると読まない()
+        Using dlg As New ダイアログ応答(DialogResult.Cancel), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/12/2027#)
+            Enter(frm, "gcd使用日TO")
+            Assert.Equal("発注確定処理　［使用日別］|指定した日付範囲で読み込みます。" & vbCrLf & "よろしいですか？", dlg.最後)
+            Assert.Equal(0, 明細(frm).RowCount)
+        End Using
+    End Sub
+
     ''' <summary>読込 in each run mode, 取消 (F9), next supplier (F1), an unknown supplier code, 終了 (F10).</summary>
     <Fact>
     Public Sub 読込_各実行モードで読み仕入先は前後に送れて未登録コードは案内を出す()

@@ -23,14 +23,14 @@ Public Class SKYX110Tests
         Return 部品(Of GcMultiRow)(frm, "gmrGrid")
     End Function
 
-    ''' <summary>The form as SKYX110BE opens it, shown, with district 1 of 2027/01 entered and read (Enter on the last
+    ''' <summary>The form as SKYX110BE opens it, shown, with district 1 of January (2027 unless given) entered and read (Enter on the last
     ''' header field, 発注群).</summary>
-    Private Shared Function 画面() As SKYX110F0
+    Private Shared Function 画面(Optional ByVal int対象年 As Integer = 2027) As SKYX110F0
         起動("SKYX110")
         Dim frm As New SKYX110F0
         frm.Show()
         Application.DoEvents()
-        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象年").Value = 2027
+        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象年").Value = int対象年
         部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象月").Value = 1
         部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnH地区CD").Value = 1
         frm.GetType.GetMethod("Head_Controls_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
@@ -64,7 +64,7 @@ Public Class SKYX110Tests
             Assert.Equal("0000001", 明細(frm).Rows(0).Cells("gct食品コード").Value)
             明細(frm).Rows(0).Cells("gcn単価").Value = 4600D
             押す(frm, "gcb更新")
-            Assert.Contains("更新しますか？", dlg.最後)
+            Assert.Equal("入札単価|更新しますか？", dlg.最後)
         End Using
         Assert.Equal(4600D, 単価一覧()("0000001/10000"))
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
@@ -117,6 +117,15 @@ Public Class SKYX110Tests
             Assert.Contains("入力した規格容量は登録されていません。", dlg.最後)
         End Using
         Assert.Equal(before, 単価一覧())
+    End Sub
+
+    ''' <summary>A year before 2000 is refused with the reason and nothing is read.</summary>
+    <Fact>
+    Public Sub 読込_2000年より前の対象年は断る()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面(1999)
+            Assert.Equal({"入札単価|対象年は2000年以降を入力してください。"}, dlg.表示.ToArray)
+            Assert.Equal(0, 明細(frm).RowCount)
+        End Using
     End Sub
 
     ''' <summary>F5 on the bid-kind cell opens the code list of kind 32 and takes the chosen code and name.</summary>
