@@ -58,7 +58,7 @@ Public Class CKSM231CTests
                 Dim ws As IXLWorksheet = wb.Worksheet("20270112_昼")
                 Assert.Equal({"中央一小", "ごはん　肉じゃが", "122", "20", "ごはん", "　　精白米", "10kg袋", "80", "31.2", "kg", "炊飯する"},
                              {"B2", "C4", "O3", "Q4", "B8", "B9", "E9", "F9", "J9", "L9", "S9"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
-                Assert.StartsWith("1月12日(", ws.Cell("D3").GetString)
+                Assert.Equal("1月12日(火)", ws.Cell("D3").GetString)
             End Using
         End Using
     End Sub

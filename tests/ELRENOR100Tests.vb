@@ -79,6 +79,7 @@ Public Class ELRENOR100Tests
             Assert.Contains(names, Function(s) s.Contains("じゃがいも"))
             Assert.Contains(names, Function(s) s.StartsWith(" *") AndAlso s.Contains("豚"))
             Assert.Equal("中央第一小学校", dtPrint.Rows(0)("SCHNM"))
+            Assert.Equal("火", dtPrint.Rows(0)("YOUBI"))
         End Using
     End Sub
 

@@ -54,6 +54,7 @@ Public Class NGSNA120Tests
                              wb.Worksheets.Select(Function(w) w.Name).ToArray)
                 Dim ws As IXLWorksheet = wb.Worksheet("20270112_昼_000")
                 Assert.Equal("ごはん　肉じゃが", ws.Cell("A20").GetString)
+                Assert.Equal("（ 火 ）", ws.Cell("A11").GetString)
                 Assert.Equal({"", "精白米", "80", "31.2", "Kg"}, {"C15", "D15", "G15", "L15", "M15"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
             End Using
             部品(Of RadioButton)(frm, "grb印字する").Checked = True

@@ -42,6 +42,9 @@ Namespace ItsAppBase
         ''' </summary>
         Public Function Startup(ByVal strCommand As String) As Returns
             Try
+                ' 日本語版 Windows 向けのスイート: 日付・曜日 ("ddd") はどのスレッドでも日本語の書式にする。
+                Globalization.CultureInfo.DefaultThreadCurrentCulture = Globalization.CultureInfo.GetCultureInfo("ja-JP")
+                Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
                 Dim items As String() = If(strCommand, String.Empty).Split(","c)
                 ProgramID = items(0).Trim
                 パラメータ1 = If(items.Length > 1, items(1).Trim, String.Empty)
