@@ -297,6 +297,28 @@ Public Class MYZMI150Tests
         End Using
     End Sub
 
+    ''' <summary>A period or a food range given backwards stops at its message: the job is not started.</summary>
+    <Fact>
+    Public Sub 作成_逆の期間と食品範囲は案内して止まる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As MYZMI150F0 = 画面(Of MYZMI150F0)("MYZMI150")
+            For Each name As String In {"gcn期間年FR", "gcn期間年TO"}
+                数値(frm, name).Value = 2027
+                数値(frm, name.Replace("年", "月")).Value = 1
+            Next
+            数値(frm, "gcn期間日FR").Value = 14
+            数値(frm, "gcn期間日TO").Value = 12
+            押す(frm, "gcb作成")
+            Assert.StartsWith("食品単価表|", Assert.Single(dlg.表示))
+
+            数値(frm, "gcn期間日FR").Value = 12
+            部品(Of Control)(frm, "gct食品コードFR").Text = "0000009"
+            部品(Of Control)(frm, "gct食品コードTO").Text = "0000001"
+            押す(frm, "gcb作成")
+            Assert.Equal(2, dlg.表示.Count)
+            Assert.Contains("食品コードの開始・終了コード大小", dlg.最後)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub 検索と取消と終了()
         Using frm As MYZMI150F0 = 画面(Of MYZMI150F0)("MYZMI150")

@@ -569,14 +569,14 @@ Partial Public Class MYZMI150F0
     ''' </summary>
     Private Function Fnc_CHK_Body() As ItsAppBase.SysConst.Returns
 
-        If Fnc_CHK_期間年FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
-        If Fnc_CHK_期間月FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
-        If Fnc_CHK_期間日FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
-        If Fnc_CHK_期間年TO() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
-        If Fnc_CHK_期間月TO() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
-        If Fnc_CHK_期間日TO(True) <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
+        If Fnc_CHK_期間年FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
+        If Fnc_CHK_期間月FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
+        If Fnc_CHK_期間日FR() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
+        If Fnc_CHK_期間年TO() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
+        If Fnc_CHK_期間月TO() <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
+        If Fnc_CHK_期間日TO(True) <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
 
-        If Fnc_CHK_食品コード(True, True) <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err_Nml
+        If Fnc_CHK_食品コード(True, True) <> ItsAppBase.SysConst.Returns.Nml Then Return ItsAppBase.SysConst.Returns.Err
 
         Return ItsAppBase.SysConst.Returns.Nml
 
@@ -588,7 +588,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         Return ItsAppBase.SysConst.Returns.Nml
@@ -601,7 +601,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         Return ItsAppBase.SysConst.Returns.Nml
@@ -618,7 +618,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         '-- 日付チェック
@@ -636,7 +636,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
         Return ItsAppBase.SysConst.Returns.Nml
     End Function
@@ -647,7 +647,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         Return ItsAppBase.SysConst.Returns.Nml
@@ -660,7 +660,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         Return ItsAppBase.SysConst.Returns.Nml
@@ -680,7 +680,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         '-- 日付チェック
@@ -696,7 +696,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         '   終了日
@@ -711,7 +711,7 @@ Partial Public Class MYZMI150F0
             ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
             ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
             ItsAppBase.SysMsg.MessageDsp()
-            Return ItsAppBase.SysConst.Returns.Err_Nml
+            Return ItsAppBase.SysConst.Returns.Err
         End If
 
         '   開始 ~ 終了日付
@@ -723,7 +723,7 @@ Partial Public Class MYZMI150F0
                 ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.ERR_1910
                 ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
                 ItsAppBase.SysMsg.MessageDsp()
-                Return ItsAppBase.SysConst.Returns.Err_Nml
+                Return ItsAppBase.SysConst.Returns.Err
             End If
         End If
 
@@ -747,7 +747,7 @@ Partial Public Class MYZMI150F0
                 ItsAppBase.SysMsg.MessageItem1 = "食品コードの開始・終了コード大小"
                 ItsAppBase.SysMsg.MessageItem2 = CstrTitleText
                 ItsAppBase.SysMsg.MessageDsp()
-                Return ItsAppBase.SysConst.Returns.Err_Nml
+                Return ItsAppBase.SysConst.Returns.Err
             End If
 
         End If
@@ -822,12 +822,12 @@ Partial Public Class MYZMI150F0
                 End If
 
                 ' No-data is passed through unchanged, and every other failure is reduced to
-                ' Err_Nml. Sub_ACT_作成 reports Err_Nml as a read failure.
+                ' Err. Sub_ACT_作成 reports Err as a read failure.
                 If rtn <> ItsAppBase.SysConst.Returns.Nml Then
                     If rtn = ItsAppBase.SysConst.Returns.Sql_Error_NoData Then
                         Return ItsAppBase.SysConst.Returns.Sql_Error_NoData
                     End If
-                    Return ItsAppBase.SysConst.Returns.Err_Nml
+                    Return ItsAppBase.SysConst.Returns.Err
                 End If
             End Using
         End Using
