@@ -44,8 +44,8 @@ Public Class ELRENOR700Tests
     Private Shared ReadOnly 印刷先 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "print")
 #End Region
 
-    ''' <summary>The form proposes the processing month's trial, whose Enter brings its month; preview shows the survey
-    ''' and print writes its pages.</summary>
+    ''' <summary>The form proposes the processing month's trial, whose Enter brings its month; preview (F4) shows the
+    ''' survey and print writes its pages.</summary>
     <Fact>
     Public Sub リスト_プレビューと印刷は試案の調査表を出す()
         For Each f As String In If(Directory.Exists(印刷先), Directory.GetFiles(印刷先, "ELRENOR700_*"), New String() {})
@@ -55,14 +55,14 @@ Public Class ELRENOR700Tests
             Assert.Equal(2027011D, 数値(frm, "gcnスケジュールNo").Value)
             Assert.Equal(2027D, 数値(frm, "gcn摘要年").Value)
             Assert.Equal(1D, 数値(frm, "gcn摘要月").Value)
-            押す(frm, "gcbプレビュー")
+            Assert.True(キー(frm, Keys.F4))
             Assert.Contains("献立食品調査表", dlg.最後)
             押す(frm, "gcb印刷")
         End Using
         Assert.NotEmpty(Directory.GetFiles(印刷先, "ELRENOR700_*.png"))
     End Sub
 
-    ''' <summary>Excel (after the confirmation) writes the sheet from the template: the month, trial and allergen names
+    ''' <summary>Excel (F3, after the confirmation) writes the sheet from the template: the month, trial and allergen names
     ''' in the header, then per menu its line (day, weekday, name) and its dishes with the allergen marks.</summary>
     <Fact>
     Public Sub EXCEL表_試案の調査表をシートに書く()
@@ -70,7 +70,7 @@ Public Class ELRENOR700Tests
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As ELRENOR700F0 = 画面()
             strFile = Path.Combine(Common.KONPath, Common.v8ExcelName)
             If File.Exists(strFile) Then File.Delete(strFile)
-            押す(frm, "gcbEXCEL表")
+            Assert.True(キー(frm, Keys.F3))
             Assert.Contains("作成を開始します。", dlg.表示(0))
         End Using
         Using wb As New XLWorkbook(strFile)
@@ -127,3 +127,19 @@ Public Class ELRENOR700Tests
     End Sub
 
 End Class
+
+''' <summary>A function key pressed on a shown form (shared by the ELRENOR700 and SKYS041 tests).</summary>
+Friend Module ファンクションキー
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11" (ByVal d As IntPtr, ByVal w As IntPtr, ByVal revert As Integer, ByVal t As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (ByVal d As IntPtr) As Integer
+
+    ''' <summary>The form takes the input focus (with no window manager, that makes it the active form), then the key
+    ''' goes through its GcShortcut1: True when the form handled it, False when the key is not registered.</summary>
+    Friend Function キー(ByVal frm As Form, ByVal key As Keys) As Boolean
+        Dim d As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(d, frm.Handle, 2, IntPtr.Zero)
+        XCloseDisplay(d)
+        Return 部品(Of GrapeCity.Win.Editors.GcShortcut)(frm, "GcShortcut1").ProcessKey(frm, key)
+    End Function
+End Module

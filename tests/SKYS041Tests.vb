@@ -60,7 +60,7 @@ Public Class SKYS041Tests
             Assert.Equal("食パン", 部品(Of Control)(frm, "gcrH食品名").Text)
 
             ' F9 returns to the header; a double click there opens the food list (answered at 0000004).
-            部品(Of Button)(frm, "gcb取消").PerformClick()
+            Assert.True(キー(frm, Keys.F9))
             Assert.True(部品(Of Control)(frm, "cntHead").Enabled)
             部品(Of Control)(frm, "gctH食品コード").Text = "0000004"
             呼ぶ(frm, "Head_Controls_DoubleClick", 部品(Of Control)(frm, "gctH食品コード"), EventArgs.Empty)

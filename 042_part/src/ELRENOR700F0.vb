@@ -82,6 +82,8 @@ Public Class ELRENOR700F0
     End Function
 
     Private Sub Sub_INI_Shortcut()
+        GcShortcut1.ShortcutKeys.Add(Keys.F3)   'Excel
+        GcShortcut1.ShortcutKeys.Add(Keys.F4)   'プレビュー
         GcShortcut1.ShortcutKeys.Add(Keys.F5)   '印刷
         GcShortcut1.ShortcutKeys.Add(Keys.F6)
         GcShortcut1.ShortcutKeys.Add(Keys.F8)

@@ -165,6 +165,7 @@ Partial Public Class SKYS041_MainF0
         GcShortcut1.ShortcutKeys.Add(Keys.F2)
         GcShortcut1.ShortcutKeys.Add(Keys.F6)
         GcShortcut1.ShortcutKeys.Add(Keys.F7)
+        GcShortcut1.ShortcutKeys.Add(Keys.F9)
         GcShortcut1.ShortcutKeys.Add(Keys.F10)
 
     End Sub
