@@ -127,8 +127,9 @@ Public Class MYZMI120Tests
         Next
     End Sub
 
-    ''' <summary>Create writes each day's sheet, the standard, the intake per food class and the staples; the same
-    ''' day twice is refused, and days without menus end with the no-data message.</summary>
+    ''' <summary>Create writes each day's sheet with the foods' origins, the standard, the intake per food class, the
+    ''' staples and the share of each origin per day (精白米 and 豚肉 県内産, さば 外国産); the same day twice is refused,
+    ''' and days without menus end with the no-data message.</summary>
     <Fact>
     Public Sub 作成_週報の各頁を書き誤りは案内する()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As MYZMI120F0 = 画面(Of MYZMI120F0)("MYZMI120")
@@ -143,11 +144,17 @@ Public Class MYZMI120Tests
                 Assert.Equal(370, ws.Cell("I4").GetValue(Of Integer))
                 Assert.Equal("ごはん", ws.Cell("A10").GetString)
                 Assert.Equal("米", ws.Cell("C10").GetString)
+                Assert.Equal("県内産", ws.Cell("D10").GetString)
+                Assert.Equal("国内産", ws.Cell("D15").GetString)
                 Assert.Equal("中央第一小学校", wb.Worksheet("5日目").Cell("R3").GetString)
                 Assert.Equal(3, wb.Worksheet("その1").Cell("N17").GetValue(Of Integer))
                 Assert.Equal(650, wb.Worksheet("その1").Cell("AB16").GetValue(Of Integer))
                 Assert.Equal(80, wb.Worksheet("その2").Cell("K11").GetValue(Of Integer))
                 Assert.Equal("食パン", wb.Worksheet("その3").Cell("T11").GetString)
+                ' 地域, 県内, 国内 and 輸入 of the 12th (ごはん 肉じゃが) and the 13th (食パン さば)
+                Dim 割合 = Function(r As Integer) {"U", "W", "AA", "AC"}.Select(Function(c) wb.Worksheet("その3").Cell(c & r).GetValue(Of Decimal))
+                Assert.Equal({0D, 27.5D, 72.5D, 0D}, 割合(10))
+                Assert.Equal({0D, 0D, 81.7D, 18.3D}, 割合(12))
             End Using
 
             日付(frm, 12, 12, 13, 14, 15)

@@ -1,5 +1,6 @@
 -- MYZMI120 週報 (part 016): S000 copies the lunch menu rows (FDSYUKAH/FDSYUKAL) of the five chosen days of one
--- school into MYZMI120W週報 with each row's serving nutrients and price, and returns the row count; the other
+-- school into MYZMI120W週報 with each row's serving nutrients, price and origin (産地区分: the food's FDNTANKA.NTANYOBI1
+-- of the month, FDHOUKOK kind 33), and returns the row count; the other
 -- procedures read the sheets of the weekly report from it. Nutrients per 100 g (FODSEIBN): energy 1, protein 3+4,
 -- fat 5+6, Na 21, Ca 10, Mg 25, Fe 12, Zn 26, VitA 16, B1 17, B2 18, C 19, fiber 22, salt 20 (FDKIJUN the same).
 DROP PROCEDURE IF EXISTS MYZMI120S000Set週報データ;
@@ -16,13 +17,13 @@ CREATE PROCEDURE MYZMI120S000Set週報データ(
   IN i学校コードFR INT, IN i学校コードTO INT, IN i食品名区分 INT, IN i対象パターン区分 INT, OUT oデータ件数 INT)
 BEGIN
   DELETE FROM MYZMI120W週報;
-  INSERT INTO MYZMI120W週報 (行番号, 予定日, 学校コード, 合計人数, 料理コード, 料理名, 食品コード, 食品名, 純使用量, 廃棄率,
-    購入金額, 残食率, エネルギー, たんぱく質, 脂質, ナトリウム, カルシウム, マグネシウム, 鉄, 亜鉛, ビタミンA, ビタミンB1,
+  INSERT INTO MYZMI120W週報 (行番号, 予定日, 学校コード, 合計人数, 料理コード, 料理名, 食品コード, 食品名, 産地区分, 産地区分名,
+    純使用量, 廃棄率, 購入金額, 残食率, エネルギー, たんぱく質, 脂質, ナトリウム, カルシウム, マグネシウム, 鉄, 亜鉛, ビタミンA, ビタミンB1,
     ビタミンB2, ビタミンC, 食物繊維, 料理食品区分, 調理形態INDEX, 分類)
   SELECT ROW_NUMBER() OVER (ORDER BY h.SDKYMD, h.SDKCODE, l.SDMFUBAN), h.SDKYMD, h.SDKCODE,
          h.SDKNINZU11 + h.SDKNINZU12 + h.SDKNINZU13 + h.SDKNINZU14 + h.SDKNINZU15 + h.SDKNINZU16,
          l.SDMRCODE, l.SDMRYORIMEI, IF(l.SDMSCODE = '0000000', '', l.SDMSCODE),
-         COALESCE(IF(i食品名区分 = 0, f.FODRAKNM, f.FODNAME), ''), l.SDMGSUU,
+         COALESCE(IF(i食品名区分 = 0, f.FODRAKNM, f.FODNAME), ''), COALESCE(n.産地区分, 0), COALESCE(o.HOUNAME, ''), l.SDMGSUU,
          IF(f.FODKEY IS NULL, 0, 100 - f.FODSEIBN23), ROUND(l.SDMGSUU * COALESCE(f.FODGRTAN, 0), 2),
          COALESCE(100 - z.率, 0),
          COALESCE(l.SDMGSUU * f.FODSEIBN1 / 100, 0), COALESCE(l.SDMGSUU * (f.FODSEIBN3 + f.FODSEIBN4) / 100, 0),
@@ -41,6 +42,9 @@ BEGIN
                  AND l.SDMKONKB = h.SDKKONKB AND l.SDMYOBIKBN1 = h.SDKYOBIKBN1
   LEFT JOIN FDFODMST f ON f.FODKEY = l.SDMSCODE
   LEFT JOIN FDRYOMSTHD r ON r.RYORCODE = l.SDMRCODE
+  LEFT JOIN (SELECT NTANYMD, NTANFCODE, MIN(NTANYOBI1) AS 産地区分 FROM FDNTANKA GROUP BY NTANYMD, NTANFCODE) n
+         ON n.NTANFCODE = l.SDMSCODE AND n.NTANYMD = DATE_FORMAT(h.SDKYMD, '%Y-%m-01')
+  LEFT JOIN FDHOUKOK o ON o.HOUKBN = 33 AND o.HOUCODE = n.産地区分
   LEFT JOIN FDZANSAI z ON z.献立実施日付 = h.SDKYMD AND z.学校コード = h.SDKCODE AND z.食事区分 = h.SDKSYOKB
                       AND z.献立区分 = h.SDKKONKB AND z.連番 = h.SDKYOBIKBN1 AND l.SDMSCODE <> '0000000'
                       AND z.料理コード = IF(l.SDMRCODE = 0, l.SDMSCODE, CAST(l.SDMRCODE AS CHAR CHARACTER SET utf8mb4) COLLATE utf8mb4_unicode_ci)
@@ -109,13 +113,15 @@ BEGIN
     AND 予定日 IN (DATE(i対象日付1), DATE(i対象日付2), DATE(i対象日付3), DATE(i対象日付4), DATE(i対象日付5))
   GROUP BY 予定日 ORDER BY 予定日 LIMIT 10;
 END //
--- Page3_3: the share (%) of food weight by origin on each chosen day. The masters record no origin, so every food
--- counts as 国内.
+-- Page3_3: the share (%) of food weight by origin on each chosen day: 産地区分 4 地域産, 1 県内産, 2 国内産, 3 外国産 (輸入).
 CREATE PROCEDURE MYZMI120S700GetPage3_3データ(
   IN i対象日付1 DATETIME, IN i対象日付2 DATETIME, IN i対象日付3 DATETIME, IN i対象日付4 DATETIME, IN i対象日付5 DATETIME)
 BEGIN
-  SELECT ROW_NUMBER() OVER (ORDER BY 予定日) - 1 AS 出力位置, 0 AS 地域, 0 AS 県内,
-         IF(SUM(純使用量) = 0, 0, 100) AS 国内, 0 AS 輸入
+  SELECT ROW_NUMBER() OVER (ORDER BY 予定日) - 1 AS 出力位置,
+         IF(SUM(純使用量) = 0, 0, ROUND(SUM(IF(産地区分 = 4, 純使用量, 0)) * 100 / SUM(純使用量), 1)) AS 地域,
+         IF(SUM(純使用量) = 0, 0, ROUND(SUM(IF(産地区分 = 1, 純使用量, 0)) * 100 / SUM(純使用量), 1)) AS 県内,
+         IF(SUM(純使用量) = 0, 0, ROUND(SUM(IF(産地区分 = 2, 純使用量, 0)) * 100 / SUM(純使用量), 1)) AS 国内,
+         IF(SUM(純使用量) = 0, 0, ROUND(SUM(IF(産地区分 = 3, 純使用量, 0)) * 100 / SUM(純使用量), 1)) AS 輸入
   FROM MYZMI120W週報
   WHERE 食品コード <> ''
     AND 予定日 IN (DATE(i対象日付1), DATE(i対象日付2), DATE(i対象日付3), DATE(i対象日付4), DATE(i対象日付5))

@@ -1,6 +1,7 @@
 -- 週報 (MYZMI120) work data: the menu rows of the chosen days and school that MYZMI120S000 builds and the
 -- Page/X日目 reads (MYZMI120S100..S700) return. 料理食品区分 0 = dish (or stand-alone food) row, 1 = food of a dish;
--- 調理形態INDEX = the line of the row's dish on Page1_1 (0 米飯, 1 パン, 12 牛乳, 15 煮物, 16 焼物, 17 汁物); 分類 = FODKENKY.
+-- 調理形態INDEX = the line of the row's dish on Page1_1 (0 米飯, 1 パン, 12 牛乳, 15 煮物, 16 焼物, 17 汁物); 分類 = FODKENKY;
+-- 産地区分 = the food's origin code (FDNTANKA.NTANYOBI1, FDHOUKOK kind 33), 産地区分名 its name.
 CREATE TABLE MYZMI120W週報 (
   行番号 INT NOT NULL,
   予定日 DATE NOT NULL,
@@ -10,6 +11,7 @@ CREATE TABLE MYZMI120W週報 (
   料理名 VARCHAR(60) NOT NULL DEFAULT '',
   食品コード VARCHAR(7) NOT NULL DEFAULT '',
   食品名 VARCHAR(40) NOT NULL DEFAULT '',
+  産地区分 INT NOT NULL DEFAULT 0,
   産地区分名 VARCHAR(20) NOT NULL DEFAULT '',
   純使用量 DECIMAL(12,4) NOT NULL DEFAULT 0,
   廃棄率 DECIMAL(12,4) NOT NULL DEFAULT 0,
