@@ -103,6 +103,27 @@ Public Class MYZMI110Tests
         End Using
     End Sub
 
+    ''' <summary>集計方法 2 counts school 2's menu without staple (2026-11-30) as a serving day, 3 adds its nutrients but
+    ''' not the day; センター学校 1 leaves out the centre's own school 4 (中学校).</summary>
+    <Fact>
+    Public Sub 実行_主食なし献立とセンター学校は指定どおり集計する()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As MYZMI110F0 = 画面(Of MYZMI110F0)("MYZMI110")
+            Dim strFile As String = 出力("栄養管理報告書.xlsx")
+            Dim 実績 = Function(int集計方法 As Integer, intセンター学校 As Integer) As String()
+                         数値(frm, "gcn集計方法").Value = int集計方法
+                         数値(frm, "gcnセンター学校").Value = intセンター学校
+                         押す(frm, "gcb実行")
+                         Using wb As New XLWorkbook(strFile)
+                             Return {wb.Worksheet("裏").Cell("C16").GetString, wb.Worksheet("裏").Cell("G16").GetString}
+                         End Using
+                     End Function
+            Assert.Equal({"429", "525"}, 実績(1, 2))
+            Assert.Equal({"413", "525"}, 実績(2, 2))
+            Assert.Equal({"454", "525"}, 実績(3, 2))
+            Assert.Equal({"413", "514"}, 実績(2, 1))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub 一覧表示と取消と終了()
         Using frm As MYZMI110F0 = 画面(Of MYZMI110F0)("MYZMI110")

@@ -73,7 +73,7 @@ Public Class SKYD079Tests
             クリック(部品(Of Control)(frm, "rdo食品"))
             Assert.Equal(12, grd.RowCount)
             クリック(部品(Of Control)(frm, "rdo献立"))
-            Assert.Equal(2, grd.RowCount)
+            Assert.Equal(3, grd.RowCount)
 
             ' The 追加 header ticks every row, a second click clears them.
             Dim 見出し As New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc追加_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader)

@@ -1,13 +1,14 @@
 -- Sample master rows (ItsCustom/ItsSearch masters): parameters, code/name kinds, schools 1-3, suppliers 1-3,
 -- foods '0000001'..'0000012' with their specs and allergens, report layouts, allowed piece fractions.
--- Processing month (PARYY2/PARMM2) 2027/01, current month (PARYY1/PARMM1) 2026/12.
+-- Processing month (PARYY2/PARMM2) 2027/01, current month (PARYY1/PARMM1) 2026/12. Centre code (PARCCODE) 4 is also
+-- the code of the centre's own school (db/data/30_MYZMI1x0.sql).
 
 INSERT INTO FDPARAF (PARKEY, PARCCODE, PARCNAME, PARYY1, PARMM1, PARYY2, PARMM2, PARSZEIRITU, PARTAISYOKBN,
   PARTAISYORYAK1, PARTAISYORYAK2, PARTAISYORYAK3, PARTAISYORYAK4, PARCTL, PARHACPTN, PARHTANKAKBN,
   PARKBN3, PARKBN8, PARKBN10, PARKAKE1, PARKAKE2, PARKAKE3, PARKAKE4, PARKENKYUCD, PARMNT2DD, PARROCKDATE, PARUPDDATE) VALUES
-(0, 1, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
+(0, 4, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
   1, 0, 0, 1.000, 1.000, 1.250, 1.000, 1, 1, '2027-01-01', '2027-01-31'),
-(1, 1, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
+(1, 4, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
   1, 0, 0, 1.000, 1.000, 1.250, 1.000, 1, 1, '2027-01-01', '2027-01-31');
 
 INSERT INTO FDPARA4 (PARAKEY, PARASUBKEY, PARAHDKBN, PARAHDSYUKBN, PARAHDYYMM, PARAHOKOKUBI) VALUES

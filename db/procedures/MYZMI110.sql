@@ -1,6 +1,8 @@
 -- MYZMI110 栄養管理報告書 (part 014): S000 builds the report rows in MYZMI110W帳票 from the school daily menus
 -- (FDSYUKAH/FDSYUKAL, lunch) of the period and school range, and returns the page count; S200 returns them.
 -- Pages: 処理選択 2 (学校毎出力) = one page per school with menus, else one page for the whole range.
+-- 集計方法 for menus without staple (FDKONFLHD.KONBRKBN '7' 主食なし): 1 left out, 2 included, 3 included but not
+-- counted as a serving day. センター学校 1 leaves out the centre's own school (SCHCODE = FDPARAF.PARCCODE).
 -- Nutrient SEQNO 0..13 -> FODSEIBN/KIJSEIBN: 0 energy 1, 1 protein 3+4, 2 fat 5+6, 3 salt 20, 4 Ca 10, 5 Fe 12,
 -- 6 VitA 16, 7 B1 17, 8 B2 18, 9 C 19, 10 fiber 22, 11 Mg 25, 12 Zn 26, 13 Na 21.
 DROP PROCEDURE IF EXISTS MYZMI110S000Set栄養管理データ;
@@ -12,10 +14,11 @@ CREATE PROCEDURE MYZMI110S000Set栄養管理データ(
   IN i契約情報_郵便 VARCHAR(20), IN i契約情報_住所 VARCHAR(100), IN i契約情報_電話 VARCHAR(20), OUT o頁数 INT)
 BEGIN
   DELETE FROM MYZMI110W帳票;
-  -- per school, day and target: the nutrients of one serving
+  -- per school, day and target: the nutrients of one serving, and whether the day counts as a serving day
   DROP TEMPORARY TABLE IF EXISTS tmp日別;
   CREATE TEMPORARY TABLE tmp日別 AS
   SELECT h.SDKCODE AS 学校, h.SDKYMD AS 日付, h.SDKTAIKB AS 対象,
+         IF(i集計方法 = 3, MAX(COALESCE(k.KONBRKBN, '') <> '7'), 1) AS 日数,
          SUM(l.SDMGSUU * f.FODSEIBN1 / 100) AS N0, SUM(l.SDMGSUU * (f.FODSEIBN3 + f.FODSEIBN4) / 100) AS N1,
          SUM(l.SDMGSUU * (f.FODSEIBN5 + f.FODSEIBN6) / 100) AS N2, SUM(l.SDMGSUU * f.FODSEIBN20 / 100) AS N3,
          SUM(l.SDMGSUU * f.FODSEIBN10 / 100) AS N4, SUM(l.SDMGSUU * f.FODSEIBN12 / 100) AS N5,
@@ -27,8 +30,11 @@ BEGIN
   JOIN FDSYUKAL l ON l.SDMYMD = h.SDKYMD AND l.SDMCODE = h.SDKCODE AND l.SDMTAIKB = h.SDKTAIKB AND l.SDMSYOKB = h.SDKSYOKB
                  AND l.SDMKONKB = h.SDKKONKB AND l.SDMYOBIKBN1 = h.SDKYOBIKBN1
   LEFT JOIN FDFODMST f ON f.FODKEY = l.SDMSCODE
+  LEFT JOIN FDKONFLHD k ON k.KONKCODE = h.SDKKCODE
   WHERE h.SDKSYOKB = 2 AND h.SDKYMD BETWEEN i対象年月1 AND LAST_DAY(i対象年月2)
     AND h.SDKCODE BETWEEN i範囲指定FR AND i範囲指定TO AND h.SDKTAIKB IN (2, 3)
+    AND (i集計方法 <> 1 OR COALESCE(k.KONBRKBN, '') <> '7')
+    AND (iセンター学校 <> 1 OR h.SDKCODE NOT IN (SELECT PARCCODE FROM FDPARAF WHERE PARKEY = 0))
   GROUP BY h.SDKCODE, h.SDKYMD, h.SDKTAIKB;
   -- pages
   DROP TEMPORARY TABLE IF EXISTS tmp頁;
@@ -54,8 +60,9 @@ BEGIN
            CAST(COALESCE(ELT(q.SEQNO + 1, k.KIJSEIBN1, k.KIJSEIBN3 + k.KIJSEIBN4, k.KIJSEIBN5 + k.KIJSEIBN6, k.KIJSEIBN20,
                 k.KIJSEIBN10, k.KIJSEIBN12, k.KIJSEIBN16, k.KIJSEIBN17, k.KIJSEIBN18, k.KIJSEIBN19, k.KIJSEIBN22,
                 k.KIJSEIBN25, k.KIJSEIBN26, k.KIJSEIBN21), 0) AS DECIMAL(12,4)) AS 基準,
-           CAST(ELT(q.SEQNO + 1, AVG(a.N0), AVG(a.N1), AVG(a.N2), AVG(a.N3), AVG(a.N4), AVG(a.N5), AVG(a.N6), AVG(a.N7),
-                AVG(a.N8), AVG(a.N9), AVG(a.N10), AVG(a.N11), AVG(a.N12), AVG(a.N13)) AS DECIMAL(12,4)) AS 実績
+           CAST(COALESCE(ELT(q.SEQNO + 1, SUM(a.N0), SUM(a.N1), SUM(a.N2), SUM(a.N3), SUM(a.N4), SUM(a.N5), SUM(a.N6),
+                SUM(a.N7), SUM(a.N8), SUM(a.N9), SUM(a.N10), SUM(a.N11), SUM(a.N12), SUM(a.N13)) / NULLIF(SUM(a.日数), 0), 0)
+                AS DECIMAL(12,4)) AS 実績
     FROM tmp頁 p
     JOIN tmp日別 a ON p.学校 = 0 OR a.学校 = p.学校
     CROSS JOIN (SELECT 0 AS SEQNO UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL
