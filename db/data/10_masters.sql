@@ -1,13 +1,14 @@
 -- Sample master rows (ItsCustom/ItsSearch masters): parameters, code/name kinds, schools 1-3, suppliers 1-3,
 -- foods '0000001'..'0000012' with their specs and allergens, report layouts, allowed piece fractions.
--- Processing month (PARYY2/PARMM2) 2027/01, current month (PARYY1/PARMM1) 2026/12.
+-- Processing month (PARYY2/PARMM2) 2027/01, current month (PARYY1/PARMM1) 2026/12. Centre code (PARCCODE) 4 is also
+-- the code of the centre's own school (db/data/30_MYZMI1x0.sql).
 
 INSERT INTO FDPARAF (PARKEY, PARCCODE, PARCNAME, PARYY1, PARMM1, PARYY2, PARMM2, PARSZEIRITU, PARTAISYOKBN,
   PARTAISYORYAK1, PARTAISYORYAK2, PARTAISYORYAK3, PARTAISYORYAK4, PARCTL, PARHACPTN, PARHTANKAKBN,
   PARKBN3, PARKBN8, PARKBN10, PARKAKE1, PARKAKE2, PARKAKE3, PARKAKE4, PARKENKYUCD, PARMNT2DD, PARROCKDATE, PARUPDDATE) VALUES
-(0, 1, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
+(0, 4, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
   1, 0, 0, 1.000, 1.000, 1.250, 1.000, 1, 1, '2027-01-01', '2027-01-31'),
-(1, 1, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
+(1, 4, '中央学校給食センター', 2026, 12, 2027, 1, 8.00, '0', '職員', '小学校', '中学校', 'その他', 0, 1, 1,
   1, 0, 0, 1.000, 1.000, 1.250, 1.000, 1, 1, '2027-01-01', '2027-01-31');
 
 INSERT INTO FDPARA4 (PARAKEY, PARASUBKEY, PARAHDKBN, PARAHDSYUKBN, PARAHDYYMM, PARAHOKOKUBI) VALUES
@@ -24,7 +25,7 @@ INSERT INTO FDHOUKOK (HOUKBN, HOUCODE, HOUNAME) VALUES
 (14, 1, 'ごはん'), (14, 2, 'パン'), (14, 3, '煮物'), (14, 4, '焼物'), (14, 5, '汁物'),
 (31, 1, 'せん切り'), (31, 2, '乱切り'), (31, 3, 'さいの目切り'), (31, 4, 'いちょう切り'),
 (32, 1, '月間見積'), (32, 2, '学期見積'), (32, 3, '年間契約'),
-(33, 1, '県内産'), (33, 2, '国内産'), (33, 3, '外国産'),
+(33, 1, '県内産'), (33, 2, '国内産'), (33, 3, '外国産'), (33, 4, '地域産'),
 (36, 1, '端数切上げ'), (36, 2, '端数切捨て'), (36, 3, '四捨五入'),
 (42, 1, 'Aグループ'), (42, 2, 'Bグループ'), (42, 3, 'Cグループ'), (42, 4, 'その他'),
 (50, 1, 'えび'), (50, 2, 'かに'), (50, 3, '小麦'), (50, 4, 'そば'), (50, 5, '卵'), (50, 6, '乳'), (50, 7, '落花生'),
