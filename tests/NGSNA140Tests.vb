@@ -44,7 +44,8 @@ Public Class NGSNA140Tests
     End Function
 #End Region
 
-    ''' <summary>Excel writes the month's menu of school 1: header, and one line per food with its nutrients.</summary>
+    ''' <summary>Excel writes the month's menu of school 1: header, and one line per food with its nutrients (fat
+    ''' FODSEIBN5 + FODSEIBN6, as ELRENOR100 prints it).</summary>
     <Fact>
     Public Sub EXCEL表_学校の月の献立を食品ごとに書く()
         Using dlg As New ダイアログ応答, frm As NGSNA140F0 = 画面()
@@ -57,6 +58,7 @@ Public Class NGSNA140Tests
                 Assert.Equal("中央第一小学校", ws.Cell("I2").GetString)
                 Assert.Equal({"1/12", "ごはん　肉じゃが", "ごはん", "精白米", "80", "穀類", "273.6"},
                              {"A5", "C5", "D5", "E5", "F5", "G5", "H5"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+                Assert.Equal("0.7", ws.Cell("J5").GetString)
                 Assert.Equal("", ws.Cell("A6").GetString)
                 Assert.Equal("1/13", ws.Cell("A11").GetString)
             End Using

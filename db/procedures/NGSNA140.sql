@@ -40,8 +40,8 @@ BEGIN
 END //
 
 -- 対象データ: one row per food of each day's menu, with the dish, the amount per person, the food group (FDHOUKOK
--- kind 2) and the three nutrients of the amount (energy FODSEIBN1, protein FODSEIBN3 + FODSEIBN4, fat FODSEIBN5,
--- per 100 g). i料理名区分 1 = dish names in hiragana; i食品名区分 1 = food names in hiragana.
+-- kind 2) and the three nutrients of the amount (energy FODSEIBN1, protein FODSEIBN3 + FODSEIBN4, fat FODSEIBN5
+-- + FODSEIBN6, per 100 g). i料理名区分 1 = dish names in hiragana; i食品名区分 1 = food names in hiragana.
 CREATE PROCEDURE NGSNA140S300Get対象データ(IN i作成期間FR DATE, IN i作成期間TO DATE, IN i学校コード INT, IN i対象区分 INT,
                                           IN i料理名区分 INT, IN i食品名区分 INT)
 BEGIN
@@ -51,7 +51,7 @@ BEGIN
          COALESCE(k.HOUNAME, '') AS 食品群,
          ROUND(m.SDMGSUU * f.FODSEIBN1 / 100, 1) AS エネルギー,
          ROUND(m.SDMGSUU * (f.FODSEIBN3 + f.FODSEIBN4) / 100, 1) AS たんぱく質,
-         ROUND(m.SDMGSUU * f.FODSEIBN5 / 100, 1) AS 脂質
+         ROUND(m.SDMGSUU * (f.FODSEIBN5 + f.FODSEIBN6) / 100, 1) AS 脂質
     FROM FDSYUKAH h
     JOIN FDPARAF p ON p.PARKEY = 0
     JOIN FDSYUKAL m ON m.SDMYMD = h.SDKYMD AND m.SDMCODE = h.SDKCODE AND m.SDMTAIKB = h.SDKTAIKB
