@@ -63,6 +63,39 @@ Public Class CKSM231CTests
         End Using
     End Sub
 
+    ''' <summary>仕入先を印字する puts each food's supplier in the line's last column, a seasoning marked with ※.</summary>
+    <Fact>
+    Public Sub EXCEL出力_仕入先印字で食品の仕入先を書く()
+        Using 退避 As New 退避("FDFODMST"), dlg As New ダイアログ応答, frm As CKSM231CF0 = 画面()
+            SQL("UPDATE FDFODMST SET FODCTL = 9 WHERE FODKEY = '0000008'")
+            部品(Of CheckBox)(frm, "chk仕入先印字フラグ").Checked = True
+            押す(frm, "gcbExcel")
+            Using wb As New XLWorkbook(出力())
+                Dim ws As IXLWorksheet = wb.Worksheet("20270112_昼")
+                Assert.Equal({"", "みどり食品", "さくら青果", "※  さくら青果"}, {"M8", "M9", "M13", "M14"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Ordering per target (PARHACPTN 2): target 2 gives one sheet per day and meal with the eaters and purchase
+    ''' quantities of its schools 1 and 2 summed.</summary>
+    <Fact>
+    Public Sub EXCEL出力_対象別発注では対象の学校を合計する()
+        Using 退避 As New 退避("FDPARAF"), dlg As New ダイアログ応答
+            SQL("UPDATE FDPARAF SET PARHACPTN = 2")
+            Using frm As CKSM231CF0 = 画面()
+                数値(frm, "gcn対象区分").Value = 2
+                押す(frm, "gcbExcel")
+                Using wb As New XLWorkbook(出力())
+                    Assert.Equal({"20270112_昼", "20270113_昼"}, wb.Worksheets.Select(Function(w) w.Name).ToArray)
+                    Dim ws As IXLWorksheet = wb.Worksheet("20270112_昼")
+                    Assert.Equal({"小学校", "184", "32", "　　精白米", "80", "47.28"},
+                                 {"B2", "O3", "Q4", "B9", "F9", "J9"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+                End Using
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>No school and a day past the month's end stop with the screen's guide; a period without menus is told.</summary>
     <Fact>
     Public Sub 入力チェック_学校なし_日付誤り_献立のない期間()
