@@ -76,9 +76,10 @@ Public Class OKYS210Tests
     End Sub
 
     ''' <summary>A missing file, another extension and a CSV without rows each stop with the screen's message and no
-    ''' report; a row with a bad price is listed as an error and left unchanged.</summary>
+    ''' report; rows with a bad price or an impossible date are listed as errors and left unchanged, the good row beside
+    ''' them is written.</summary>
     <Fact>
-    Public Sub 入力チェック_ファイルなし_拡張子違い_明細なし_単価不正()
+    Public Sub 入力チェック_ファイルなし_拡張子違い_明細なし_単価不正_日付不正()
         Dim 帳票 As New List(Of DataTable)
         Using 退避 As New 退避("FDKIKKFL"), dlg As ダイアログ応答 = 応答(帳票), frm As OKYS210F0 = 画面()
             Dim txt As Control = 部品(Of Control)(frm, "gctファイル名")
@@ -98,10 +99,14 @@ Public Class OKYS210Tests
             Assert.Contains("単価連動データがありません", dlg.最後)
             Assert.Empty(帳票)
             File.WriteAllText(txt.Text, "商品コード,商品名,規格名,変更日,新単価,旧単価,終売区分" & vbCrLf &
-                              "K0001,精白米,10kg袋,2027/02/01,abc,4500,0" & vbCrLf, sjis)
+                              "K0001,精白米,10kg袋,2027/02/01,abc,4500,0" & vbCrLf &
+                              "K0004,鶏卵,M玉10個,2027/13/45,260,240,0" & vbCrLf &
+                              "K0003,牛乳,200ml,2027/02/01,45,44,0" & vbCrLf, sjis)
             押す(frm, "gcb実行")
             Assert.Single(帳票)
             Assert.Equal(4500D, CDec(SQL("SELECT KIKTANKA FROM FDKIKKFL WHERE KIKKYUFODCD = 'K0001'")))
+            Assert.Equal(250D, CDec(SQL("SELECT KIKTANKA FROM FDKIKKFL WHERE KIKKYUFODCD = 'K0004'")))
+            Assert.Equal(45D, CDec(SQL("SELECT KIKTANKA FROM FDKIKKFL WHERE KIKKYUFODCD = 'K0003'")))
         End Using
     End Sub
 

@@ -24,7 +24,8 @@ BEGIN
     LEFT JOIN FDFODMST f ON f.FODKEY = k.KIKFODCD;
 
   UPDATE tmpOKYS210 SET 判定 = 'エラー：商品コードなし' WHERE 食品コード IS NULL;
-  UPDATE tmpOKYS210 SET 判定 = 'エラー：変更日不正'
+  -- IGNORE: under strict mode STR_TO_DATE of an impossible date (2027/13/45) raises an error here instead of giving NULL.
+  UPDATE IGNORE tmpOKYS210 SET 判定 = 'エラー：変更日不正'
    WHERE 判定 = '' AND STR_TO_DATE(REPLACE(変更日, '-', '/'), '%Y/%m/%d') IS NULL;
   UPDATE tmpOKYS210 SET 判定 = 'エラー：新単価不正' WHERE 判定 = '' AND 新単価 NOT REGEXP '^[0-9]+(\\.[0-9]+)?$';
   UPDATE tmpOKYS210 SET 判定 = '警告：旧単価相違'
