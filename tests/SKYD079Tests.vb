@@ -196,6 +196,29 @@ Public Class SKYD079Tests
         Directory.Delete(strDir, True)
     End Sub
 
+    ''' <summary>F1: the zip read into emptied tables at every level (each list comes ticked 追加) gives back the foods
+    ''' with egg, which only bread's blend uses (the export adds the parts of blends).</summary>
+    <Fact>
+    Public Sub 取込_空の表に全段階で取り込むと配合の材料の食品も入る()
+        Dim strDir As String = 作業フォルダ()
+        Dim 表() As String = {"FDFODMST", "FDKIKKFL", "FDBUNKAI", "FDNENKYO", "FDRYOMSTHD", "FDRYOMSTMS", "FDKOUTEI", "FDKONFLHD", "FDKONFLMS", "FDSIANF", "FDSIANTR", "FDSIANMEI"}
+        Using bk As New 退避(表), dlg As New ダイアログ応答(DialogResult.OK)
+            For Each strTable As String In 表
+                SQL("DELETE FROM " & strTable)
+            Next
+            Using frm As SKYD079F1 = 取込画面(Path.Combine(strDir, "CSdl.zip"))
+                ' Schedules, menus, dishes, foods.
+                For i As Integer = 1 To 4
+                    部品(Of Button)(frm, "gcb開始").PerformClick()
+                Next
+                Assert.Contains("正常に終了しました。", dlg.最後)
+            End Using
+            Assert.Equal(11L, CLng(SQL("SELECT COUNT(*) FROM FDFODMST")))
+            Assert.Equal("鶏卵", SQL("SELECT FODNAME FROM FDFODMST f JOIN FDBUNKAI b ON b.BUNKOCODE = f.FODKEY WHERE b.BUNSCODE = '0000002' AND b.GYONO = 1"))
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
     ''' <summary>F1: the zip chosen in the open dialog (double-click on the file name) is read; 開始 on the menus
     ''' lists their dishes, on the dishes their foods, where the food search (double-click on 新コード) and the numbering
     ''' give a free code; with dishes left out the menus go straight to all their foods.</summary>

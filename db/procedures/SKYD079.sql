@@ -332,6 +332,7 @@ END //
 
 -- Merge of an imported file. Each level whose flag is 1 takes its list rows marked 追加 (under 新コード when given) or
 -- 置換 (over the master row of the same code): the level's master rows of those codes are replaced by the file's rows.
+-- The foods bring along the parts of their blends that the file holds (the export adds them) and the master lacks.
 -- Every code in the file's twelve tables is first renumbered by the lists (WK_<table>), so rows of other levels refer
 -- to the new codes; SS00 hands the renumbered tables back.
 CREATE PROCEDURE SKYD079SR00Set更新(IN iSKBN INT, IN iRKBN INT, IN iKKBN INT, IN iKSKBN INT,
@@ -355,6 +356,9 @@ BEGIN
   CALL SKYD079_WK作成('FDKOUTEI', iKOU_DATA);   CALL SKYD079_WK作成('FDKONFLHD', iKHD_DATA);
   CALL SKYD079_WK作成('FDKONFLMS', iKMS_DATA);  CALL SKYD079_WK作成('FDSIANF', iKSHD_DATA);
   CALL SKYD079_WK作成('FDSIANTR', iKSMS_DATA);  CALL SKYD079_WK作成('FDSIANMEI', iKSME_DATA);
+  INSERT IGNORE INTO tmpSKYD079MAP
+  SELECT DISTINCT 3, b.BUNKOCODE, b.BUNKOCODE FROM WK_FDBUNKAI b JOIN tmpSKYD079MAP m ON m.KBN = 3 AND m.OLDCODE = b.BUNSCODE
+   WHERE b.BUNKOCODE IN (SELECT FODKEY FROM WK_FDFODMST) AND b.BUNKOCODE NOT IN (SELECT FODKEY FROM FDFODMST);
 
   -- renumbering
   UPDATE WK_FDFODMST w JOIN tmpSKYD079MAP m ON m.KBN = 3 AND m.OLDCODE = w.FODKEY SET w.FODKEY = m.NEWCODE;
