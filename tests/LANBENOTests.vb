@@ -117,6 +117,27 @@ Public Class LANBENOTests
         End Using
     End Sub
 
+    ''' <summary>Print: the screen fills each day and target group (幼児, 児童・生徒, 成人) up to a page of 41 rows, so the
+    ''' trial with three more days (19-21 January as 12-14) prints 8 x 3 pages.</summary>
+    <Fact>
+    Public Sub 印刷_日と対象の組ごとに1ページ()
+        Dim strDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "print")
+        Directory.CreateDirectory(strDir)
+        For Each strFile As String In Directory.GetFiles(strDir, "LANBENO_*.png")
+            File.Delete(strFile)
+        Next
+        Using bk As New 退避("FDSIANF", "FDSIANTR"), dlg As New ダイアログ応答(DialogResult.OK)
+            SQL("INSERT INTO FDSIANF SELECT SIACODE, SIAYMD + INTERVAL 7 DAY, SIASYOKB, SIATAIKB, SIAKONKB, SIAKCODE FROM FDSIANF WHERE SIAYMD <= @p0", #1/14/2027#)
+            SQL("INSERT INTO FDSIANTR SELECT SIMCODE, SIMYMD + INTERVAL 7 DAY, SIMSYOKB, SIMTAIKB, SIMKONKB, SIMRCODE, SIMSCODE, SIMGSUU, SIMKOSU FROM FDSIANTR WHERE SIMYMD <= @p0", #1/14/2027#)
+            Using frm As LANBENOF0 = 画面()
+                Enter(frm, "gcnスケジュールNo")
+                人数(frm)
+                部品(Of Button)(frm, "gcb印刷").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(24, Directory.GetFiles(strDir, "LANBENO_*.png").Length)
+    End Sub
+
     ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
     ''' target (kg) and the amount.</summary>
     <Fact>
