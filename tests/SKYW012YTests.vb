@@ -140,6 +140,27 @@ Public Class SKYW012YTests
         End Using
     End Sub
 
+    ''' <summary>A multi-piece food (さば, 60 g a piece, 10 a pack) is saved (F6): its 一個当(g) is found in the specs and
+    ''' the changed price is written back to its spec.</summary>
+    <Fact>
+    Public Sub 更新_複数入りの食品の範囲を保存し規格の単価を書き換える()
+        Using bk As New 退避("FDHACHU", "FDKIKKFL"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/18/2027#)
+            部品(Of RadioButton)(frm, "grb表示区分_食品順").Checked = True
+            部品(Of Control)(frm, "gct食品コードFR").Text = "0000012"
+            部品(Of Control)(frm, "gct食品コードTO").Text = "0000012"
+            Enter(frm, "gct食品コードTO")
+            Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+            Assert.Equal(60D, CDec(grd.Rows(0).Cells("gcn規格容量").Value))
+            セル移動(frm, 0, "gcn発注単価")
+            grd.Rows(0).Cells("gcn発注単価").Value = 950D
+            セル移動(frm, 1, "gcn発注数量")
+            部品(Of Button)(frm, "gcb更新").PerformClick()
+            Assert.DoesNotContain("一個当", 部品(Of Control)(frm, "gcr案内メッセージ").Text)
+            Assert.Equal(950D, CDec(SQL("SELECT 発注単価 FROM FDHACHU WHERE 食品コード='0000012' AND 発注対象コード=1 AND 使用日='2027-01-13' AND 規格容量=60")))
+            Assert.Equal(950D, CDec(SQL("SELECT KIKTANKA FROM FDKIKKFL WHERE KIKFODCD='0000012' AND KIKIKOSURYO=60")))
+        End Using
+    End Sub
+
     ''' <summary>仕入先一括変更: every row of a food takes the supplier of its first row.</summary>
     <Fact>
     Public Sub 仕入先一括変更_同じ食品の行は先頭行の仕入先になる()

@@ -22,7 +22,7 @@ BEGIN
     LEFT JOIN FDSCHOOLHD s ON s.SCHCODE = iコード
     LEFT JOIN FDFODMST f ON f.FODKEY = h.食品コード
     LEFT JOIN FDHOUKOK g ON g.HOUKBN = 6 AND g.HOUCODE = h.発注群コード
-    LEFT JOIN FDKIKKFL k ON k.KIKFODCD = h.食品コード AND k.KIKSURYO = h.規格容量 AND k.KIKIRISU = h.入数
+    LEFT JOIN FDKIKKFL k ON k.KIKFODCD = h.食品コード AND k.KIKIKOSURYO = h.規格容量 AND k.KIKIRISU = h.入数
     LEFT JOIN FDHOUKOK u ON u.HOUKBN = 7 AND u.HOUCODE = k.KIKCTL
    WHERE h.使用日 BETWEEN i使用日FR AND i使用日TO AND h.仕入先コード = i給食会コード
      AND (iコード = 0 OR h.発注対象コード = iコード)

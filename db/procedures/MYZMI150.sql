@@ -40,7 +40,7 @@ CREATE PROCEDURE MYZMI150S100Get発注ファイル(IN i期間FR DATE, IN i期間
 BEGIN
   DROP TEMPORARY TABLE IF EXISTS tmp単価;
   CREATE TEMPORARY TABLE tmp単価 AS
-  SELECT DISTINCT 食品コード, 規格名称, 規格容量, 仕入先コード, 消費税区分, 発注単価 AS 単価
+  SELECT DISTINCT 食品コード, 規格名称, 規格容量 * 入数 AS 規格容量, 仕入先コード, 消費税区分, 発注単価 AS 単価
   FROM FDHACHU WHERE 使用日 BETWEEN i期間FR AND i期間TO AND 食品コード BETWEEN i食品コードFR AND i食品コードTO;
   CALL MYZMI150S900単価表(i期間FR, i期間TO, i食品名略名, i税率, '発注データ');
 END //

@@ -1,6 +1,7 @@
 -- SKYW012Y 発注確定処理 (part 050): the procedures the order confirmation screen calls.
 -- Orders are FDHACHU; the grid's columns are its Japanese column names plus the joined names, KEY_* (the row's
 -- stored key) and 行ステータス (0 new, 1 stored, 9 deleted). 見積分類 = 発注群コード = FODHGUNCD (FDHOUKOK kind 6).
+-- 規格容量 is the size of one piece (the grid's 一個当(g), KIKIKOSURYO); 入数 pieces make the spec (KIKSURYO).
 
 -- The procedures compare their text with the tables' columns: create them in the database's collation.
 SET NAMES utf8mb4 COLLATE utf8mb4_unicode_ci;
@@ -68,7 +69,7 @@ END //
 
 -- 発注データ更新: 行ステータス 9 deletes the stored row (KEY_*), 1 rewrites it, 0 adds it under a new slip number.
 -- The screen sends 発注月 as a month (1..12); it is stored as yyyyMM with the use date's year. With
--- 発注時単価自動更新区分 = 1 the unit price is written back to the food's spec (規格容量 = KIKSURYO, 入数 = KIKIRISU).
+-- 発注時単価自動更新区分 = 1 the unit price is written back to the food's spec (規格容量 = KIKIKOSURYO, 入数 = KIKIRISU).
 CREATE PROCEDURE SKYW012YS300Set発注データ更新(IN i発注パターン INT, IN i発注対象コード INT, IN i発注時単価自動更新区分 INT, IN iDATA LONGTEXT)
 BEGIN
   DECLARE v_slip INT DEFAULT 0;
@@ -111,7 +112,7 @@ BEGIN
 
   IF i発注時単価自動更新区分 = 1 THEN
     UPDATE FDKIKKFL k JOIN tmpSKYW012Y t ON t.行ステータス IN (0, 1) AND k.KIKFODCD = t.食品コード
-       AND k.KIKSURYO = t.規格容量 AND k.KIKIRISU = t.入数 AND t.発注単価 <> 0
+       AND k.KIKIKOSURYO = t.規格容量 AND k.KIKIRISU = t.入数 AND t.発注単価 <> 0
        SET k.KIKTANKA = t.発注単価;
   END IF;
   DROP TEMPORARY TABLE tmpSKYW012Y;
