@@ -3,7 +3,7 @@ Imports GrapeCity.Win.MultiRow
 Imports ItsAppBase
 Imports Xunit
 
-''' <summary>SKYX110 入札単価 (part 051) on the bid prices of district 1, January 2027 (db/data/22_orders.sql). Each test
+''' <summary>SKYX110 入札単価 (part 051) on the bid prices of district 0, January 2027 (db/data/22_orders.sql). Each test
 ''' leaves the prices as it found them.</summary>
 Public Class SKYX110Tests
 
@@ -23,8 +23,8 @@ Public Class SKYX110Tests
         Return 部品(Of GcMultiRow)(frm, "gmrGrid")
     End Function
 
-    ''' <summary>The form as SKYX110BE opens it, shown, with district 1 of 2027/01 entered and read (Enter on the last
-    ''' header field, 発注群).</summary>
+    ''' <summary>The form as SKYX110BE opens it, shown, with 2027/01 entered and read (Enter on the last header field,
+    ''' 発注群); the district field is disabled and stays 0.</summary>
     Private Shared Function 画面() As SKYX110F0
         起動("SKYX110")
         Dim frm As New SKYX110F0
@@ -32,18 +32,17 @@ Public Class SKYX110Tests
         Application.DoEvents()
         部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象年").Value = 2027
         部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn対象月").Value = 1
-        部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnH地区CD").Value = 1
         frm.GetType.GetMethod("Head_Controls_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
             .Invoke(frm, {部品(Of Control)(frm, "chk発注群"), New KeyEventArgs(Keys.Enter)})
         Return frm
     End Function
 
-    ''' <summary>The prices of district 1, January 2027, as the screen reads them: food code → price.</summary>
+    ''' <summary>The prices of district 0, January 2027, as the screen reads them: food code → price.</summary>
     Private Shared Function 単価一覧() As Dictionary(Of String, Decimal)
         Dim d As New Dictionary(Of String, Decimal)
         Using da As New DataAccess, prm As New DataParam_SQLServer, dt As New DataTable
             prm.Add_In("@i対象年月", #1/1/2027#)
-            prm.Add_In("@i地区CD", 1)
+            prm.Add_In("@i地区CD", 0)
             prm.Add_In("@i発注群", 0)
             da.SP_GetData("SKYX110S000Get入札単価マスタ", prm, dt)
             For Each r As DataRow In dt.Rows
@@ -74,8 +73,8 @@ Public Class SKYX110Tests
         Assert.Equal(before, 単価一覧())
     End Sub
 
-    ''' <summary>An inserted row (food 0000002, spec 40) is saved in the district read; deleting it (after OK) and saving
-    ''' removes it again.</summary>
+    ''' <summary>An inserted row (food 0000002, spec 40) is saved in the district read with the new row's 産地区分 9;
+    ''' deleting it (after OK) and saving removes it again.</summary>
     <Fact>
     Public Sub 挿入と行削除_足した行を保存し消した行を取り除く()
         Dim before As Dictionary(Of String, Decimal) = 単価一覧()
@@ -89,11 +88,11 @@ Public Class SKYX110Tests
                 .Cells("gcn規格容量").Value = 40D
                 .Cells("gcn単価").Value = 37D
                 .Cells("gcn業者CD").Value = 1
-                .Cells("gcn産地区分").Value = 2
             End With
             押す(frm, "gcb更新")
         End Using
         Assert.Equal(37D, 単価一覧()("0000002/40"))
+        Assert.Equal(9, CInt(SQL("SELECT NTANYOBI1 FROM FDNTANKA WHERE NTANFCODE = '0000002' AND NTANYORYO = 40 AND NTANTIKU = 0")))
 
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
             Dim i As Integer = Enumerable.Range(0, 明細(frm).RowCount).First(Function(n) CStr(明細(frm).Rows(n).Cells("gct食品コード").Value) = "0000002" AndAlso CDec(明細(frm).Rows(n).Cells("gcn規格容量").Value) = 40D)
