@@ -81,11 +81,11 @@ Public Class SKYD010Tests
     End Sub
 
     ''' <summary>Process steps (sub-form F2), instruction notes (F3) and finished quantity / pots (F4) entered on dish 2
-    ''' are saved with it by F6 (the pot input is on when the parameter PARKBN10 is set).</summary>
+    ''' are saved with it by F6 (the pot input is on: the sample parameter PARKBN10 is set); its half-width kana name is
+    ''' kept whole.</summary>
     <Fact>
     Public Sub 登録_工程と指示書と出来上り量を入れて料理を保存する()
-        Using bk As New 退避("FDRYOMSTHD", "FDRYOMSTMS", "FDKOUTEI", "FDPARAF"), dlg As New ダイアログ応答(DialogResult.OK)
-            SQL("UPDATE FDPARAF SET PARKBN10 = 1 WHERE PARKEY = 0")
+        Using bk As New 退避("FDRYOMSTHD", "FDRYOMSTMS", "FDKOUTEI"), dlg As New ダイアログ応答(DialogResult.OK)
             Dim frm As SKYD010_MainF0 = 画面(2)
             dlg.操作 = Sub(f As Form)
                            If TypeOf f Is SKYD010_MainF2 Then
