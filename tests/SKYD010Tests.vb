@@ -112,6 +112,7 @@ Public Class SKYD010Tests
             Assert.Equal("野菜を洗って切る", SQL("SELECT KOUTEI1 FROM FDKOUTEI WHERE KOUTEIRCODE = 2"))
             Assert.Equal("強火で炒める", SQL("SELECT RYOTUKURIKATA FROM FDRYOMSTMS WHERE RYORCODE = 2 AND RYORSNO = 1"))
             Assert.Equal(3, CInt(SQL("SELECT RYOYOBII2 FROM FDRYOMSTHD WHERE RYORCODE = 2")))
+            Assert.Equal("ﾆｸｼﾞｬｶﾞ", SQL("SELECT RYOYOBIS1 FROM FDRYOMSTHD WHERE RYORCODE = 2"))
             Assert.Equal(50D, CDec(SQL("SELECT RYOSEIBN440 FROM FDRYOMSTHD WHERE RYORCODE = 2")))
             Assert.Equal(4, CInt(SQL("SELECT COUNT(*) FROM FDRYOMSTMS WHERE RYORCODE = 2")))
             frm.Dispose()

@@ -67,8 +67,8 @@ Public Class SKYS040Tests
         End Using
     End Sub
 
-    ''' <summary>An edited food and its allergens are saved (F6); a new code assigned from a picked food and filled from
-    ''' it as reference is saved (the spec screen then opens) and deleted (F7).</summary>
+    ''' <summary>An edited food and its allergens are saved (F6), its half-width kana name kept whole; a new code assigned
+    ''' from a picked food and filled from it as reference is saved (the spec screen then opens) and deleted (F7).</summary>
     <Fact>
     Public Sub 登録と削除_変更を保存し自動作成の新コードを参照から作って消す()
         Using bk As New 退避("FDFODMST", "FDFODARE", "FDKIKKFL"), dlg As New ダイアログ応答(DialogResult.OK), dlg2 As New ダイアログ応答(DialogResult.OK), frm As SKYS040_MainF0 = 画面()
@@ -77,6 +77,7 @@ Public Class SKYS040Tests
             部品(Of CheckBox)(frm, "gcfアレルギー5").Checked = True
             ボタン(frm, "gcb登録_S2")
             Assert.Equal("牛乳（200ml）", SQL("SELECT FODNAME FROM FDFODMST WHERE FODKEY='0000003'"))
+            Assert.Equal("ｷﾞｭｳﾆｭ", SQL("SELECT FODKANA FROM FDFODMST WHERE FODKEY='0000003'"))
             Assert.Equal(1, CInt(SQL("SELECT FODARERUGI FROM FDFODARE WHERE FODKEY='0000003' AND ARENO=5")))
             Assert.Equal(1, CInt(SQL("SELECT FODARERUGI FROM FDFODARE WHERE FODKEY='0000003' AND ARENO=6")))
             Assert.Equal(2, CInt(SQL("SELECT FODYTANI FROM FDFODMST WHERE FODKEY='0000003'")))

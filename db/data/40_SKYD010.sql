@@ -1,24 +1,24 @@
 -- SKYD010 料理作成 (part 032): sample dishes 1-4 and 10001 (header, ingredient rows and stored totals, written
 -- through the screen's own save procedure), a standard dish, and process steps of 肉じゃが.
 
-CALL SKYD010S200Set料理情報(1, '', 'ごはん', '', 1, 1, 'ゴハン', 'ごはん', 'ごはん', 'ごはん',
+CALL SKYD010S200Set料理情報(1, '', 'ごはん', '', 1, 1, 'ｺﾞﾊﾝ', 'ごはん', 'ごはん', 'ごはん',
   '[{"RYORSNO": 1, "RYOSCODE": "0000001", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "", "RYOTUKURIKATA": "炊飯する", "RYOKOSUU1": 0, "RYOGRSUU1": 100, "RYOKOSUU2": 0, "RYOGRSUU2": 80, "RYOKOSUU3": 0, "RYOGRSUU3": 100, "RYOKOSUU4": 0, "RYOGRSUU4": 80}]',
   0, 0, 0, 0, 2);
-CALL SKYD010S200Set料理情報(2, '', '肉じゃが', '', 2, 3, 'ニクジャガ', '肉じゃが', 'にくじゃが', '肉じゃが',
+CALL SKYD010S200Set料理情報(2, '', '肉じゃが', '', 2, 3, 'ﾆｸｼﾞｬｶﾞ', '肉じゃが', 'にくじゃが', '肉じゃが',
   '[{"RYORSNO": 1, "RYOSCODE": "0000005", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "一口大", "RYOTUKURIKATA": "炒める", "RYOKOSUU1": 0, "RYOGRSUU1": 30, "RYOKOSUU2": 0, "RYOGRSUU2": 25, "RYOKOSUU3": 0, "RYOGRSUU3": 35, "RYOKOSUU4": 0, "RYOGRSUU4": 25}, {"RYORSNO": 2, "RYOSCODE": "0000009", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "乱切り", "RYOTUKURIKATA": "煮る", "RYOKOSUU1": 0, "RYOGRSUU1": 50, "RYOKOSUU2": 0, "RYOGRSUU2": 40, "RYOKOSUU3": 0, "RYOGRSUU3": 60, "RYOKOSUU4": 0, "RYOGRSUU4": 40}, {"RYORSNO": 3, "RYOSCODE": "0000007", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "くし切り", "RYOTUKURIKATA": "", "RYOKOSUU1": 0, "RYOGRSUU1": 30, "RYOKOSUU2": 0, "RYOGRSUU2": 25, "RYOKOSUU3": 0, "RYOGRSUU3": 35, "RYOKOSUU4": 0, "RYOGRSUU4": 25}, {"RYORSNO": 4, "RYOSCODE": "0000008", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "いちょう切り", "RYOTUKURIKATA": "", "RYOKOSUU1": 0, "RYOGRSUU1": 15, "RYOKOSUU2": 0, "RYOGRSUU2": 12, "RYOKOSUU3": 0, "RYOGRSUU3": 18, "RYOKOSUU4": 0, "RYOGRSUU4": 12}]',
   0, 0, 0, 0, 3);
-CALL SKYD010S200Set料理情報(3, '', '豆腐とキャベツのすまし汁', '', 3, 5, 'トウフトキャベツノスマシジル', '豆腐とキャベツのすまし汁', 'とうふとキャベツのすましじる', '豆腐とキャベツのすまし汁',
+CALL SKYD010S200Set料理情報(3, '', '豆腐とキャベツのすまし汁', '', 3, 5, 'ｽﾏｼｼﾞﾙ', '豆腐とキャベツのすまし汁', 'とうふとキャベツのすましじる', '豆腐とキャベツのすまし汁',
   '[{"RYORSNO": 1, "RYOSCODE": "0000011", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "さいの目切り", "RYOTUKURIKATA": "", "RYOKOSUU1": 0, "RYOGRSUU1": 20, "RYOKOSUU2": 0, "RYOGRSUU2": 15, "RYOKOSUU3": 0, "RYOGRSUU3": 25, "RYOKOSUU4": 0, "RYOGRSUU4": 15}, {"RYORSNO": 2, "RYOSCODE": "0000010", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "ざく切り", "RYOTUKURIKATA": "", "RYOKOSUU1": 0, "RYOGRSUU1": 15, "RYOKOSUU2": 0, "RYOGRSUU2": 12, "RYOKOSUU3": 0, "RYOGRSUU3": 18, "RYOKOSUU4": 0, "RYOGRSUU4": 12}]',
   0, 0, 0, 0, 2);
-CALL SKYD010S200Set料理情報(4, '', 'さばの塩焼き', '', 4, 4, 'サバノシオヤキ', 'さばの塩焼き', 'さばのしおやき', 'さばの塩焼き',
+CALL SKYD010S200Set料理情報(4, '', 'さばの塩焼き', '', 4, 4, 'ｻﾊﾞｼｵﾔｷ', 'さばの塩焼き', 'さばのしおやき', 'さばの塩焼き',
   '[{"RYORSNO": 1, "RYOSCODE": "0000012", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 6, "RYOSITASYORI": "", "RYOTUKURIKATA": "焼く", "RYOKOSUU1": 1, "RYOGRSUU1": 60, "RYOKOSUU2": 1, "RYOGRSUU2": 60, "RYOKOSUU3": 1, "RYOGRSUU3": 60, "RYOKOSUU4": 1, "RYOGRSUU4": 60}]',
   0, 0, 0, 0, 1);
-CALL SKYD010S200Set料理情報(10001, '', 'オムレツ', '', 5, 4, 'オムレツ', 'オムレツ', 'おむれつ', 'オムレツ',
+CALL SKYD010S200Set料理情報(10001, '', 'オムレツ', '', 5, 4, 'ｵﾑﾚﾂ', 'オムレツ', 'おむれつ', 'オムレツ',
   '[{"RYORSNO": 1, "RYOSCODE": "0000004", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 1, "RYOSITASYORI": "", "RYOTUKURIKATA": "", "RYOKOSUU1": 1, "RYOGRSUU1": 50, "RYOKOSUU2": 1, "RYOGRSUU2": 50, "RYOKOSUU3": 1, "RYOGRSUU3": 50, "RYOKOSUU4": 1, "RYOGRSUU4": 50}, {"RYORSNO": 2, "RYOSCODE": "0000007", "RYOBIRIT": 0, "RYONETKB": 0, "RYOTANKK": 0, "RYOSITASYORI": "", "RYOTUKURIKATA": "", "RYOKOSUU1": 0, "RYOGRSUU1": 10, "RYOKOSUU2": 0, "RYOGRSUU2": 8, "RYOKOSUU3": 0, "RYOGRSUU3": 12, "RYOKOSUU4": 0, "RYOGRSUU4": 8}]',
   0, 0, 0, 0, 1);
 
 INSERT INTO FDHYOJUNHD (RYORCODE, RYOMEISYO, RYOHIRAGANA, RYOYOBIS1, RYOYOBIS2, RYOTEXT1, RYOYOBII1, RYOYOBII2) VALUES
-(1, 'カレーライス（標準）', 'かれーらいす', 'カレーライス', 'カレー', 'カレーライス', 3, 3);
+(1, 'カレーライス（標準）', 'かれーらいす', 'ｶﾚｰﾗｲｽ', 'カレー', 'カレーライス', 3, 3);
 INSERT INTO FDHYOJUNMS (RYORCODE, RYORSNO, RYOSCODE, RYOGRSUU1, RYOGRSUU2, RYOGRSUU3, RYOGRSUU4, RYOSITASYORI, RYOTUKURIKATA) VALUES
 (1, 1, '0000005', 40, 30, 45, 30, '一口大', '炒める'), (1, 2, '0000009', 50, 40, 60, 40, '乱切り', '煮込む'),
 (1, 3, '0000007', 40, 30, 45, 30, 'くし切り', ''), (1, 4, '0000008', 20, 15, 25, 15, 'いちょう切り', '');
