@@ -103,11 +103,10 @@ Public Class SKYNY030Tests
             Assert.Contains(dlg.表示, Function(x) x.Contains("見積依頼書（Excel）に該当年月のデータが存在しません。"))
             Assert.Equal(4200D, CDec(単価(1, 1, 1)))
 
-            dlg.操作 = Nothing
-            Using dlg2 As New ダイアログ応答(DialogResult.Cancel)
-                部品(Of Button)(frm, "gcbフロッピーデータ取込").PerformClick()
-                Assert.Contains("キャンセルされました。", dlg2.最後)
-            End Using
+            ' One responder only: a second one would race this one for the file dialog.
+            dlg.操作 = Sub(f) f.DialogResult = DialogResult.Cancel
+            部品(Of Button)(frm, "gcbフロッピーデータ取込").PerformClick()
+            Assert.Contains("キャンセルされました。", dlg.最後)
         End Using
     End Sub
 
