@@ -72,6 +72,14 @@ Namespace GrapeCity.Win.Common
             Dim row As Integer = If(v = TextVAlign.Middle OrElse v = TextVAlign.Center, 1, If(v = TextVAlign.Bottom OrElse v = TextVAlign.Far, 2, 0))
             Return CType(1 << (row * 4 + col), ContentAlignment)
         End Function
+        ''' <summary>Draws text aligned in a rectangle and clipped to it, also a line taller than the rectangle.</summary>
+        Sub DrawText(g As Graphics, text As String, font As Font, color As Color, r As Rectangle, a As ContentAlignment)
+            Dim row As Integer = If(a >= ContentAlignment.BottomLeft, 2, If(a >= ContentAlignment.MiddleLeft, 1, 0))
+            Using sf As New StringFormat With {.Alignment = CType((CInt(a) >> (row * 4)) \ 2, StringAlignment), .LineAlignment = CType(row, StringAlignment)},
+                  b As New SolidBrush(color)
+                g.DrawString(text, font, b, r, sf)
+            End Using
+        End Sub
     End Module
 
 End Namespace
@@ -81,7 +89,7 @@ Namespace GrapeCity.Win.Buttons
     Public Class GcLabel
         Inherits Label
         Private _h As TextHAlign, _v As TextVAlign
-        Public Property DisabledForeColor As Color
+        Public Property DisabledForeColor As Color = SystemColors.GrayText
         Public Property WrapMode As TextWrapMode
         Public Property TextHAlign As TextHAlign
             Get
@@ -99,6 +107,11 @@ Namespace GrapeCity.Win.Buttons
                 _v = value : TextAlign = Align.ToContent(_h, _v)
             End Set
         End Property
+        ''' <summary>Draws the text inside border and Padding, clipped (Mono's Label draws none where less than one line fits), in DisabledForeColor when disabled.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim r As New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
+            Align.DrawText(e.Graphics, Text, Font, If(Enabled, ForeColor, DisabledForeColor), r, TextAlign)
+        End Sub
     End Class
 
     ''' <summary>Button; PreventMultipleClick ignores a click while the previous click's handlers still run.</summary>
@@ -115,6 +128,12 @@ Namespace GrapeCity.Win.Buttons
             Finally
                 _busy = False
             End Try
+        End Sub
+        ''' <summary>Mono's Button draws no caption where not one line fits inside its 4 px frame: it is drawn here then, clipped.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r As Rectangle = Rectangle.Inflate(ClientRectangle, -4, -4)
+            If r.Height < TextRenderer.MeasureText(Text.Split(ChrW(10))(0), Font).Height Then Align.DrawText(e.Graphics, Text, Font, If(Enabled, ForeColor, SystemColors.GrayText), r, TextAlign)
         End Sub
     End Class
 
