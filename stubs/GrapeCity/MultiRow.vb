@@ -740,43 +740,59 @@ Namespace GrapeCity.Win.MultiRow
                 For Each h As Cell In _見出し入力
                     h.Editor.Dispose() : h.Editor = Nothing
                 Next
-                _見出し入力.Clear() : _見出し上段.Clear()
+                _見出し入力.Clear() : _見出し上段.Clear() : _見出し跨ぎ.Clear()
                 Columns.Clear()
                 If value Is Nothing Then Return
                 Dim headers As New List(Of Cell)
                 For Each sec As ColumnHeaderSection In value.ColumnHeaders
                     headers.AddRange(sec.Cells)
                 Next
+                ' A template assigned again: its header cells are matched afresh, keeping their text.
+                For Each h As Cell In headers.Where(Function(x) x.Column IsNot Nothing)
+                    Dim text As Object = h.Value
+                    h.Column = Nothing
+                    h.Value = text
+                Next
                 ColumnHeadersVisible = headers.Count > 0
                 If value.ColumnHeaders.Count > 0 AndAlso value.ColumnHeaders(0).Height > 4 Then
                     ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                     ColumnHeadersHeight = value.ColumnHeaders(0).Height
                 End If
-                ' Mono draws no cell text in a row lower than about 20 px (e.g. 9 pt text in a 16 px row): those rows get 20 px.
-                If value.Row.Height > 0 Then RowTemplate.Height = Math.Max(value.Row.Height, 20)
+                ' Mono draws no cell text in a row lower than its font's line and 4 px: rows get the height their cells' fonts need.
+                Dim fit As Integer = value.Row.Cells.Select(Function(x) TextRenderer.MeasureText("0", If(x.Style?.Font, Font)).Height + 4).DefaultIfEmpty(0).Max()
+                If value.Row.Height > 0 Then RowTemplate.Height = Math.Max(value.Row.Height, fit)
                 ' Columns in the template's cell order (a cell index is its place in Row.Cells), shown by location.
                 For Each c As Cell In value.Row.Cells
                     Dim col As DataGridViewColumn = c.CreateColumn()
                     col.Name = c.Name
                     col.Tag = c
                     col.DataPropertyName = c.DataField
-                    col.Width = Math.Max(c.Size.Width, 5)
                     col.ReadOnly = c.ReadOnly OrElse Not c.Enabled OrElse TypeOf c Is LabelCell OrElse TypeOf c Is HeaderCell
                     col.Visible = c.Visible
                     col.SortMode = DataGridViewColumnSortMode.NotSortable
                     If c.Style IsNot Nothing Then c.Style.ApplyTo(col.DefaultCellStyle)
-                    Dim h As Cell = If(headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X),
-                        headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width))
+                    ' The header at the cell's left edge (else one over it) is the column's; a hidden cell takes none.
+                    Dim h As Cell = If(Not c.Visible, Nothing, If(headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X),
+                        headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width)))
                     If h IsNot Nothing Then
                         Dim text As Object = h.Value
                         h.Column = col
                         h.Value = text
                     End If
+                    ' A cell without a size is as wide as its header cell.
+                    col.Width = Math.Max(If(c.Size.Width = 0 AndAlso h IsNot Nothing, h.Size.Width, c.Size.Width), 5)
                     c.Column = col
                     Columns.Add(col)
                 Next
                 For Each c As Cell In value.Row.Cells.OrderBy(Function(x) x.Location.Y).ThenBy(Function(x) x.Location.X)
                     c.Column.DisplayIndex = Columns.Count - 1
+                Next
+                ' A header cell over more cells than its own column's is drawn across them all.
+                For Each c As Cell In value.Row.Cells.Where(Function(x) Not headers.Any(Function(h) h.Column Is x.Column))
+                    Dim h As Cell = headers.FirstOrDefault(Function(x) TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width)
+                    If h Is Nothing Then Continue For
+                    _見出し跨ぎ(c.Column) = h
+                    If h.Column IsNot Nothing Then _見出し跨ぎ(h.Column) = h
                 Next
                 For Each h As GcNumberCell In headers.OfType(Of GcNumberCell)()
                     見出し入力を作る(h)
@@ -790,6 +806,8 @@ Namespace GrapeCity.Win.MultiRow
         ' cell (CellScope.ColumnHeader) while it has the focus, and raises the grid's events for it.
         Private ReadOnly _見出し入力 As New List(Of Cell)
         Private ReadOnly _見出し上段 As New Dictionary(Of DataGridViewColumn, Integer)
+        ''' <summary>Columns under a header cell that spans more than one column: the header drawn over each.</summary>
+        Private ReadOnly _見出し跨ぎ As New Dictionary(Of DataGridViewColumn, Cell)
 
         Private Sub 見出し入力を作る(h As GcNumberCell)
             Dim ed As New GcNumberEditingControl With {.Fields = h.Fields, .MaxValue = h.MaxValue, .MinValue = h.MinValue, .HighlightText = h.HighlightText,
@@ -1147,10 +1165,19 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then RaiseEvent CellPainting(Me, New CellPaintingEventArgs(Me, e))
-            Dim h As Integer
+            Dim h As Integer, hs As Cell = Nothing
             If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
                 e.PaintBackground(e.ClipBounds, False)
                 TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width, h), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                e.Handled = True
+            ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し跨ぎ.TryGetValue(Columns(e.ColumnIndex), hs) Then
+                ' The spanning header's text, placed over its whole width, shows through this column's part of it.
+                e.PaintBackground(e.ClipBounds, False)
+                Dim x As Integer = e.CellBounds.X - DirectCast(Columns(e.ColumnIndex).Tag, Cell).Location.X + hs.Location.X
+                Dim clip As Region = e.Graphics.Clip
+                e.Graphics.SetClip(e.CellBounds, Drawing2D.CombineMode.Intersect)
+                TextRenderer.DrawText(e.Graphics, CStr(hs.Value), e.CellStyle.Font, New Rectangle(x, e.CellBounds.Y, hs.Size.Width, e.CellBounds.Height), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
+                e.Graphics.Clip = clip
                 e.Handled = True
             End If
             MyBase.OnCellPainting(e)
