@@ -183,8 +183,8 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _readOnly = v
-                If GridCell IsNot Nothing Then GridCell.ReadOnly = v OrElse Not _enabled
-                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = v OrElse Not _enabled
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
+                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = 閉じている
             End Set
         End Property
 
@@ -194,8 +194,8 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _enabled = v
-                If GridCell IsNot Nothing Then GridCell.ReadOnly = _readOnly OrElse Not v
-                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = _readOnly OrElse Not v
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
+                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = 閉じている
             End Set
         End Property
 
@@ -205,8 +205,16 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _visible = v
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
                 If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.Visible = v
             End Set
+        End Property
+
+        ''' <summary>Closed for input: read-only, disabled, hidden, or a label.</summary>
+        Friend ReadOnly Property 閉じている As Boolean
+            Get
+                Return _readOnly OrElse Not _enabled OrElse Not _visible OrElse TypeOf Me Is LabelCell OrElse TypeOf Me Is HeaderCell
+            End Get
         End Property
 
         Public ReadOnly Property RowIndex As Integer
@@ -740,7 +748,7 @@ Namespace GrapeCity.Win.MultiRow
                 For Each h As Cell In _見出し入力
                     h.Editor.Dispose() : h.Editor = Nothing
                 Next
-                _見出し入力.Clear() : _見出し上段.Clear() : _見出し跨ぎ.Clear()
+                _見出し入力.Clear() : _見出し上段.Clear() : _見出し跨ぎ.Clear() : _セル毎.Clear()
                 Columns.Clear()
                 If value Is Nothing Then Return
                 Dim headers As New List(Of Cell)
@@ -767,7 +775,7 @@ Namespace GrapeCity.Win.MultiRow
                     col.Name = c.Name
                     col.Tag = c
                     col.DataPropertyName = c.DataField
-                    col.ReadOnly = c.ReadOnly OrElse Not c.Enabled OrElse TypeOf c Is LabelCell OrElse TypeOf c Is HeaderCell
+                    col.ReadOnly = c.閉じている
                     col.Visible = c.Visible
                     col.SortMode = DataGridViewColumnSortMode.NotSortable
                     If c.Style IsNot Nothing Then c.Style.ApplyTo(col.DefaultCellStyle)
@@ -882,6 +890,37 @@ Namespace GrapeCity.Win.MultiRow
             Return If(best Is Nothing, Columns(columnIndex).Name, best.Name)
         End Function
 
+        ''' <summary>The cell object that rules a grid cell: its own once one was made, else its column's template cell.</summary>
+        Private Function 効く(c As DataGridViewCell) As Cell
+            Return If(TryCast(c.Tag, Cell), TryCast(c.OwningColumn.Tag, Cell))
+        End Function
+
+        ' Columns opened for one row's cell: their other cells are closed one by one, also those of rows added later.
+        Private ReadOnly _セル毎 As New HashSet(Of DataGridViewColumn)
+
+        ''' <summary>One row's cell hidden (shown empty) or opened or closed for input on its own: its column is shown or
+        ''' opened for it when needed, the column's other cells keeping their own or their template's state.</summary>
+        Friend Sub セルの状態(c As Cell)
+            If c.Visible Then c.Column.Visible = True
+            If Not c.閉じている AndAlso c.Column.ReadOnly Then
+                c.Column.ReadOnly = False
+                _セル毎.Add(c.Column)
+                For Each r As DataGridViewRow In GridRows
+                    r.Cells(c.Column.Index).ReadOnly = 効く(r.Cells(c.Column.Index)).閉じている
+                Next
+            End If
+            c.GridCell.ReadOnly = c.閉じている
+            InvalidateCell(c.GridCell)
+        End Sub
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            For Each col As DataGridViewColumn In _セル毎
+                For r As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
+                    GridRows(r).Cells(col.Index).ReadOnly = DirectCast(col.Tag, Cell).閉じている
+                Next
+            Next
+            MyBase.OnRowsAdded(e)
+        End Sub
+
         Friend Function CellOf(c As DataGridViewCell) As Cell
             If c Is Nothing Then Return Nothing
             Dim cell As Cell = TryCast(c.Tag, Cell)
@@ -995,9 +1034,10 @@ Namespace GrapeCity.Win.MultiRow
         End Function
 
 #Region "moves"
-        Private Function CanStop(col As DataGridViewColumn) As Boolean
-            Dim c As Cell = TryCast(col.Tag, Cell)
-            Return col.Visible AndAlso (c Is Nothing OrElse (c.Selectable AndAlso c.TabStop AndAlso c.Enabled))
+        ''' <summary>Whether a move stops at a grid cell: by the cell's own state in its row, else its template's.</summary>
+        Private Function CanStop(gc As DataGridViewCell) As Boolean
+            Dim c As Cell = 効く(gc)
+            Return gc.OwningColumn.Visible AndAlso (c Is Nothing OrElse (c.Visible AndAlso c.Selectable AndAlso c.TabStop AndAlso c.Enabled))
         End Function
 
         ''' <summary>Next/previous stopping cell; with wrap, continues on the next/previous row.</summary>
@@ -1012,17 +1052,19 @@ Namespace GrapeCity.Win.MultiRow
             End If
             Dim c As DataGridViewCell = MyBase.CurrentCell
             If c Is Nothing OrElse Not EndEdit() Then Return
-            Dim r As Integer = c.RowIndex, i As Integer = c.ColumnIndex
+            ' The row's cells in tab order (cells of equal TabIndex in the template's order).
+            Dim order As List(Of Integer) = Columns.Cast(Of DataGridViewColumn).OrderBy(Function(x) DirectCast(x.Tag, Cell).TabIndex).Select(Function(x) x.Index).ToList()
+            Dim r As Integer = c.RowIndex, i As Integer = order.IndexOf(c.ColumnIndex)
             Do
                 i += dir
-                If i < 0 OrElse i >= Columns.Count Then
+                If i < 0 OrElse i >= order.Count Then
                     If Not wrap Then Return
                     r += dir
                     If r < 0 OrElse r >= GridRows.Count Then Return
-                    i = If(dir > 0, 0, Columns.Count - 1)
+                    i = If(dir > 0, 0, order.Count - 1)
                 End If
-                If CanStop(Columns(i)) Then
-                    MyBase.CurrentCell = GridRows(r).Cells(i)
+                If CanStop(GridRows(r).Cells(order(i))) Then
+                    MyBase.CurrentCell = GridRows(r).Cells(order(i))
                     Return
                 End If
             Loop
@@ -1166,7 +1208,11 @@ Namespace GrapeCity.Win.MultiRow
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then RaiseEvent CellPainting(Me, New CellPaintingEventArgs(Me, e))
             Dim h As Integer, hs As Cell = Nothing
-            If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Not 効く(GridRows(e.RowIndex).Cells(e.ColumnIndex)).Visible Then
+                ' A cell hidden in its row shows as empty.
+                e.Paint(e.CellBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border)
+                e.Handled = True
+            ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
                 e.PaintBackground(e.ClipBounds, False)
                 TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width, h), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
                 e.Handled = True
