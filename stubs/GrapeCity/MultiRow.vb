@@ -600,7 +600,7 @@ Namespace GrapeCity.Win.MultiRow
     End Class
 
     Public NotInheritable Class EditingActions
-        Public Shared ReadOnly Property BeginEdit As New MultiRowAction(Sub(g) g.BeginEdit(True), Function(g) Not g.IsCurrentCellInEditMode)
+        Public Shared ReadOnly Property BeginEdit As New MultiRowAction(Sub(g) g.BeginEdit(True), Function(g) Not g.IsCurrentCellInEditMode AndAlso g.現在セルを編集できる)
         Public Shared ReadOnly Property EndEdit As New MultiRowAction(Sub(g) g.EndEdit(), Function(g) g.IsCurrentCellInEditMode)
         Public Shared ReadOnly Property CancelCellEdit As New MultiRowAction(Sub(g) g.CancelEdit(), Function(g) g.IsCurrentCellInEditMode)
     End Class
@@ -610,7 +610,8 @@ Namespace GrapeCity.Win.MultiRow
         Public Shared ReadOnly Property SelectPreviousControl As New MultiRowAction(Sub(g) g.SelectNextOutside(False))
     End Class
 
-    ''' <summary>Key bindings: a key with actions runs the first action that applies; an unregistered key does nothing.</summary>
+    ''' <summary>Key bindings: a key with actions runs the first action that applies; an unregistered key is left to the
+    ''' screen (the grid does nothing with it).</summary>
     Public Class ShortcutKeyManager
         Friend ReadOnly Bindings As New Dictionary(Of Keys, List(Of MultiRowAction))
         Friend ReadOnly Removed As New HashSet(Of Keys)
@@ -1016,11 +1017,15 @@ Namespace GrapeCity.Win.MultiRow
         End Property
 
         Public Shadows Property EditMode As EditMode
-        ''' <summary>Commits the edited value without validating the cell (the screens call it from CellValidating).</summary>
+        ''' <summary>Commits the edited value without validating the cell (the screens call it from CellValidating), and ends
+        ''' the current row's edit so that its data source holds the value.</summary>
         Public Overloads Function CommitEdit() As Boolean
             _committing = True
             Try
-                Return MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                If Not MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit) Then Return False
+                Dim item As IEditableObject = If(MyBase.CurrentRow Is Nothing, Nothing, TryCast(MyBase.CurrentRow.DataBoundItem, IEditableObject))
+                If item IsNot Nothing Then item.EndEdit()
+                Return True
             Finally
                 _committing = False
             End Try
@@ -1083,7 +1088,8 @@ Namespace GrapeCity.Win.MultiRow
             If f IsNot Nothing Then f.SelectNextControl(Me, forward, True, True, True)
         End Sub
 
-        ''' <summary>Runs the key's bound actions (the first that applies); True when the key was taken.</summary>
+        ''' <summary>Runs the key's bound actions (the first that applies); True when the key was taken. An unregistered key
+        ''' goes on to the form's ProcessCmdKey and the KeyDown handlers (ProcessDataGridViewKey leaves it alone).</summary>
         Private Function RunKey(keyData As Keys) As Boolean
             Dim acts As List(Of MultiRowAction) = Nothing
             If ShortcutKeyManager.Bindings.TryGetValue(keyData, acts) Then
@@ -1094,19 +1100,24 @@ Namespace GrapeCity.Win.MultiRow
                     _editReason = BeginEditReason.Programmatic
                     Return True
                 End If
-                ' While editing, a key none of whose actions applies goes on to the editing control (its KeyDown).
-                Return Not IsCurrentCellInEditMode
             End If
-            Return ShortcutKeyManager.Removed.Contains(keyData)
+            ' A key none of whose actions applies goes on to the KeyDown handlers (the editing control's while editing).
+            Return False
         End Function
+        Friend ReadOnly Property 現在セルを編集できる As Boolean
+            Get
+                Return MyBase.CurrentCell IsNot Nothing AndAlso Not MyBase.CurrentCell.ReadOnly
+            End Get
+        End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             ' In a header input cell only Tab keys act on the grid; other keys go to the editor (its KeyDown).
             If (見出しの入力中() Is Nothing OrElse (keyData And Keys.KeyCode) = Keys.Tab) AndAlso RunKey(keyData) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
+        ''' <summary>In an edited cell Enter goes to the editing control's KeyDown first (編集中のキー passes it on when not taken).</summary>
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
-            If 見出しの入力中() IsNot Nothing OrElse (IsCurrentCellInEditMode AndAlso ShortcutKeyManager.Bindings.ContainsKey(keyData)) Then Return False
+            If 見出しの入力中() IsNot Nothing OrElse (IsCurrentCellInEditMode AndAlso (keyData = Keys.Enter OrElse ShortcutKeyManager.Bindings.ContainsKey(keyData))) Then Return False
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
@@ -1117,6 +1128,7 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
 
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If ShortcutKeyManager.Removed.Contains(e.KeyData) Then Return False
             If e.KeyCode = Keys.F2 Then _editReason = BeginEditReason.KeyDown
             Try
                 Return MyBase.ProcessDataGridViewKey(e)
@@ -1149,6 +1161,42 @@ Namespace GrapeCity.Win.MultiRow
             RemoveHandler e.Control.TextChanged, AddressOf EditingControl_TextChanged
             AddHandler e.Control.TextChanged, AddressOf EditingControl_TextChanged
             RaiseEvent EditingControlShowing(Me, New EditingControlShowingEventArgs(e.Control, e.CellStyle))
+            ' After the screen's handlers, so that it runs last.
+            RemoveHandler e.Control.KeyDown, AddressOf 編集中のキー
+            AddHandler e.Control.KeyDown, AddressOf 編集中のキー
+            RemoveHandler e.Control.Leave, AddressOf 編集を離れる
+            AddHandler e.Control.Leave, AddressOf 編集を離れる
+        End Sub
+        ''' <summary>Enter that no KeyDown handler of the focused editing control took goes on to the grid's own handling.</summary>
+        Private Sub 編集中のキー(sender As Object, e As KeyEventArgs)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso DirectCast(sender, Control).Focused Then e.Handled = ProcessDataGridViewKey(e)
+        End Sub
+
+        ''' <summary>The editing control takes the focus, as in MultiRow: it is the form's ActiveControl and keys reach its
+        ''' KeyDown first. Its text stays as the edit began (selected, not dirty).</summary>
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            If Not MyBase.BeginEdit(selectAll) Then Return False
+            Dim ctl = TryCast(EditingControl, IDataGridViewEditingControl)
+            If ctl IsNot Nothing AndAlso ContainsFocus AndAlso Not EditingControl.Focused Then
+                _内側 = True : EditingControl.Focus() : _内側 = False
+                ctl.EditingControlValueChanged = False
+                NotifyCurrentCellDirty(False)
+                ctl.PrepareEditingControlForEdit(selectAll)
+            End If
+            Return True
+        End Function
+        ' Mono raises the grid's Enter again when the focus moves between the grid and its editing control; MultiRow does not.
+        Private _内側 As Boolean
+        Private Sub 編集を離れる(sender As Object, e As EventArgs)
+            _内側 = True
+        End Sub
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            If _内側 Then _内側 = False : Return
+            MyBase.OnEnter(e)
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            _内側 = False
+            MyBase.OnLeave(e)
         End Sub
         Private Sub EditingControl_TextChanged(sender As Object, e As EventArgs)
             Dim c As DataGridViewCell = MyBase.CurrentCell
