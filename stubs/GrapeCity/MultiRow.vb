@@ -183,8 +183,8 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _readOnly = v
-                If GridCell IsNot Nothing Then GridCell.ReadOnly = v OrElse Not _enabled
-                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = v OrElse Not _enabled
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
+                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = 閉じている
             End Set
         End Property
 
@@ -194,8 +194,8 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _enabled = v
-                If GridCell IsNot Nothing Then GridCell.ReadOnly = _readOnly OrElse Not v
-                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = _readOnly OrElse Not v
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
+                If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.ReadOnly = 閉じている
             End Set
         End Property
 
@@ -205,8 +205,16 @@ Namespace GrapeCity.Win.MultiRow
             End Get
             Set(v As Boolean)
                 _visible = v
+                If GridCell IsNot Nothing Then Grid.セルの状態(Me)
                 If GridCell Is Nothing AndAlso Column IsNot Nothing AndAlso Not TypeOf Me Is HeaderCell Then Column.Visible = v
             End Set
+        End Property
+
+        ''' <summary>Closed for input: read-only, disabled, hidden, or a label.</summary>
+        Friend ReadOnly Property 閉じている As Boolean
+            Get
+                Return _readOnly OrElse Not _enabled OrElse Not _visible OrElse TypeOf Me Is LabelCell OrElse TypeOf Me Is HeaderCell
+            End Get
         End Property
 
         Public ReadOnly Property RowIndex As Integer
@@ -592,7 +600,7 @@ Namespace GrapeCity.Win.MultiRow
     End Class
 
     Public NotInheritable Class EditingActions
-        Public Shared ReadOnly Property BeginEdit As New MultiRowAction(Sub(g) g.BeginEdit(True), Function(g) Not g.IsCurrentCellInEditMode)
+        Public Shared ReadOnly Property BeginEdit As New MultiRowAction(Sub(g) g.BeginEdit(True), Function(g) Not g.IsCurrentCellInEditMode AndAlso g.現在セルを編集できる)
         Public Shared ReadOnly Property EndEdit As New MultiRowAction(Sub(g) g.EndEdit(), Function(g) g.IsCurrentCellInEditMode)
         Public Shared ReadOnly Property CancelCellEdit As New MultiRowAction(Sub(g) g.CancelEdit(), Function(g) g.IsCurrentCellInEditMode)
     End Class
@@ -602,7 +610,8 @@ Namespace GrapeCity.Win.MultiRow
         Public Shared ReadOnly Property SelectPreviousControl As New MultiRowAction(Sub(g) g.SelectNextOutside(False))
     End Class
 
-    ''' <summary>Key bindings: a key with actions runs the first action that applies; an unregistered key does nothing.</summary>
+    ''' <summary>Key bindings: a key with actions runs the first action that applies; an unregistered key is left to the
+    ''' screen (the grid does nothing with it).</summary>
     Public Class ShortcutKeyManager
         Friend ReadOnly Bindings As New Dictionary(Of Keys, List(Of MultiRowAction))
         Friend ReadOnly Removed As New HashSet(Of Keys)
@@ -740,43 +749,59 @@ Namespace GrapeCity.Win.MultiRow
                 For Each h As Cell In _見出し入力
                     h.Editor.Dispose() : h.Editor = Nothing
                 Next
-                _見出し入力.Clear() : _見出し上段.Clear()
+                _見出し入力.Clear() : _見出し上段.Clear() : _見出し跨ぎ.Clear() : _セル毎.Clear()
                 Columns.Clear()
                 If value Is Nothing Then Return
                 Dim headers As New List(Of Cell)
                 For Each sec As ColumnHeaderSection In value.ColumnHeaders
                     headers.AddRange(sec.Cells)
                 Next
+                ' A template assigned again: its header cells are matched afresh, keeping their text.
+                For Each h As Cell In headers.Where(Function(x) x.Column IsNot Nothing)
+                    Dim text As Object = h.Value
+                    h.Column = Nothing
+                    h.Value = text
+                Next
                 ColumnHeadersVisible = headers.Count > 0
                 If value.ColumnHeaders.Count > 0 AndAlso value.ColumnHeaders(0).Height > 4 Then
                     ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
                     ColumnHeadersHeight = value.ColumnHeaders(0).Height
                 End If
-                ' Mono draws no cell text in a row lower than about 20 px (e.g. 9 pt text in a 16 px row): those rows get 20 px.
-                If value.Row.Height > 0 Then RowTemplate.Height = Math.Max(value.Row.Height, 20)
+                ' Mono draws no cell text in a row lower than its font's line and 4 px: rows get the height their cells' fonts need.
+                Dim fit As Integer = value.Row.Cells.Select(Function(x) TextRenderer.MeasureText("0", If(x.Style?.Font, Font)).Height + 4).DefaultIfEmpty(0).Max()
+                If value.Row.Height > 0 Then RowTemplate.Height = Math.Max(value.Row.Height, fit)
                 ' Columns in the template's cell order (a cell index is its place in Row.Cells), shown by location.
                 For Each c As Cell In value.Row.Cells
                     Dim col As DataGridViewColumn = c.CreateColumn()
                     col.Name = c.Name
                     col.Tag = c
                     col.DataPropertyName = c.DataField
-                    col.Width = Math.Max(c.Size.Width, 5)
-                    col.ReadOnly = c.ReadOnly OrElse Not c.Enabled OrElse TypeOf c Is LabelCell OrElse TypeOf c Is HeaderCell
+                    col.ReadOnly = c.閉じている
                     col.Visible = c.Visible
                     col.SortMode = DataGridViewColumnSortMode.NotSortable
                     If c.Style IsNot Nothing Then c.Style.ApplyTo(col.DefaultCellStyle)
-                    Dim h As Cell = If(headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X),
-                        headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width))
+                    ' The header at the cell's left edge (else one over it) is the column's; a hidden cell takes none.
+                    Dim h As Cell = If(Not c.Visible, Nothing, If(headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso x.Location.X = c.Location.X),
+                        headers.FirstOrDefault(Function(x) x.Column Is Nothing AndAlso TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width)))
                     If h IsNot Nothing Then
                         Dim text As Object = h.Value
                         h.Column = col
                         h.Value = text
                     End If
+                    ' A cell without a size is as wide as its header cell.
+                    col.Width = Math.Max(If(c.Size.Width = 0 AndAlso h IsNot Nothing, h.Size.Width, c.Size.Width), 5)
                     c.Column = col
                     Columns.Add(col)
                 Next
                 For Each c As Cell In value.Row.Cells.OrderBy(Function(x) x.Location.Y).ThenBy(Function(x) x.Location.X)
                     c.Column.DisplayIndex = Columns.Count - 1
+                Next
+                ' A header cell over more cells than its own column's is drawn across them all.
+                For Each c As Cell In value.Row.Cells.Where(Function(x) Not headers.Any(Function(h) h.Column Is x.Column))
+                    Dim h As Cell = headers.FirstOrDefault(Function(x) TypeOf x Is HeaderCell AndAlso x.Location.X <= c.Location.X AndAlso c.Location.X < x.Location.X + x.Size.Width)
+                    If h Is Nothing Then Continue For
+                    _見出し跨ぎ(c.Column) = h
+                    If h.Column IsNot Nothing Then _見出し跨ぎ(h.Column) = h
                 Next
                 For Each h As GcNumberCell In headers.OfType(Of GcNumberCell)()
                     見出し入力を作る(h)
@@ -790,6 +815,8 @@ Namespace GrapeCity.Win.MultiRow
         ' cell (CellScope.ColumnHeader) while it has the focus, and raises the grid's events for it.
         Private ReadOnly _見出し入力 As New List(Of Cell)
         Private ReadOnly _見出し上段 As New Dictionary(Of DataGridViewColumn, Integer)
+        ''' <summary>Columns under a header cell that spans more than one column: the header drawn over each.</summary>
+        Private ReadOnly _見出し跨ぎ As New Dictionary(Of DataGridViewColumn, Cell)
 
         Private Sub 見出し入力を作る(h As GcNumberCell)
             Dim ed As New GcNumberEditingControl With {.Fields = h.Fields, .MaxValue = h.MaxValue, .MinValue = h.MinValue, .HighlightText = h.HighlightText,
@@ -863,6 +890,37 @@ Namespace GrapeCity.Win.MultiRow
             End If
             Return If(best Is Nothing, Columns(columnIndex).Name, best.Name)
         End Function
+
+        ''' <summary>The cell object that rules a grid cell: its own once one was made, else its column's template cell.</summary>
+        Private Function 効く(c As DataGridViewCell) As Cell
+            Return If(TryCast(c.Tag, Cell), TryCast(c.OwningColumn.Tag, Cell))
+        End Function
+
+        ' Columns opened for one row's cell: their other cells are closed one by one, also those of rows added later.
+        Private ReadOnly _セル毎 As New HashSet(Of DataGridViewColumn)
+
+        ''' <summary>One row's cell hidden (shown empty) or opened or closed for input on its own: its column is shown or
+        ''' opened for it when needed, the column's other cells keeping their own or their template's state.</summary>
+        Friend Sub セルの状態(c As Cell)
+            If c.Visible Then c.Column.Visible = True
+            If Not c.閉じている AndAlso c.Column.ReadOnly Then
+                c.Column.ReadOnly = False
+                _セル毎.Add(c.Column)
+                For Each r As DataGridViewRow In GridRows
+                    r.Cells(c.Column.Index).ReadOnly = 効く(r.Cells(c.Column.Index)).閉じている
+                Next
+            End If
+            c.GridCell.ReadOnly = c.閉じている
+            InvalidateCell(c.GridCell)
+        End Sub
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            For Each col As DataGridViewColumn In _セル毎
+                For r As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
+                    GridRows(r).Cells(col.Index).ReadOnly = DirectCast(col.Tag, Cell).閉じている
+                Next
+            Next
+            MyBase.OnRowsAdded(e)
+        End Sub
 
         Friend Function CellOf(c As DataGridViewCell) As Cell
             If c Is Nothing Then Return Nothing
@@ -959,11 +1017,15 @@ Namespace GrapeCity.Win.MultiRow
         End Property
 
         Public Shadows Property EditMode As EditMode
-        ''' <summary>Commits the edited value without validating the cell (the screens call it from CellValidating).</summary>
+        ''' <summary>Commits the edited value without validating the cell (the screens call it from CellValidating), and ends
+        ''' the current row's edit so that its data source holds the value.</summary>
         Public Overloads Function CommitEdit() As Boolean
             _committing = True
             Try
-                Return MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                If Not MyBase.CommitEdit(DataGridViewDataErrorContexts.Commit) Then Return False
+                Dim item As IEditableObject = If(MyBase.CurrentRow Is Nothing, Nothing, TryCast(MyBase.CurrentRow.DataBoundItem, IEditableObject))
+                If item IsNot Nothing Then item.EndEdit()
+                Return True
             Finally
                 _committing = False
             End Try
@@ -977,9 +1039,10 @@ Namespace GrapeCity.Win.MultiRow
         End Function
 
 #Region "moves"
-        Private Function CanStop(col As DataGridViewColumn) As Boolean
-            Dim c As Cell = TryCast(col.Tag, Cell)
-            Return col.Visible AndAlso (c Is Nothing OrElse (c.Selectable AndAlso c.TabStop AndAlso c.Enabled))
+        ''' <summary>Whether a move stops at a grid cell: by the cell's own state in its row, else its template's.</summary>
+        Private Function CanStop(gc As DataGridViewCell) As Boolean
+            Dim c As Cell = 効く(gc)
+            Return gc.OwningColumn.Visible AndAlso (c Is Nothing OrElse (c.Visible AndAlso c.Selectable AndAlso c.TabStop AndAlso c.Enabled))
         End Function
 
         ''' <summary>Next/previous stopping cell; with wrap, continues on the next/previous row.</summary>
@@ -994,17 +1057,19 @@ Namespace GrapeCity.Win.MultiRow
             End If
             Dim c As DataGridViewCell = MyBase.CurrentCell
             If c Is Nothing OrElse Not EndEdit() Then Return
-            Dim r As Integer = c.RowIndex, i As Integer = c.ColumnIndex
+            ' The row's cells in tab order (cells of equal TabIndex in the template's order).
+            Dim order As List(Of Integer) = Columns.Cast(Of DataGridViewColumn).OrderBy(Function(x) DirectCast(x.Tag, Cell).TabIndex).Select(Function(x) x.Index).ToList()
+            Dim r As Integer = c.RowIndex, i As Integer = order.IndexOf(c.ColumnIndex)
             Do
                 i += dir
-                If i < 0 OrElse i >= Columns.Count Then
+                If i < 0 OrElse i >= order.Count Then
                     If Not wrap Then Return
                     r += dir
                     If r < 0 OrElse r >= GridRows.Count Then Return
-                    i = If(dir > 0, 0, Columns.Count - 1)
+                    i = If(dir > 0, 0, order.Count - 1)
                 End If
-                If CanStop(Columns(i)) Then
-                    MyBase.CurrentCell = GridRows(r).Cells(i)
+                If CanStop(GridRows(r).Cells(order(i))) Then
+                    MyBase.CurrentCell = GridRows(r).Cells(order(i))
                     Return
                 End If
             Loop
@@ -1023,7 +1088,8 @@ Namespace GrapeCity.Win.MultiRow
             If f IsNot Nothing Then f.SelectNextControl(Me, forward, True, True, True)
         End Sub
 
-        ''' <summary>Runs the key's bound actions (the first that applies); True when the key was taken.</summary>
+        ''' <summary>Runs the key's bound actions (the first that applies); True when the key was taken. An unregistered key
+        ''' goes on to the form's ProcessCmdKey and the KeyDown handlers (ProcessDataGridViewKey leaves it alone).</summary>
         Private Function RunKey(keyData As Keys) As Boolean
             Dim acts As List(Of MultiRowAction) = Nothing
             If ShortcutKeyManager.Bindings.TryGetValue(keyData, acts) Then
@@ -1034,19 +1100,24 @@ Namespace GrapeCity.Win.MultiRow
                     _editReason = BeginEditReason.Programmatic
                     Return True
                 End If
-                ' While editing, a key none of whose actions applies goes on to the editing control (its KeyDown).
-                Return Not IsCurrentCellInEditMode
             End If
-            Return ShortcutKeyManager.Removed.Contains(keyData)
+            ' A key none of whose actions applies goes on to the KeyDown handlers (the editing control's while editing).
+            Return False
         End Function
+        Friend ReadOnly Property 現在セルを編集できる As Boolean
+            Get
+                Return MyBase.CurrentCell IsNot Nothing AndAlso Not MyBase.CurrentCell.ReadOnly
+            End Get
+        End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             ' In a header input cell only Tab keys act on the grid; other keys go to the editor (its KeyDown).
             If (見出しの入力中() Is Nothing OrElse (keyData And Keys.KeyCode) = Keys.Tab) AndAlso RunKey(keyData) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
+        ''' <summary>In an edited cell Enter goes to the editing control's KeyDown first (編集中のキー passes it on when not taken).</summary>
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
-            If 見出しの入力中() IsNot Nothing OrElse (IsCurrentCellInEditMode AndAlso ShortcutKeyManager.Bindings.ContainsKey(keyData)) Then Return False
+            If 見出しの入力中() IsNot Nothing OrElse (IsCurrentCellInEditMode AndAlso (keyData = Keys.Enter OrElse ShortcutKeyManager.Bindings.ContainsKey(keyData))) Then Return False
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
@@ -1057,6 +1128,7 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
 
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If ShortcutKeyManager.Removed.Contains(e.KeyData) Then Return False
             If e.KeyCode = Keys.F2 Then _editReason = BeginEditReason.KeyDown
             Try
                 Return MyBase.ProcessDataGridViewKey(e)
@@ -1089,6 +1161,42 @@ Namespace GrapeCity.Win.MultiRow
             RemoveHandler e.Control.TextChanged, AddressOf EditingControl_TextChanged
             AddHandler e.Control.TextChanged, AddressOf EditingControl_TextChanged
             RaiseEvent EditingControlShowing(Me, New EditingControlShowingEventArgs(e.Control, e.CellStyle))
+            ' After the screen's handlers, so that it runs last.
+            RemoveHandler e.Control.KeyDown, AddressOf 編集中のキー
+            AddHandler e.Control.KeyDown, AddressOf 編集中のキー
+            RemoveHandler e.Control.Leave, AddressOf 編集を離れる
+            AddHandler e.Control.Leave, AddressOf 編集を離れる
+        End Sub
+        ''' <summary>Enter that no KeyDown handler of the focused editing control took goes on to the grid's own handling.</summary>
+        Private Sub 編集中のキー(sender As Object, e As KeyEventArgs)
+            If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso DirectCast(sender, Control).Focused Then e.Handled = ProcessDataGridViewKey(e)
+        End Sub
+
+        ''' <summary>The editing control takes the focus, as in MultiRow: it is the form's ActiveControl and keys reach its
+        ''' KeyDown first. Its text stays as the edit began (selected, not dirty).</summary>
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            If Not MyBase.BeginEdit(selectAll) Then Return False
+            Dim ctl = TryCast(EditingControl, IDataGridViewEditingControl)
+            If ctl IsNot Nothing AndAlso ContainsFocus AndAlso Not EditingControl.Focused Then
+                _内側 = True : EditingControl.Focus() : _内側 = False
+                ctl.EditingControlValueChanged = False
+                NotifyCurrentCellDirty(False)
+                ctl.PrepareEditingControlForEdit(selectAll)
+            End If
+            Return True
+        End Function
+        ' Mono raises the grid's Enter again when the focus moves between the grid and its editing control; MultiRow does not.
+        Private _内側 As Boolean
+        Private Sub 編集を離れる(sender As Object, e As EventArgs)
+            _内側 = True
+        End Sub
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            If _内側 Then _内側 = False : Return
+            MyBase.OnEnter(e)
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            _内側 = False
+            MyBase.OnLeave(e)
         End Sub
         Private Sub EditingControl_TextChanged(sender As Object, e As EventArgs)
             Dim c As DataGridViewCell = MyBase.CurrentCell
@@ -1147,10 +1255,23 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then RaiseEvent CellPainting(Me, New CellPaintingEventArgs(Me, e))
-            Dim h As Integer
-            If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
+            Dim h As Integer, hs As Cell = Nothing
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Not 効く(GridRows(e.RowIndex).Cells(e.ColumnIndex)).Visible Then
+                ' A cell hidden in its row shows as empty.
+                e.Paint(e.CellBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border)
+                e.Handled = True
+            ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し上段.TryGetValue(Columns(e.ColumnIndex), h) Then
                 e.PaintBackground(e.ClipBounds, False)
                 TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width, h), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                e.Handled = True
+            ElseIf e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso _見出し跨ぎ.TryGetValue(Columns(e.ColumnIndex), hs) Then
+                ' The spanning header's text, placed over its whole width, shows through this column's part of it.
+                e.PaintBackground(e.ClipBounds, False)
+                Dim x As Integer = e.CellBounds.X - DirectCast(Columns(e.ColumnIndex).Tag, Cell).Location.X + hs.Location.X
+                Dim clip As Region = e.Graphics.Clip
+                e.Graphics.SetClip(e.CellBounds, Drawing2D.CombineMode.Intersect)
+                TextRenderer.DrawText(e.Graphics, CStr(hs.Value), e.CellStyle.Font, New Rectangle(x, e.CellBounds.Y, hs.Size.Width, e.CellBounds.Height), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
+                e.Graphics.Clip = clip
                 e.Handled = True
             End If
             MyBase.OnCellPainting(e)
