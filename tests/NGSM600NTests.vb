@@ -62,6 +62,7 @@ Public Class NGSM600NTests
             Assert.Contains("正常に終了しました。", dlg.最後)
             Assert.Equal(3L, SQL("SELECT COUNT(*) FROM W_NGSM600N WHERE 区分 = '新規'"))
             Assert.Equal("ミックスベジタブル", SQL("SELECT FODNAME FROM FDFODMST WHERE FODKEY = '0000103' AND FODBUNKA = 1"))
+            Assert.Equal("ﾐｯｸｽ", SQL("SELECT FODKANA FROM FDFODMST WHERE FODKEY = '0000103'"))
             Assert.Equal(2L, SQL("SELECT COUNT(*) FROM FDKIKKFL WHERE KIKFODCD = '0000103'"))
             Assert.Equal(3L, SQL("SELECT COUNT(*) FROM FDBUNKAI WHERE BUNSCODE = '0000103'"))
             Assert.False(File.Exists(Path.Combine(Common.TpPath, "CFod.zip")))
