@@ -7,19 +7,12 @@ Imports Xunit
 ''' <summary>The ItsEditFile library: CSV, Excel (through the Excel stand-in) and XML files, and the
 ''' output dialog. The Excel save format comes from the system setting ExcelSaveFormat (1 = .xlsx).</summary>
 Public Class ItsEditFileTests
-    Implements IDisposable
 
     Private ReadOnly strDir As String = Path.Combine(Path.GetTempPath(), "ItsEditFileTests", Guid.NewGuid().ToString("N"))
     Private Shared ReadOnly SJIS As Encoding = Encoding.GetEncoding("Shift_JIS")
-    Private ReadOnly tmr応答 As Timer
 
     Public Sub New()
         Directory.CreateDirectory(strDir)
-        tmr応答 = 応答()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        tmr応答.Dispose()
     End Sub
 
     Private Shared Function 明細() As DataTable
@@ -137,7 +130,8 @@ Public Class ItsEditFileTests
     Public Sub DataOutputDialog_EachChoiceWritesItsFile(strMethod As String, intFilter As Integer, strExt As String, strHeader As String)
         Dim strName As String = "出力" & strExt
         Dim strPath As String = strDir
-        Using dlg As New DataOutputDialog
+        ' The answering timer ticks on the thread that made it: the test's own, which xunit need not share with the constructor.
+        Using tmr As Timer = 応答(), dlg As New DataOutputDialog
             Select Case strMethod
                 Case "Show" : dlg.Show(明細(), strName, strPath, intFilter)
                 Case "Show_CSV" : dlg.Show_CSV(明細(), strName, strPath, intFilter)

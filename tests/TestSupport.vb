@@ -10,6 +10,10 @@ Public Module TestSupport
 
     ''' <summary>Common.Startup for a program ID, as the program's *BE does before it opens its form.</summary>
     Public Sub 起動(ByVal strProgramID As String)
+        ' Fonts of the forms the last tests closed are finalized now, while nothing draws: libgdiplus under Mono breaks
+        ' its heap when the finalizer thread deletes a font while this thread draws text.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Assert.Equal(SysConst.Returns.OK, Common.Startup(strProgramID))
         ' A dialog nothing answers would hang the whole run: a late answer closes it with Cancel.
         If 保険 Is Nothing Then 保険 = New ダイアログ応答(DialogResult.Cancel, 10000)
