@@ -33,7 +33,7 @@ Public Class ItsEditFileTests
     <Fact>
     Public Sub Csv_QuotedExportIsShiftJisWithCrLfRowsAndImportRejoinsQuotedCommas()
         Dim strFile As String = Path.Combine(strDir, "quoted.csv")
-        Using objCSV As New Csv
+        Using tmr As Timer = 応答(), objCSV As New Csv
             Assert.Equal(SysConst.Returns.SUCCEED, objCSV.ExportCsv(strFile, 明細(), ",", Csv.DoubleQuotation.On, Csv.FirstLine.ColumnName, Csv.MsgDsp.Off))
             Dim strText As String = File.ReadAllText(strFile, SJIS)
             Assert.Equal(SJIS.GetBytes(strText), File.ReadAllBytes(strFile))
@@ -50,7 +50,7 @@ Public Class ItsEditFileTests
         Dim strFile As String = Path.Combine(strDir, "data.csv")
         Dim dtOut As DataTable = 明細()
         dtOut.Rows(1)(1) = "たまねぎ"
-        Using objCSV As New Csv
+        Using tmr As Timer = 応答(), objCSV As New Csv
             objCSV.ExportCsv(strFile, dtOut, ",", Csv.DoubleQuotation.Off, Csv.FirstLine.Data, Csv.MsgDsp.Off, Csv.SaveMode.OverWrite)
             objCSV.ExportCsv(strFile, dtOut, ",", Csv.DoubleQuotation.Off, Csv.FirstLine.Data, Csv.MsgDsp.Off, Csv.SaveMode.Add)
             Dim dt As New DataTable
@@ -66,7 +66,7 @@ Public Class ItsEditFileTests
     <Fact>
     Public Sub Excel_ExportThenImportGivesTheTableBackAndASecondExportReplacesTheSheet()
         Dim strFile As String = Path.Combine(strDir, "明細.xlsx")
-        Using objEXCEL As New Excel
+        Using tmr As Timer = 応答(), objEXCEL As New Excel
             Assert.Equal(".xlsx", objEXCEL.ExcelFileExtension)
             Assert.Equal(SysConst.Returns.Normal, objEXCEL.ExportExcel(strFile, "明細", 明細(), "", Excel.AutoFit.On, Excel.LineStyle.Thin, Excel.MsgDsp.Off))
             Dim dt As New DataTable
@@ -89,7 +89,7 @@ Public Class ItsEditFileTests
         Dim strXml As String = Path.Combine(strDir, "明細.xml")
         Dim strXsd As String = Path.Combine(strDir, "明細.xsd")
         Dim strOther As String = Path.Combine(strDir, "other.xsd")
-        Using objXML As New Xml
+        Using tmr As Timer = 応答(), objXML As New Xml
             Assert.Equal(SysConst.Returns.OK, objXML.ExportXml(ds, strXml))
             Assert.Equal(SysConst.Returns.OK, objXML.ExportSchema(ds, strXsd))
             Dim dsOther As New DataSet("献立")
@@ -130,7 +130,6 @@ Public Class ItsEditFileTests
     Public Sub DataOutputDialog_EachChoiceWritesItsFile(strMethod As String, intFilter As Integer, strExt As String, strHeader As String)
         Dim strName As String = "出力" & strExt
         Dim strPath As String = strDir
-        ' The answering timer ticks on the thread that made it: the test's own, which xunit need not share with the constructor.
         Using tmr As Timer = 応答(), dlg As New DataOutputDialog
             Select Case strMethod
                 Case "Show" : dlg.Show(明細(), strName, strPath, intFilter)
