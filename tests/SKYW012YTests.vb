@@ -120,14 +120,13 @@ Public Class SKYW012YTests
             Assert.Equal(2, CInt(grd.Rows(2).Cells("gcn仕入先コード").Value))
             Assert.Equal(4000D, CDec(grd.Rows(2).Cells("gcn発注単価").Value))
 
-            ' F4 on the empty last row inserts a row, filled as the user types: rice on 15 January, 3 bags, delivered that day.
+            ' F4 on the empty last row inserts a row, filled as the user types: rice on 15 January, 3 bags; 納入日 follows the use day.
             セル移動(frm, 3, "gcd使用日")
             部品(Of Button)(frm, "gcb挿入").PerformClick()
             For Each v As KeyValuePair(Of String, Object) In {New KeyValuePair(Of String, Object)("gcd使用日", #1/15/2027#),
                                                               New KeyValuePair(Of String, Object)("gct食品コード", "0000001"),
                                                               New KeyValuePair(Of String, Object)("gcn発注数量", 3D),
-                                                              New KeyValuePair(Of String, Object)("gcn仕入先コード", 1),
-                                                              New KeyValuePair(Of String, Object)("gcd納入日", #1/15/2027#)}
+                                                              New KeyValuePair(Of String, Object)("gcn仕入先コード", 1)}
                 セル移動(frm, 3, v.Key)
                 grd.Rows(3).Cells(v.Key).Value = v.Value
             Next
@@ -135,7 +134,7 @@ Public Class SKYW012YTests
             部品(Of Button)(frm, "gcb更新").PerformClick()
             Assert.Contains("訂正された明細を更新します。", String.Join(",", dlg.表示))
             Assert.Equal(3L, CLng(SQL("SELECT COUNT(*) FROM FDHACHU WHERE 食品コード='0000001' AND 発注対象コード=1 AND 仕入先コード=2 AND 発注単価=4000")))
-            Assert.Equal(3D, CDec(SQL("SELECT 発注数量 FROM FDHACHU WHERE 食品コード='0000001' AND 発注対象コード=1 AND 使用日='2027-01-15'")))
+            Assert.Equal(#1/15/2027#, CDate(SQL("SELECT 納入日 FROM FDHACHU WHERE 食品コード='0000001' AND 発注対象コード=1 AND 使用日='2027-01-15' AND 発注数量=3")))
             ' The unit price is written back to the rice spec (発注時単価自動更新区分 = 1).
             Assert.Equal(4000D, CDec(SQL("SELECT KIKTANKA FROM FDKIKKFL WHERE KIKFODCD='0000001' AND KIKSYUKIKKBN=1")))
 

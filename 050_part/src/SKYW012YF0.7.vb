@@ -95,8 +95,6 @@ Partial Public Class SKYW012YF0
     Private Sub Sub_SET_納入日(intRowIndex As Integer, dtm使用日 As Date)
         Dim dtm納入日 As New DateTime(599266080000000000)
 
-        ' The cell is written only when the lookup returns Returns.ValueFalse; on any other result
-        ' the row keeps its previous delivery date.
         If Fnc_DB_Get納入日(dtm使用日, dtm納入日) = Returns.ValueFalse Then
             gmrGrid.Rows(intRowIndex).Cells("gcd納入日").Value = dtm納入日
         End If

@@ -167,7 +167,7 @@ Namespace ItsAppBase
             Unknown = 80
             Ups = 81
             UserError = 82
-            ValueFalse = 83
+            ValueFalse = 0 ' 正常終了: 050 が SUCCESS と同じ意味で比べる
             WarningAlert = 1 ' 該当データなし: 001 が RC_NOTEXISTS と同じ意味で比べる
             処理 = 86
         End Enum
