@@ -47,7 +47,7 @@ Public Class SKYW012YTests
         End Using
     End Sub
 
-    ''' <summary>読込 in each run mode, 取消 (F9), next supplier (F1), an unknown supplier code, 終了 (F10).</summary>
+    ''' <summary>読込 in each run mode, a supplier chosen from the list (F5), 取消 (F9), next supplier (F1), an unknown supplier code, 終了 (F10).</summary>
     <Fact>
     Public Sub 読込_各実行モードで読み仕入先は前後に送れて未登録コードは案内を出す()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/12/2027#)
@@ -79,9 +79,11 @@ Public Class SKYW012YTests
             部品(Of Button)(frm, "gcb取消").PerformClick()
             部品(Of RadioButton)(frm, "grb表示区分_仕入先順").Checked = True
             部品(Of GrapeCity.Win.Editors.GcDate)(frm, "gcd使用日TO").Value = #1/18/2027#
-            ' A double-click on the supplier code picks from the supplier search (its first row, 1).
-            呼ぶ(frm, "Head_Controls_DoubleClick", 部品(Of Control)(frm, "gcn仕入先コード"), EventArgs.Empty)
+            ' F5 on the supplier code picks from the supplier search (its first row, 1) and loads its 12 orders of the week.
+            frm.ActiveControl = 部品(Of Control)(frm, "gcn仕入先コード")
+            キー(frm, Keys.F5)
             Assert.Equal(1, CInt(部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn仕入先コード").Value))
+            Assert.Equal(13, 明細(frm).RowCount)
             呼ぶ(frm, "gcb次表示_Click", 部品(Of Button)(frm, "gcb次表示"), EventArgs.Empty)
             Assert.Equal(2, CInt(部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcn仕入先コード").Value))
             Enter(frm, "gcn仕入先コード")

@@ -177,18 +177,15 @@ Partial Public Class SKYW012YF0
     ''-----------------------------------------------------------------------
     Private Sub gcb一覧照会_Click(sender As Object, e As EventArgs) Handles gcb一覧照会.Click
         Try
-            If Fnc_ControlPracticable(ProcessMode.Begin) = ProcessState.On Then Exit Sub
+            ' As on a double-click, the lookup leaves the processing state to the load a choice starts.
+            If _ProcessState = ProcessState.On Then Exit Sub
 
-            Try
-                ' Captured before the lookup runs, so Sub_ACT_検索 receives the field that had
-                ' focus. Anything that moves focus before this line changes which lookup opens.
-                Dim objControl As Control = ActiveControl       ' カレントコントロールを取得
+            ' Captured before the lookup runs, so Sub_ACT_検索 receives the field that had
+            ' focus. Anything that moves focus before this line changes which lookup opens.
+            Dim objControl As Control = ActiveControl       ' カレントコントロールを取得
 
-                ' 処理を実行する。
-                Sub_ACT_検索(objControl)
-            Finally
-                Fnc_ControlPracticable(ProcessMode.End)
-            End Try
+            ' 処理を実行する。
+            Sub_ACT_検索(objControl)
         Catch ex As Exception
             ErrMsgDsp(ex)
         End Try
