@@ -162,6 +162,8 @@ Public Class SKYW012YTests
             Enter(frm, "gct食品コードTO")
             Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
             Assert.Equal(60D, CDec(grd.Rows(0).Cells("gcn規格容量").Value))
+            ' 発注累計kg is the weight ordered: 390 pieces of 60 g on 13 January.
+            Assert.Equal(23.4D, CDec(grd.Rows(0).Cells("gcn発注累計kg").Value))
             セル移動(frm, 0, "gcn発注単価")
             grd.Rows(0).Cells("gcn発注単価").Value = 950D
             セル移動(frm, 1, "gcn発注数量")

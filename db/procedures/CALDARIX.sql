@@ -1,6 +1,7 @@
 -- CALDARIX 給食物資注文書 (part 025): the month's orders (FDHACHU) placed with the prefectural 給食会 (the supplier whose
 -- code is FDPARAF.PARKENKYUCD) for one order target (school, group or 対象区分 as FDPARAF.PARHACPTN decides; 0 = all),
--- one line per day and food, by order group (分類, FDHOUKOK kind 6). Read by CALDARIX_EC0.
+-- one line per day and food, by order group (分類, FDHOUKOK kind 6), the quantity in specs (発注数量 counts pieces, 入数 to a
+-- spec). Read by CALDARIX_EC0.
 
 DROP PROCEDURE IF EXISTS CALDARIXS000Get給食物資注文書;
 
@@ -15,8 +16,8 @@ BEGIN
          h.発注群コード AS 分類コード, COALESCE(g.HOUNAME, '') AS 分類名,
          DATE_FORMAT(h.使用日, '%c/%e') AS 使用日, COALESCE(NULLIF(f.FODHACYUMEI, ''), f.FODNAME, '') AS 品名,
          h.食品コード AS コード, h.規格名称 AS 容量,
-         SUM(FLOOR(h.発注数量)) AS 数量_整数部,
-         NULLIF(ROUND(SUM(h.発注数量 - FLOOR(h.発注数量)) * 100), 0) AS 数量_小数部,
+         SUM(FLOOR(h.発注数量 / GREATEST(h.入数, 1))) AS 数量_整数部,
+         NULLIF(ROUND(SUM(h.発注数量 / GREATEST(h.入数, 1) - FLOOR(h.発注数量 / GREATEST(h.入数, 1))) * 100), 0) AS 数量_小数部,
          COALESCE(u.HOUNAME, '') AS 単位
     FROM FDHACHU h
     LEFT JOIN FDSCHOOLHD s ON s.SCHCODE = iコード

@@ -1,7 +1,8 @@
 -- SKYW012Y 発注確定処理 (part 050): the procedures the order confirmation screen calls.
 -- Orders are FDHACHU; the grid's columns are its Japanese column names plus the joined names, KEY_* (the row's
 -- stored key) and 行ステータス (0 new, 1 stored, 9 deleted). 見積分類 = 発注群コード = FODHGUNCD (FDHOUKOK kind 6).
--- 規格容量 is the size of one piece (the grid's 一個当(g), KIKIKOSURYO); 入数 pieces make the spec (KIKSURYO).
+-- 規格容量 is the size of one piece (the grid's 一個当(g), KIKIKOSURYO); 入数 pieces make the spec (KIKSURYO). 発注数量 and
+-- 初期発注数 count pieces, so 規格容量 × 発注数量 is the weight ordered (発注累計kg); 発注単価 is the spec's price (KIKTANKA).
 
 -- The procedures compare their text with the tables' columns: create them in the database's collation.
 SET NAMES utf8mb4 COLLATE utf8mb4_unicode_ci;
