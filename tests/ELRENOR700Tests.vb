@@ -128,7 +128,7 @@ Public Class ELRENOR700Tests
 
 End Class
 
-''' <summary>A function key pressed on a shown form (shared by the ELRENOR700 and SKYS041 tests).</summary>
+''' <summary>A function key pressed on a shown form (shared by the ELRENOR700, SKYS041 and SKYW012Y tests).</summary>
 Friend Module ファンクションキー
     Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
     Private Declare Function XSetInputFocus Lib "libX11" (ByVal d As IntPtr, ByVal w As IntPtr, ByVal revert As Integer, ByVal t As IntPtr) As Integer
