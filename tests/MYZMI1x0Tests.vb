@@ -170,7 +170,7 @@ Public Class MYZMI120Tests
                 Assert.Equal("中央第一小学校", wb.Worksheet("5日目").Cell("R3").GetString)
                 Assert.Equal(3, wb.Worksheet("その1").Cell("N17").GetValue(Of Integer))
                 Assert.Equal(650, wb.Worksheet("その1").Cell("AB16").GetValue(Of Integer))
-                Assert.Equal(80, wb.Worksheet("その2").Cell("K11").GetValue(Of Integer))
+                Assert.Equal(80, wb.Worksheet("その2").Cell("K12").GetValue(Of Integer))
                 Assert.Equal("食パン", wb.Worksheet("その3").Cell("T11").GetString)
                 ' 地域, 県内, 国内 and 輸入 of the 12th (ごはん 肉じゃが) and the 13th (食パン さば)
                 Dim 割合 = Function(r As Integer) {"U", "W", "AA", "AC"}.Select(Function(c) wb.Worksheet("その3").Cell(c & r).GetValue(Of Decimal))
@@ -307,12 +307,12 @@ Public Class MYZMI150Tests
             Using wb As New XLWorkbook(strFile)
                 Dim ws As IXLWorksheet = wb.Worksheet("食品単価表")
                 Assert.Equal("納入データ", ws.Cell("G2").GetString)
-                Assert.Equal("【穀類】", ws.Cell("C6").GetString)
-                Assert.True(ws.Cell("G6").IsEmpty)
-                Assert.Equal(1, ws.Cell("B7").GetValue(Of Integer))
-                Assert.Equal("米", ws.Cell("C7").GetString)
-                Assert.Equal(4500, ws.Cell("G7").GetValue(Of Integer))
-                Assert.Equal(486, ws.Cell("I7").GetValue(Of Integer))
+                Assert.Equal("【米・大麦類】", ws.Cell("C8").GetString)
+                Assert.True(ws.Cell("G8").IsEmpty)
+                Assert.Equal(1, ws.Cell("B9").GetValue(Of Integer))
+                Assert.Equal("米", ws.Cell("C9").GetString)
+                Assert.Equal(4500, ws.Cell("G9").GetValue(Of Integer))
+                Assert.Equal(486, ws.Cell("I9").GetValue(Of Integer))
             End Using
 
             部品(Of RadioButton)(frm, "rdo発注データ").Checked = True
@@ -320,7 +320,7 @@ Public Class MYZMI150Tests
             押す(frm, "gcb作成")
             Using wb As New XLWorkbook(strFile)
                 Assert.Equal("発注データ", wb.Worksheet("食品単価表").Cell("G2").GetString)
-                Assert.Equal("精白米", wb.Worksheet("食品単価表").Cell("C7").GetString)
+                Assert.Equal("精白米", wb.Worksheet("食品単価表").Cell("C9").GetString)
             End Using
         End Using
     End Sub

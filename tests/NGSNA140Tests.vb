@@ -56,7 +56,7 @@ Public Class NGSNA140Tests
                 Assert.Equal("2027年1月", ws.Cell("B2").GetString)
                 Assert.Equal("中央学校給食センター", ws.Cell("F2").GetString)
                 Assert.Equal("中央第一小学校", ws.Cell("I2").GetString)
-                Assert.Equal({"1/12", "ごはん　肉じゃが", "ごはん", "精白米", "80", "穀類", "273.6"},
+                Assert.Equal({"1/12", "ごはん　肉じゃが", "ごはん", "精白米", "80", "米・大麦類", "273.6"},
                              {"A5", "C5", "D5", "E5", "F5", "G5", "H5"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
                 Assert.Equal("0.7", ws.Cell("J5").GetString)
                 Assert.Equal("", ws.Cell("A6").GetString)

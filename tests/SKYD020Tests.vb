@@ -91,17 +91,20 @@ Public Class SKYD020Tests
         End Using
     End Sub
 
-    ''' <summary>The intake analysis (F2) shows grams per food class against the rice standard of the target group,
-    ''' and the allergy sub-form ticks the allergens of the menu's foods (乳 of the milk, 豚肉 of the pork).</summary>
+    ''' <summary>The intake analysis (F2) shows grams per food class against the rice standard of the target group, each
+    ''' food on the row captioned with its class (精白米 on 米・大麦類, 牛乳 on 牛乳, none on パン・めん類), and the
+    ''' allergy sub-form ticks the allergens of the menu's foods (乳 of the milk, 豚肉 of the pork).</summary>
     <Fact>
     Public Sub 分析とアレルギー_食品分類の摂取量と基準を示しアレルギーを示す()
         Dim lst As New List(Of String)
         Using dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
             dlg.操作 = Sub(f As Form)
                            If TypeOf f Is SKYD020_MainF2 Then
-                               lst.Add(文字(f, "gcf米摂取量0_S7") & "/" & 文字(f, "gcf米基準値0") & "/" & 文字(f, "gcf米充足率0"))
+                               lst.Add(文字(f, "gcf分類1_S7") & ":" & 文字(f, "gcf米摂取量0_S7"))
+                               lst.Add(文字(f, "gcf分類2_S7") & ":" & 文字(f, "gcf米摂取量1_S7") & "/" & 文字(f, "gcf米基準値1") & "/" & 文字(f, "gcf米充足率1"))
+                               lst.Add(文字(f, "gcf分類3_S7") & ":" & 文字(f, "gcf米摂取量2_S7") & "/" & 文字(f, "gcf米基準値2"))
                                押す(f, "gcb表示対象切替")
-                               lst.Add(文字(f, "gcf対象区分名") & ":" & 文字(f, "gcf米摂取量0_S7"))
+                               lst.Add(文字(f, "gcf対象区分名") & ":" & 文字(f, "gcf米摂取量1_S7"))
                            ElseIf TypeOf f Is SKYD020_MainF1 Then
                                For i As Integer = 1 To 27
                                    If 部品(Of CheckBox)(f, "gcfアレルギー" & i).Checked Then lst.Add(部品(Of CheckBox)(f, "gcfアレルギー" & i).Text)
@@ -111,7 +114,7 @@ Public Class SKYD020Tests
             明細へ(frm, 1)
             押す(frm, "gcb分析_S3")
             押す(frm, "gcbアレルギー表示_S3")
-            Assert.Equal({"100.00/90.00/111.1%", "小学校:80.00", "乳", "豚肉"}, lst.ToArray)
+            Assert.Equal({"パン・めん類: ", "米・大麦類:100.00/90.00/111.1%", "牛　乳:200.00/206.00", "小学校:80.00", "乳", "豚肉"}, lst.ToArray)
         End Using
     End Sub
 

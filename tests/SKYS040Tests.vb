@@ -43,7 +43,7 @@ Public Class SKYS040Tests
             Assert.True(チェック(frm, "gcfアレルギー3") AndAlso チェック(frm, "gcfアレルギー6"))
             Assert.False(チェック(frm, "gcfアレルギー5"))
             Assert.True(チェック(frm, "gcfB配合") AndAlso チェック(frm, "gcfB学年別供給"))
-            Assert.Equal("穀類", 部品(Of Control)(frm, "gcrB週報名").Text)
+            Assert.Equal("パン・めん類", 部品(Of Control)(frm, "gcrB週報名").Text)
             Assert.Equal("2026年12月01日", 部品(Of Control)(frm, "gcr最終更新日").Text)
 
             ボタン(frm, "gcb次表示")
