@@ -47,7 +47,7 @@ Public Class SKYW012YTests
         End Using
     End Sub
 
-    ''' <summary>読込 in each run mode, a supplier chosen from the list (F5), 取消 (F9), next supplier (F1), an unknown supplier code, 終了 (F10).</summary>
+    ''' <summary>読込 in each run mode, a supplier chosen from the list (F5), 取消 (F9), next supplier (F1), an unknown supplier code, 終了 (F10) declined and then accepted.</summary>
     <Fact>
     Public Sub 読込_各実行モードで読み仕入先は前後に送れて未登録コードは案内を出す()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/12/2027#)
@@ -96,8 +96,16 @@ Public Class SKYW012YTests
             Assert.Equal("仕入先コードが違います。再入力して下さい.", 部品(Of Control)(frm, "gcr案内メッセージ").Text)
             Assert.Equal(0, 明細(frm).RowCount)
 
-            ' F10 asks and closes.
-            部品(Of Button)(frm, "gcb終了").PerformClick()
+            ' F10 asks: declined, the form stays and its keys still act; accepted, it closes.
+            dlg.Dispose()
+            Using 取消 As New ダイアログ応答(DialogResult.Cancel)
+                キー(frm, Keys.F10)
+            End Using
+            Application.DoEvents()
+            Assert.True(frm.Visible)
+            Using 了解 As New ダイアログ応答(DialogResult.OK)
+                キー(frm, Keys.F10)
+            End Using
             Assert.False(frm.Visible)
         End Using
     End Sub

@@ -10,6 +10,10 @@ Namespace ItsControls
         ''' </summary>
         Public Sub SetIniForm(ByVal frm As Form, ByVal objStyle As GrapeCity.Win.Components.GcStylePlus)
             frm.StartPosition = FormStartPosition.CenterScreen
+            ' Mono の Form.Close は終了を取り消しても閉じた印を残し、Form.ActiveForm が二度とその画面を返さず
+            ' ファンクションキーが効かなくなるため、取り消された終了の後で印を外す
+            Dim fldClosed As Reflection.FieldInfo = GetType(Form).GetField("closed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If fldClosed IsNot Nothing Then AddHandler frm.FormClosing, Sub(s, e) If e.Cancel Then frm.BeginInvoke(Sub() fldClosed.SetValue(frm, False))
         End Sub
 
         ''' <summary>
