@@ -243,6 +243,26 @@ Public Class SKYD020Tests
         End Using
     End Sub
 
+    ''' <summary>鶏卵 typed (and Enter) into a row inserted above the milk is saved by F6, the milk keeping its own kind;
+    ''' the menu then loads again.</summary>
+    <Fact>
+    Public Sub 行挿入と登録_挿入した行の食品を保存し牛乳は区分のまま読み直す()
+        Using bk As New 退避("FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            明細へ(frm, 7)
+            押す(frm, "gcb行挿入_S2")
+            grd.BeginEdit(True)
+            grd.EditingControl.Text = "0000004"
+            呼ぶ(frm, "editingControl_KeyDown", grd.EditingControl, New KeyEventArgs(Keys.Enter))
+            押す(frm, "gcb登録_S1")
+            Assert.Equal("0000004", SQL("SELECT KONSCD FROM FDKONFLMS WHERE KONKCODE = 1 AND KONRSNO = 8"))
+            Assert.Equal(0, CInt(SQL("SELECT KONRSKBN FROM FDKONFLMS WHERE KONKCODE = 1 AND KONSCD = '0000003'")))
+            部品(Of GrapeCity.Win.Editors.GcNumber)(frm, "gcnH献立コード").Value = 1
+            呼ぶ(frm, "Head_Controls_KeyDown", 部品(Of Control)(frm, "gcnH献立コード"), New KeyEventArgs(Keys.Enter))
+            Assert.Equal(10, 明細(frm).Rows.Count)
+        End Using
+    End Sub
+
     ''' <summary>F3 / F4 and the spec button open the dish (part 032), food (046) and spec (047) screens on the current
     ''' row: the dish row passes its dish code, the food row its food code.</summary>
     <Fact>

@@ -73,16 +73,16 @@ Public Class SKYX110Tests
         Assert.Equal(before, 単価一覧())
     End Sub
 
-    ''' <summary>An inserted row (food 0000002, spec 40) is saved in the district read with the new row's 産地区分 9;
-    ''' deleting it (after OK) and saving removes it again.</summary>
+    ''' <summary>A row inserted above 鶏卵 takes the cursor and what is entered there (food 0000002, spec 40); it is saved
+    ''' in the district read with the new row's 産地区分 9; deleting it (after OK) and saving removes it again.</summary>
     <Fact>
     Public Sub 挿入と行削除_足した行を保存し消した行を取り除く()
         Dim before As Dictionary(Of String, Decimal) = 単価一覧()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
-            明細(frm).CurrentCellPosition = New CellPosition(0, "gcn単価")
+            明細(frm).CurrentCellPosition = New CellPosition(3, "gcn単価")
             押す(frm, "gcb挿入")
             Assert.Equal(before.Count + 1, 明細(frm).RowCount)
-            With 明細(frm).Rows(0)
+            With 明細(frm).CurrentRow
                 .Cells("gcn入札区分").Value = 1
                 .Cells("gct食品コード").Value = "0000002"
                 .Cells("gcn規格容量").Value = 40D

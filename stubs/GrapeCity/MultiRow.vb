@@ -922,6 +922,48 @@ Namespace GrapeCity.Win.MultiRow
             MyBase.OnRowsAdded(e)
         End Sub
 
+        ' The bound list: Mono adds the grid row of an item inserted into it at the end, and moves the current cell with
+        ' the list's position. In MultiRow each row's cell states stay with its row, and the current cell that only
+        ' follows its row raises no events.
+        Private _一覧 As CurrencyManager
+        Private Sub 一覧を見る()
+            If _一覧 IsNot Nothing Then RemoveHandler _一覧.ListChanged, AddressOf 一覧の変更
+            _一覧 = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(DataSource, DataMember), CurrencyManager))
+            If _一覧 IsNot Nothing Then AddHandler _一覧.ListChanged, AddressOf 一覧の変更
+        End Sub
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            一覧を見る()
+        End Sub
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            一覧を見る()
+        End Sub
+
+        ''' <summary>The bound item (a DataRowView's row) shown at a grid row index, or Nothing.</summary>
+        Private Function 項目(rowIndex As Integer) As Object
+            If _一覧 Is Nothing OrElse rowIndex < 0 OrElse rowIndex >= _一覧.Count Then Return Nothing
+            Dim v As Object = _一覧.List(rowIndex)
+            Return If(TypeOf v Is DataRowView, DirectCast(v, DataRowView).Row, v)
+        End Function
+
+        ''' <summary>An item inserted above the last row: the rows' states from there move down one row with their items,
+        ''' and the inserted row takes its template's.</summary>
+        Private Sub 一覧の変更(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType <> ListChangedType.ItemAdded OrElse GridRows.Count <> _一覧.Count OrElse e.NewIndex >= GridRows.Count - 1 Then Return
+            For r As Integer = GridRows.Count - 1 To e.NewIndex Step -1
+                Dim d As DataGridViewRow = GridRows(r), s As DataGridViewRow = If(r = e.NewIndex, Nothing, GridRows(r - 1))
+                For i As Integer = 0 To Columns.Count - 1
+                    Dim c As Cell = If(s Is Nothing, Nothing, TryCast(s.Cells(i).Tag, Cell))
+                    d.Cells(i).Tag = c
+                    d.Cells(i).Style = If(s Is Nothing, New DataGridViewCellStyle, s.Cells(i).Style)
+                    If c IsNot Nothing Then c.GridCell = d.Cells(i)
+                    d.Cells(i).ReadOnly = 効く(d.Cells(i)).閉じている
+                Next
+                d.DefaultCellStyle = If(s Is Nothing, New DataGridViewCellStyle, s.DefaultCellStyle)
+            Next
+        End Sub
+
         Friend Function CellOf(c As DataGridViewCell) As Cell
             If c Is Nothing Then Return Nothing
             Dim cell As Cell = TryCast(c.Tag, Cell)
@@ -1140,7 +1182,7 @@ Namespace GrapeCity.Win.MultiRow
 
 #Region "events"
         Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
-            If _committing Then Return
+            If 編集の行が消えた() OrElse _committing Then Return
             MyBase.OnCellValidating(e)
             Dim a As New CellValidatingEventArgs(Me, e)
             RaiseEvent CellValidating(Me, a)
@@ -1151,7 +1193,15 @@ Namespace GrapeCity.Win.MultiRow
             Dim a As New CellBeginEditEventArgs(Me, e, _editReason)
             RaiseEvent CellBeginEdit(Me, a)
             e.Cancel = e.Cancel OrElse a.Cancel
+            _編集の項目 = 項目(e.RowIndex)
         End Sub
+        ' The bound item of the edited cell's row: when the bound rows are reset or removed under it, the edit is cancelled.
+        Private _編集の項目 As Object
+        Private Function 編集の行が消えた() As Boolean
+            If Not IsCurrentCellInEditMode OrElse 項目(MyBase.CurrentCell.RowIndex) Is _編集の項目 Then Return False
+            CancelEdit()
+            Return True
+        End Function
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
             MyBase.OnCellEndEdit(e)
             RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(Me, e))
@@ -1226,11 +1276,16 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnCellEnter(e As DataGridViewCellEventArgs)
             MyBase.OnCellEnter(e)
-            RaiseEvent CellEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            If Not _付いて行く Then RaiseEvent CellEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            _付いて行く = False
+            _入った項目 = 項目(e.RowIndex)
         End Sub
+        ' The item of the row last entered; a move of the current cell to where the list's position took that item follows it.
+        Private _入った項目 As Object, _付いて行く As Boolean
         Protected Overrides Sub OnCellLeave(e As DataGridViewCellEventArgs)
             MyBase.OnCellLeave(e)
-            RaiseEvent CellLeave(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            _付いて行く = _一覧 IsNot Nothing AndAlso _一覧.Position <> e.RowIndex AndAlso _入った項目 IsNot Nothing AndAlso 項目(_一覧.Position) Is _入った項目
+            If Not _付いて行く Then RaiseEvent CellLeave(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
         End Sub
         Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellClick(e)
@@ -1247,11 +1302,11 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
         Protected Overrides Sub OnRowEnter(e As DataGridViewCellEventArgs)
             MyBase.OnRowEnter(e)
-            RaiseEvent RowEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            If Not _付いて行く Then RaiseEvent RowEnter(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
         End Sub
         Protected Overrides Sub OnRowLeave(e As DataGridViewCellEventArgs)
             MyBase.OnRowLeave(e)
-            RaiseEvent RowLeave(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
+            If Not _付いて行く Then RaiseEvent RowLeave(Me, New CellEventArgs(Me, e.RowIndex, e.ColumnIndex))
         End Sub
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then RaiseEvent CellPainting(Me, New CellPaintingEventArgs(Me, e))
