@@ -263,6 +263,41 @@ Public Class SKYD010Tests
         End Using
     End Sub
 
+    ''' <summary>A double click on the empty row's food code (its edit begun by the click before) opens the food list and
+    ''' the food picked there fills the row; a count and Enter keep the grid focused with 食品作成 (F3) on; a double click
+    ''' on the quantity then opens the food's specs and takes the piece weight picked there.</summary>
+    <Fact>
+    Public Sub 検索_食品コードと使用量のダブルクリックで一覧から選ぶ()
+        Dim lst As New List(Of String)
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD010_MainF0 = 画面(2)
+            dlg.操作 = Sub(f As Form)
+                           lst.Add(f.Text)
+                           Dim dgv As DataGridView = 部品(Of DataGridView)(f, "dgv一覧")
+                           For Each r As DataGridViewRow In dgv.Rows
+                               If CStr(r.Cells(0).Value) = "0000012" Then dgv.CurrentCell = r.Cells(0)
+                           Next
+                       End Sub
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_食品一覧")
+            明細へ(frm)
+            grd.CurrentCellPosition = New CellPosition(4, "gct食品コード")
+            grd.BeginEdit(True)
+            呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New CellEventArgs(4, grd.CurrentCell.CellIndex, "gct食品コード", CellScope.Row))
+            Assert.Equal("さば　切身", 明細(frm).Rows(4)("FODNAME"))
+
+            grd.BeginEdit(True)
+            grd.EditingControl.Text = "1"
+            呼ぶ(frm, "editingControl_KeyDown", grd.EditingControl, New KeyEventArgs(Keys.Enter))
+            Assert.Same(grd, frm.ActiveControl)
+            Assert.True(部品(Of Control)(frm, "gcb食品作成_S3").Enabled)
+
+            grd.CurrentCellPosition = New CellPosition(4, "gcn使用量1")
+            grd.BeginEdit(True)
+            呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New CellEventArgs(4, grd.CurrentCell.CellIndex, "gcn使用量1", CellScope.Row))
+            Assert.Equal({"食品一覧", "食品規格一覧"}, lst.ToArray)
+            Assert.Equal(60D, CDec(明細(frm).Rows(4)("RYOGRSUU1")))
+        End Using
+    End Sub
+
     ''' <summary>A nutrient button lists the foods by that nutrient, largest first (ｴﾈﾙｷﾞｰ: 精白米 first, 蛋白(動物性): 鶏肉 first; Cancel keeps the row),
     ''' and the food picked there replaces the current row's food; in the instruction notes (F3) the 切り方 search (F5)
     ''' puts the method picked (2 切る) into the row and appends its name to the prep text, which F6 saves.</summary>

@@ -322,6 +322,13 @@ Namespace GrapeCity.Win.MultiRow
             End If
             ctl.Text = If(initialFormattedValue Is Nothing, "", initialFormattedValue.ToString())
         End Sub
+        ''' <summary>An edit ended or cancelled while its editing control has the focus leaves the focus on the grid (Mono
+        ''' would pass it to the form's next control as the editing control goes).</summary>
+        Public Overrides Sub DetachEditingControl()
+            Dim ctl As Control = DataGridView.EditingControl
+            If ctl IsNot Nothing AndAlso ctl.ContainsFocus Then DataGridView.Focus()
+            MyBase.DetachEditingControl()
+        End Sub
     End Class
 
     Public Class CellStyle
