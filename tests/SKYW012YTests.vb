@@ -212,8 +212,8 @@ Public Class SKYW012YTests
         End Using
     End Sub
 
-    ''' <summary>食品範囲集計: two clicked rows of one food are summed on the first through sub-form F1; rows of
-    ''' different foods are refused.</summary>
+    ''' <summary>食品範囲集計 (clicked right after the load): two clicked rows of one food are summed on the first through
+    ''' sub-form F1; rows of different foods are refused.</summary>
     <Fact>
     Public Sub 食品範囲集計_同じ食品の範囲をF1で先頭行にまとめ違う食品は断る()
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/18/2027#)
@@ -225,7 +225,6 @@ Public Class SKYW012YTests
             dlg.操作 = Sub(f)
                            If TypeOf f Is SKYW012YF1 Then 部品(Of Button)(f, "gcb集計").PerformClick()
                        End Sub
-            セル移動(frm, 0, "gcn発注数量")
             部品(Of Button)(frm, "gcb食品範囲集計").PerformClick()
             For Each intRow As Integer In {0, 1}
                 セル移動(frm, intRow, "gcn発注数量")

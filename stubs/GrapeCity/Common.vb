@@ -181,6 +181,14 @@ Namespace GrapeCity.Win.Containers
             Invalidate()
         End Sub
 
+        ''' <summary>Disabled while it holds its form's active control, it passes the focus to the form's next control, as on
+        ''' Windows (Mono leaves the focus on the disabled control).</summary>
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            Dim f As Form = FindForm()
+            If Not Enabled AndAlso f IsNot Nothing AndAlso Contains(f.ActiveControl) Then f.SelectNextControl(Me, True, True, True, True)
+            MyBase.OnEnabledChanged(e)
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If CaptionFormat Is Nothing Then Return
