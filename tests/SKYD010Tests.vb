@@ -265,7 +265,7 @@ Public Class SKYD010Tests
 
     ''' <summary>A double click on the empty row's food code (its edit begun by the click before) opens the food list and
     ''' the food picked there fills the row; a count and Enter keep the grid focused with 食品作成 (F3) on; a double click
-    ''' on the quantity then opens the food's specs and takes the piece weight picked there.</summary>
+    ''' in the current quantity cell then opens the food's specs and takes the piece weight picked there.</summary>
     <Fact>
     Public Sub 検索_食品コードと使用量のダブルクリックで一覧から選ぶ()
         Dim lst As New List(Of String)
@@ -290,9 +290,11 @@ Public Class SKYD010Tests
             Assert.Same(grd, frm.ActiveControl)
             Assert.True(部品(Of Control)(frm, "gcb食品作成_S3").Enabled)
 
+            ' The quantity is the current cell: the first click begins its edit, the second lands in its editing control.
             grd.CurrentCellPosition = New CellPosition(4, "gcn使用量1")
             grd.BeginEdit(True)
-            呼ぶ(frm, "gmrGrid_CellDoubleClick", grd, New CellEventArgs(4, grd.CurrentCell.CellIndex, "gcn使用量1", CellScope.Row))
+            呼ぶ(grd.EditingControl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+            Application.DoEvents()
             Assert.Equal({"食品一覧", "食品規格一覧"}, lst.ToArray)
             Assert.Equal(60D, CDec(明細(frm).Rows(4)("RYOGRSUU1")))
         End Using

@@ -1223,7 +1223,19 @@ Namespace GrapeCity.Win.MultiRow
             AddHandler e.Control.KeyDown, AddressOf 編集中のキー
             RemoveHandler e.Control.Leave, AddressOf 編集を離れる
             AddHandler e.Control.Leave, AddressOf 編集を離れる
+            RemoveHandler e.Control.MouseDown, AddressOf 編集中の押下
+            AddHandler e.Control.MouseDown, AddressOf 編集中の押下
         End Sub
+        ''' <summary>A double-click in the editing control, or one whose first click began the edit (a click on the current
+        ''' cell does, so the second lands in the editing control), is the cell's double-click, as in MultiRow.</summary>
+        Private Sub 編集中の押下(sender As Object, e As MouseEventArgs)
+            Dim c As DataGridViewCell = MyBase.CurrentCell
+            If e.Button = MouseButtons.Left AndAlso c IsNot Nothing AndAlso (e.Clicks > 1 OrElse (Date.Now - _押した時).TotalMilliseconds <= SystemInformation.DoubleClickTime) Then
+                _押した時 = Date.MinValue
+                BeginInvoke(New MethodInvoker(Sub() OnCellDoubleClick(New DataGridViewCellEventArgs(c.ColumnIndex, c.RowIndex))))
+            End If
+        End Sub
+        Private _押した時 As Date
         ''' <summary>Enter that no KeyDown handler of the focused editing control took goes on to the grid's own handling.</summary>
         Private Sub 編集中のキー(sender As Object, e As KeyEventArgs)
             If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso DirectCast(sender, Control).Focused Then e.Handled = ProcessDataGridViewKey(e)
@@ -1278,6 +1290,7 @@ Namespace GrapeCity.Win.MultiRow
         End Function
         ''' <summary>A click focuses the grid: Mono leaves the focus elsewhere when the grid is already its form's active control.</summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _押した時 = Date.Now
             If Not Focused AndAlso Not IsCurrentCellInEditMode Then Focus()
             MyBase.OnMouseDown(e)
         End Sub
