@@ -177,7 +177,8 @@ Public Class SKYD020Tests
         End Using
     End Sub
 
-    ''' <summary>Notes for the instruction sheet (sub-form F3) and the cautions (F6) are saved with the menu by F6.</summary>
+    ''' <summary>Notes for the instruction sheet (sub-form F3) and the cautions (F6) are saved with the menu by F6, the
+    ''' foods in a dish keeping its code (CKSM231C finds their notes by it) and the milk none.</summary>
     <Fact>
     Public Sub 指示書と注意点_下処理と注意事項を入れて献立を保存する()
         Using bk As New 退避("FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ後応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
@@ -198,6 +199,7 @@ Public Class SKYD020Tests
             押す(frm, "gcb登録_S1")
             Assert.Equal("角切り", SQL("SELECT KONSITASYORI FROM FDKONFLMS WHERE KONKCODE = 1 AND KONRSNO = 4"))
             Assert.Equal("熱に注意", SQL("SELECT KONYOBIS1 FROM FDKONFLHD WHERE KONKCODE = 1"))
+            Assert.Equal("1,2,2,2,2,0", SQL("SELECT GROUP_CONCAT(KONRCD ORDER BY KONRSNO) FROM FDKONFLMS WHERE KONKCODE = 1 AND KONRSKBN <> 1"))
         End Using
     End Sub
 
