@@ -105,6 +105,30 @@ Public Class SKYX110Tests
         Assert.Equal(before, 単価一覧())
     End Sub
 
+    ''' <summary>On a row inserted above 鶏卵, F5 on 入札区分 takes 学期見積 and moves on to 食品CD; F5 in the edit begun
+    ''' there takes 食パン and lists its specs, of which 1枚40g is taken; F6 saves the row with them.</summary>
+    <Fact>
+    Public Sub 挿入と検索_足した行の区分と編集中の食品と規格を一覧から入れて保存する()
+        Dim 選ぶ As New Dictionary(Of String, String) From {{"区分一覧", "2"}, {"食品一覧", "0000002"}, {"食品規格一覧", "1枚40g"}}
+        Using bk As New 退避("FDNTANKA"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
+            dlg.操作 = Sub(f As Form)
+                           If Not 選ぶ.ContainsKey(f.Text) Then Return
+                           Dim dgv As DataGridView = 部品(Of DataGridView)(f, "dgv一覧")
+                           For Each r As DataGridViewRow In dgv.Rows
+                               If CStr(r.Cells(0).Value) = 選ぶ(f.Text) Then dgv.CurrentCell = r.Cells(0)
+                           Next
+                       End Sub
+            明細(frm).Focus()
+            明細(frm).CurrentCellPosition = New CellPosition(3, "gcn単価")
+            押す(frm, "gcb挿入")
+            押す(frm, "gcb検索")
+            明細(frm).BeginEdit(True)
+            押す(frm, "gcb検索")
+            押す(frm, "gcb更新")
+            Assert.Equal(2, CInt(SQL("SELECT NTANNYUSATU FROM FDNTANKA WHERE NTANFCODE = '0000002' AND NTANYORYO = 40 AND NTANTIKU = 0")))
+        End Using
+    End Sub
+
     ''' <summary>A spec capacity the food does not have stops the save with the screen's message; nothing is written.</summary>
     <Fact>
     Public Sub 登録_登録のない規格容量は保存しない()

@@ -161,6 +161,8 @@ Namespace GrapeCity.Win.MultiRow
             Set(v As Object)
                 If GridCell IsNot Nothing Then
                     GridCell.Value = If(v Is Nothing, DBNull.Value, v)
+                    ' The cell being edited shows the value set, and its edit ends with that value.
+                    If GridCell.IsInEditMode AndAlso Grid.EditingControl IsNot Nothing Then Grid.RefreshEdit()
                 ElseIf Editor IsNot Nothing Then
                     Editor.Value = If(v Is Nothing OrElse IsDBNull(v), CType(Nothing, Decimal?), CDec(v))
                 ElseIf Column IsNot Nothing AndAlso TypeOf Me Is HeaderCell Then
