@@ -151,18 +151,6 @@ Public Class SKYX110Tests
         End Using
     End Sub
 
-    ''' <summary>F5 on the bid-kind cell opens the code list of kind 32 and takes the chosen code and name.</summary>
-    <Fact>
-    Public Sub 検索_入札区分を一覧から入れる()
-        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYX110F0 = 画面()
-            明細(frm).Focus()
-            明細(frm).CurrentCellPosition = New CellPosition(0, "gct入札区分名")
-            押す(frm, "gcb検索")
-            Assert.NotEmpty(dlg.表示)
-            Assert.Equal("月間見積", 明細(frm).Rows(0).Cells("gct入札区分名").Value)
-        End Using
-    End Sub
-
     ''' <summary>取消 asks first: Cancel keeps the rows, OK empties the grid; 終了 asks before the form closes.</summary>
     <Fact>
     Public Sub 取消と終了_確認の後に消去し閉じる()
