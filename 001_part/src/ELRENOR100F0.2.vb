@@ -538,6 +538,12 @@ Partial Public Class ELRENOR100F0
                             Case Returns.Nomal
                                 '明細データ取得
                                 enmRtn = Fnc_DB_Get対象データ_詳細(DT明細)
+                                If enmRtn <> Returns.Nomal AndAlso enmRtn <> Returns.WarningAlert Then
+                                    MessageID = ID.ReadError2013
+                                    MessageItem1 = "印刷データの読込"
+                                    MessageDsp()
+                                    Exit Sub
+                                End If
                                 Sub_Creat_帳票データ(dtbl対象データ, DT明細, DT帳票)
                                 '印刷処理
                                 If Fnc_Print(enm印刷区分, DT帳票) <> Returns.Nomal Then Exit Sub
