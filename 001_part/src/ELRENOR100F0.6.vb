@@ -346,14 +346,14 @@ Partial Public Class ELRENOR100F0
     Public Shared Function MidB(stTarget As String, iStart As Integer, iByteSize As Integer) As String
         ' iStart and iByteSize count Shift_JIS bytes, not characters. For example, "給食A" is 5
         ' bytes, and MidB("給食A", 3, 2) returns "食". A range that cuts a double-byte character
-        ' decodes that byte to a substitute character. A range past the end throws
+        ' decodes that byte to a substitute character. A size past the end returns the rest; a start beyond that throws
         ' ArgumentOutOfRangeException.
         Dim enc = Encoding.GetEncoding("Shift_JIS")
 
         Dim hoge = enc.GetBytes(stTarget)
 
 
-        Return enc.GetString(hoge, iStart - 1, iByteSize)
+        Return enc.GetString(hoge, iStart - 1, Math.Min(iByteSize, hoge.Length - (iStart - 1)))
     End Function
 
     ''' <summary>
