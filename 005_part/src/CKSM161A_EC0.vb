@@ -317,7 +317,8 @@ Public Class CKSM161A_EC0 : Implements System.IDisposable
             End If
 
             Try
-                objSheet.Cells(5, intCol).Value = strArlNo
+                wksRange = objSheet.Cells(5, intCol)
+                wksRange.Value = strArlNo
             Finally
                 Try
                     PobjEXCEL.Fnc_Release_Object(wksRange, Excel.ReleaseCOM.FinalRelease)
@@ -655,6 +656,10 @@ Public Class CKSM161A_EC0 : Implements System.IDisposable
             wksCells3 = wksCells(intAddressRow + CintMeisaiRowNum - 1, intAddressCol + objSet明細DT.GetLength(1) - 2)
             wksRange = objSheet.Range(wksCells2, wksCells3)
             wksRange.Value = objSet明細DT
+            Try
+                PobjEXCEL.Fnc_Release_Object(wksRange, Excel.ReleaseCOM.FinalRelease)
+            Catch ex As Exception
+            End Try
 
             For intRowLoop As Integer = intAddressRow To intAddressRow + CintMeisaiRowNum - 1
                 Dim obj太字 As Object = objSet明細DT(intRowLoop - intAddressRow, objSet明細DT.GetLength(1) - 1)
