@@ -223,7 +223,7 @@ Public Class CKSM231C_EC0
                 ' Each release sits in its own Try so that one failure does not skip the rest. The
                 ' book is closed and Excel is quit before their references are released. Any
                 ' object left unreleased keeps the Excel process alive.
-                Try : objBook.Close() : PobjEXCEL.Fnc_Release_Object(objBook) : Catch ex As Exception : End Try
+                Try : objBook.Close(False) : PobjEXCEL.Fnc_Release_Object(objBook) : Catch ex As Exception : End Try
                 Try : PobjEXCEL.Fnc_Release_Object(objBooks) : Catch ex As Exception : End Try
                 Try : xlApp.Quit() : PobjEXCEL.Fnc_Release_Object(xlApp) : Catch ex As Exception : End Try
 
