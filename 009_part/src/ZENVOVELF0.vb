@@ -109,6 +109,8 @@ Public Class ZENVOVELF0
                     PobjWKFDPARAF.翌年 = objFDPARAF.PARYY2
                     PobjWKFDPARAF.翌月 = objFDPARAF.PARMM2
                     PobjWKFDPARAF.センター名 = objFDPARAF.PARCNAME
+                Else
+                    Return SysConst.Returns.ERR
                 End If
             End Using
         End Using
@@ -220,6 +222,7 @@ Public Class ZENVOVELF0
             If Fnc_INI_Program() <> SysConst.Returns.OK Then
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             'コントロール属性設定
