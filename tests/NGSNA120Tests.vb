@@ -67,6 +67,35 @@ Public Class NGSNA120Tests
         End Using
     End Sub
 
+    ''' <summary>A sheet's first line prints its food, amount and count even when the last line of the sheet before had
+    ''' the same keys (here the days' milk lines alone).</summary>
+    <Fact>
+    Public Sub EXCEL出力_シートの先頭行は前のシートと同じ食品でも書く()
+        起動("NGSNA120")
+        Using dlg As New ダイアログ応答, da As New DataAccess, prm As New DataParam_SQLServer, dt As New DataTable
+            prm.Add_In("@iグループコード", 0)
+            prm.Add_In("@i学校コード", 1)
+            prm.Add_In("@i期間FR", #1/1/2027#)
+            prm.Add_In("@i期間TO", #1/31/2027#)
+            prm.Add_In("@i試案コード", 2027011)
+            prm.Add_In("@i食品名", 0)
+            prm.Add_In("@i購入先", 0)
+            Assert.Equal(SysConst.Returns.OK, da.SP_GetData("NGSNA120S000Get対象データ", prm, dt))
+            For Each dr As DataRow In dt.Select("SCODE <> '0000003'")
+                dt.Rows.Remove(dr)
+            Next
+            Using ec As New ISHIS040_EC0
+                Assert.Equal(SysConst.Returns.Success, ec.Export(dt))
+            End Using
+            Using wb As New XLWorkbook(出力())
+                Assert.Equal(5, wb.Worksheets.Count)
+                For Each ws As IXLWorksheet In wb.Worksheets
+                    Assert.Equal({"牛乳", "200", "1"}, {"D15", "G15", "I15"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+                Next
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>An unknown school and a period without menus stop with the screen's message, writing nothing.</summary>
     <Fact>
     Public Sub 入力チェック_学校不明_献立のない期間()

@@ -566,10 +566,11 @@ Public Class ISHIS040_EC0
     Private decPrevKOSU As Decimal
     Private Sub Sub_Set_明細行(ByRef objSet明細DT(,) As Object, ByVal intRow As Integer, ByVal dtrDR As DataRow)
 
-        ' Columns C, D, G, I, J and N are written only when RCODE, SCODE, SIRCD, GSUU or KOSU
-        ' differs from the previous detail row. A repeated row leaves them empty and shows only
-        ' the order amount and unit.
-        If intPrevRCODE <> ObjToInt(dtrDR(DT列名.RCODE)) Or strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) _
+        ' Columns C, D, G, I, J and N are written on a page's first detail row, and otherwise only
+        ' when RCODE, SCODE, SIRCD, GSUU or KOSU differs from the previous detail row. A repeated
+        ' row leaves them empty and shows only the order amount and unit.
+        Dim blnTop As Boolean = (intRow = 0)
+        If blnTop Or intPrevRCODE <> ObjToInt(dtrDR(DT列名.RCODE)) Or strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) _
                                  Or intPrevSIRCD <> ObjToInt(dtrDR(DT列名.SIRCD)) _
                                  Or decPrevGSUU <> ObjToDec(dtrDR(DT列名.GSUU)) _
                                  Or decPrevKOSU <> ObjToDec(dtrDR(DT列名.KOSU)) Then
@@ -579,13 +580,13 @@ Public Class ISHIS040_EC0
 
                 '購入先を印刷しない または 会社コード = '000000' が購入先になっている
                 objSet明細DT(intRow, XLS列.C) = String.Empty
-                If strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) Then
+                If blnTop Or strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) Then
                     objSet明細DT(intRow, XLS列.D) = ObjToStr(dtrDR(DT列名.FODNM))
                 Else
                     objSet明細DT(intRow, XLS列.D) = "〃"
                 End If
 
-            ElseIf intPrevSIRCD <> ObjToInt(dtrDR(DT列名.SIRCD)) Or strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) Then
+            ElseIf blnTop Or intPrevSIRCD <> ObjToInt(dtrDR(DT列名.SIRCD)) Or strPrevSCODE <> ObjToStr(dtrDR(DT列名.SCODE)) Then
                 objSet明細DT(intRow, XLS列.C) = ObjToStr(dtrDR(DT列名.SIRNM))
                 objSet明細DT(intRow, XLS列.D) = ObjToStr(dtrDR(DT列名.FODNM))
 
