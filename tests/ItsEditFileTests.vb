@@ -63,6 +63,20 @@ Public Class ItsEditFileTests
         End Using
     End Sub
 
+    ''' <summary>A quoted value ending in the delimiter is split before a field that is a lone quote, which closes it.</summary>
+    <Fact>
+    Public Sub Csv_ImportRejoinsAQuotedValueEndingInTheDelimiter()
+        Dim strFile As String = Path.Combine(strDir, "comma.csv")
+        Dim dtOut As DataTable = 明細()
+        dtOut.Rows(1)(1) = "たまねぎ,"
+        Using tmr As Timer = 応答(), objCSV As New Csv
+            objCSV.ExportCsv(strFile, dtOut, ",", Csv.DoubleQuotation.On, Csv.FirstLine.ColumnName, Csv.MsgDsp.Off)
+            Dim dt As New DataTable
+            Assert.Equal(SysConst.Returns.SUCCEED, objCSV.ImportCsv(strFile, dt, Csv.DoubleQuotation.On))
+            Assert.Equal(行(dtOut), 行(dt))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Excel_ExportThenImportGivesTheTableBackAndASecondExportReplacesTheSheet()
         Dim strFile As String = Path.Combine(strDir, "明細.xlsx")

@@ -728,9 +728,10 @@ Public Class Csv
                                 Dim objColumnType As Type = String.Empty.GetType
                                 '二重引用符で項目が囲まれている場合：
                                 If enmDoubleQuotation = DoubleQuotation.On Then
-                                    ' A field that both starts and ends with a quote is a complete
-                                    ' quoted value, so its first and last characters are removed.
-                                    If strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
+                                    ' A field of two or more characters that starts and ends with a
+                                    ' quote is a complete quoted value, so its first and last
+                                    ' characters are removed.
+                                    If strField.Length > 1 And strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
                                         strSplitField = strField.Substring(1, strField.Length - 2)
                                         objDataTable.Columns.Add(strSplitField.ToString, objColumnType)
                                         i = i + 1
@@ -743,11 +744,11 @@ Public Class Csv
                                         ' delimiter put back, and the piece ending in a quote
                                         ' closes the value. The outer quotes are then stripped,
                                         ' giving a,b as one column name.
-                                        If strField.StartsWith(ControlChars.Quote) = True And strField.EndsWith(ControlChars.Quote) = False And blnField = 0 Then
+                                        If strField.StartsWith(ControlChars.Quote) = True And (strField.EndsWith(ControlChars.Quote) = False Or strField.Length = 1) And blnField = 0 Then
                                             strSplitField = strField.ToString
                                             blnField = 1
                                         Else
-                                            If strField.StartsWith(ControlChars.Quote) = False And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
+                                            If (strField.StartsWith(ControlChars.Quote) = False Or strField.Length = 1) And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
                                                 strSplitField = strSplitField & strDelimiter & strField
                                                 strSplitField = strSplitField.Substring(1, strSplitField.Length - 2)
                                                 blnField = 0
@@ -786,7 +787,7 @@ Public Class Csv
                                     Return SysConst.Returns.ERR_ABORT
                                 End If
                                 If enmDoubleQuotation = DoubleQuotation.On Then
-                                    If strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
+                                    If strField.Length > 1 And strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
                                         strSplitField = strField.Substring(1, strField.Length - 2)
                                         rowTarget(i) = strSplitField
                                         i = i + 1
@@ -796,11 +797,11 @@ Public Class Csv
                                         ' that closes it completes that value, which fills one
                                         ' cell. i advances once per completed value, not once per
                                         ' field.
-                                        If strField.StartsWith(ControlChars.Quote) = True And strField.EndsWith(ControlChars.Quote) = False And blnField = 0 Then
+                                        If strField.StartsWith(ControlChars.Quote) = True And (strField.EndsWith(ControlChars.Quote) = False Or strField.Length = 1) And blnField = 0 Then
                                             strSplitField = strField.ToString
                                             blnField = 1
                                         Else
-                                            If strField.StartsWith(ControlChars.Quote) = False And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
+                                            If (strField.StartsWith(ControlChars.Quote) = False Or strField.Length = 1) And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
                                                 strSplitField = strSplitField & strDelimiter & strField
                                                 strSplitField = strSplitField.Substring(1, strSplitField.Length - 2)
                                                 blnField = 0
@@ -845,16 +846,16 @@ Public Class Csv
                                 End If
 
                                 If enmDoubleQuotation = DoubleQuotation.On Then
-                                    If strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
+                                    If strField.Length > 1 And strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
                                         strSplitField = strField.Substring(1, strField.Length - 2)
                                         rowTarget(i) = strSplitField
                                         i = i + 1
                                     Else
-                                        If strField.StartsWith(ControlChars.Quote) = True And strField.EndsWith(ControlChars.Quote) = False And blnField = 0 Then
+                                        If strField.StartsWith(ControlChars.Quote) = True And (strField.EndsWith(ControlChars.Quote) = False Or strField.Length = 1) And blnField = 0 Then
                                             strSplitField = strField.ToString
                                             blnField = 1
                                         Else
-                                            If strField.StartsWith(ControlChars.Quote) = False And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
+                                            If (strField.StartsWith(ControlChars.Quote) = False Or strField.Length = 1) And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
                                                 strSplitField = strSplitField & strDelimiter & strField
                                                 strSplitField = strSplitField.Substring(1, strSplitField.Length - 2)
                                                 blnField = 0
@@ -891,16 +892,16 @@ Public Class Csv
                                     Return SysConst.Returns.ERR_ABORT
                                 End If
                                 If enmDoubleQuotation = DoubleQuotation.On Then
-                                    If strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
+                                    If strField.Length > 1 And strField.StartsWith(ControlChars.Quote) And strField.EndsWith(ControlChars.Quote) Then
                                         strSplitField = strField.Substring(1, strField.Length - 2)
                                         rowTarget(i) = strSplitField
                                         i = i + 1
                                     Else
-                                        If strField.StartsWith(ControlChars.Quote) = True And strField.EndsWith(ControlChars.Quote) = False And blnField = 0 Then
+                                        If strField.StartsWith(ControlChars.Quote) = True And (strField.EndsWith(ControlChars.Quote) = False Or strField.Length = 1) And blnField = 0 Then
                                             strSplitField = strField.ToString
                                             blnField = 1
                                         Else
-                                            If strField.StartsWith(ControlChars.Quote) = False And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
+                                            If (strField.StartsWith(ControlChars.Quote) = False Or strField.Length = 1) And strField.EndsWith(ControlChars.Quote) = True And blnField = 1 Then
                                                 strSplitField = strSplitField & strDelimiter & strField
                                                 strSplitField = strSplitField.Substring(1, strSplitField.Length - 2)
                                                 blnField = 0
