@@ -165,4 +165,14 @@ Public Class ItsEditFileTests
         End If
     End Sub
 
+    ''' <summary>With no index passed and no stored format, Show_EXCEL_CSV starts on Excel, the setting's default.</summary>
+    <Fact>
+    Public Sub DataOutputDialog_ShowExcelCsvStartsOnExcelByDefault()
+        Dim strName As String = "出力.xlsx", strPath As String = strDir, intFilter As Integer = 0
+        Using tmr As Timer = 応答(), dlg As New DataOutputDialog
+            dlg.Show_EXCEL_CSV(明細(), strPath, "", "", strName, intFilter)
+        End Using
+        Assert.Equal(1, intFilter)
+    End Sub
+
 End Class

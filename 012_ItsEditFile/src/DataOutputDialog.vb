@@ -386,6 +386,9 @@ Public Class DataOutputDialog
 
             If strFileOutName.TrimEnd <> String.Empty Then Me.PstrFileOutName = strFileOutName
             If strFileOutPath.TrimEnd <> String.Empty Then Me.PstrFileOutPath = strFileOutPath
+            ' The stored format uses the order of Show (1 plain CSV, 2 quoted CSV, 3 Excel), so it
+            ' is moved to the order of this list before the caller's index is applied.
+            If Me.PintFilterIndex >= 1 And Me.PintFilterIndex <= 3 Then Me.PintFilterIndex = (Me.PintFilterIndex Mod 3) + 1
             If intFilterIndex > 0 And intFilterIndex <= 3 Then Me.PintFilterIndex = intFilterIndex
 
             '//データを登録
@@ -554,8 +557,8 @@ Public Class DataOutputDialog
                         = SysConst.Returns.OK Then
 
                         Me.PintFilterIndex = SysValope.ObjToInt(strDataOutFomatID)
-                        ' A stored value of 0 also falls back to 3. In Show that is Excel, but in
-                        ' Show_EXCEL_CSV it is quoted CSV.
+                        ' A stored value of 0 also falls back to 3, which is Excel in the order of
+                        ' Show; Show_EXCEL_CSV moves it to its own order.
                         If Me.PintFilterIndex = 0 Then Me.PintFilterIndex = 3 'エラーの時はＥＸＣＥＬにする
                     Else
                         Me.PintFilterIndex = 3 'ＥＸＣＥＬファイル
