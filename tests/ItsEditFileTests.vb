@@ -96,6 +96,23 @@ Public Class ItsEditFileTests
         End Using
     End Sub
 
+    ''' <summary>A sheet holding only a header in A1 imports as that column with no rows.</summary>
+    <Fact>
+    Public Sub Excel_ImportOfAHeaderOnlySheetGivesItsColumn()
+        Dim strFile As String = Path.Combine(strDir, "見出し.xlsx")
+        Dim dtOut As DataTable = 明細()
+        dtOut.Columns.Remove("名前")
+        dtOut.Columns.Remove("数量")
+        dtOut.Rows.Clear()
+        Using tmr As Timer = 応答(), objEXCEL As New Excel
+            Assert.Equal(SysConst.Returns.Normal, objEXCEL.ExportExcel(strFile, "明細", dtOut, "", Excel.AutoFit.Off, Excel.LineStyle.None, Excel.MsgDsp.Off))
+            Dim dt As New DataTable
+            Assert.Equal(SysConst.Returns.Normal, objEXCEL.ImportExcel(strFile, "明細", dt))
+            Assert.Equal({"コード"}, dt.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
+            Assert.Empty(dt.Rows)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Xml_ImportChecksTheSchemaAndLoadsRowsWhenItMatches()
         Dim ds As New DataSet("献立")

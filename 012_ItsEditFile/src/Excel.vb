@@ -545,6 +545,7 @@ Public Class Excel
                         ' row before the title is written into A1.
                         objWorkRange = objWorkSheet.Range("1:1")
                         objWorkRange.Insert()
+                        Call Fnc_Release_Object(objWorkRange)
 
                         objWorkRange = objWorkSheet.Range("A1")
                         objWorkRange.value = strExcelDataTop
@@ -901,7 +902,13 @@ Public Class Excel
                     ' The Value of a multi-cell range comes back as a two-dimensional array
                     ' indexed from 1 and relative to the used range's top-left cell, so
                     ' intTitleNO counts rows from the first used row, not from sheet row 1.
-                    aryData = CType(objRange.GetType.InvokeMember("Value", Reflection.BindingFlags.GetProperty, Nothing, objRange, Nothing), System.Array)
+                    Dim objValue As Object = objRange.GetType.InvokeMember("Value", Reflection.BindingFlags.GetProperty, Nothing, objRange, Nothing)
+                    If (objValue IsNot Nothing) AndAlso Not (TypeOf objValue Is System.Array) Then
+                        aryData = System.Array.CreateInstance(GetType(Object), New Integer() {1, 1}, New Integer() {1, 1})
+                        aryData.SetValue(objValue, 1, 1)
+                    Else
+                        aryData = CType(objValue, System.Array)
+                    End If
                     ' An empty used range returns Warning; the Finally blocks still close the
                     ' book and quit Excel.
                     If (aryData Is Nothing) OrElse (aryData.Length = 0) Then
