@@ -291,7 +291,7 @@ Public Class MYZMI110_EC0
                 Try
                     ' The book is closed before Quit, so Excel has no open workbook left when the
                     ' application is told to exit.
-                    objBook.Close()
+                    objBook.Close(False)
                     PobjEXCEL.Fnc_Release_Object(objBook, Excel.ReleaseCOM.Release_Only)
                 Catch ex As Exception
                 End Try
