@@ -305,6 +305,7 @@ Public Class MYZMI120F0
                 ' needs could not be loaded.
                 FLG_終了確認不要 = True
                 Close()
+                Exit Sub
             End If
 
             'フォームのコントロールの初期値を設定する
