@@ -187,6 +187,25 @@ Public Class MYZMI120Tests
         End Using
     End Sub
 
+    ''' <summary>A dish without foods as the last line of the 12th: the week is still written, that day's lines as they
+    ''' are.</summary>
+    <Fact>
+    Public Sub 作成_食品のない料理で終わる日も書く()
+        Using 退避 As New 退避("FDSYUKAL"), dlg As New ダイアログ応答(DialogResult.OK), frm As MYZMI120F0 = 画面(Of MYZMI120F0)("MYZMI120")
+            SQL("INSERT INTO FDSYUKAL (SDMYMD, SDMCODE, SDMTAIKB, SDMSYOKB, SDMKONKB, SDMYOBIKBN1, SDMFUBAN, SDMRCODE, SDMSCODE, SDMRYORIMEI) " &
+                "VALUES ('2027-01-12', 1, 2, 2, 0, 1, 9, 3, '0000000', '豆腐とキャベツのすまし汁')")
+            ダブルクリック(frm, "gcn学校コード")
+            日付(frm, 18, 12, 13, 14, 15)
+            Dim strFile As String = 出力("週報様式_中央第一小学校2027年度01月.xlsx")
+            押す(frm, "gcb作成")
+            Assert.True(File.Exists(strFile), String.Join(" / ", dlg.表示))
+            Using wb As New XLWorkbook(strFile)
+                Assert.Equal("肉じゃが", wb.Worksheet("1日目").Cell("A11").GetString)
+                Assert.Equal("牛乳", wb.Worksheet("1日目").Cell("A15").GetString)
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub 取消と終了_確認してから()
         Using frm As MYZMI120F0 = 画面(Of MYZMI120F0)("MYZMI120")

@@ -676,7 +676,7 @@ Public Class MYZMI120_EC0
                 strOrgExcelName = System.IO.Path.GetDirectoryName(strOrgExcelName) + "\" + System.IO.Path.GetFileNameWithoutExtension(strOrgExcelName) + strExtention
             End If
             If System.IO.Path.GetExtension(strExcelName).ToLower <> strExtention Then
-                strOrgExcelName = System.IO.Path.GetDirectoryName(strExcelName) + "\" + System.IO.Path.GetFileNameWithoutExtension(strExcelName) + strExtention
+                strExcelName = System.IO.Path.GetDirectoryName(strExcelName) + "\" + System.IO.Path.GetFileNameWithoutExtension(strExcelName) + strExtention
             End If
             '３．Excelファイルが使用中でないか、存在するか
             If Me.Fnc_CHK_ExcelFile(typClassType, strOrgExcelName, strExcelName) Then Return Returns.InvalidProcess
@@ -1136,7 +1136,9 @@ Public Class MYZMI120_EC0
             End If
             '料理区分=1(材料行)の場合は行飛ばし
             If SysValope.ObjToInt(dr(DT列名_X日目.料理食品区分)) = 0 Then
-                obj料理名(intRecIndex, 0) = dr(DT列名_X日目.料理名)
+                If intRecIndex < intPageRows Then
+                    obj料理名(intRecIndex, 0) = dr(DT列名_X日目.料理名)
+                End If
                 If SysValope.ObjToInt(dr(DT列名_X日目.食品コード)) = 0 Then
                     Continue For
                 End If
@@ -1177,7 +1179,7 @@ Public Class MYZMI120_EC0
         Next
         ' dr stays Nothing only when the day table has no rows, and the caller already skips that
         ' case.
-        If Not dr Is Nothing Then
+        If Not dr Is Nothing AndAlso intPageRows > 0 Then
             '献立名
             Call Sub_Set_明細データ(objSheet, intRows, obj料理名, CintMeisaiLeftCol_X日目_献立名, CintMeisaiTopRow_X日目)
             '購入金額
