@@ -235,6 +235,7 @@ Public Class MYZMI130F0
                 ' confirmation.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             ' コントロールの書式設定を初期化する
