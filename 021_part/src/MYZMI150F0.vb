@@ -205,6 +205,7 @@ Partial Public Class MYZMI150F0
                 ' Setting this flag makes FormClosing skip the confirmation prompt.
                 FLG_終了確認不要 = True
                 Me.Close()
+                Exit Sub
             End If
             ' - コントロールスタイル初期処理 -
             ItsControls.ControlSettings.SetIniForm(Me, Me.GcStylePlus1)
