@@ -144,16 +144,21 @@ Public Class MYZMI150_EC0
                     xlApp.ScreenUpdating = True
                 End Try
 
+                Dim xlRange As Object = Nothing
                 Try
                     ' Selecting A1 on the first sheet before saving makes the workbook open at its
                     ' top-left.
-                    Dim xlRange As Object = xlSheets.Item(1)
+                    xlRange = xlSheets.Item(1)
                     xlRange.Select()
                     xlRange2 = xlRange.Range("A1")
                     xlRange2.Select()
                 Finally
                     Try
                         PobjEXCEL.Fnc_Release_Object(Of Object)(xlRange2, ItsEditFile.Excel.ReleaseCOM.Release)
+                    Catch ex As Exception
+                    End Try
+                    Try
+                        PobjEXCEL.Fnc_Release_Object(Of Object)(xlRange, ItsEditFile.Excel.ReleaseCOM.Release)
                     Catch ex As Exception
                     End Try
                 End Try
@@ -286,8 +291,10 @@ Public Class MYZMI150_EC0
             ' Reads row 0 of dttヘッダ用, so the header table must have at least one row. Otherwise
             ' the exception is reported by Export's handler.
             objRange.Value = SysValope.ObjToStr(objヘッダー.dttヘッダ用.Rows(0).Item("作成年月日FR")) & " ～ " & SysValope.ObjToStr(objヘッダー.dttヘッダ用.Rows(0).Item("作成年月日TO"))
+            PobjEXCEL.Fnc_Release_Object(Of Object)(objRange, ItsEditFile.Excel.ReleaseCOM.Release)
             objRange = objSheet.Range("G2")
             objRange.Value = SysValope.ObjToStr(objヘッダー.dttヘッダ用.Rows(0).Item("作成方法"))
+            PobjEXCEL.Fnc_Release_Object(Of Object)(objRange, ItsEditFile.Excel.ReleaseCOM.Release)
             objRange = objSheet.Range("J2")
             objRange.Value = "1頁"
 
@@ -388,6 +395,7 @@ Public Class MYZMI150_EC0
                 objRange2 = objSheet.Rows(intPastRow.ToString & ":" & intPastRow.ToString)
                 objRange1.copy()
                 objRange2.Insert()
+                PobjEXCEL.Fnc_Release_Object(Of Object)(objRange1, ItsEditFile.Excel.ReleaseCOM.Release)
                 ' The page number cell is row 2 of each block. Page 1 writes "2頁" to J53,
                 ' replacing the "1頁" copied from J2.
                 objRange1 = objSheet.Range("J" & SysValope.ObjToStr(CintPageRowNum * intPage + 2))
