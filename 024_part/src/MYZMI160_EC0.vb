@@ -243,6 +243,10 @@ Public Class MYZMI160_EC0
                 Catch ex As Exception
                 End Try
                 Try
+                    PobjEXCEL.Fnc_Release_Object(Of Object)(objSheet_Src, ItsEditFile.Excel.ReleaseCOM.Release)
+                Catch ex As Exception
+                End Try
+                Try
                     PobjEXCEL.Fnc_Release_Object(Of Object)(objSheets_Src, ItsEditFile.Excel.ReleaseCOM.Release)
                 Catch ex As Exception
                 End Try
@@ -251,7 +255,7 @@ Public Class MYZMI160_EC0
                 Catch ex As Exception
                 End Try
                 Try
-                    objXCLBOOK.Close()
+                    objXCLBOOK.Close(False)
                     PobjEXCEL.Fnc_Release_Object(Of Object)(objXCLBOOK, ItsEditFile.Excel.ReleaseCOM.Release)
                 Catch ex As Exception
                 End Try
@@ -382,7 +386,8 @@ Public Class MYZMI160_EC0
             End If
 
             Try
-                objSheet.Cells(5, intRow).Value = strTemp
+                objXCLRange1 = objSheet.Cells(5, intRow)
+                objXCLRange1.Value = strTemp
             Finally
                 Try
                     PobjEXCEL.Fnc_Release_Object(Of Object)(objXCLRange1, ItsEditFile.Excel.ReleaseCOM.Release)
@@ -711,6 +716,7 @@ Public Class MYZMI160_EC0
             objXCLRange1.Value = objSet明細DT
 
             'アクティブ状態の解除
+            PobjEXCEL.Fnc_Release_Object(Of Object)(objXCLRange1, ItsEditFile.Excel.ReleaseCOM.Release)
             objXCLRange1 = objXCLSHEET.Range("A1")
             objXCLRange1.Select()
 
