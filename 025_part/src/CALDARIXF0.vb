@@ -632,9 +632,9 @@ Public Class CALDARIXF0
         Dim intCode As Integer = ItsAppBase.SysValope.ObjToInt(gcn対象区分.Value)
 
         'ヌルCHK
-        If intCode = 0 Then
-            ' Zero counts as not entered and is rejected before the range test. The label in the
-            ' message depends on グループ献立区分.
+        If gcn対象区分.Value Is Nothing OrElse (intCode = 0 AndAlso gcn対象区分.MinValue > 0) Then
+            ' An empty value, or zero when the range starts above zero, counts as not entered and is
+            ' rejected before the range test. The label in the message depends on グループ献立区分.
             gcn対象区分.Focus()
             SysMsg.MessageID = SysMsg.ID.MSG入力チェック
             If PobjWKFDPARAF.グループ献立区分 = 0.ToString Then
