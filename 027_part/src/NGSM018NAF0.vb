@@ -238,6 +238,7 @@ Public Class NGSM018NAF0
                 ' The flag is set before Close so that FormClosing skips the exit confirmation.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             'スタイルの設定
