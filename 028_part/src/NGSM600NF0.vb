@@ -452,7 +452,8 @@ Partial Public Class NGSM600NF0
         End If
 
         ' Finally runs on every exit from this Try, including each Exit Sub below, so the CSV
-        ' folder and zip are deleted and the closing message is shown in all those cases.
+        ' folder and zip are deleted in all those cases; the closing message is shown only when the run completes.
+        Dim bln正常終了 As Boolean = False
         Try
 
             ' データの更新
@@ -489,18 +490,23 @@ Partial Public Class NGSM600NF0
                             SysMsg.MessageID = SysMsg.ID._2014
                             SysMsg.MessageItem1 = "帳票作成失敗"
                             SysMsg.MessageDsp()
+                            Exit Sub
                     End Select
                 End Using
             End If
+
+            bln正常終了 = True
 
         Finally
 
             Me.Fnc_Delete_Csv()
 
-            SysMsg.MessageID = SysMsg.ID._5901
-            SysMsg.MessageItem1 = "正常に終了しました。"
-            SysMsg.MessageItem2 = CstrTitleText
-            SysMsg.MessageDsp()
+            If bln正常終了 Then
+                SysMsg.MessageID = SysMsg.ID._5901
+                SysMsg.MessageItem1 = "正常に終了しました。"
+                SysMsg.MessageItem2 = CstrTitleText
+                SysMsg.MessageDsp()
+            End If
 
             PobjTopControl.Focus()
 
