@@ -197,6 +197,7 @@ Public Class NGSNA120F0
                 Case Keys.F9
                     gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
             End Select
             e.Handled = True
@@ -948,6 +949,11 @@ Public Class NGSNA120F0
             If SysValope.V8IntTryToDate(int期間年, _
                                         int期間月, int期間日TO,
                                         dt期間日TO) <> SysConst.Returns.Success Then
+                gcn期間日TO.Focus()
+                Return SysConst.Returns.Err
+            End If
+
+            If int期間日FR > int期間日TO Then
                 gcn期間日TO.Focus()
                 Return SysConst.Returns.Err
             End If
