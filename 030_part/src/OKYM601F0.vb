@@ -581,7 +581,7 @@ Public Class OKYM601F0
             Dim strFileName As String = System.DateTime.Today.ToString("yyyyMMdd") & "給食会CD重複エラー.csv"
             PstrCSV重複 = IO.Path.Combine(PstrCsvパス, strFileName)
             If Fnc_Export_Csv(PstrCSV重複, dttEx) <> 0 Then
-                reVal = Returns.Err
+                Return Returns.Err
             End If
 
         Else
@@ -616,7 +616,7 @@ Public Class OKYM601F0
                         Dim strFileName As String = Date.Now.ToString("yyyyMMdd_HHmmss") & "_配合.csv"
                         PstrCSV配合 = IO.Path.Combine(PstrCsvパス, strFileName)
                         If Fnc_Export_Csv(PstrCSV配合, dttEx) <> 0 Then
-                            reVal = Returns.Err
+                            Return Returns.Err
                         End If
                         SysMsg.MessageID = SysMsg.ID.完了
                         SysMsg.MessageItem1 = "作成しました。"
