@@ -198,6 +198,7 @@ Partial Public Class SKYD010_MainF0
                 ' Set before Close so FormClosing disposes without asking for exit confirmation.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             ' Style適用
