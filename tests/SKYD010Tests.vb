@@ -166,6 +166,24 @@ Public Class SKYD010Tests
         End Using
     End Sub
 
+    ''' <summary>An unregistered food code whose search is cancelled is searched again at F6, and cancelling that
+    ''' search saves nothing.</summary>
+    <Fact>
+    Public Sub 登録_未登録の食品コードは検索を取り消せば保存しない()
+        Using bk As New 退避("FDRYOMSTHD", "FDRYOMSTMS"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD010_MainF0 = 画面(2)
+            dlg.操作 = Sub(f As Form) If f.Text = "食品一覧" Then f.DialogResult = DialogResult.Cancel
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_食品一覧")
+            明細へ(frm)
+            grd.CurrentCellPosition = New CellPosition(4, "gct食品コード")
+            grd.BeginEdit(True)
+            grd.EditingControl.Text = "0000099"
+            呼ぶ(frm, "editingControl_KeyDown", grd.EditingControl, New KeyEventArgs(Keys.Enter))
+            押す(frm, "gcb登録_S1")
+            Assert.Equal(0L, CLng(SQL("SELECT COUNT(*) FROM FDRYOMSTMS WHERE RYOSCODE = '0000099'")))
+            Assert.Equal({"食品一覧", "食品一覧"}, dlg.表示.ToArray)
+        End Using
+    End Sub
+
     ''' <summary>Rows are inserted above the current one, moved in row-move mode and deleted; the totals follow.</summary>
     <Fact>
     Public Sub 行操作_挿入し移動し削除して合計が変わる()

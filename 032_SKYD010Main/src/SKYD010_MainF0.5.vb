@@ -86,7 +86,7 @@ Partial Public Class SKYD010_MainF0
                 ' Process steps are written only when they were loaded in this session, that is
                 ' when the table has rows.
                 If (rtn = Returns.RtnOK) AndAlso (PdttFDKOUTEI.Rows.Count > 0) Then rtn = Fnc_DB_Set工程情報(clsDataAccess)
-                clsDataAccess.CommitTran()
+                If (rtn = Returns.RtnOK) Then clsDataAccess.CommitTran()
             Finally
                 clsDataAccess.RollbackTran()
             End Try
@@ -433,6 +433,8 @@ Partial Public Class SKYD010_MainF0
 
         ' RowCount - 2 skips the trailing empty input row.
         For intRIndex As Integer = 0 To gmrGrid1_食品一覧.RowCount - 2
+            ' A code whose search was cancelled still shows the unregistered name and is looked up again.
+            If (SysValope.ObjToStr(gmrGrid1_食品一覧.Rows(intRIndex).Cells("gct食品名").Value) = Cstr未登録食品名) Then gmrGrid1_食品一覧.Rows(intRIndex).Cells("gct食品コード").Style.Tag = CstrTagErr_文字列
             If (Fnc_CHK_G食品コード(intRIndex, True) <> Returns.RtnOK) Then Return Returns.RtnNG
             For intCountCode As Integer = 1 To 4
                 Dim strCNo As String = intCountCode.ToString("0")
@@ -544,7 +546,7 @@ Partial Public Class SKYD010_MainF0
                                             Else
                                                 ' Storing the rejected code in Tag means the same
                                                 ' unknown code is not looked up again until the user
-                                                ' changes it.
+                                                ' changes it or registers (Fnc_CHK_Grid).
                                                 gmc.Style.Tag = str食品コード
                                                 Return Returns.RtnCancel
                                             End If
