@@ -112,6 +112,7 @@ Public Class SKYD010_MainF1
             Select Case e.KeyCode
                 Case Keys.F10
                     ' Goes through the button's Click, so F10 and the button share one close path.
+                    Me.isF10_Processed = True
                     Me.gcb戻る.PerformClick()
             End Select
 
