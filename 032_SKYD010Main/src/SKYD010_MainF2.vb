@@ -93,6 +93,7 @@ Public Class SKYD010_MainF2
         Select Case e.KeyCode
             '戻るボタン
             Case System.Windows.Forms.Keys.F10
+                isF10_Processed = True
                 gcb戻る.PerformClick()
         End Select
         e.Handled = True
