@@ -386,6 +386,7 @@ Partial Public Class SKYD010_MainF3
                         End If
                     End If
                 Finally
+                    FLG_Gridチェック済 = False
                     ItsControls.ControlSettings.SelectText(Me)
                 End Try
             End If
