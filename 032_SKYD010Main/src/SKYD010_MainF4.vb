@@ -404,19 +404,19 @@ Public Class SKYD010_MainF4
                 ' Keys are dropped for a column whose net usage reads as zero, so a finished
                 ' quantity can only be typed where there is a target. Sub_SET_Body also takes
                 ' those columns out of the tab order.
-                If SysValope.ObjToInt(gcn正味使用量1.Value) = 0 Then
+                If SysValope.ObjToDec(gcn正味使用量1.Value) = 0 Then
                     e.Handled = True
                 End If
             ElseIf sender Is gcn出来上り量2 Then
-                If SysValope.ObjToInt(gcn正味使用量2.Value) = 0 Then
+                If SysValope.ObjToDec(gcn正味使用量2.Value) = 0 Then
                     e.Handled = True
                 End If
             ElseIf sender Is gcn出来上り量3 Then
-                If SysValope.ObjToInt(gcn正味使用量3.Value) = 0 Then
+                If SysValope.ObjToDec(gcn正味使用量3.Value) = 0 Then
                     e.Handled = True
                 End If
             ElseIf sender Is gcn出来上り量4 Then
-                If SysValope.ObjToInt(gcn正味使用量4.Value) = 0 Then
+                If SysValope.ObjToDec(gcn正味使用量4.Value) = 0 Then
                     e.Handled = True
                 End If
             End If
