@@ -560,6 +560,7 @@ Partial Class SKYD020_MainF0
                     Return i - 1
                 End If
             Next
+            Return dtb.Rows.Count - 1
         End If
         Return intRow
     End Function
