@@ -442,6 +442,7 @@ Partial Public Class SKYD020_MainF0
                 Finally
                     ' Runs on every exit from the Enter handling, including the early Returns that
                     ' leave focus on a cell that failed.
+                    FLG_Gridチェック済 = False
                     ControlSettings.SelectText(Me)
                 End Try
 
