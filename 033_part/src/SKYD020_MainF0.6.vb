@@ -168,7 +168,7 @@ Partial Public Class SKYD020_MainF0
                     '料理内食品削除
                     '残行の先頭が料理内食品なら削除
                     If dt明細.Rows.Count > intTargetRow Then
-                        Do While SysValope.ObjToInt(dt明細.Rows(intTargetRow).Item("KONRSKBN")) = Enm料理区分.料理内食品
+                        Do While dt明細.Rows.Count > intTargetRow AndAlso SysValope.ObjToInt(dt明細.Rows(intTargetRow).Item("KONRSKBN")) = Enm料理区分.料理内食品
                             dt明細.Rows.RemoveAt(intTargetRow)
                         Loop
                     Else '行無しは1行挿入
@@ -321,7 +321,7 @@ Partial Public Class SKYD020_MainF0
         ElseIf gcnH参照コード.Enabled Then
             Using data献立情報 As New KONFLHD
                 Using search As New Search
-                    returnValue = search.search献立一覧(SysValope.ObjToInt(gcnH献立コード.Value), data献立情報)
+                    returnValue = search.search献立一覧(SysValope.ObjToInt(gcnH参照コード.Value), data献立情報)
                 End Using
                 If returnValue = SysConst.Returns_Search.Success Then
                     gcnH参照コード.Value = data献立情報.KONKCODE
