@@ -66,12 +66,19 @@ Partial Public Class SKYD020_MainF0
             Select Case retRtn
                 Case Returns.RetOK
                     retRtn = Fnc_DB_GetFDKIJUN(dptSMTHD)
-                    Using objHoukoku As New Com01_EC0
-                        Dim retExport As Returns = objHoukoku.Export(dptOutput, dptSMTHD)
-                        If retExport <> Returns.RetOK Then
-                            'ｶｽﾀﾑ帳票(Excel)実行時に異常が発生しました。	[%1]
-                        End If
-                    End Using
+                    If retRtn <> Returns.RetOK AndAlso retRtn <> Returns.RetNG_NOTFOUND Then
+                        '異常が発生しました	[%1]
+                        SysMsg.MessageID = 2013
+                        SysMsg.MessageItem1 = "基準値データの読込"
+                        SysMsg.MessageDsp()
+                    Else
+                        Using objHoukoku As New Com01_EC0
+                            Dim retExport As Returns = objHoukoku.Export(dptOutput, dptSMTHD)
+                            If retExport <> Returns.RetOK Then
+                                'ｶｽﾀﾑ帳票(Excel)実行時に異常が発生しました。	[%1]
+                            End If
+                        End Using
+                    End If
                 Case Returns.RetNG_NOTFOUND
                     'データが存在しません。	[%1]
                     SysMsg.MessageID = 1903
