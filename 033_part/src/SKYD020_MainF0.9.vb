@@ -621,12 +621,12 @@ END_SEARCH:
                 Dim WDecKOSU As Decimal = ObjToDec(drv("KONKOSU" & WKOS))
                 Dim WDecGSUU As Decimal = ObjToDec(drv("KONGSUU" & WKOS))
 
-                ' Only groups with both a count and an amount are checked. A negative count uses
-                ' the amount undivided.
+                ' Only groups with both a count and an amount are checked. The amount is divided
+                ' by the count.
                 If WDecKOSU <> 0 And WDecGSUU <> 0 Then
                     Dim WDecGRAM As Decimal = 0
 
-                    If WDecKOSU > 0 AndAlso WDecGSUU <> 0 Then
+                    If WDecKOSU <> 0 AndAlso WDecGSUU <> 0 Then
                         WDecGRAM = NumRound(WDecGSUU / WDecKOSU, 7)
                     Else
                         WDecGRAM = WDecGSUU
