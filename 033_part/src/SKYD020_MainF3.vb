@@ -187,6 +187,7 @@ Public Class SKYD020_MainF3
             ' 処理制御
             If Fnc_ControlPracticable(ProcessMode.Begin) = ProcessState.On Then Exit Sub
             Try
+                Me.gmrGrid.Focus()
                 Sub_ACT_検索()
             Finally
                 ' 処理制御
@@ -484,6 +485,7 @@ Public Class SKYD020_MainF3
                         If (Me.gmrGrid.EditingControl IsNot Nothing) _
                             AndAlso (Me.gmrGrid.EditingControl IsNot Nothing) _
                             AndAlso (Fnc_CHK_G切り方(r_idx, True) <> Returns.Normal) Then
+                            FLG_Gridチェック済 = False
                             Exit Sub
                         End If
                         SelectionActions.MoveToNextCell.Execute(Me.gmrGrid)
