@@ -87,8 +87,7 @@ Public Class SKYD020_MainF4
 
 			' 処理実行
 			Try
-				' The return value is ignored, because a no-data message is already shown inside
-				' Fnc_DB_Get料理一覧. The code box text is sent unchecked on this path.
+				' The code box text is sent unchecked on this path.
 				Sub_ACT_使用頻度()
 			Finally
 				Fnc_ControlPracticable(ProcessMode.End)
@@ -363,7 +362,16 @@ Public Class SKYD020_MainF4
 	' 使用頻度ボタン押下時処理
 	Private Sub Sub_ACT_使用頻度()
 		' 取得処理
-		Fnc_DB_Get料理一覧(enm使用頻度.On)
+		Select Case Fnc_DB_Get料理一覧(enm使用頻度.On)
+			Case SysConst.Returns.Normal, SysConst.Returns.NoMasterError
+				Exit Select
+			Case Else
+				Sub_CLR_Body()
+				' エラーメッセージ
+				SysMsg.MessageID = SysMsg.ID.既に登録されたデータは存在します_50
+				SysMsg.MessageItem1 = "使用頻度"
+				SysMsg.MessageDsp()
+		End Select
 	End Sub
 
 	' 選択ボタン押下時
