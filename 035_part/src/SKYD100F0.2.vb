@@ -487,6 +487,10 @@ Partial Public Class SKYD100F0
         ' In range mode the deleted block runs from the lower to the higher of the anchor row and
         ' the current row.
         If FLG_範囲指定 Then
+            If Row範囲 = -1 AndAlso Col範囲 = -1 Then
+                Row範囲 = gmrGrid.CurrentCellPosition.RowIndex
+                Col範囲 = gmrGrid.CurrentCellPosition.CellIndex
+            End If
             If Row範囲 > gmrGrid.CurrentCellPosition.RowIndex Then
                 intWorkRow = gmrGrid.CurrentCellPosition.RowIndex
                 intWorkRowEnd = Row範囲
