@@ -26,6 +26,7 @@ Partial Public Class SKYD300YF0
             If Fnc_INI_Program() Then
                 FLG_終了確認不要 = True
                 Me.Close()
+                Exit Sub
             End If
 
             'フォームの初期化
@@ -422,6 +423,7 @@ Partial Public Class SKYD300YF0
                             ' An invalid 水F keeps the caret in place. A valid one moves on within
                             ' the same row.
                             If Fnc_CHK_G水F(G_No) Then
+                                FLG_Gridチェック済 = False
                                 SelectText(Me)
                                 Exit Sub
                             Else
