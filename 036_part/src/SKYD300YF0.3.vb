@@ -185,9 +185,11 @@ Partial Public Class SKYD300YF0
         '学校コード存在チェック
         If [Enum].IsDefined(GetType(enm合計学校コード), intSCHCODE) Then
             gct学校名.Text = "【" & ObjToStr([Enum].ToObject(GetType(enm合計学校コード), intSCHCODE)).TrimEnd() & "】"
-            ' The status is not checked. When no row is found, Pint読込学校コード is left at 0 and later
-            ' reads use 0.
-            Fnc_DB_Get最小学校コード(Pint読込学校コード)
+            ' When no row is found or the lookup fails, the check fails.
+            If Fnc_DB_Get最小学校コード(Pint読込学校コード) <> ItsAppBase.SysConst.Returns.cstttnNml Then
+                gcn学校コード.Focus()
+                Return ItsAppBase.SysConst.Returns.cstttnErr
+            End If
             Pint合計指定F = 1
         Else    '通常の学校の場合
             Using objFDSCHOOLHD As New FDSCHOOLHD
