@@ -140,6 +140,19 @@ Public Class SKYD300YTests
         End Using
     End Sub
 
+    ''' <summary>A dish's leftover set to 0 kg (F6 in kg mode) gets a per-person value of 0, not the one read.</summary>
+    <Fact>
+    Public Sub 入力_kgを0にした料理は一人量も0になる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD300YF0 = 画面()
+            ヘッダー(frm, #1/12/2027#, 1)
+            Enter(frm, "Head4_Controls_KeyDown", "gcn残菜合計")
+            押す(frm, "gcb実行")
+            明細(frm).Rows(1).Cells("gcn残菜量").Value = 0D
+            押す(frm, "gcb実行")
+            Assert.Equal(0D, CDec(明細(frm).Rows(1).Cells("gcn一人量").Value))
+        End Using
+    End Sub
+
     ''' <summary>F12 switches the entry from kg to percent and back.</summary>
     <Fact>
     Public Sub 切替_kgと率の入力を切り替える()

@@ -526,7 +526,7 @@ Partial Public Class SKYD300YF0
             If gmrGrid.Rows.Count > 0 Then
                 intRowLim = gmrGrid.Rows.Count - 1
             Else
-                intRowLim = 0
+                intRowLim = -1
             End If
         Else
             intRow = intRIndex
@@ -772,16 +772,16 @@ Partial Public Class SKYD300YF0
                 dec残菜量 = 0
                 If dec一人量 <> 0 Then
                     ' Grams per person times attendance, converted to kg: 25 g × 400 people / 1000
-                    ' = 10.00 kg. Rows whose per-person value is 0 keep their previous 残菜量.
+                    ' = 10.00 kg. Rows whose per-person value is 0 get 0 kg.
                     ' Attendance comes from Pint実施人員, not the gcn実施人員 control.
                     dec残菜量 = ItsAppBase.SysValope.NumRound((dec一人量 * Pint実施人員) / 1000, 2)
-                    drwRow.BeginEdit()
-                    Try
-                        drwRow("残菜量") = dec残菜量
-                    Finally
-                        drwRow.EndEdit()
-                    End Try
                 End If
+                drwRow.BeginEdit()
+                Try
+                    drwRow("残菜量") = dec残菜量
+                Finally
+                    drwRow.EndEdit()
+                End Try
             Next
         End Using
     End Sub
@@ -806,7 +806,7 @@ Partial Public Class SKYD300YF0
                 dec残菜量 = ItsAppBase.SysValope.ObjToDec(drwRow("残菜量"))
 
                 dec一人量 = 0
-                ' Rows with 0 kg leave their earlier 一人量 untouched.
+                ' Rows with 0 kg get an 一人量 of 0.
                 If dec残菜量 <> 0 Then
                     If Pint実施人員 <> 0 Then
                         ' Kilograms turned into grams per person: 10.00 kg × 1000 / 400 = 25.00 g.
@@ -821,14 +821,14 @@ Partial Public Class SKYD300YF0
                             dec一人量 = 999.99D
                         End If
                     End If
-
-                    drwRow.BeginEdit()
-                    Try
-                        drwRow("一人量") = dec一人量
-                    Finally
-                        drwRow.EndEdit()
-                    End Try
                 End If
+
+                drwRow.BeginEdit()
+                Try
+                    drwRow("一人量") = dec一人量
+                Finally
+                    drwRow.EndEdit()
+                End Try
             Next
         End Using
     End Sub
