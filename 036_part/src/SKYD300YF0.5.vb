@@ -20,60 +20,19 @@ Partial Public Class SKYD300YF0
     Private Sub Sub_CALC_一人量_率()
         '計算：一人量 
         Dim dt As DataTable = DirectCast(gmrGrid.DataSource, DataTable)
-        Try
-            Dim dr As DataRow
-            ' Rows are read by grid row position, so the grid and the table must keep the same row
-            ' order and count.
-            For I As Integer = 0 To gmrGrid.Rows.Count - 1
-                dr = dt.Rows(I)
-                Dim rate As Decimal = ObjToDec(dr("率"))
-                Dim amt1 As Decimal = ObjToDec(dr("一人当配給量"))
-                Dim calc As Decimal = 0
-                ' Rows with a rate of 0 are not written, so their 一人量 keeps its earlier value.
-                If rate <> 0 Then
-                    ' Example: 一人当配給量 50 at rate 30 gives 50 × 30 / 100 = 15.00.
-                    calc = NumRound(amt1 * (rate / 100), 2)
-                    ' Results beyond ±999.99 are clamped to that bound, so 1234.5 becomes 999.99.
-                    If calc > 999.99D OrElse calc < -999.99D Then
-                        If calc < 0 Then
-                            calc = -999.99D
-                        Else
-                            calc = 999.99D
-                        End If
-                    End If
-                    dr.BeginEdit()
-                    Try
-                        dr("一人量") = calc
-                    Finally
-                        dr.EndEdit()
-                    End Try
-                End If
-            Next
-        Finally
-            If dt IsNot Nothing Then
-                DirectCast(dt, IDisposable).Dispose()
-            End If
-        End Try
-    End Sub
-
-    Private Sub Sub_CALC_率()
-        '計算：率
-        Dim dt As DataTable = DirectCast(gmrGrid.DataSource, DataTable)
-        Try
-            Dim dr As DataRow
-            For I As Integer = 0 To gmrGrid.Rows.Count - 1
-                dr = dt.Rows(I)
-                Dim amt1 As Decimal = ObjToDec(dr("一人当配給量"))
-                Dim amt2 As Decimal = ObjToDec(dr("残菜量"))
-                Dim amt3 As Decimal = amt1 * Pint実施人員
-                Dim calc As Decimal = 0
-                ' With no people served or no per-person amount, the rate stays 0 instead of
-                ' dividing by zero.
-                If amt3 <> 0 Then
-                    ' Leftover is scaled by 1000 against the total served. Example: 50 × 100
-                    ' people = 5000, and a leftover of 1.5 gives 1.5 × 1000 × 100 / 5000 = 30.00.
-                    calc = NumRound(amt2 * 1000 * 100 / amt3, 2)
-                End If
+        Dim dr As DataRow
+        ' Rows are read by grid row position, so the grid and the table must keep the same row
+        ' order and count.
+        For I As Integer = 0 To gmrGrid.Rows.Count - 1
+            dr = dt.Rows(I)
+            Dim rate As Decimal = ObjToDec(dr("率"))
+            Dim amt1 As Decimal = ObjToDec(dr("一人当配給量"))
+            Dim calc As Decimal = 0
+            ' Rows with a rate of 0 are not written, so their 一人量 keeps its earlier value.
+            If rate <> 0 Then
+                ' Example: 一人当配給量 50 at rate 30 gives 50 × 30 / 100 = 15.00.
+                calc = NumRound(amt1 * (rate / 100), 2)
+                ' Results beyond ±999.99 are clamped to that bound, so 1234.5 becomes 999.99.
                 If calc > 999.99D OrElse calc < -999.99D Then
                     If calc < 0 Then
                         calc = -999.99D
@@ -83,16 +42,45 @@ Partial Public Class SKYD300YF0
                 End If
                 dr.BeginEdit()
                 Try
-                    dr("率") = calc
+                    dr("一人量") = calc
                 Finally
                     dr.EndEdit()
                 End Try
-            Next
-        Finally
-            If dt IsNot Nothing Then
-                DirectCast(dt, IDisposable).Dispose()
             End If
-        End Try
+        Next
+    End Sub
+
+    Private Sub Sub_CALC_率()
+        '計算：率
+        Dim dt As DataTable = DirectCast(gmrGrid.DataSource, DataTable)
+        Dim dr As DataRow
+        For I As Integer = 0 To gmrGrid.Rows.Count - 1
+            dr = dt.Rows(I)
+            Dim amt1 As Decimal = ObjToDec(dr("一人当配給量"))
+            Dim amt2 As Decimal = ObjToDec(dr("残菜量"))
+            Dim amt3 As Decimal = amt1 * Pint実施人員
+            Dim calc As Decimal = 0
+            ' With no people served or no per-person amount, the rate stays 0 instead of
+            ' dividing by zero.
+            If amt3 <> 0 Then
+                ' Leftover is scaled by 1000 against the total served. Example: 50 × 100
+                ' people = 5000, and a leftover of 1.5 gives 1.5 × 1000 × 100 / 5000 = 30.00.
+                calc = NumRound(amt2 * 1000 * 100 / amt3, 2)
+            End If
+            If calc > 999.99D OrElse calc < -999.99D Then
+                If calc < 0 Then
+                    calc = -999.99D
+                Else
+                    calc = 999.99D
+                End If
+            End If
+            dr.BeginEdit()
+            Try
+                dr("率") = calc
+            Finally
+                dr.EndEdit()
+            End Try
+        Next
     End Sub
 
     '*****************************************************************
