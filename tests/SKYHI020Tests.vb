@@ -78,6 +78,38 @@ Public Class SKYHI020Tests
         End Try
     End Sub
 
+    ''' <summary>A Sunday's foods go to the week's last block (AK to AP), as its weekday's do.</summary>
+    <Fact>
+    Public Sub Export_日曜日の食品は最後の欄に書く()
+        Dim ci As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("ja-JP")
+        Try
+            起動("SKYHI020")
+            File.Delete(出力())
+            ' The menu of Friday the 15th is served on Sunday the 17th instead.
+            Dim dtDays As DataTable = 日別(), dtLines As DataTable = 明細()
+            For Each dr As DataRow In dtDays.Select("SDKYMD = #1/15/2027#")
+                dr("SDKYMD") = #1/17/2027# : dr("曜日") = "日"
+            Next
+            For Each dr As DataRow In dtLines.Select("SDMYMD = #1/15/2027#")
+                dr("SDMYMD") = #1/17/2027# : dr("曜日") = "日"
+            Next
+            Using dlg As New ダイアログ応答, ec As New SKYHI020_EC0
+                Assert.Equal(SysConst.Returns.ProcOK, ec.Export(ヘッダー(), dtDays, dtLines))
+            End Using
+            Using wb As New XLWorkbook(出力())
+                Dim ws As IXLWorksheet = wb.Worksheet("2027.01.12～")
+                Assert.Equal("1月17日", ws.Cell("AK3").GetString)
+                ' The 13th (Wednesday, M to R) has the same menu.
+                Assert.NotEqual("", ws.Cell("N10").GetString)
+                Assert.Equal({"N10", "O10", "P10"}.Select(Function(a) ws.Cell(a).GetString).ToArray,
+                             {"AL10", "AM10", "AN10"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+            End Using
+        Finally
+            Thread.CurrentThread.CurrentCulture = ci
+        End Try
+    End Sub
+
     ''' <summary>An empty main table writes no sheet and ends with the class's error result.</summary>
     <Fact>
     Public Sub Export_空の表は書かずにエラーを返す()

@@ -366,6 +366,9 @@ Public Class SKYHI020_EC0
                             dvwSubDT.RowFilter = "SDMYMD >= '" & dtmmin.ToString & "' AND " & "SDMYMD <= '" & dtmmax.ToString & "'"
                             dataSubTable = dvwSubDT.ToTable
 
+                            If objSheet IsNot Nothing Then
+                                PobjEXCEL.Fnc_Release_Object(objSheet, ItsEditFile.Excel.ReleaseCOM.FinalRelease)
+                            End If
                             objSheet = objSheets.Item(strNAME1)
                             objSheet.Select()
 
@@ -400,6 +403,9 @@ Public Class SKYHI020_EC0
                     objSheetOrg.Delete()
                     objExcel.DisplayAlerts = True
 
+                    If objSheet IsNot Nothing Then
+                        PobjEXCEL.Fnc_Release_Object(objSheet, ItsEditFile.Excel.ReleaseCOM.FinalRelease)
+                    End If
                     objSheet = objSheets.Item(1)
                     objSheet.Select()
 
@@ -860,7 +866,7 @@ Public Class SKYHI020_EC0
             Dim int開始行 As Integer = CintMeisaiTopRow - 3
             Dim int終了行 As Integer = int列数 + 10
 
-            objRange = objSheet.Range("A" & int開始行 & ":AI" & int終了行)
+            objRange = objSheet.Range("A" & int開始行 & ":AP" & int終了行)
 
             objRange.Value = obj食品
         Finally
@@ -877,9 +883,8 @@ Public Class SKYHI020_EC0
 
     Private Sub Sub_Set_明細データ(ByVal objヘッダー As clsヘッダー, ByVal drRow As DataRow, ByVal dtDT_RYO As DataTable, ByVal dttSub As DataTable, ByRef obj食品(,) As Object)
 
-        ' The empty Catch means any exception, such as a Decimal division by zero in the quantity
-        ' formulas, stops filling this day's remaining items without a message. Rows already
-        ' written are kept.
+        ' Any exception, such as a Decimal division by zero in the quantity formulas, is passed
+        ' on to the caller, which reports it.
         Try
 
             Dim j As Integer = 0
@@ -970,6 +975,7 @@ Public Class SKYHI020_EC0
             Next
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
@@ -1034,7 +1040,11 @@ Public Class SKYHI020_EC0
 
             Dim decGRSU1 As Decimal = Fnc_Get_重量(decGRSU, decKOSU, decHAIKI)
 
-            Dim decTANKA2 As Decimal = Fnc_Get_単価(decGRSU, decKOSU, decHAIKI, ObjToStr(drFOD.Item("KIKKBN1")).Trim, drFOD)
+            Dim decTANKA2 As Decimal = 0
+            Dim strKIKKBN1 As String = ObjToStr(drFOD.Item("KIKKBN1")).Trim
+            If (strKIKKBN1 <> "" AndAlso ObjToDec(drFOD.Item("KIKIRISU")) <> 0) OrElse (strKIKKBN1 = "" AndAlso decHAIKI <> 100) Then
+                decTANKA2 = Fnc_Get_単価(decGRSU, decKOSU, decHAIKI, strKIKKBN1, drFOD)
+            End If
 
             Dim str食品名称 As String = String.Empty
             Dim dcm総食品総重量 As Decimal = 0.0
@@ -1239,7 +1249,8 @@ Public Class SKYHI020_EC0
             If dcm人数 <> 0 Then
                 ' Later groups with the same KYOKIKSU are folded into this row. Their head counts
                 ' are added here and then zeroed, so the check above skips them. Each fold also
-                ' lowers int総明細数 by one, and the row-advance check below compares against it.
+                ' lowers int総明細数 by one. The row-advance check below looks for a later group
+                ' with people left.
                 For j2 As Integer = j + 1 To int明細本数 - 1
                     If dcm給食数2 = ObjToDec(drFOD("KYOKIKSU" & ((j2 + 1) * int係数体 - (int係数体 - 1)))) Then
                         dcm人数 = dcm人数 + ObjToDec(objNINZU(j2))
@@ -1288,7 +1299,7 @@ Public Class SKYHI020_EC0
                     obj明細(int列位置 + 5, int明細位置) = drFOD("SIRRYAKUNM").ToString
                 End If
 
-                If j <> int総明細数 - 1 Then
+                If Fnc_後続明細あり(objNINZU, j) Then
                     int明細位置 = int明細位置 + 1
                     If int明細位置 > Pint明細数 Then
                         If obj明細.GetLength(1) - 1 < int明細位置 Then
@@ -1302,6 +1313,15 @@ Public Class SKYHI020_EC0
 
 
     End Sub
+
+    Private Function Fnc_後続明細あり(ByVal objNINZU() As Object, ByVal j As Integer) As Boolean
+        For k As Integer = j + 1 To objNINZU.Length - 1
+            If ObjToDec(objNINZU(k)) <> 0 Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' Net weight after the waste percent, e.g. 200 with 15 gives 170. With no piece count the
