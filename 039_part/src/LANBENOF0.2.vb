@@ -261,7 +261,7 @@ Partial Public Class LANBENOF0
         Me.gcn予定数量5_3.SingleBorderColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(153, Byte), Integer), CType(CType(102, Byte), Integer))
         Me.gcn予定数量5_3.Size = New System.Drawing.Size(55, 24)
         Me.gcn予定数量5_3.Spin.AllowSpin = False
-        Me.gcn予定数量5_3.TabIndex = CintPageRowNum
+        Me.gcn予定数量5_3.TabIndex = 41
         Me.gcn予定数量5_3.Value = New Decimal(New Integer() {1234, 0, 0, 0})
         Me.gcn予定数量5_3.ValueSign = GrapeCity.Win.Editors.ValueSignControl.Positive
         '
