@@ -397,7 +397,7 @@ Partial Class LANBENOF0
         Me.gcn食数計2.HighlightText = True
         Me.gcn食数計2.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.gcn食数計2.Location = New System.Drawing.Point(577, 74)
-        Me.gcn食数計2.MaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
+        Me.gcn食数計2.MaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.gcn食数計2.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.gcn食数計2.Name = "gcn食数計2"
         Me.gcn食数計2.NegativeColor = System.Drawing.Color.Black
