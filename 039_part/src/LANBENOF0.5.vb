@@ -173,6 +173,7 @@ Partial Public Class LANBENOF0
                     SysMsg.MessageDsp()
                     FLG_終了確認不要 = True     '終了時にＯＫ　ＮＧのメッセージを表示しないための処理
                     Me.Close()
+                    Exit Sub
             End Select
             '// ==========================================================================================
             gcn予定数量0_2.MaxValue = 9999
@@ -421,8 +422,14 @@ Partial Public Class LANBENOF0
                 gcnスケジュールNo.Value = intコード
                 ' Runs the same check as pressing Enter, so a number picked from the list is
                 ' validated the same way as a typed one.
-                Call Fnc_CHK_スケジュールNO(True)
-                gcn印刷範囲日FR.Focus()
+                If Fnc_CHK_スケジュールNO(True) <> SysConst.Returns.Success Then
+                    SysMsg.MessageID = 1006
+                    SysMsg.MessageItem1 = "試案番号が未登録か、摘要年月が一致しません。"
+                    SysMsg.MessageItem2 = CstrTitleText
+                    SysMsg.MessageDsp()
+                Else
+                    gcn印刷範囲日FR.Focus()
+                End If
             End If
         End If
         Call ControlSettings.SelectText(Me)
@@ -507,9 +514,16 @@ Partial Public Class LANBENOF0
                     End Using
 
 
-                ' This case is tested only when the first case is false. It runs the main query
-                ' again into dtPrn, and only a Failure result leaves early.
-                Case Fnc_DB_Get対象データ(dtPrn) = SysConst.Returns.Failure
+                ' No rows in the range: nothing to export, so it leaves early.
+                Case dtDel.Rows.Count = 0
+                    Exit Sub
+
+                ' This case runs only when the detail query did not succeed. It shows a message
+                ' and leaves early.
+                Case Else
+                    SysMsg.MessageID = 2013
+                    SysMsg.MessageItem1 = "印刷データの読込"
+                    SysMsg.MessageDsp()
                     Exit Sub
             End Select
 
