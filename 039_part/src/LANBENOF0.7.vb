@@ -497,9 +497,9 @@ Partial Public Class LANBENOF0
                 Dim dttMeisai As DataTable = Nothing
                 Select Case intVersion
                     Case 0 '全員
-                        dvDV.RowFilter = "SIMSCODE = '" & strShokuhinCode & "' AND SIMRCODE = 0 AND SIMTAIKB = 1"
+                        dvDV.RowFilter = "SIMSCODE = '" & strShokuhinCode & "' AND SIMRCODE = 0 AND (SIMTAIKB = 1 OR SIMTAIKB = 2)"
                     Case 1 '給食・中食
-                        dvDV.RowFilter = "SIMSCODE = '" & strShokuhinCode & "' AND SIMRCODE = 0 AND (SIMTAIKB = 2 OR SIMTAIKB = 3)"
+                        dvDV.RowFilter = "SIMSCODE = '" & strShokuhinCode & "' AND SIMRCODE = 0 AND (SIMTAIKB = 3 OR SIMTAIKB = 4)"
                     Case 2 '教職員
                         dvDV.RowFilter = "SIMSCODE = '" & strShokuhinCode & "' AND SIMRCODE = 0 AND SIMTAIKB = 4"
                 End Select
