@@ -388,9 +388,9 @@ Partial Public Class LANBENOF0
 
                 '2020/05/18 単位2は使わなくする
                 If ObjToStr(drRow("TANI1")).Trim <> "" Then
-                    obj明細(15, int明細位置) = ObjToStr(drRow("TANI1"))
+                    obj明細(15, lngDspROW) = ObjToStr(drRow("TANI1"))
                 Else
-                    obj明細(15, int明細位置) = ObjToStr(drRow("TANI2"))
+                    obj明細(15, lngDspROW) = ObjToStr(drRow("TANI2"))
                 End If
 
             End If
