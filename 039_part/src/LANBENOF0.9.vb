@@ -62,7 +62,7 @@ Partial Public Class LANBENOF0
         End Select
 
         '食品名
-        obj明細(intIndex, int明細位置) = "　　" & ItsAppBase.SysValope.ObjToStr(drFOD("FODNAME"))
+        obj明細(0, int明細位置) = "　　" & ItsAppBase.SysValope.ObjToStr(drFOD("FODNAME"))
 
 
         For intLOOP As Integer = 0 To intLOOP1 - 1
