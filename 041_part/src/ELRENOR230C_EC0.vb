@@ -511,9 +511,10 @@ Public Class ELRENOR230C_EC0
         '算定日（年月日）
         Try
             objRange = objSheet.Range(CStr("D" & intRow2.ToString))
-            ' Unlike the grouping code, CDate has no fallback here. An SDKYMD that is not a date
-            ' throws and ends the export with the system error message.
-            objRange.Value = CDate(dtrDR("SDKYMD")).ToString("M月 d日 dddd")
+            ' As in the grouping code, an SDKYMD that is not a date falls back to CdtmErr_日付.
+            Dim dtmSDKYMD As Date
+            If ObjTryToDate(dtrDR("SDKYMD"), dtmSDKYMD) <> Returns.Success Then dtmSDKYMD = CdtmErr_日付
+            objRange.Value = dtmSDKYMD.ToString("M月 d日 dddd")
         Finally
             Try
                 PobjEXCEL.Fnc_Release_Object(objRange, Excel.ReleaseCOM.FinalRelease)
