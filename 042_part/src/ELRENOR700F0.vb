@@ -513,7 +513,7 @@ Public Class ELRENOR700F0
 
                         For j As Integer = 1 To intAddRowNum
                             Dim dr As DataRow = DT_Report.NewRow()
-                            dr("総行") = DT_Report.Rows.Count + j
+                            dr("総行") = DT_Report.Rows.Count + 1
                             dr("行") = j
                             ' Every padding row records how many padding rows were added.
                             dr("最大行") = intAddRowNum
@@ -680,10 +680,10 @@ Public Class ELRENOR700F0
         If Fnc_CHK_摘要年() <> 0 Then Return Returns.致命的なエラー
         If Fnc_CHK_摘要月() <> 0 Then Return Returns.致命的なエラー
 
-        ' Year and month are each tested against both parameter months separately, so year 1 with
-        ' month 2 also passes. A mismatch stops the run with focus on the year and no message.
-        bln摘出条件変更 = (gcn摘要年.Value <> m_year1 And gcn摘要年.Value <> m_year2) Or
-                          (gcn摘要月.Value <> m_month1 And gcn摘要月.Value <> m_month2)
+        ' Year and month must match one parameter month as a pair. A mismatch stops the run with
+        ' focus on the year and no message.
+        bln摘出条件変更 = Not ((gcn摘要年.Value = m_year1 And gcn摘要月.Value = m_month1) Or
+                          (gcn摘要年.Value = m_year2 And gcn摘要月.Value = m_month2))
         If bln摘出条件変更 Then
             gcn摘要年.Focus()
             Return Returns.致命的なエラー
