@@ -86,6 +86,21 @@ Public Class ELRENOR700Tests
         End Using
     End Sub
 
+    ''' <summary>The trial's 44 lines fill two pages of 32: each page's header carries its own page number.</summary>
+    <Fact>
+    Public Sub EXCEL表_各ページに頁番号を書く()
+        Dim strFile As String = Path.Combine(Common.KONPath, Common.v8ExcelName)
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As ELRENOR700F0 = 画面()
+            strFile = Path.Combine(Common.KONPath, Common.v8ExcelName)
+            If File.Exists(strFile) Then File.Delete(strFile)
+            押す(frm, "gcbEXCEL表")
+        End Using
+        Using wb As New XLWorkbook(strFile)
+            Dim ws As IXLWorksheet = wb.Worksheet("Sheet1")
+            Assert.Equal({"1", "2"}, {"AI2", "AI37"}.Select(Function(a) ws.Cell(a).GetString).ToArray)
+        End Using
+    End Sub
+
     ''' <summary>A trial code that does not exist in the month is refused: nothing is read, the focus goes back to it.
     ''' The search fills the code and the trial's month.</summary>
     <Fact>

@@ -668,6 +668,7 @@ Public Class ELRENOR700_EC0
     Private Sub Sub_Copy_ページ(ByVal objSheets As Object, ByVal intPage As Integer)
 
         Dim objTemplate As Object
+        Dim objPageNo As Object
         Dim objSheet As Object
         Dim intRow As Integer
 
@@ -681,6 +682,10 @@ Public Class ELRENOR700_EC0
             ' The destination is one row, and Excel pastes all 35 template rows starting from it.
             objTemplate.Copy(objSheet)
 
+            'ページ番号
+            objPageNo = objSheets.Item("Sheet1").Range("AI" & (intRow + 1).ToString)
+            objPageNo.Value = intPage + 1
+
         Finally
             Try
                 Me.PobjEXCEL.Fnc_Release_Object(objSheet, ItsEditFile.Excel.ReleaseCOM.Release)
@@ -688,6 +693,10 @@ Public Class ELRENOR700_EC0
             End Try
             Try
                 Me.PobjEXCEL.Fnc_Release_Object(objTemplate, ItsEditFile.Excel.ReleaseCOM.Release)
+            Catch ex As Exception
+            End Try
+            Try
+                Me.PobjEXCEL.Fnc_Release_Object(objPageNo, ItsEditFile.Excel.ReleaseCOM.Release)
             Catch ex As Exception
             End Try
         End Try
