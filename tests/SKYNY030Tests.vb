@@ -110,6 +110,22 @@ Public Class SKYNY030Tests
         End Using
     End Sub
 
+    ''' <summary>A sheet whose second page lacks its category is refused, and the first page's prices are not saved.</summary>
+    <Fact>
+    Public Sub 取込_見積分類のない頁がある見積依頼書は何も保存しない()
+        Using bk As New 退避("FDKAIJI"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYNY030F0 = 画面()
+            Dim strFile As String = Path.Combine(Path.GetTempPath(), "見積依頼書_分類なし.xlsx")
+            Using wb As New ClosedXML.Excel.XLWorkbook(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", "見積依頼書.xlsx"))
+                wb.Worksheet(1).Cell("B34").Clear()
+                wb.SaveAs(strFile)
+            End Using
+            dlg.操作 = Sub(f) If f.Text = "開く" Then ファイル指定(f, strFile)
+            部品(Of Button)(frm, "gcbフロッピーデータ取込").PerformClick()
+            Assert.Contains(dlg.表示, Function(x) x.Contains("見積依頼書（Excel）に見積分類のデータが存在しません。"))
+            Assert.Null(単価(1, 1, 1))
+        End Using
+    End Sub
+
     ''' <summary>An unknown category or bidder and a missing bidder are refused with the field named; the search
     ''' dialogs fill the codes (answered on their first row).</summary>
     <Fact>

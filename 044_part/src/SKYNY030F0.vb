@@ -1071,10 +1071,13 @@ Public Class SKYNY030F0
 
                 Catch ex As System.Exception
 
+                    Call ItsAppBase.Common.ErrMsgDsp(ex)
+                    Exit Sub
+
                 End Try
             End Using
-            ' Runs after every confirmed save, successful or not, and resets the screen without a
-            ' second confirmation.
+            ' Runs after every confirmed save that returns, successful or not, and resets the screen
+            ' without a second confirmation.
             Call Sub_ACT_取消(False)
             '***********************処理終了
         End If
@@ -1148,7 +1151,8 @@ Public Class SKYNY030F0
             '***　ファイル選択と読込み処理　***
 
             '-- Open明細の設定                      テキスト選択ボックス表示
-            With New System.Windows.Forms.OpenFileDialog()
+            Using dlgOpen As New System.Windows.Forms.OpenFileDialog()
+            With dlgOpen
 
                 '-- 原本ファイル名ｾｯﾄ -------------------------------------------------------------------------------------
                 .FileName = ItsAppBase.Common.v8ExcelName
@@ -1185,6 +1189,7 @@ Public Class SKYNY030F0
                     Exit Sub
                 End If
             End With
+            End Using
 
             '読込処理
             Using Form As New ItsEditFile.Excel
@@ -1328,10 +1333,16 @@ Public Class SKYNY030F0
                         ' buffer is cleared. Otherwise they would be saved under the new code.
                         If int見積分類コード <> int_比較用 Then
                             '見積分類コードが変わった為、登録していないデータの登録を行う
-                            Call Fnc_DB_Set見積開示情報(int_比較用, _
+                            If Fnc_DB_Set見積開示情報(int_比較用, _
                                             int応札業者コード, _
                                             dttSIR, _
-                                            objDA)
+                                            objDA) <> ItsAppBase.SysConst.Returns.ExitSuccess Then
+                                'SQL文が失敗しました。処理中止
+                                ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.SYS2009
+                                Call ItsAppBase.SysMsg.MessageDsp()
+                                chkError = True
+                                Exit Do
+                            End If
 
                             int_比較用 = int見積分類コード
 
@@ -1398,10 +1409,13 @@ Public Class SKYNY030F0
                 End If
 
                 '見積開示の内容を登録
-                Dim enmReturn As ItsAppBase.SysConst.Returns = Fnc_DB_Set見積開示情報(int_比較用, _
-                                                                                      int応札業者コード, _
-                                                                                      dttSIR, _
-                                                                                      objDA)
+                Dim enmReturn As ItsAppBase.SysConst.Returns = -1
+                If chkError = False Then
+                    enmReturn = Fnc_DB_Set見積開示情報(int_比較用, _
+                                                      int応札業者コード, _
+                                                      dttSIR, _
+                                                      objDA)
+                End If
 
                 'エラーチェック
                 If chkError = False And cnt1 = 0 Then
@@ -1412,8 +1426,8 @@ Public Class SKYNY030F0
                     chkError = True
                 End If
 
-                ' The completion message depends only on this final save. Results of the saves
-                ' made on category changes inside the loop are not looked at.
+                ' The completion message depends on this final save. A failed save made on a
+                ' category change inside the loop ends the import with an error instead.
                 If enmReturn = ItsAppBase.SysConst.Returns.ExitSuccess Then
                     If chkError = False Then
                         ItsAppBase.SysMsg.MessageID = ItsAppBase.SysMsg.ID.SYS5901
