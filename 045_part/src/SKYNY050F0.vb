@@ -461,6 +461,7 @@ Public Class SKYNY050F0
                     ' This flag lets FormClosing close without asking for confirmation.
                     FLG_起動エラー = True
                     Call Me.Close()
+                    Exit Sub
 
             End Select
             cntHead.Enabled = True
@@ -967,7 +968,7 @@ Public Class SKYNY050F0
                             SysMsg.MessageDsp()
                     End If
                 Catch ex As Exception
-
+                    Call ErrMsgDsp(ex)
                 Finally
                     FLG_Fkey = False
 
@@ -985,6 +986,7 @@ Public Class SKYNY050F0
             If FLG_Fkey Then
                 Sub_ACT_読込()
                 FLG_Fkey = False
+                FLG_一括選定 = False
                 Sub_SET_Buttom()
             End If
         End If
