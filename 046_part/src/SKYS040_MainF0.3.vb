@@ -495,6 +495,7 @@ Partial Public Class SKYS040_MainF0
                 ' confirmation.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             ControlSettings.SetIniForm(Me, GcStylePlus1)
