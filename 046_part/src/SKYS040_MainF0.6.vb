@@ -104,11 +104,11 @@ Partial Public Class SKYS040_MainF0
 
             '表示
             Dim str参照コード As String = gctH食品コード.Text.TrimEnd
-            ' The code box is captured above, before it can be overwritten here, so the tender
-            ' check further down uses the code that was on screen before this load, not the loaded
-            ' FODKEY.
+            ' The code box is captured above and taken again after it is overwritten here, so the
+            ' tender check further down uses the same code that Sub_SET_BEnabled reads.
             If blnHset = True Then
                 gctH食品コード.Text = SysValope.ObjToStr(.Item("FODKEY"))
+                str参照コード = gctH食品コード.Text.TrimEnd
                 ' Clearing the reference code lets the check below fill it from FODCOPY5TEI. When
                 ' blnHset is False, a reference code already on screen is kept.
                 gctH参照コード.Text = String.Empty
