@@ -985,6 +985,7 @@ Public Class SKYS050_MainF0
                 SysMsg.MessageID = SysMsg.ID.Ams2009
                 SysMsg.MessageDsp()
             End If
+            Exit Sub
         End If
 
         ' False keeps the food code text, so the same code can be entered again at once.
