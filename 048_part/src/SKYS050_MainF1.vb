@@ -80,6 +80,7 @@ Public Class SKYS050_MainF1
                 Case Keys.F9
                     gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
             End Select
             e.Handled = True
