@@ -190,6 +190,7 @@ Partial Public Class SKYS060_MainF0
                 ' Makes FormClosing skip the exit confirmation and dispose directly.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
             '#####フォームのINIファイル読込#################################
             SetIniForm(Me, GcStylePlus1)
