@@ -339,6 +339,7 @@ Partial Public Class SKYW012YF0
                 ' directly.
                 FLG_終了確認不要 = True         ' 終了確認メッセージ表示無
                 Me.Close()
+                Exit Sub
             End If
 
             '-----------------------------------------------------------------------
@@ -959,7 +960,6 @@ Partial Public Class SKYW012YF0
                 '-----------------------------------------------------------------------
                 '--処理抑止   (これがないとGridのデフォルト動作が始まる)
                 '-----------------------------------------------------------------------
-                FLG_Gridチェック済 = True ' エンター時のCellValidatingイベントが重複しチェックを省く為にON
                 ' Handled stops the grid's own Enter movement. The cursor is moved further down
                 ' only after the check for this cell passes.
                 e.Handled = True
@@ -1001,6 +1001,7 @@ Partial Public Class SKYW012YF0
                     Case "gcn納入先コード"
                         If Fnc_CHK_B納入先コード(RowNo, True, True) <> Returns.処理正常 Then Exit Sub
                 End Select
+                FLG_Gridチェック済 = True ' エンター時のCellValidatingイベントが重複しチェックを省く為にON
                 '-----------------------------------------------------------------------
                 '--入力エラーで無い場合，カーソル移動
                 '-----------------------------------------------------------------------
