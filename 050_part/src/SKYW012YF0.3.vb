@@ -614,7 +614,7 @@ Partial Public Class SKYW012YF0
                                     ' NAME（入力チェック含む）の表示
                                     Fnc_CHK_H食品コードFR(False)
                                 Case sender Is gct食品コードTO
-                                    gct食品コードTO.Text = Str食品コードFr
+                                    gct食品コードTO.Text = Str食品コードTo
                                     ' NAME（入力チェック含む）の表示
                                     Fnc_CHK_H食品コードTO(False)
                             End Select
