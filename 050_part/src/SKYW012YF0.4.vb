@@ -170,7 +170,7 @@ Partial Public Class SKYW012YF0
         Dim objRow As DataRow
         Dim dtm使用日 As DateTime
 
-        Using objTable As DataTable = DirectCast(gmrGrid.DataSource, DataTable)
+        Dim objTable As DataTable = DirectCast(gmrGrid.DataSource, DataTable)
             ' The grid row index is used directly as the DataTable row index, so both must list
             ' rows in the same order.
             objRow = objTable.Rows(intRow)
@@ -190,7 +190,6 @@ Partial Public Class SKYW012YF0
                 PList削除行KEY.Add(objKey)
             End If
             objTable.Rows.RemoveAt(intRow)
-        End Using
 
         ' If the last row was deleted, a new row is inserted at the same index so the focus move
         ' below has a row to land on. Example: 5 rows, delete index 4, index 4 is then refilled.
