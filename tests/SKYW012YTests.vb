@@ -159,6 +159,29 @@ Public Class SKYW012YTests
         End Using
     End Sub
 
+    ''' <summary>A row inserted with a use date but no food code is refused on save (F6): nothing is written.</summary>
+    <Fact>
+    Public Sub 更新_食品コードのない行は保存しない()
+        Using bk As New 退避("FDHACHU"), dlg As New ダイアログ応答(DialogResult.OK), frm As SKYW012YF0 = 画面(#1/12/2027#, #1/18/2027#)
+            部品(Of RadioButton)(frm, "grb表示区分_食品順").Checked = True
+            部品(Of Control)(frm, "gct食品コードFR").Text = "0000001"
+            部品(Of Control)(frm, "gct食品コードTO").Text = "0000001"
+            Enter(frm, "gct食品コードTO")
+            Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+            Dim lng件数 As Long = CLng(SQL("SELECT COUNT(*) FROM FDHACHU"))
+            セル移動(frm, 3, "gcd使用日")
+            部品(Of Button)(frm, "gcb挿入").PerformClick()
+            セル移動(frm, 3, "gcd使用日")
+            grd.Rows(3).Cells("gcd使用日").Value = #1/15/2027#
+            セル移動(frm, 3, "gcn発注数量")
+            grd.Rows(3).Cells("gcn発注数量").Value = 3D
+            セル移動(frm, 3, "gct備考")
+            部品(Of Button)(frm, "gcb更新").PerformClick()
+            Assert.Equal(lng件数, CLng(SQL("SELECT COUNT(*) FROM FDHACHU")))
+            Assert.Equal("食品コードがありません。再入力して下さい。", 部品(Of Control)(frm, "gcr案内メッセージ").Text)
+        End Using
+    End Sub
+
     ''' <summary>A multi-piece food (さば, 60 g a piece, 10 a pack) is saved (F6): its 一個当(g) is found in the specs and
     ''' the changed price is written back to its spec.</summary>
     <Fact>

@@ -255,12 +255,16 @@ Partial Public Class SKYW012YF0
             gcr案内メッセージ.Text = "明細の項目を訂正できます。"
         End If
 
-        ' An empty code shows the error marker in both name cells but still returns NomalEnd, so
-        ' the save check lets it pass.
+        ' An empty code shows the error marker in both name cells. It fails the check once the row
+        ' has a usage date, so a row still blank, such as the empty last row, can be left.
         If strFODCODE = String.Empty Then
             gmrGrid.Rows(intRowIndex).Cells("gct食品名").Value = Cstrエラー表示
             gmrGrid.Rows(intRowIndex).Cells("gct食品略名").Value = Cstrエラー表示
-            Return SysConst.Returns.NomalEnd
+            If gmrGrid.Rows(intRowIndex).Cells("gcd使用日").Value Is DBNull.Value Then Return SysConst.Returns.NomalEnd
+            If blnDspMessage Then
+                gcr案内メッセージ.Text = "食品コードがありません。再入力して下さい。"
+            End If
+            Return SysConst.Returns.ErrorEnd
 
         Else
 
