@@ -26,7 +26,7 @@ Partial Public Class SKYW012YF0
     ''' <remarks></remarks>
 #Region "Sub_挿入 : グリッド行の挿入"
     Private Sub Sub_挿入(ByVal intRowIndex As Integer)
-        Using objTable As DataTable = CType(gmrGrid.DataSource, DataTable)
+        Dim objTable As DataTable = CType(gmrGrid.DataSource, DataTable)
             Dim drowWork As DataRow
             drowWork = objTable.NewRow
             drowWork.BeginEdit()
@@ -43,7 +43,6 @@ Partial Public Class SKYW012YF0
             Else
                 objTable.Rows.Add(drowWork)
             End If
-        End Using
     End Sub
 #End Region
 
@@ -54,7 +53,7 @@ Partial Public Class SKYW012YF0
     ''' <remarks></remarks>
 #Region "Sub_SET_DataRow初期値 : 引数の行オブジェクトに初期値を設定する処理"
     Private Sub Sub_SET_DataRow初期値(ByRef dtrDR As DataRow)
-        Using dtbTable As DataTable = dtrDR.Table
+        Dim dtbTable As DataTable = dtrDR.Table
             For i As Integer = 0 To dtbTable.Columns.Count - 1
                 Dim gtypColumnType As Type
                 gtypColumnType = dtbTable.Columns(i).DataType
@@ -81,7 +80,6 @@ Partial Public Class SKYW012YF0
                         dtrDR(i) = DBNull.Value
                 End Select
             Next
-        End Using
     End Sub
 #End Region
 
