@@ -51,6 +51,7 @@ Partial Public Class ELRENOR100F0
             Case Keys.F9
                 gcb取消.PerformClick()
             Case Keys.F10
+                isF10_Processed = True
                 gcb終了.PerformClick()
         End Select
         ' Every registered key is marked handled, including F6 and F8, which have no case here.
