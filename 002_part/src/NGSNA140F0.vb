@@ -138,6 +138,7 @@ Public Class NGSNA140F0
                     Me.gcb取消.PerformClick()
                 Case Keys.F10
                     'F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
             End Select
 
