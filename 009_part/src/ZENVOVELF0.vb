@@ -153,6 +153,7 @@ Public Class ZENVOVELF0
                 Case Keys.F9
                     Me.gcb取消.PerformClick()  '取消
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()  '終了
             End Select
             e.Handled = True
