@@ -151,6 +151,7 @@ Public Class NGSM018NAF0
             Case Keys.F9
                 Me.gcb取消.PerformClick()
             Case Keys.F10
+                isF10_Processed = True
                 Me.gcb終了.PerformClick()
         End Select
 
