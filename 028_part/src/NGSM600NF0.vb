@@ -216,6 +216,7 @@ Partial Public Class NGSM600NF0
                     Me.gcb実行.PerformClick()
 
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
 
             End Select
