@@ -198,7 +198,7 @@ Public Class CKSM161A_EC0 : Implements System.IDisposable
                 Catch ex As Exception
                 End Try
                 Try
-                    wksWorkBook.Close()
+                    wksWorkBook.Close(False)
                     PobjEXCEL.Fnc_Release_Object(wksWorkBook, Excel.ReleaseCOM.FinalRelease)
                 Catch ex As Exception
                 End Try
