@@ -832,7 +832,7 @@ Public Class MYZMI120_EC0
                     'Exceptionは空で捕捉します
                 End Try
                 Try
-                    objWorkbook.Close()
+                    objWorkbook.Close(False)
                     PobjEXCEL.Fnc_Release_Object(objWorkbook)
                 Catch ex As Exception
                     'Exceptionは空で捕捉します
