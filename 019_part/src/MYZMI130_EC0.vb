@@ -360,7 +360,7 @@ Public Class MYZMI130_EC0
                 Try : PobjEXCEL.Fnc_Release_Object(objMI_APL, ItsEditFile.Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
                 ' The workbook is closed after SaveAs and before Quit. Each release has its own
                 ' Try, so one failure doesn't skip the rest and leave Excel running.
-                Try : objMISHEETS.Close() : PobjEXCEL.Fnc_Release_Object(objMISHEETS, ItsEditFile.Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
+                Try : objMISHEETS.Close(False) : PobjEXCEL.Fnc_Release_Object(objMISHEETS, ItsEditFile.Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
                 Try : PobjEXCEL.Fnc_Release_Object(objWORKBOOKS, ItsEditFile.Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
                 ' Quit comes last, after every object taken from the application has been
                 ' released.
