@@ -116,6 +116,7 @@ Public Class MYZMI140_EC0
                     Return Returns.Failure
                 End If
             Finally
+                objApp.DisplayAlerts = False
                 objBook.Close()
                 objApp.Quit()
             End Try
