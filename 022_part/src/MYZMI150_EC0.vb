@@ -183,7 +183,7 @@ Public Class MYZMI150_EC0
                 Catch ex As Exception
                 End Try
                 Try
-                    xlBook.Close()
+                    xlBook.Close(False)
                     PobjEXCEL.Fnc_Release_Object(Of Object)(xlBook, ItsEditFile.Excel.ReleaseCOM.Release)
                 Catch ex As Exception
                 End Try
