@@ -208,6 +208,7 @@ Public Class CKSM231C_EC0
                 Dim intNo As Integer = 1
                 ' The first remaining sheet is selected so that the saved workbook opens on the
                 ' first menu.
+                Try : PobjEXCEL.Fnc_Release_Object(objSheet) : Catch ex As Exception : End Try
                 objSheet = objSheets.Item(intNo)
                 objSheet.Select()
 
