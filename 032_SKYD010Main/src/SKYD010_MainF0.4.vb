@@ -159,6 +159,7 @@ Partial Public Class SKYD010_MainF0
                 Finally
                     ' In a Finally block, so text selection runs even after the Exit Sub paths
                     ' above.
+                    FLG_Gridチェック済 = False
                     SelectText(Me)
                 End Try
 
