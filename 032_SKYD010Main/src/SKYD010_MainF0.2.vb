@@ -371,7 +371,7 @@ Partial Public Class SKYD010_MainF0
                         Call gcb工程入力_S3.PerformClick()           '// 工程入力 for3
                     End If
                 Case Keys.F9 : Call gcb取消_S4.PerformClick()        '// 画面クリア for4
-                Case Keys.F10 : Call gcb終了_S4.PerformClick()       '// 終了 for4
+                Case Keys.F10 : isF10_Processed = True : Call gcb終了_S4.PerformClick()       '// 終了 for4
                 Case Keys.F11 : Call gcb指示書入力_S3.PerformClick() '// 指示書 for3
                 Case Keys.F12 : Call gcb対象切替.PerformClick()      '// 対象切替 
                 ' Any other key that reaches here is swallowed without running a button.
