@@ -105,6 +105,7 @@ Partial Public Class SKYD010_MainF3
                 Case Keys.F5
                     gcb検索.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb戻る.PerformClick()
             End Select
             e.Handled = True
