@@ -194,6 +194,7 @@ Public Class SKYD010_MainF4
                 Case Keys.F9
                     gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
             End Select
             e.Handled = True
