@@ -238,6 +238,7 @@ Partial Public Class SKYD079F0
             Case Keys.F9
                 gcb取消.PerformClick()
             Case Keys.F10
+                isF10_Processed = True
                 gcb終了.PerformClick()
         End Select
 
