@@ -408,6 +408,7 @@ Public Class SKYD079F1
                 Me.gcb取消.PerformClick()
 
             Case Keys.F10    '終了
+                Me.isF10_Processed = True
                 Me.gcb終了.PerformClick()
 
             Case Else
