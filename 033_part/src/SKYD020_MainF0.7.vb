@@ -63,9 +63,10 @@ Partial Public Class SKYD020_MainF0
                     DT.Rows.RemoveAt(intGridRowｶﾚﾝﾄ) '指定された料理行を削除
 
                     '削除した料理に属している食品行を削除
-                    Do While SysValope.ObjToInt(DT.Rows(intGridRowｶﾚﾝﾄ)("KONRSKBN")) = 2
+                    Do While DT.Rows.Count > intGridRowｶﾚﾝﾄ AndAlso SysValope.ObjToInt(DT.Rows(intGridRowｶﾚﾝﾄ)("KONRSKBN")) = 2
                         DT.Rows.RemoveAt(intGridRowｶﾚﾝﾄ)
                     Loop
+                    If DT.Rows.Count = intGridRowｶﾚﾝﾄ Then Sub_Insert_NewRow(intGridRowｶﾚﾝﾄ, Enm料理区分.新規行)
 
                 Case 2  '食品の場合
 
