@@ -169,6 +169,21 @@ Public Class SKYD300YTests
         End Using
     End Sub
 
+    ''' <summary>A dish's rate set to 0 % (F6 in percent mode) gets 0 kg, not kg from the per-person value read.</summary>
+    <Fact>
+    Public Sub 入力_率を0にした料理は残菜量も0になる()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD300YF0 = 画面()
+            ヘッダー(frm, #1/12/2027#, 1)
+            Enter(frm, "Head4_Controls_KeyDown", "gcn残菜合計")
+            押す(frm, "gcb実行")
+            押す(frm, "gcb切替")
+            明細(frm).Rows(1).Cells("gcn率").Value = 0D
+            押す(frm, "gcb実行")
+            Assert.Equal(0D, CDec(明細(frm).Rows(1).Cells("gcn一人量").Value))
+            Assert.Equal(0D, CDec(明細(frm).Rows(1).Cells("gcn残菜量").Value))
+        End Using
+    End Sub
+
     ''' <summary>The apportionment table for schools 1-3 on 13 January, whose leftovers are the 小学校 total's: preview,
     ''' print (Enter on To after F5) and Excel (each school's share by head count); a range From above To gets the
     ''' screen's guide.</summary>

@@ -28,7 +28,7 @@ Partial Public Class SKYD300YF0
             Dim rate As Decimal = ObjToDec(dr("率"))
             Dim amt1 As Decimal = ObjToDec(dr("一人当配給量"))
             Dim calc As Decimal = 0
-            ' Rows with a rate of 0 are not written, so their 一人量 keeps its earlier value.
+            ' Rows with a rate of 0 get an 一人量 of 0.
             If rate <> 0 Then
                 ' Example: 一人当配給量 50 at rate 30 gives 50 × 30 / 100 = 15.00.
                 calc = NumRound(amt1 * (rate / 100), 2)
@@ -40,13 +40,13 @@ Partial Public Class SKYD300YF0
                         calc = 999.99D
                     End If
                 End If
-                dr.BeginEdit()
-                Try
-                    dr("一人量") = calc
-                Finally
-                    dr.EndEdit()
-                End Try
             End If
+            dr.BeginEdit()
+            Try
+                dr("一人量") = calc
+            Finally
+                dr.EndEdit()
+            End Try
         Next
     End Sub
 
