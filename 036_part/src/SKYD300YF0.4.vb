@@ -697,54 +697,53 @@ Partial Public Class SKYD300YF0
         Dim dec配給量 As Decimal = 0
         Dim dec残菜量 As Decimal = 0
 
-        Using dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
+        Dim dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
 
-            '除外以外の料理を集計
-            For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
-                ' Grid row i is read as table row i, so the grid must show the table's rows in the
-                ' same order and count.
-                drwRow = dttDT.Rows(intRow)
-                If ItsAppBase.SysValope.ObjToInt(drwRow("除外F")) = 0 Then
-                    dec配給量合計 = dec配給量合計 + ItsAppBase.SysValope.ObjToDec(drwRow("一人当配給量"))
+        '除外以外の料理を集計
+        For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
+            ' Grid row i is read as table row i, so the grid must show the table's rows in the
+            ' same order and count.
+            drwRow = dttDT.Rows(intRow)
+            If ItsAppBase.SysValope.ObjToInt(drwRow("除外F")) = 0 Then
+                dec配給量合計 = dec配給量合計 + ItsAppBase.SysValope.ObjToDec(drwRow("一人当配給量"))
+            End If
+        Next
+
+        For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
+            drwRow = dttDT.Rows(intRow)
+            dec配給量 = ItsAppBase.SysValope.ObjToDec(drwRow("一人当配給量"))
+
+            dec残菜量 = 0
+            ' Excluded dishes are neither counted in the total nor cleared; they keep whatever
+            ' 残菜量 they already had.
+            If ItsAppBase.SysValope.ObjToInt(drwRow("除外F")) = 0 Then
+                ' If the non-excluded dishes have no serving amount in total, each of them is
+                ' set to 0 instead of dividing by zero.
+                If dec配給量合計 <> 0 Then
+                    ' Each non-excluded dish gets the total in proportion to its serving
+                    ' amount, rounded to 2 places. Example: 12 kg over amounts 200 and 100
+                    ' gives 8.00 and 4.00 kg. Rounding remainders are not redistributed: 10 kg
+                    ' over three equal dishes gives 3.33 each, 9.99 in all.
+                    dec残菜量 = ItsAppBase.SysValope.NumRound((dec残菜合計 * dec配給量) / dec配給量合計, 2)
                 End If
-            Next
 
-            For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
-                drwRow = dttDT.Rows(intRow)
-                dec配給量 = ItsAppBase.SysValope.ObjToDec(drwRow("一人当配給量"))
-
-                dec残菜量 = 0
-                ' Excluded dishes are neither counted in the total nor cleared; they keep whatever
-                ' 残菜量 they already had.
-                If ItsAppBase.SysValope.ObjToInt(drwRow("除外F")) = 0 Then
-                    ' If the non-excluded dishes have no serving amount in total, each of them is
-                    ' set to 0 instead of dividing by zero.
-                    If dec配給量合計 <> 0 Then
-                        ' Each non-excluded dish gets the total in proportion to its serving
-                        ' amount, rounded to 2 places. Example: 12 kg over amounts 200 and 100
-                        ' gives 8.00 and 4.00 kg. Rounding remainders are not redistributed: 10 kg
-                        ' over three equal dishes gives 3.33 each, 9.99 in all.
-                        dec残菜量 = ItsAppBase.SysValope.NumRound((dec残菜合計 * dec配給量) / dec配給量合計, 2)
+                ' Clamped to ±9999.99 so the value fits the kg column.
+                If dec残菜量 > 9999.99D OrElse dec残菜量 < -9999.99D Then
+                    If dec残菜量 < 0 Then
+                        dec残菜量 = -9999.99D
+                    Else
+                        dec残菜量 = 9999.99D
                     End If
-
-                    ' Clamped to ±9999.99 so the value fits the kg column.
-                    If dec残菜量 > 9999.99D OrElse dec残菜量 < -9999.99D Then
-                        If dec残菜量 < 0 Then
-                            dec残菜量 = -9999.99D
-                        Else
-                            dec残菜量 = 9999.99D
-                        End If
-                    End If
-
-                    drwRow.BeginEdit()
-                    Try
-                        drwRow("残菜量") = dec残菜量
-                    Finally
-                        drwRow.EndEdit()
-                    End Try
                 End If
-            Next
-        End Using
+
+                drwRow.BeginEdit()
+                Try
+                    drwRow("残菜量") = dec残菜量
+                Finally
+                    drwRow.EndEdit()
+                End Try
+            End If
+        Next
 
     End Sub
 #End Region
@@ -761,29 +760,28 @@ Partial Public Class SKYD300YF0
         Dim dec一人量 As Decimal = 0
         Dim dec残菜量 As Decimal = 0
 
-        Using dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
-            For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
+        Dim dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
+        For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
 
-                drwRow = dttDT.Rows(intRow)
+            drwRow = dttDT.Rows(intRow)
 
-                'グリッドから一人量を取得
-                dec一人量 = ItsAppBase.SysValope.ObjToDec(drwRow("一人量"))
+            'グリッドから一人量を取得
+            dec一人量 = ItsAppBase.SysValope.ObjToDec(drwRow("一人量"))
 
-                dec残菜量 = 0
-                If dec一人量 <> 0 Then
-                    ' Grams per person times attendance, converted to kg: 25 g × 400 people / 1000
-                    ' = 10.00 kg. Rows whose per-person value is 0 get 0 kg.
-                    ' Attendance comes from Pint実施人員, not the gcn実施人員 control.
-                    dec残菜量 = ItsAppBase.SysValope.NumRound((dec一人量 * Pint実施人員) / 1000, 2)
-                End If
-                drwRow.BeginEdit()
-                Try
-                    drwRow("残菜量") = dec残菜量
-                Finally
-                    drwRow.EndEdit()
-                End Try
-            Next
-        End Using
+            dec残菜量 = 0
+            If dec一人量 <> 0 Then
+                ' Grams per person times attendance, converted to kg: 25 g × 400 people / 1000
+                ' = 10.00 kg. Rows whose per-person value is 0 get 0 kg.
+                ' Attendance comes from Pint実施人員, not the gcn実施人員 control.
+                dec残菜量 = ItsAppBase.SysValope.NumRound((dec一人量 * Pint実施人員) / 1000, 2)
+            End If
+            drwRow.BeginEdit()
+            Try
+                drwRow("残菜量") = dec残菜量
+            Finally
+                drwRow.EndEdit()
+            End Try
+        Next
     End Sub
 #End Region
 
@@ -799,38 +797,37 @@ Partial Public Class SKYD300YF0
         Dim dec残菜量 As Decimal = 0
         Dim dec一人量 As Decimal = 0
 
-        Using dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
-            For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
-                drwRow = dttDT.Rows(intRow)
-                'グリッドから残菜量を取得
-                dec残菜量 = ItsAppBase.SysValope.ObjToDec(drwRow("残菜量"))
+        Dim dttDT As DataTable = CType(gmrGrid.DataSource, DataTable)
+        For intRow As Integer = 0 To gmrGrid.Rows.Count - 1
+            drwRow = dttDT.Rows(intRow)
+            'グリッドから残菜量を取得
+            dec残菜量 = ItsAppBase.SysValope.ObjToDec(drwRow("残菜量"))
 
-                dec一人量 = 0
-                ' Rows with 0 kg get an 一人量 of 0.
-                If dec残菜量 <> 0 Then
-                    If Pint実施人員 <> 0 Then
-                        ' Kilograms turned into grams per person: 10.00 kg × 1000 / 400 = 25.00 g.
-                        ' With zero attendance the result stays 0.
-                        dec一人量 = ItsAppBase.SysValope.NumRound((dec残菜量 * 1000) / Pint実施人員, 2)
-                    End If
-                    ' Clamped to ±999.99 to fit the per-person column.
-                    If dec一人量 > 999.99D OrElse dec一人量 < -999.99D Then
-                        If dec一人量 < 0 Then
-                            dec一人量 = -999.99D
-                        Else
-                            dec一人量 = 999.99D
-                        End If
+            dec一人量 = 0
+            ' Rows with 0 kg get an 一人量 of 0.
+            If dec残菜量 <> 0 Then
+                If Pint実施人員 <> 0 Then
+                    ' Kilograms turned into grams per person: 10.00 kg × 1000 / 400 = 25.00 g.
+                    ' With zero attendance the result stays 0.
+                    dec一人量 = ItsAppBase.SysValope.NumRound((dec残菜量 * 1000) / Pint実施人員, 2)
+                End If
+                ' Clamped to ±999.99 to fit the per-person column.
+                If dec一人量 > 999.99D OrElse dec一人量 < -999.99D Then
+                    If dec一人量 < 0 Then
+                        dec一人量 = -999.99D
+                    Else
+                        dec一人量 = 999.99D
                     End If
                 End If
+            End If
 
-                drwRow.BeginEdit()
-                Try
-                    drwRow("一人量") = dec一人量
-                Finally
-                    drwRow.EndEdit()
-                End Try
-            Next
-        End Using
+            drwRow.BeginEdit()
+            Try
+                drwRow("一人量") = dec一人量
+            Finally
+                drwRow.EndEdit()
+            End Try
+        Next
     End Sub
 #End Region
 
