@@ -383,6 +383,7 @@ Partial Public Class SKYD100F0
                 ' The startup-error flag set above makes FormClosing dispose without asking for
                 ' confirmation.
                 Me.Close()
+                Exit Sub
             End If
 
             SetIniForm(Me, GcStylePlus1)
