@@ -151,6 +151,24 @@ Public Class SKYD100Tests
         End Using
     End Sub
 
+    ''' <summary>Range mode with no cell clicked yet: Delete clears the current cell alone (after OK).</summary>
+    <Fact>
+    Public Sub 範囲指定_クリック前のDeleteは今のセルだけをクリアする()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD100F0 = 画面()
+            読込(frm)
+            人数(frm, 100, 0, 0, 0)
+            部品(Of Button)(frm, "gcb範囲指定").PerformClick()
+
+            明細(frm).Focus()
+            明細(frm).CurrentCellPosition = New CellPosition(1, "gcn一人当り使用量")
+            呼ぶ(frm, "ProcessCmdKey", New Message(), Keys.Delete)
+
+            Assert.Contains("選択した範囲をクリアします。", dlg.最後)
+            Assert.Equal(0D, CDec(明細(frm).Rows(1).Cells("gcn一人当り使用量").Value))
+            Assert.Equal(44.44D, CDec(明細(frm).Rows(4).Cells("gcn一人当り使用量").Value))
+        End Using
+    End Sub
+
     ''' <summary>Preview shows the pot table (the pots worked out from the head counts); print writes its pages.</summary>
     <Fact>
     Public Sub 印刷_プレビューを見せ印刷はページを書き出す()

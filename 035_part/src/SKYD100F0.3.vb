@@ -22,9 +22,9 @@ Partial Public Class SKYD100F0
 #Region " Private Sub "
     ''' <summary>
     ''' Clears every cell in the rectangle between the anchor cell (Row範囲, Col範囲) and the current
-    ''' cell, then ends range mode. The anchor must already be set, because -1 is not a valid grid
-    ''' index. If the user cancels, nothing is cleared and the current cell gets back the value
-    ''' saved before editing.
+    ''' cell, then ends range mode. With no anchor yet (-1), the current cell is the anchor. If the
+    ''' user cancels, nothing is cleared and the current cell gets back the value saved before
+    ''' editing.
     ''' </summary>
     Private Sub Sub_ACT_範囲指定クリア()
 
@@ -49,6 +49,10 @@ Partial Public Class SKYD100F0
         ' Set before any cell value is changed, and not reset in this method.
         FLG_クリア = True
 
+        If Row範囲 = -1 AndAlso Col範囲 = -1 Then
+            Row範囲 = gmrGrid.CurrentCell.RowIndex
+            Col範囲 = gmrGrid.CurrentCell.CellIndex
+        End If
         Dim intLower As Integer = Row範囲
         Dim intRight As Integer = Col範囲
         Dim intUpper As Integer = gmrGrid.CurrentCell.RowIndex
