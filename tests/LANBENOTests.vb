@@ -138,6 +138,29 @@ Public Class LANBENOTests
         Assert.Equal(24, Directory.GetFiles(strDir, "LANBENO_*.png").Length)
     End Sub
 
+    ''' <summary>Print with the pattern by target pairs (PARTAISYOKBN 1): a food served alone (牛乳, 1 本 for 小学校 and
+    ''' 中学校) lands on its target's page and column as the dish foods do: 小学校 (123 = grades 3-4) in the second
+    ''' column of the 職員・小学校 page, 中学校 (145 = grades 5-6 and staff) in the first column of the next.</summary>
+    <Fact>
+    Public Sub 印刷_対象の組の版で単品の食品を対象の列に出す()
+        Using bk As New 退避("FDPARAF"), dlg As New ダイアログ応答(DialogResult.OK)
+            SQL("UPDATE FDPARAF SET PARTAISYOKBN = 1")
+            Using frm As LANBENOF0 = 画面()
+                Enter(frm, "gcnスケジュールNo")
+                人数(frm)
+                数値(frm, "gcn印刷範囲日TO").Value = 12
+                Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
+                呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
+                呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
+                呼ぶ(frm, "Sub_Creat_帳票データ_1", args)
+                Dim rows As DataRow() = CType(args(2), DataTable).Select("FODNM = '牛乳'", "PAGENO")
+                Assert.Equal("", rows(0)("SOSIYO_1").ToString.Trim)
+                Assert.Equal("123.00", rows(0)("SOSIYO_2"))
+                Assert.Equal("145.00", rows(1)("SOSIYO_1"))
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
     ''' target (kg) and the amount.</summary>
     <Fact>

@@ -72,22 +72,22 @@ Partial Public Class LANBENOF0
             Case 3
         End Select
 
-        ' intTAIKB 3 fills detail columns 8 to 13 and totals 3 to 5, the second column set on the
-        ' report. Values 1, 2 and 4 use columns 2 to 7 and totals 0 to 2. Any other value leaves
+        ' intTAIKB 2 and 4 fill detail columns 8 to 13 and totals 3 to 5, the second column set on
+        ' the report. Values 1 and 3 use columns 2 to 7 and totals 0 to 2. Any other value leaves
         ' the quantity position at 0, which is the name column.
         Select Case intTAIKB
             Case 1
                 int食品数量位置 = 2
                 int食品予備位置 = 0
             Case 2
-                int食品数量位置 = 2
-                int食品予備位置 = 0
-            Case 3
                 int食品数量位置 = 8
                 int食品予備位置 = 3
-            Case 4
+            Case 3
                 int食品数量位置 = 2
                 int食品予備位置 = 0
+            Case 4
+                int食品数量位置 = 8
+                int食品予備位置 = 3
         End Select
 
 
