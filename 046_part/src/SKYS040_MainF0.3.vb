@@ -228,7 +228,7 @@ Partial Public Class SKYS040_MainF0
                 Case Keys.F6 : gcb登録_S2.PerformClick()
                 Case Keys.F7 : gcb削除.PerformClick()
                 Case Keys.F9 : gcb取消.PerformClick()
-                Case Keys.F10 : gcb終了.PerformClick()
+                Case Keys.F10 : isF10_Processed = True : gcb終了.PerformClick()
                 '20200720.1 START
                 Case Keys.F11 : gcb学年別供給作成_S3.PerformClick()
                     '20200720.1 E N D
