@@ -556,6 +556,7 @@ Public Class SKYS050_MainF0
                 Case Keys.F9
                     Me.gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
             End Select
             e.Handled = True
