@@ -36,6 +36,7 @@ Partial Public Class SKYS060_MainF0
                 Case Keys.F9
                     gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
             End Select
             e.Handled = True
