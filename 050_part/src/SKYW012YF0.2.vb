@@ -62,6 +62,7 @@ Partial Public Class SKYW012YF0
                     gcb取消.PerformClick()
                     ' ｢取消｣ボタンを実行します。
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
                     ' ｢終了｣ボタンを実行します。
             End Select
