@@ -1041,6 +1041,7 @@ Public Class SKYX110F0
                 Case Keys.F9
                     Me.gcb再試.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
             End Select
             e.Handled = True
