@@ -1291,7 +1291,7 @@ Public Class SKYX110F0
             ''選択行がある場合、その行に挿入する
             Me.intRIndex = gmrGrid.CurrentCellPosition.RowIndex
         End If
-        Using dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
+        Dim dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
 
             Dim dr As DataRow = dtbGrid.NewRow
             '列の値設定
@@ -1334,8 +1334,6 @@ Public Class SKYX110F0
             ' InsertAt places the row at that position of the DataTable, which drives the grid row
             ' order.
             dtbGrid.Rows.InsertAt(dr, Me.intRIndex)
-
-        End Using
 
         'セル制御
         Me.gmrGrid.Rows(Me.intRIndex)(GridCell名.入札区分名).Selectable = True
@@ -1518,7 +1516,7 @@ Public Class SKYX110F0
         ' cursor may have moved.
         Me.intRIndex = gmrGrid.CurrentCellPosition.RowIndex
 
-        Using dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
+        Dim dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
 
             '削除データテーブルに格納
             Dim dr As DataRow = Me.dtDeleteData.NewRow
@@ -1540,7 +1538,6 @@ Public Class SKYX110F0
 
             '対象行を削除
             dtbGrid.Rows.RemoveAt(Me.intRIndex)
-        End Using
 
 
         Sub_SET_Button()
