@@ -1238,6 +1238,7 @@ Public Class SKYX110F0
                     If _Ret <> SysConst.Returns.OK Then
                         SysMsg.MessageID = SysMsg.ID._005E
                         SysMsg.MessageDsp()
+                        Exit Sub
                     End If
 
                 Catch
