@@ -107,7 +107,8 @@ Namespace ExcelStandIn
             Xl.SaveAs(CStr(Filename))
         End Sub
 
-        Public Sub Close()
+        ''' <summary>Closes the book unsaved; the callers pass False or nothing for SaveChanges.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
             App.Books.Remove(Me)
             If App.ActiveBook Is Me Then App.ActiveBook = App.Books.LastOrDefault()
             Xl.Dispose()
