@@ -63,6 +63,20 @@ Public Class ItsEditFileTests
         End Using
     End Sub
 
+    ''' <summary>A quoted value ending in the delimiter is split before a field that is a lone quote, which closes it.</summary>
+    <Fact>
+    Public Sub Csv_ImportRejoinsAQuotedValueEndingInTheDelimiter()
+        Dim strFile As String = Path.Combine(strDir, "comma.csv")
+        Dim dtOut As DataTable = 明細()
+        dtOut.Rows(1)(1) = "たまねぎ,"
+        Using tmr As Timer = 応答(), objCSV As New Csv
+            objCSV.ExportCsv(strFile, dtOut, ",", Csv.DoubleQuotation.On, Csv.FirstLine.ColumnName, Csv.MsgDsp.Off)
+            Dim dt As New DataTable
+            Assert.Equal(SysConst.Returns.SUCCEED, objCSV.ImportCsv(strFile, dt, Csv.DoubleQuotation.On))
+            Assert.Equal(行(dtOut), 行(dt))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Excel_ExportThenImportGivesTheTableBackAndASecondExportReplacesTheSheet()
         Dim strFile As String = Path.Combine(strDir, "明細.xlsx")
@@ -79,6 +93,23 @@ Public Class ItsEditFileTests
             dt = New DataTable
             Assert.Equal(SysConst.Returns.Normal, objEXCEL.ImportExcel(strFile, "明細", dt))
             Assert.Equal(行(dt2), 行(dt))
+        End Using
+    End Sub
+
+    ''' <summary>A sheet holding only a header in A1 imports as that column with no rows.</summary>
+    <Fact>
+    Public Sub Excel_ImportOfAHeaderOnlySheetGivesItsColumn()
+        Dim strFile As String = Path.Combine(strDir, "見出し.xlsx")
+        Dim dtOut As DataTable = 明細()
+        dtOut.Columns.Remove("名前")
+        dtOut.Columns.Remove("数量")
+        dtOut.Rows.Clear()
+        Using tmr As Timer = 応答(), objEXCEL As New Excel
+            Assert.Equal(SysConst.Returns.Normal, objEXCEL.ExportExcel(strFile, "明細", dtOut, "", Excel.AutoFit.Off, Excel.LineStyle.None, Excel.MsgDsp.Off))
+            Dim dt As New DataTable
+            Assert.Equal(SysConst.Returns.Normal, objEXCEL.ImportExcel(strFile, "明細", dt))
+            Assert.Equal({"コード"}, dt.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
+            Assert.Empty(dt.Rows)
         End Using
     End Sub
 
@@ -149,6 +180,16 @@ Public Class ItsEditFileTests
             End Using
             Assert.Equal(行(明細()), 行(dt))
         End If
+    End Sub
+
+    ''' <summary>With no index passed and no stored format, Show_EXCEL_CSV starts on Excel, the setting's default.</summary>
+    <Fact>
+    Public Sub DataOutputDialog_ShowExcelCsvStartsOnExcelByDefault()
+        Dim strName As String = "出力.xlsx", strPath As String = strDir, intFilter As Integer = 0
+        Using tmr As Timer = 応答(), dlg As New DataOutputDialog
+            dlg.Show_EXCEL_CSV(明細(), strPath, "", "", strName, intFilter)
+        End Using
+        Assert.Equal(1, intFilter)
     End Sub
 
 End Class

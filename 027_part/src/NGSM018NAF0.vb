@@ -151,6 +151,7 @@ Public Class NGSM018NAF0
             Case Keys.F9
                 Me.gcb取消.PerformClick()
             Case Keys.F10
+                isF10_Processed = True
                 Me.gcb終了.PerformClick()
         End Select
 
@@ -238,6 +239,7 @@ Public Class NGSM018NAF0
                 ' The flag is set before Close so that FormClosing skips the exit confirmation.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
 
             'スタイルの設定

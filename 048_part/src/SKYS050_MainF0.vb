@@ -556,6 +556,7 @@ Public Class SKYS050_MainF0
                 Case Keys.F9
                     Me.gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
             End Select
             e.Handled = True
@@ -985,6 +986,7 @@ Public Class SKYS050_MainF0
                 SysMsg.MessageID = SysMsg.ID.Ams2009
                 SysMsg.MessageDsp()
             End If
+            Exit Sub
         End If
 
         ' False keeps the food code text, so the same code can be entered again at once.

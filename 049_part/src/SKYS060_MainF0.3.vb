@@ -36,6 +36,7 @@ Partial Public Class SKYS060_MainF0
                 Case Keys.F9
                     gcb取消.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     gcb終了.PerformClick()
             End Select
             e.Handled = True
@@ -190,6 +191,7 @@ Partial Public Class SKYS060_MainF0
                 ' Makes FormClosing skip the exit confirmation and dispose directly.
                 FLG_起動エラー = True
                 Me.Close()
+                Exit Sub
             End If
             '#####フォームのINIファイル読込#################################
             SetIniForm(Me, GcStylePlus1)

@@ -1041,6 +1041,7 @@ Public Class SKYX110F0
                 Case Keys.F9
                     Me.gcb再試.PerformClick()
                 Case Keys.F10
+                    isF10_Processed = True
                     Me.gcb終了.PerformClick()
             End Select
             e.Handled = True
@@ -1237,6 +1238,7 @@ Public Class SKYX110F0
                     If _Ret <> SysConst.Returns.OK Then
                         SysMsg.MessageID = SysMsg.ID._005E
                         SysMsg.MessageDsp()
+                        Exit Sub
                     End If
 
                 Catch
@@ -1290,7 +1292,7 @@ Public Class SKYX110F0
             ''選択行がある場合、その行に挿入する
             Me.intRIndex = gmrGrid.CurrentCellPosition.RowIndex
         End If
-        Using dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
+        Dim dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
 
             Dim dr As DataRow = dtbGrid.NewRow
             '列の値設定
@@ -1333,8 +1335,6 @@ Public Class SKYX110F0
             ' InsertAt places the row at that position of the DataTable, which drives the grid row
             ' order.
             dtbGrid.Rows.InsertAt(dr, Me.intRIndex)
-
-        End Using
 
         'セル制御
         Me.gmrGrid.Rows(Me.intRIndex)(GridCell名.入札区分名).Selectable = True
@@ -1517,7 +1517,7 @@ Public Class SKYX110F0
         ' cursor may have moved.
         Me.intRIndex = gmrGrid.CurrentCellPosition.RowIndex
 
-        Using dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
+        Dim dtbGrid As DataTable = CType(Me.gmrGrid.DataSource, DataTable)
 
             '削除データテーブルに格納
             Dim dr As DataRow = Me.dtDeleteData.NewRow
@@ -1539,7 +1539,6 @@ Public Class SKYX110F0
 
             '対象行を削除
             dtbGrid.Rows.RemoveAt(Me.intRIndex)
-        End Using
 
 
         Sub_SET_Button()
