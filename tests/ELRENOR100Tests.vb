@@ -71,7 +71,7 @@ Public Class ELRENOR100Tests
             Dim args2 As Object() = {dtSub}
             t.GetMethod("Fnc_DB_Get対象データ_詳細", flg).Invoke(frm, args2)
             Dim dtPrint As DataTable = CType(t.GetMethod("Fnc_Create_PrintDT", flg).Invoke(frm, Nothing), DataTable)
-            Dim args3 As Object() = {CType(args1(0), DataTable), CType(args2(0), DataTable), dtPrint}
+            Dim args3 As Object() = {args1(0), args2(0), dtPrint}
             t.GetMethod("Sub_Creat_帳票データ", flg).Invoke(frm, args3)
             dtPrint = CType(args3(2), DataTable)
             Dim names As List(Of String) = dtPrint.Rows.Cast(Of DataRow).Select(Function(r) r("MEISHO").ToString).ToList

@@ -112,7 +112,7 @@ Public Class SKYD079Tests
             Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
             クリック(部品(Of Control)(frm, "rdo食品"))
             呼ぶ(frm, "gmrGrid_CellClick", grd, New GrapeCity.Win.MultiRow.CellEventArgs(-1, -1, "chc追加_S12", GrapeCity.Win.MultiRow.CellScope.ColumnHeader))
-            CType(grd, DataGridView).ClearSelection()
+            grd.ClearSelection()
             For i As Integer = 1 To 3
                 CType(grd, DataGridView).Rows(i).Cells(0).Selected = True
             Next
