@@ -242,8 +242,7 @@ Namespace ExcelStandIn
         ''' <summary>Pastes the clipboard's tab-separated text at the selected cell, as if typed.</summary>
         Public Sub Paste()
             Dim anchor As IXLCell = If(Xl.ActiveCell, Xl.Cell(1, 1))
-            Dim strText As String = Clipboard.GetText()
-            Dim strLines() As String = strText.Replace(vbCrLf, vbLf).Split(CChar(vbLf))
+            Dim strLines() As String = Clipboard.GetText().Replace(vbCrLf, vbLf).Split(CChar(vbLf))
             Dim intLines As Integer = strLines.Length
             If intLines > 0 AndAlso strLines(intLines - 1) = String.Empty Then intLines -= 1
             For intRow As Integer = 0 To intLines - 1
