@@ -350,10 +350,10 @@ Partial Public Class ELRENOR100F0
         ' ArgumentOutOfRangeException.
         Dim enc = Encoding.GetEncoding("Shift_JIS")
 
-        Dim hoge = enc.GetBytes(stTarget)
+        Dim bytes = enc.GetBytes(stTarget)
 
 
-        Return enc.GetString(hoge, iStart - 1, Math.Min(iByteSize, hoge.Length - (iStart - 1)))
+        Return enc.GetString(bytes, iStart - 1, Math.Min(iByteSize, bytes.Length - (iStart - 1)))
     End Function
 
     ''' <summary>
