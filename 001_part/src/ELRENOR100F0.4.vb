@@ -520,7 +520,7 @@ Partial Public Class ELRENOR100F0
 
         Dim decKONSU As Decimal = SysValope.ObjToDec(drFOD.Item("SDMGSUU"))
         Dim decSUU2 As Decimal = SysValope.ObjToDec(drFOD.Item("SDMKOSU"))
-        Dim int某郷土料理対象区分 As Integer = SysValope.ObjToInt(drFOD.Item("KYOKEITAI"))
+        Dim int供給形態 As Integer = SysValope.ObjToInt(drFOD.Item("KYOKEITAI"))
         Dim int分割区分 As Integer = SysValope.ObjToInt(drFOD.Item("SDMGNBKB"))
         Dim int処理区分 As Integer = SysValope.ObjToInt(drFOD.Item("SDKCODE"))
 
@@ -538,7 +538,7 @@ Partial Public Class ELRENOR100F0
 
                 Sub_Set_食品詳細_学年別供給(int明細数, int料理位置, _
                                    drFOD, obj明細, obj明細計, _
-                                   int某郷土料理対象区分)
+                                   int供給形態)
             Else
 
                 Sub_Set_食品詳細(int明細数, int料理位置, _
