@@ -811,7 +811,7 @@ Public Class NGSNA140F0
     Private Function Fnc_CHK_学校コード(ByVal flgError As Boolean) As SysConst.Returns
 
         Dim intコード2 As Integer
-        Dim strFIM如何 As String
+        Dim str先頭桁 As String
 
         If Not Me.gcn学校コード.Visible Then Return SysConst.Returns.Normal
 
@@ -840,13 +840,13 @@ Public Class NGSNA140F0
                     Else
                         '対象区分セット
 
-                        strFIM如何 = intコード2.ToString.Trim.Substring(0, 1)
+                        str先頭桁 = intコード2.ToString.Trim.Substring(0, 1)
                         ' The first digit comes from the integer value, which has no leading
                         ' zeros, so a displayed code 012345 is read as 12345 and gives "1".
                         ' Mapping: 1→2, 2→3, 3→4, 5→1. For example, code 234567 starts with "2"
                         ' and sets the target group to 3. Any other leading digit, including the
                         ' "0" of code 0, leaves the target group unchanged.
-                        Select Case strFIM如何
+                        Select Case str先頭桁
                             Case "1"
                                 Me.gcn対象区分.Value = 2
 
