@@ -274,31 +274,31 @@ Public Class ISHIS040_EC0
                                        ByVal strOrgExcelName As String,
                                        ByVal strExcelName As String) As Returns
 
-        Dim strMath As String = String.Empty
+        Dim strMsg As String = String.Empty
 
-        ' Each failed check throws, so all failures share one message and log path, with strMath
+        ' Each failed check throws, so all failures share one message and log path, with strMsg
         ' carrying the text shown. The first failure returns SYSTEM_ERROR.
         Try
             If typClassType Is Nothing Then
-                strMath = "Excelアプリケーションが認識できません。"
-                Throw New Exception(strMath)
+                strMsg = "Excelアプリケーションが認識できません。"
+                Throw New Exception(strMsg)
             End If
             If Not File.Exists(strOrgExcelName) Then
-                strMath = "原本EXCELファイルが存在しません。"
-                Throw New Exception(strMath)
+                strMsg = "原本EXCELファイルが存在しません。"
+                Throw New Exception(strMsg)
             End If
             If PobjEXCEL.CheckFileUsing(strOrgExcelName) Then
-                strMath = "原本EXCELファイルが使用中です。"
-                Throw New Exception(strMath)
+                strMsg = "原本EXCELファイルが使用中です。"
+                Throw New Exception(strMsg)
             End If
             If PobjEXCEL.CheckFileUsing(strExcelName) Then
-                strMath = "出力EXCELファイルが使用中です。"
-                Throw New Exception(strMath)
+                strMsg = "出力EXCELファイルが使用中です。"
+                Throw New Exception(strMsg)
             End If
 
         Catch ex As Exception
             'キャッチした例外の処理
-            MessageID = SysMsg.ID.E00024 : MessageItem1 = strMath : MessageItem2 = ProgramName : MessageDsp()
+            MessageID = SysMsg.ID.E00024 : MessageItem1 = strMsg : MessageItem2 = ProgramName : MessageDsp()
             OutAppLog(ex)
             Return Returns.SYSTEM_ERROR
         End Try
@@ -428,23 +428,23 @@ Public Class ISHIS040_EC0
     Private Sub Sub_Set_NewSheet(ByVal objSheets As Object, ByVal strSheetName As String)
 
         Dim objTEMPLATE As Object = Nothing
-        Dim objCellRng As Object = Nothing
+        Dim objLastSheet As Object = Nothing
         Dim objDISTSheet As Object = Nothing
         Try
             objTEMPLATE = objSheets.Item(v8ExcelSheetName)
 
             '新しいシートの挿入
-            objCellRng = objSheets.Item(objSheets.Count)
+            objLastSheet = objSheets.Item(objSheets.Count)
             ' The copy lands after the last sheet, so Count afterwards indexes the new sheet,
             ' which is then renamed.
-            objTEMPLATE.Copy(After:=objCellRng)
+            objTEMPLATE.Copy(After:=objLastSheet)
             objDISTSheet = objSheets.Item(objSheets.Count)
             objDISTSheet.Name = strSheetName
 
         Finally
             '実体開放　※コレをやらないとシート間でオブジェクトの置き換えが行われた時、開放できないオブジェクトが残ってしまう
             Try : PobjEXCEL.Fnc_Release_Object(objDISTSheet, Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
-            Try : PobjEXCEL.Fnc_Release_Object(objCellRng, Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
+            Try : PobjEXCEL.Fnc_Release_Object(objLastSheet, Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
             Try : PobjEXCEL.Fnc_Release_Object(objTEMPLATE, Excel.ReleaseCOM.FinalRelease) : Catch ex As Exception : End Try
         End Try
     End Sub
