@@ -203,7 +203,7 @@ Public Class Excel
         Dim intY As Integer
         Dim strDataText As Text.StringBuilder
         Dim intRowIndex As Integer
-        Dim objWorkFont As Object
+        Dim objWorkColumn As Object
         Dim o行計 As Integer = 0
 
         Try
@@ -331,18 +331,18 @@ Public Class Excel
                     objWorkSheets = WorkApp.GetType.InvokeMember("Sheets", Reflection.BindingFlags.GetProperty, Nothing, WorkApp, Nothing)
                     Dim シート数 As Integer = ObjToInt(objWorkSheets.GetType.InvokeMember("Count", Reflection.BindingFlags.GetProperty, Nothing, objWorkSheets, Nothing))
                     Dim iSheet As Integer = 1
-                    Dim strSheet As Object
+                    Dim objTempSheet As Object
                     Dim i As Integer
                     ' Excel collections are numbered from 1.
                     For i = iSheet To シート数
                         Try
                             oBuf2(0) = i
-                            strSheet = objWorkSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objWorkSheets, oBuf2)
-                            If strSheetName = strSheet.Name Then
+                            objTempSheet = objWorkSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objWorkSheets, oBuf2)
+                            If strSheetName = objTempSheet.Name Then
                                 ' ｼｰﾄが既に存在する場合は既存のｼｰﾄを使用する
                                 PblnIsExistsSheet = True
                                 ' The sheet is fetched a second time because the reference in
-                                ' strSheet is released in the Finally below even on a match,
+                                ' objTempSheet is released in the Finally below even on a match,
                                 ' so objWorkSheet needs its own reference that stays valid
                                 ' after the loop.
                                 objWorkSheet = objWorkSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objWorkSheets, oBuf2)
@@ -350,7 +350,7 @@ Public Class Excel
                             End If
                         Finally
                             Try
-                                Call Fnc_Release_Object(strSheet)
+                                Call Fnc_Release_Object(objTempSheet)
                             Catch ex As Exception
                             End Try
                         End Try
@@ -408,11 +408,11 @@ Public Class Excel
                     ' System.String are affected.
                     If (objDataTable.Columns(intI).DataType.ToString() = "System.String") Then
                         Try
-                            objWorkFont = objWorkSheet.Columns((intI + 1))
-                            objWorkFont.NumberFormat = "@"
+                            objWorkColumn = objWorkSheet.Columns((intI + 1))
+                            objWorkColumn.NumberFormat = "@"
                         Finally
                             Try
-                                Call Fnc_Release_Object(objWorkFont)
+                                Call Fnc_Release_Object(objWorkColumn)
                             Catch ex As Exception
                             End Try
                         End Try
@@ -786,7 +786,7 @@ Public Class Excel
         Dim objBook As Object
         Dim objSheets As Object
         Dim objSheet As Object
-        Dim strSheet As Object
+        Dim objTempSheet As Object
         Dim objRange As Object
         Dim objRow As DataRow
         Dim aryData As System.Array
@@ -797,7 +797,7 @@ Public Class Excel
         Dim intTitle As Integer
         Dim intDataS As Integer
         Dim intDataE As Integer
-        Dim intEndCol As Integer
+        Dim intEndRow As Integer
         Dim oBuf As Object() = New Object(0) {}
 
         Try
@@ -867,18 +867,18 @@ Public Class Excel
                     For i = iSheet To シート数
                         Try
                             oBuf2(0) = i
-                            strSheet = objSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objSheets, oBuf2)
-                            If strSheetName = strSheet.Name Then
+                            objTempSheet = objSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objSheets, oBuf2)
+                            If strSheetName = objTempSheet.Name Then
                                 PblnIsExistsSheet = True
                                 ' The sheet is fetched again for the same reason as in
-                                ' ExportExcel: strSheet is released in the Finally below even
+                                ' ExportExcel: objTempSheet is released in the Finally below even
                                 ' when the names match.
                                 objSheet = objSheets.GetType.InvokeMember("Item", Reflection.BindingFlags.GetProperty, Nothing, objSheets, oBuf2)
                                 Exit For
                             End If
                         Finally
                             Try
-                                Call Fnc_Release_Object(strSheet)
+                                Call Fnc_Release_Object(objTempSheet)
                             Catch ex As Exception
                             End Try
                         End Try
@@ -926,12 +926,12 @@ Public Class Excel
                 '----- ｲﾝﾃﾞﾝｸｽの初期化
                 intRowIndex = 0
                 intCol = 1
-                ' Dimension 1 is the column count and dimension 0 the row count; intEndCol
+                ' Dimension 1 is the column count and dimension 0 the row count; intEndRow
                 ' holds the last row number.
                 intDataE = aryData.GetUpperBound(1)
                 intTitle = intTitleNO
                 intDataS = intTitle + 1
-                intEndCol = aryData.GetUpperBound(0)        ' 使用されているセルの行数を取得
+                intEndRow = aryData.GetUpperBound(0)        ' 使用されているセルの行数を取得
 
                 ' Guards a used range without a column, which would leave no header to read.
                 If intCol > intDataE Then
@@ -999,10 +999,10 @@ Public Class Excel
                 End If
 
                 ''データ行取得ループ
-                If intDataS <= intEndCol Then
+                If intDataS <= intEndRow Then
                     ' With the title on the last used row no data rows are read, and the call
                     ' returns Normal with columns only.
-                    For intRow = intDataS To intEndCol
+                    For intRow = intDataS To intEndRow
                         intRowIndex = 0
                         objRow = obj1.NewRow()
                         ''データ行のデータ設定
