@@ -944,7 +944,6 @@ Public Class Excel
                     Return SysConst.Returns.Abnormal
                 End If
                 ''データ行取得
-                Dim obj1 As DataTable = objDataTable
                 ''項目行取得
                 '' インデックス値を設定
 
@@ -960,8 +959,7 @@ Public Class Excel
                             intRowIndex = intRowIndex + 1
                             Exit For
                         Else
-                            Dim obj As Type = String.Empty.GetType()
-                            obj1.Columns.Add(aryData.GetValue(intRow, intIndex).ToString().TrimEnd(), obj)
+                            objDataTable.Columns.Add(aryData.GetValue(intRow, intIndex).ToString().TrimEnd(), String.Empty.GetType())
                         End If
                     Next
                 Else
@@ -976,8 +974,7 @@ Public Class Excel
                             intRowIndex = intRowIndex + 1
                             Exit For
                         Else
-                            Dim obj As Type = String.Empty.GetType()
-                            obj1.Columns.Add("COL" & ObjToStr(intIndex), obj)
+                            objDataTable.Columns.Add("COL" & ObjToStr(intIndex), String.Empty.GetType())
                         End If
                     Next
                 End If
@@ -989,7 +986,7 @@ Public Class Excel
                 ' a blank fourth cell leave intDataE 3, and with no blank cell the For ends
                 ' one past the upper bound so intDataE keeps the full width. A blank first
                 ' cell adds no column and stops the import here.
-                If obj1.Columns.Count <= 0 Then
+                If objDataTable.Columns.Count <= 0 Then
                     SysMsg.MessageID = SysMsg.ID.E2014
                     SysMsg.MessageItem1 = "ファイルフォーマットエラー：" &
                                           "取込ファイルを確認してください。"
@@ -1004,7 +1001,7 @@ Public Class Excel
                     ' returns Normal with columns only.
                     For intRow = intDataS To intEndRow
                         intRowIndex = 0
-                        objRow = obj1.NewRow()
+                        objRow = objDataTable.NewRow()
                         ''データ行のデータ設定
                         For intIndex = intCol To aryData.GetUpperBound(1)
                             ''定義列数にあるかどうか
@@ -1035,7 +1032,7 @@ Public Class Excel
                             ' A row is kept unless every column in range is Nothing; e.g. with
                             ' 3 columns a row of three empty cells is skipped, while a row
                             ' holding only spaces is kept, because only Nothing is counted.
-                            obj1.Rows.Add(objRow)
+                            objDataTable.Rows.Add(objRow)
                         End If
                     Next
                 End If
