@@ -80,7 +80,7 @@ Public Class DataOutputDialog
         Try
 
             If Me.StartUp <> SysConst.Returns.OK Then
-                SysMsg.MessageID = 1001 'メソッド内初期設定で失敗しました
+                SysMsg.MessageID = SysMsg.ID.F1001 'メソッド内初期設定で失敗しました
                 SysMsg.MessageDsp()
                 Return SysConst.Returns.OK
             End If
@@ -206,7 +206,7 @@ Public Class DataOutputDialog
             ' Only the CSV filters are built here, and with Excel off the format index starts at
             ' 1.
             If Me.StartUp(True, False) <> SysConst.Returns.OK Then
-                SysMsg.MessageID = 1001 'メソッド内初期設定で失敗しました
+                SysMsg.MessageID = SysMsg.ID.F1001 'メソッド内初期設定で失敗しました
                 SysMsg.MessageDsp()
                 Return SysConst.Returns.OK
             End If
@@ -296,7 +296,7 @@ Public Class DataOutputDialog
         Try
 
             If Me.StartUp(False, True) <> SysConst.Returns.OK Then
-                SysMsg.MessageID = 1001 'メソッド内初期設定で失敗しました
+                SysMsg.MessageID = SysMsg.ID.F1001 'メソッド内初期設定で失敗しました
                 SysMsg.MessageDsp()
                 Return SysConst.Returns.OK
             End If
@@ -379,7 +379,7 @@ Public Class DataOutputDialog
         Try
 
             If Me.StartUp(True, True) <> SysConst.Returns.OK Then
-                SysMsg.MessageID = 1001 'メソッド内初期設定で失敗しました
+                SysMsg.MessageID = SysMsg.ID.F1001 'メソッド内初期設定で失敗しました
                 SysMsg.MessageDsp()
                 Return SysConst.Returns.OK
             End If
