@@ -144,7 +144,7 @@ public class KMMM601_EC0 : System.IDisposable
         int intCntRow;
         int intCntCol;
         int intCount;
-        string strTitle;
+        string strExtension;
         object objActiveWorkbook = null;
         object objTempWorkbook = null;
         object objTempSheet = null;
@@ -172,10 +172,10 @@ public class KMMM601_EC0 : System.IDisposable
             // 環境設定のExcelファイル保存形式で指定されているファイルかをチェック
             // (例：.xls ⇒ .xlsb、.xlsx ⇒ .xls)
 
-            strTitle = this.PobjEXCEL.ExcelFileExtension;
+            strExtension = this.PobjEXCEL.ExcelFileExtension;
             // The extension check ignores case; declining the warning returns Skip rather than an
             // error.
-            if (System.IO.Path.GetExtension(strFileName).ToLower() != strTitle)
+            if (System.IO.Path.GetExtension(strFileName).ToLower() != strExtension)
             {
                 SysMsg.MessageID = SysMsg.ID.SW4006;
                 SysMsg.MessageItem1 = "設定されているExcel保存形式と異なります。例外が発生する可能性があります。取込み";
@@ -223,10 +223,10 @@ public class KMMM601_EC0 : System.IDisposable
                 // Execlファイルを開く
                 //-------------------------------------------------------------------------
                 objWorkBooks = objExcel.GetType().InvokeMember("Workbooks", System.Reflection.BindingFlags.GetProperty, null, objExcel, null);
-                object[] _with1 = new object[1];
-                _with1[0] = strFileName;
+                object[] objOpenArgs = new object[1];
+                objOpenArgs[0] = strFileName;
                 // Open is given only the file name, so Excel's default options apply.
-                objTempWorkbook = objWorkBooks.GetType().InvokeMember("Open", System.Reflection.BindingFlags.InvokeMethod, null, objWorkBooks, _with1);
+                objTempWorkbook = objWorkBooks.GetType().InvokeMember("Open", System.Reflection.BindingFlags.InvokeMethod, null, objWorkBooks, objOpenArgs);
 
                 //? 該当シート名がなかったら
                 //---------------------------------------------------
@@ -241,15 +241,15 @@ public class KMMM601_EC0 : System.IDisposable
                     {
                         try
                         {
-                            object[] _with2 = new object[1];
-                            _with2[0] = i;
-                            objTempSheet = objActiveWorkbook.GetType().InvokeMember("Item", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, _with2);
+                            object[] objItemArgs = new object[1];
+                            objItemArgs[0] = i;
+                            objTempSheet = objActiveWorkbook.GetType().InvokeMember("Item", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, objItemArgs);
                             // The name comparison is a text compare through the VisualBasic
                             // runtime; the first sheet with a matching name wins.
                             if (Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(strSheetName, Microsoft.VisualBasic.CompilerServices.NewLateBinding.LateGet(objTempSheet, null, "Name", new object[] {}, null, null, null), false)) // 対象となる名前のワークシートが存在するかチェックする
                             {
                                 PblnIsExistsSheet = true;
-                                objActiveSheet = objActiveWorkbook.GetType().InvokeMember("Item", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, _with2);
+                                objActiveSheet = objActiveWorkbook.GetType().InvokeMember("Item", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, objItemArgs);
                                 break;
                             }
                         }
