@@ -38,8 +38,7 @@ public class BH1051BE
         }
         catch (Exception ex)
         {
-            Exception ex_1 = ex;
-            Common.ErrMsgDsp(ex_1);
+            Common.ErrMsgDsp(ex);
         }
     }
 }

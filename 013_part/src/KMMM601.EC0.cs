@@ -233,8 +233,7 @@ public class KMMM601_EC0 : System.IDisposable
                 if (SysValope.ObjToStr(strSheetName) != string.Empty)
                 {
                     objActiveWorkbook = objTempWorkbook.GetType().InvokeMember("Sheets", System.Reflection.BindingFlags.GetProperty, null, objTempWorkbook, null); // 一個以上のシートがあるかを判定します
-                    object argvalue = objActiveWorkbook.GetType().InvokeMember("Count", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, null);
-                    int SheetCount = SysValope.ObjToInt(argvalue);
+                    int SheetCount = SysValope.ObjToInt(objActiveWorkbook.GetType().InvokeMember("Count", System.Reflection.BindingFlags.GetProperty, null, objActiveWorkbook, null));
                     // Sheets are one-based; every sheet handle looked at is released in finally,
                     // and the match is fetched again as a separate handle.
                     for (int i = 1; i <= SheetCount; i += 1)
@@ -409,8 +408,7 @@ public class KMMM601_EC0 : System.IDisposable
                     }
                     else
                     {
-                        System.Type argitemType = "".GetType();
-                        NewdataTable.Columns.Add(strDataBuffer.GetValue(intCntRow, intCntCol).ToString().TrimEnd(), argitemType);
+                        NewdataTable.Columns.Add(strDataBuffer.GetValue(intCntRow, intCntCol).ToString().TrimEnd(), "".GetType());
                     }
                 }
 
