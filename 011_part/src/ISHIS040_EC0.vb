@@ -350,8 +350,7 @@ Public Class ISHIS040_EC0
                 ' header. SYOKB 1 gives _朝, 2 gives _昼 and every other value gives _夕; KONKB 7
                 ' becomes _007.
                 strHSheetName = dtmkey.ToString("yyyyMMdd")
-                Dim intWork As Integer = ObjToInt(dtrDR(DT列名.SYOKB))
-                Select Case intWork
+                Select Case ObjToInt(dtrDR(DT列名.SYOKB))
                     Case 1 : strHSheetName &= "_朝"
                     Case 2 : strHSheetName &= "_昼"
                     Case Else : strHSheetName &= "_夕"
