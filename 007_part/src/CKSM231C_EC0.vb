@@ -332,7 +332,7 @@ Public Class CKSM231C_EC0
                 End If
 
                 'シート名の編集
-                strDate = CDate(dtmSDKYMD).ToString("yyyyMMdd")
+                strDate = dtmSDKYMD.ToString("yyyyMMdd")
                 If SysValope.ObjToInt(dtrDR.Item(DT列名.SDKSYOKB)) = 2 And SysValope.ObjToStr(dtrDR.Item(DT列名.SDKKONKB)) = "000" Then
                 Else
                     Select Case SysValope.ObjToInt(dtrDR.Item(DT列名.SDKSYOKB))
@@ -573,14 +573,14 @@ Public Class CKSM231C_EC0
             ' The header rows on every page come from a fresh template copy, so the placeholders
             ' are still present when each page is filled.
             objExRange = objSheet.Range("D" & CStr(intCurRow + 2))
-            strValue = CStr(SysValope.ObjToStr(objExRange.Value))
+            strValue = SysValope.ObjToStr(objExRange.Value)
             ' The template cell must contain the placeholders mm, dd and aa. Month and day are
             ' written without zero padding (for example 4 and 5). aa becomes the abbreviated
             ' weekday in the current culture.
-            strValue = strValue.Replace("mm", CDate(dtmSDKYMD).Month.ToString)
-            strValue = strValue.Replace("dd", CDate(dtmSDKYMD).Day.ToString)
-            strValue = strValue.Replace("aa", CDate(dtmSDKYMD).ToString("ddd"))
-            objExRange.Value = CStr(strValue)
+            strValue = strValue.Replace("mm", dtmSDKYMD.Month.ToString)
+            strValue = strValue.Replace("dd", dtmSDKYMD.Day.ToString)
+            strValue = strValue.Replace("aa", dtmSDKYMD.ToString("ddd"))
+            objExRange.Value = strValue
 
         Finally
             'EXCELの解放(必ず解放すること)
@@ -611,7 +611,7 @@ Public Class CKSM231C_EC0
 
         Try
             objExRange = objSheet.Range("C" & CStr(intCurRow + 3))
-            objExRange.Value = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDKKONNM)))
+            objExRange.Value = SysValope.ObjToStr(dtrDR.Item(DT列名.SDKKONNM))
 
         Finally
             'EXCELの解放(必ず解放すること)
@@ -641,7 +641,7 @@ Public Class CKSM231C_EC0
 
         Try
             objExRange = objSheet.Range("R" & intCurRow.ToString)
-            objExRange.Value = CStr(Date.Today.ToString("yyyy/M/d"))
+            objExRange.Value = Date.Today.ToString("yyyy/M/d")
 
         Finally
             'EXCELの解放(必ず解放すること)
@@ -676,7 +676,7 @@ Public Class CKSM231C_EC0
 
             ' Header rows are 1, 44, 87 and so on, so row / 43 gives 0.02, 1.02, 2.02. Rounding
             ' that up yields page numbers 1, 2, 3. ChrW(12288) is a full-width space.
-            objExRange.Value = CStr(SysValope.NumRound_Up(CDec(intCurRow / CintPageRowNum)).ToString & ChrW(12288) & "頁")
+            objExRange.Value = SysValope.NumRound_Up(CDec(intCurRow / CintPageRowNum)).ToString & ChrW(12288) & "頁"
 
         Finally
             'EXCELの解放(必ず解放すること)
@@ -906,7 +906,7 @@ Public Class CKSM231C_EC0
         If intValue <> 0 Then
             Try
                 objExRange = objSheet.Range("K" & CStr(intCurRow + 3))
-                objExRange.Value = CStr("牛乳除外計")
+                objExRange.Value = "牛乳除外計"
 
             Finally
                 'EXCELの解放(必ず解放すること)
@@ -924,7 +924,7 @@ Public Class CKSM231C_EC0
             End Try
             Try
                 objExRange = objSheet.Range("L" & CStr(intCurRow + 4))
-                objExRange.Value = CStr("人")
+                objExRange.Value = "人"
 
             Finally
                 'EXCELの解放(必ず解放すること)
@@ -957,13 +957,13 @@ Public Class CKSM231C_EC0
         If SysValope.ObjToInt(dtrDR.Item(DT列名.SDMRCODE)) = 0 And _
            SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSNAME)) <> ChrW(12288) & ChrW(12288) & "〃" Then
             '材料コードが無く、食品名が"〃"でない場合は先頭の空白を除く
-            objSet明細DT(intRow, 0) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSNAME))).TrimStart
+            objSet明細DT(intRow, 0) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSNAME)).TrimStart
 
         Else
-            objSet明細DT(intRow, 0) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSNAME)))
+            objSet明細DT(intRow, 0) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSNAME))
         End If
 
-        objSet明細DT(intRow, 3) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKIKAKU))).Trim
+        objSet明細DT(intRow, 3) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKIKAKU)).Trim
 
         ' A DBNull quantity leaves the cell empty instead of printing 0.
         If dtrDR.Item(DT列名.SDMSURYO_1) IsNot DBNull.Value Then
@@ -990,19 +990,19 @@ Public Class CKSM231C_EC0
             objSet明細DT(intRow, 9) = SysValope.ObjToDec(dtrDR.Item(DT列名.SDMKOUNYU2))
         End If
 
-        objSet明細DT(intRow, 10) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMTANI)))
+        objSet明細DT(intRow, 10) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMTANI))
 
         ' Seasoning class "9" is marked with ※ (U+203B) and two spaces before the process name.
         If SysValope.ObjToStr(dtrDR.Item(DT列名.SDMTYOUMIRYO)) = "9" Then
-            objSet明細DT(intRow, 11) = ChrW(8251) & "  " & CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKNAME)))
+            objSet明細DT(intRow, 11) = ChrW(8251) & "  " & SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKNAME))
         Else
-            objSet明細DT(intRow, 11) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKNAME)))
+            objSet明細DT(intRow, 11) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMKNAME))
         End If
 
         ' Buffer columns 0, 3 to 11, 14 and 17 map to sheet columns B, E to M, P and S. The other
         ' columns stay Nothing and print blank.
-        objSet明細DT(intRow, 14) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSITASYORI)))
-        objSet明細DT(intRow, 17) = CStr(SysValope.ObjToStr(dtrDR.Item(DT列名.SDMTUKURIKATA)))
+        objSet明細DT(intRow, 14) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMSITASYORI))
+        objSet明細DT(intRow, 17) = SysValope.ObjToStr(dtrDR.Item(DT列名.SDMTUKURIKATA))
 
     End Sub
 
