@@ -120,7 +120,7 @@ Partial Public Class ELRENOR100F0
         ' F10 is a system key in Windows, so it arrives as WM_SYSKEYDOWN (260) rather than
         ' WM_KEYDOWN. Checking the message stops the key-up or other messages carrying the same
         ' key code from closing the form.
-        If m.WParam.ToInt32() = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = 260 Then
+        If m.WParam.ToInt32() = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = WM_SYSKEYDOWN Then
             Call Sub_ACT_終了()
         End If
         ' The flag is cleared after every message, so it only suppresses the close for the message

@@ -218,7 +218,7 @@ Public Class NGSNA140F0
     ''' </summary>
     Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
         'F10が押された時の処理
-        If ((m.WParam = Keys.F10) AndAlso (Not isF10_Processed) AndAlso (m.Msg = &H104)) = True Then
+        If ((m.WParam = Keys.F10) AndAlso (Not isF10_Processed) AndAlso (m.Msg = WM_SYSKEYDOWN)) = True Then
             'F10処理
             Call Sub_ACT_終了()
         End If

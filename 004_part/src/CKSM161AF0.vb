@@ -198,7 +198,7 @@ Public Class CKSM161AF0
     Protected Overrides Function ProcessKeyPreview(ByRef m As System.Windows.Forms.Message) As Boolean
         ' KeyDownイベントとKeyPreviewとキーの横取りならGcShortcut、F1は優先度低いため横取り不可。
 
-        If m.WParam = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = &H104 Then
+        If m.WParam = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = WM_SYSKEYDOWN Then
             ' This path runs only while KeyPreview is True, which Fnc_ControlPracticable sets only
             ' during a create or cancel action. &H104 is the Windows system-key-down message,
             ' which is how F10 arrives. So F10 can ask to close the form even while a sheet is

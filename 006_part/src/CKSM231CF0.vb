@@ -202,7 +202,7 @@ Public Class CKSM231CF0
     Protected Overrides Function ProcessKeyPreview(ByRef m As System.Windows.Forms.Message) As Boolean
         ' F10 arrives as WM_SYSKEYDOWN (&H104), not WM_KEYDOWN, so the message number is checked
         ' alongside the key.
-        If m.WParam = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = &H104 Then
+        If m.WParam = Keys.F10 AndAlso Not isF10_Processed AndAlso m.Msg = WM_SYSKEYDOWN Then
             Sub_ACT_終了()
         End If
         isF10_Processed = False

@@ -252,7 +252,7 @@ Public Class CKSM521F0
     Protected Overrides Function ProcessKeyPreview(ByRef m As System.Windows.Forms.Message) As Boolean
         ' 260 is WM_SYSKEYDOWN. Windows sends F10 as a system key, so it arrives with that message
         ' rather than WM_KEYDOWN. This catches F10 even when no shortcut handler sees it.
-        If m.WParam = Keys.F10 AndAlso (Not isF10_Processed) AndAlso m.Msg = 260 Then
+        If m.WParam = Keys.F10 AndAlso (Not isF10_Processed) AndAlso m.Msg = WM_SYSKEYDOWN Then
             Call Sub_ACT_終了()
         End If
         ' The flag is cleared on every key message, so any suppression it gives lasts for one

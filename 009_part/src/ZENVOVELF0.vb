@@ -206,7 +206,7 @@ Public Class ZENVOVELF0
     ''' </summary>
     Protected Overrides Function ProcessKeyPreview(ByRef m As System.Windows.Forms.Message) As Boolean
         If m.WParam = CType(Keys.F10, System.IntPtr) AndAlso _
-           Not isF10_Processed AndAlso m.Msg = 260 Then
+           Not isF10_Processed AndAlso m.Msg = WM_SYSKEYDOWN Then
             Call Sub_ACT_終了()
         End If
         isF10_Processed = False

@@ -363,7 +363,7 @@ Partial Public Class MYZMI110F0
         ' here. This path calls Sub_ACT_終了 directly and does not go through
         ' Fnc_ControlPracticable.
         If m.WParam = New IntPtr(System.Windows.Forms.Keys.F10) AndAlso Me.isF10_Processed = False _
-            AndAlso m.Msg = &H104 Then '&H104はKeyDownが発生してます。&H105はKeyUP
+            AndAlso m.Msg = WM_SYSKEYDOWN Then '&H104はKeyDownが発生してます。&H105はKeyUP
             Call Sub_ACT_終了()
         End If
 

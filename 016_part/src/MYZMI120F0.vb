@@ -280,7 +280,7 @@ Public Class MYZMI120F0
         ' ordinary key-down. Catching it here lets F10 close the form even while cntButtons is
         ' disabled during processing.
         If (m.WParam = CType(Keys.F10, IntPtr)) AndAlso Not isF10_Processed _
-            AndAlso (m.Msg = &H104) Then
+            AndAlso (m.Msg = WM_SYSKEYDOWN) Then
             Call Sub_ACT_終了()
         End If
 
