@@ -140,10 +140,6 @@ Public Class MYZMI120_EC0
     End Enum
 
     ''' <summary>
-    ''' Values are passed as indexes into Common.v8ExcelSheetName. Page1_1 and Page1_2 share 6, so
-    ''' both parts are written to the same sheet, and Page3 serves all three Page3 blocks.
-    ''' </summary>
-    ''' <summary>
     ''' 処理区分 as the screen sets it (MYZMI120F0 対象区分): the center totals name the output file.
     ''' </summary>
     Private Enum Constｼｮﾘｶﾌﾞﾝ
@@ -151,6 +147,10 @@ Public Class MYZMI120_EC0
         中 = 1
     End Enum
 
+    ''' <summary>
+    ''' Values are passed as indexes into Common.v8ExcelSheetName. Page1_1 and Page1_2 share 6, so
+    ''' both parts are written to the same sheet, and Page3 serves all three Page3 blocks.
+    ''' </summary>
     Private Enum シート名INDEX
         X日目_1日目 = 1
         X日目_2日目 = 2
