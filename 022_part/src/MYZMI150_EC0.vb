@@ -469,15 +469,15 @@ Public Class MYZMI150_EC0
 
         Try
             '開始列
-            Dim objRN As Integer = 2
+            Dim int開始列 As Integer = 2
             '開始行
-            Dim CN As Integer = (intPage * CintPageRowNum) + CintMeisaiTopRow
+            Dim int開始行 As Integer = (intPage * CintPageRowNum) + CintMeisaiTopRow
 
             objRange = objSheet.Cells
-            objRange2 = objRange(CN, objRN)
-            ' Worked example for page 1: CN = 51 + 6 = 57. The array is 40 by 10, so the range is
+            objRange2 = objRange(int開始行, int開始列)
+            ' Worked example for page 1: int開始行 = 51 + 6 = 57. The array is 40 by 10, so the range is
             ' B57:K96.
-            objRange3 = objRange(CN + CintMeisaiRowNum - 1, objRN + objSet明細DT.GetLength(1) - 1)
+            objRange3 = objRange(int開始行 + CintMeisaiRowNum - 1, int開始列 + objSet明細DT.GetLength(1) - 1)
             objRange4 = objSheet.Range(objRange2, objRange3)
             ' The whole 40-row array is written even on a short last page. Unset elements are
             ' Nothing, so copied rows that have no data of their own are written blank.
