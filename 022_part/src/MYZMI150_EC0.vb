@@ -164,7 +164,7 @@ Public Class MYZMI150_EC0
                 End Try
 
                 'ファイル保存　（パスワード・共有・別名保存）
-                If PobjEXCEL.ExcelSaveAs(xlApp, xlBook, CType(strExcelName, String)) <> SysConst.Returns.Success Then
+                If PobjEXCEL.ExcelSaveAs(xlApp, xlBook, strExcelName) <> SysConst.Returns.Success Then
                     ' Returning here still runs the outer Finally, so Excel is closed and released
                     ' before the caller sees Fail.
                     Return SysConst.Returns.Fail
