@@ -37,8 +37,8 @@ Partial Public Class SKYD010_MainF0
         ' An early Return leaves the Tag at 0, so the next check of this cell runs again.
         If decNewRYOGRSUU <> decOldRYOGRSUU Then
             '表示系項目初期化
-            Using objDataRowView As DataTable = grd.DataSource
-                Dim row As DataRow = objDataRowView.Rows(intRIndex)
+            Using dtt食品一覧 As DataTable = grd.DataSource
+                Dim row As DataRow = dtt食品一覧.Rows(intRIndex)
                 Try
                     ''***BeginEdit
                     row.BeginEdit()
@@ -208,20 +208,20 @@ Partial Public Class SKYD010_MainF0
         Dim strName As String = String.Empty
 
         Using objCom As New Master
-            Using foa As New FDFODMST
-                Select Case objCom.GetFDFODMST(strRyosCode, foa)
+            Using objFDFODMST As New FDFODMST
+                Select Case objCom.GetFDFODMST(strRyosCode, objFDFODMST)
                     Case Returns.RTN_NODATA
                         '処理なし
                     Case Returns.RTN_OK
                         ' A food flagged 1 here is logged as discontinued. The check continues,
                         ' and this alone does not make the result an error.
-                        If foa.FODYOBIS2 = 1 Then
+                        If objFDFODMST.FODYOBIS2 = 1 Then
                             ' The short name is preferred in the message, and the full name is
                             ' used when it is blank.
-                            If foa.FODRAKNM <> String.Empty Then
-                                strName = foa.FODRAKNM
+                            If objFDFODMST.FODRAKNM <> String.Empty Then
+                                strName = objFDFODMST.FODRAKNM
                             Else
-                                strName = foa.FODNAME
+                                strName = objFDFODMST.FODNAME
                             End If
                             strMsg = "終売区分のある食品" & _
                                         "(コード：" & strRyosCode & _
@@ -253,8 +253,8 @@ Partial Public Class SKYD010_MainF0
                     End If
 
                     '食品規格から終売区分を求める
-                    Using dba As New FDKIKKFL
-                        Select Case objCom.GetFDKIKKFL(strRyosCode, dec_ItkoTOR, dba)
+                    Using objFDKIKKFL As New FDKIKKFL
+                        Select Case objCom.GetFDKIKKFL(strRyosCode, dec_ItkoTOR, objFDKIKKFL)
                             ' Unlike the usage check, a missing spec here always shows a message
                             ' and moves focus to the offending column.
                             Case Returns.RTN_NODATA
@@ -266,7 +266,7 @@ Partial Public Class SKYD010_MainF0
                                 SysMsg.MessageDsp()
                                 Return Returns.RTN_ERROR
                             Case Returns.RTN_OK
-                                If dba.KIKKBN1 = "1" Then
+                                If objFDKIKKFL.KIKKBN1 = "1" Then
                                     strMsg = "終売区分のある食品規格" & _
                                                 "(食品コード：" & strRyosCode & _
                                                 " 一個あたり容量：" & dec_ItkoTOR.ToString & _
