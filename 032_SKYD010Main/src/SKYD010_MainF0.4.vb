@@ -691,7 +691,7 @@ Partial Public Class SKYD010_MainF0
                 gmrGrid1_食品一覧.SuspendLayout()
                 Wtbl = CType(gmrGrid1_食品一覧.DataSource, DataTable)
                 '選択行データ取得
-                Wdrw = CType(Wtbl.NewRow, DataRow)
+                Wdrw = Wtbl.NewRow
                 Wdrw.ItemArray = Wtbl.Rows(PintMoveSelectRow).ItemArray
 
                 '行挿入
