@@ -826,8 +826,7 @@ Partial Public Class SKYD010_MainF0
 
         Using entDetail As New SKYD010_MainF1
             ' The grid's own DataTable object is handed to the allergen form.
-            Dim add As DataTable = CType(gmrGrid1_食品一覧.DataSource, DataTable)
-            entDetail.食品一覧データ = add
+            entDetail.食品一覧データ = CType(gmrGrid1_食品一覧.DataSource, DataTable)
             entDetail.ShowDialog()
         End Using
 
