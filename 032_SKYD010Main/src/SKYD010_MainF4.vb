@@ -298,8 +298,7 @@ Public Class SKYD010_MainF4
             Call Sub_INI_Shortcut()
 
             'タイトルの設定
-            Dim str As String = Me.Text
-            Me.Text = str
+            Me.Text = Me.Text
 
             TitleContainerCtrl1.TitleText = CstrTitleText
 
