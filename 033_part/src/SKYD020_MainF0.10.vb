@@ -545,7 +545,7 @@ Partial Public Class SKYD020_MainF0
         cmb主食区分.SelectedIndex = 1
         gcnB1献立分類コード.Value = 0
         gcfB1献立分類名.Text = String.Empty
-        Dim Sru1_c1 As String
+        Dim strIndex As String
         If gmrGrid1_料理食品一覧.RowCount > 0 Then
             '表示上の件数クリア
 
@@ -560,11 +560,11 @@ Partial Public Class SKYD020_MainF0
         For i = 1 To 4
             ' The totals columns are named with a 1 to 4 suffix. For example, i = 2 clears
             ' gcn献立価格2 and gcn献立重量2.
-            Sru1_c1 = i.ToString("0")
+            strIndex = i.ToString("0")
             '金額、重量
             With gmrGrid2_合計
-                .Rows(0)("gcn献立価格" & Sru1_c1).Value = 0
-                .Rows(0)("gcn献立重量" & Sru1_c1).Value = 0
+                .Rows(0)("gcn献立価格" & strIndex).Value = 0
+                .Rows(0)("gcn献立重量" & strIndex).Value = 0
             End With
         Next
 

@@ -250,9 +250,9 @@ Partial Public Class SKYD020_MainF0
             ' Suffixes 1 to 4 match the four target groups. Price and weight start empty rather
             ' than 0.
             For i As Integer = 1 To 4
-                Dim intIndex As String = i.ToString("0")
-                .Rows(0).Cells("gcn献立価格" & intIndex).Value = Nothing
-                .Rows(0).Cells("gcn献立重量" & intIndex).Value = Nothing
+                Dim strIndex As String = i.ToString("0")
+                .Rows(0).Cells("gcn献立価格" & strIndex).Value = Nothing
+                .Rows(0).Cells("gcn献立重量" & strIndex).Value = Nothing
             Next
 
         End With
