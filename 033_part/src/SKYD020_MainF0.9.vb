@@ -505,7 +505,7 @@ END_SEARCH:
             Using dt As DataTable = CType(.DataSource, DataTable)
                 Dim dr As DataRow = dt.Rows(intRIndex)
                 Dim strKONSCD As String = ObjToStr(dr("KONSCD"))
-                Dim strKOSU As Decimal = ObjToDec(dr("KONKOSU" & Wstr2))
+                Dim decKOSU As Decimal = ObjToDec(dr("KONKOSU" & Wstr2))
                 Dim decGRAM As Decimal
 
                 Using MCADDDFL As New ItsCustom.Master
@@ -513,8 +513,8 @@ END_SEARCH:
                     ' The spec is found by the amount per piece, rounded to 7 places. For example,
                     ' 150 / 3 = 50 and 100 / 3 = 33.3333333. When the count or the amount is 0,
                     ' the amount itself is looked up.
-                    If strKOSU <> 0 AndAlso WDec使用量 <> 0 Then
-                        decGRAM = NumRound(WDec使用量 / strKOSU, 7)
+                    If decKOSU <> 0 AndAlso WDec使用量 <> 0 Then
+                        decGRAM = NumRound(WDec使用量 / decKOSU, 7)
                     Else
                         decGRAM = WDec使用量
                     End If

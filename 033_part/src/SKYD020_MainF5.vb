@@ -423,10 +423,10 @@ Public Class SKYD020_MainF5
     ''' <param name="blnIsMessage">メッセージ出力有無</param>
     ''' <returns>0:OK、0以外:NG</returns>
     Private Function Fnc_CHK_B新料理コード(ByVal blnIsMessage As Boolean) As ItsAppBase.SysConst.Returns
-        Dim szBR新料理コード As Integer = ItsAppBase.SysValope.ObjToInt(Me.gcn新料理コード.Value)
+        Dim iBR新料理コード As Integer = ItsAppBase.SysValope.ObjToInt(Me.gcn新料理コード.Value)
 
         ' Zero covers both an empty field and an unparsable value.
-        If szBR新料理コード = 0 Then
+        If iBR新料理コード = 0 Then
             '----------------------------------------------------------------------------------
             '   入力エラー
             '----------------------------------------------------------------------------------
@@ -444,10 +444,10 @@ Public Class SKYD020_MainF5
 
             ' This relies on the field showing at least seven digits (MinDigits = 7) and on zero
             ' already being rejected above. For example, 0120045 gives "012", which becomes 12.
-            Dim szFDコード作成 = ItsAppBase.SysValope.ObjToInt(Me.gcn新料理コード.Text.Substring(0, 3))
+            Dim iFDコード作成 = ItsAppBase.SysValope.ObjToInt(Me.gcn新料理コード.Text.Substring(0, 3))
 
             Using t1 As New ItsEntity.FDHOUKOK
-                Dim iHoukok As ItsAppBase.SysConst.Returns = co.GetFDHOUKOK(4, szFDコード作成, t1)
+                Dim iHoukok As ItsAppBase.SysConst.Returns = co.GetFDHOUKOK(4, iFDコード作成, t1)
                 ' Only NotExist produces a message. Any other failed lookup returns NG without
                 ' telling the user.
                 If iHoukok <> ItsAppBase.SysConst.Returns.OK Then
@@ -468,7 +468,7 @@ Public Class SKYD020_MainF5
             End Using
 
             Using tRYOMSTHD As New ItsEntity.RYOMSTHD
-                Dim iRyori As ItsAppBase.SysConst.Returns = co.GetRYOMSTHD(szBR新料理コード, True, tRYOMSTHD)
+                Dim iRyori As ItsAppBase.SysConst.Returns = co.GetRYOMSTHD(iBR新料理コード, True, tRYOMSTHD)
                 ' Only an OK lookup counts as a duplicate. NotExist and any other result let the
                 ' code through.
                 If iRyori <> ItsAppBase.SysConst.Returns.OK Then
