@@ -485,8 +485,7 @@ Partial Class SKYD020_MainF0
     Private Function Fnc_Get_G親料理コード(ByVal intRow As Integer) As Integer
         Dim dtb As DataTable = DirectCast(gmrGrid1_料理食品一覧.DataSource, DataTable)
         Dim drw As DataRow = dtb.Rows(intRow)
-        Dim intRSKBNTemp As Integer = ItsAppBase.SysValope.ObjToInt(drw(SKYD020_MainF0.GridDT列名.料理区分))
-        Dim intRSKBN As Integer = intRSKBNTemp
+        Dim intRSKBN As Integer = ItsAppBase.SysValope.ObjToInt(drw(SKYD020_MainF0.GridDT列名.料理区分))
         If intRSKBN = SKYD020_MainF0.Enm料理区分.新規行 Then
             Dim str料理区分 As String = ItsAppBase.SysValope.ObjToStr(Me.gmrGrid1_料理食品一覧.Rows(intRow)(SKYD020_MainF0.GridCell名.料理区分名コンボ).Value)
             If str料理区分 = SKYD020_MainF0.Enm料理区分.食品.ToString Then
