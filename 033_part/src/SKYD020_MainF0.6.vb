@@ -394,7 +394,7 @@ Partial Public Class SKYD020_MainF0
                         gmrGrid1_料理食品一覧.CurrentCell.Value = data食品.FODKEY
                         If Fnc_CHK_G食品コード(index, True) = SysConst.Returns.Success Then
                             '主食、直送
-                            If SysValope.ObjToInt(DirectCast(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row, DataRow)("KONRSKBN")) = Enm料理区分.食品 Then
+                            If SysValope.ObjToInt(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row("KONRSKBN")) = Enm料理区分.食品 Then
                                 gmrGrid1_料理食品一覧.CurrentCellPosition = New CellPosition(index, "chk主食マーク")
                             Else
                                 gmrGrid1_料理食品一覧.CurrentCellPosition = New CellPosition(index, "chk直送区分")
@@ -645,7 +645,7 @@ Partial Public Class SKYD020_MainF0
 
             '挿入行の区分を選択削除行から取得
 
-            If SysValope.ObjToInt(DirectCast(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row, DataRow)("KONRSKBN")) = Enm料理区分.料理内食品 Then
+            If SysValope.ObjToInt(DirectCast(gmrGrid1_料理食品一覧.CurrentRow.DataBoundItem, DataRowView).Row("KONRSKBN")) = Enm料理区分.料理内食品 Then
                 Sub_Insert_NewRow(idx挿入位置, Enm料理区分.料理内食品)
             Else
                 Sub_Insert_NewRow(idx挿入位置, Enm料理区分.新規行)

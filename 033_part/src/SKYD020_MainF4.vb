@@ -308,7 +308,7 @@ Public Class SKYD020_MainF4
 		' 検索処理
 		Dim enmResult As SysConst.Returns_Search = SysConst.Returns_Search.Canceled
 		' The food search opens only from the code box and starts from its current text.
-		If DirectCast(Me.ActiveControl, Control) Is gct食品コード Then
+		If Me.ActiveControl Is gct食品コード Then
 			Using FDFODMST As New ItsEntity.FDFODMST
 				Using Search As New ItsSearch.Search
 					enmResult = Search.search食品一覧(gct食品コード.Text, FDFODMST)
