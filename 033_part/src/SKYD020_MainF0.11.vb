@@ -105,7 +105,7 @@ Partial Public Class SKYD020_MainF0
         Call Sub_Insert_NewRow(dttDT.Rows.Count, Enm料理区分.新規行)
 
         ' 表示データを1行目に設定
-        If SysValope.ObjToInt(dttDT.Rows(0).Item("KONRSKBN")) = 1 Then         '1行目は料理データ
+        If SysValope.ObjToInt(dttDT.Rows(0).Item("KONRSKBN")) = Enm料理区分.料理 Then         '1行目は料理データ
             '料理コードに移動
             gmrGrid1_料理食品一覧.CurrentCellPosition = New CellPosition(0, "gcn料理コード")
         Else                                                                   '1行目は食品データ

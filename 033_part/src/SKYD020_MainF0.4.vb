@@ -543,7 +543,7 @@ Public Partial Class SKYD020_MainF0
                     If .DataBoundItem IsNot Nothing Then
                         ' Rows whose KONRSKBN is 2 keep a special back color; other rows return to
                         ' the default.
-                        If ObjToInt(CType(.DataBoundItem, DataRowView)("KONRSKBN")) = 2 Then
+                        If ObjToInt(CType(.DataBoundItem, DataRowView)("KONRSKBN")) = Enm料理区分.料理内食品 Then
                             .BackColor = SysColor.SpecialBackColor2
                         Else
                             .BackColor = Color.Empty

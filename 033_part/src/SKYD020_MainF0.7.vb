@@ -58,17 +58,17 @@ Partial Public Class SKYD020_MainF0
             'カレント行の区分を取得してdatatableから削除
             Dim int行区分 As Integer = SysValope.ObjToInt(DT.Rows(intGridRowｶﾚﾝﾄ)("KONRSKBN"))
             Select Case int行区分
-                Case 1  '料理の場合
+                Case Enm料理区分.料理  '料理の場合
 
                     DT.Rows.RemoveAt(intGridRowｶﾚﾝﾄ) '指定された料理行を削除
 
                     '削除した料理に属している食品行を削除
-                    Do While DT.Rows.Count > intGridRowｶﾚﾝﾄ AndAlso SysValope.ObjToInt(DT.Rows(intGridRowｶﾚﾝﾄ)("KONRSKBN")) = 2
+                    Do While DT.Rows.Count > intGridRowｶﾚﾝﾄ AndAlso SysValope.ObjToInt(DT.Rows(intGridRowｶﾚﾝﾄ)("KONRSKBN")) = Enm料理区分.料理内食品
                         DT.Rows.RemoveAt(intGridRowｶﾚﾝﾄ)
                     Loop
                     If DT.Rows.Count = intGridRowｶﾚﾝﾄ Then Sub_Insert_NewRow(intGridRowｶﾚﾝﾄ, Enm料理区分.新規行)
 
-                Case 2  '食品の場合
+                Case Enm料理区分.料理内食品  '食品の場合
 
                     ' The parent dish is looked up while the food row still exists, since the
                     ' lookup starts from that row's index. The parent sits above it, so its index
@@ -93,7 +93,7 @@ Partial Public Class SKYD020_MainF0
             ' aligned one to one.
             For intGridRow As Integer = 0 To Me.gmrGrid1_料理食品一覧.RowCount - 1
                 ' 料理行にタグを設置
-                If SysValope.ObjToInt(DT.Rows(intGridRow)("KONRSKBN")) = -1 Then
+                If SysValope.ObjToInt(DT.Rows(intGridRow)("KONRSKBN")) = Enm料理区分.新規行 Then
                     Call Sub_SET_GridCellTag(intGridRow, True)
                 Else
                     Call Sub_SET_GridCellTag(intGridRow, False)
@@ -250,7 +250,7 @@ Partial Public Class SKYD020_MainF0
 
             Dim intNum As Integer = 0
             ' Only dish rows pass their code. Any other row opens the dish screen with 0.
-            If (SysValope.ObjToInt(drvCurrent("KONRSKBN")) = 1) Then
+            If (SysValope.ObjToInt(drvCurrent("KONRSKBN")) = Enm料理区分.料理) Then
                 intNum = SysValope.ObjToInt(drvCurrent("KONRCD"))
             End If
 
@@ -284,7 +284,7 @@ Partial Public Class SKYD020_MainF0
             Dim str食品コード As String = String.Empty ' 食品コード
 
             ' Every row that is not a dish row, including kind -1, passes its food code.
-            If SysValope.ObjToInt(drvCurrent("KONRSKBN")) <> 1 Then
+            If SysValope.ObjToInt(drvCurrent("KONRSKBN")) <> Enm料理区分.料理 Then
                 str食品コード = SysValope.ObjToStr(drvCurrent("KONSCD"))
             End If
 
@@ -576,7 +576,7 @@ Partial Public Class SKYD020_MainF0
         For Each Row As Row In gmrGrid1_料理食品一覧.Rows
             Dim DV As DataRowView = CType(Row.DataBoundItem, DataRowView)
             Select Case SysValope.ObjToInt(DV("KONRSKBN"))
-                Case 1
+                Case Enm料理区分.料理
                     ' Only dish rows switch between kanji and hiragana name columns.
                     Row("gct料理名").Visible = Not Me.FLG_ひらがな表示
                     Row("gctひらがな料理名").Visible = Me.FLG_ひらがな表示
@@ -608,7 +608,7 @@ Partial Public Class SKYD020_MainF0
 
         Try
             ' 料理行でないときは抜ける
-            If int行区分 <> 1 Then
+            If int行区分 <> Enm料理区分.料理 Then
                 Return
             End If
 

@@ -486,8 +486,8 @@ Partial Public Class SKYD020_MainF0
                             ' And binds tighter than OrElse. A previous row with KONRSKBN 0 is
                             ' always rejected, but -1 is rejected only together with the cell-text
                             ' test.
-                            If SysValope.ObjToInt(dptMovF0.Rows(intRIndex - 1).Item("KONRSKBN")) = 0 OrElse _
-                               SysValope.ObjToInt(dptMovF0.Rows(intRIndex - 1).Item("KONRSKBN")) = -1 And _
+                            If SysValope.ObjToInt(dptMovF0.Rows(intRIndex - 1).Item("KONRSKBN")) = Enm料理区分.食品 OrElse _
+                               SysValope.ObjToInt(dptMovF0.Rows(intRIndex - 1).Item("KONRSKBN")) = Enm料理区分.新規行 And _
                                SysValope.ObjToStr(.Rows(intRIndex)("cmb料理区分名").Value) = Enm料理区分.食品.ToString Then
 
                                 .Focus()

@@ -104,7 +104,7 @@ Partial Public Class SKYD020_MainF0
 
                 ' The dish names are filled from the food only for rows with KONRSKBN 0, outside
                 ' 修正 mode, and while FLG_コード上書き is off.
-                If ObjToInt(dr("KONRSKBN")) = 0 AndAlso
+                If ObjToInt(dr("KONRSKBN")) = Enm料理区分.食品 AndAlso
                     (Penm処理区分 <> Enm処理区分.修正) _
                     And (FLG_コード上書き = False) Then
                     If Wstr規格略名 <> String.Empty Then
@@ -217,7 +217,7 @@ Partial Public Class SKYD020_MainF0
                 Dim dr As DataRow = dt.Rows(intRIndex)
                 ' Only rows with KONRSKBN 0 are looked up. Other rows just record the new value in
                 ' Tag.
-                If ObjToInt(dr("KONRSKBN")) = 0 Then
+                If ObjToInt(dr("KONRSKBN")) = Enm料理区分.食品 Then
                     Try
                         dr.BeginEdit()
                         ' The -9 marker works like the food-code error marker. It is left in Tag
