@@ -1375,9 +1375,9 @@ Partial Public Class SKYD079F0
 
         Dim int対象年 As Integer = 0
         Dim int対象月 As Integer = 0
-        Using dtべ As DataTable = New DataTable
+        Using dttスケジュール日付 As DataTable = New DataTable
             ' On a failed or empty read, not even the 全表示 row is added.
-            If Fnc_DB_Readスケジュール日付(dtべ) = ItsAppBase.SysConst.Returns.OK Then
+            If Fnc_DB_Readスケジュール日付(dttスケジュール日付) = ItsAppBase.SysConst.Returns.OK Then
                 'まずは全件
                 Dim dr As DataRow = dt.NewRow
                 dr.Item(CmbBox設定.ColName01) = "全表示"
@@ -1386,8 +1386,8 @@ Partial Public Class SKYD079F0
                 dr.Item(CmbBox設定.ColName03) = 00
                 dt.Rows.Add(dr)
 
-                For intCnt As Integer = 0 To dtべ.Rows.Count - 1
-                    Dim dr2 As DataRow = dtべ.Rows(intCnt)
+                For intCnt As Integer = 0 To dttスケジュール日付.Rows.Count - 1
+                    Dim dr2 As DataRow = dttスケジュール日付.Rows(intCnt)
                     int対象年 = ItsAppBase.SysValope.ObjToInt(dr2("SIAYYYY"))
                     int対象月 = ItsAppBase.SysValope.ObjToInt(dr2("SIAMM"))
 
