@@ -741,7 +741,7 @@ Public Class SKYD079F1
                 ' extracted at once, and that replaces the current lists.
                 If System.IO.File.Exists(gctファイル名.Text) = False Then
                     'メッセージ出力
-                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.E1006
                     'ファイル名が存在しません。ファイル名を指定して下さい。
                     SysMsg.MessageItem1 = "ファイル名が存在しません。ファイル名を指定して下さい。"
                     SysMsg.MessageItem2 = CstrTitleText
@@ -1171,7 +1171,7 @@ Public Class SKYD079F1
             Case Else
                 '読込失敗
                 '-- 読込に失敗しました
-                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.F2013
                 SysMsg.MessageItem1 = "読込"
                 Call SysMsg.MessageDsp()
                 Exit Sub
@@ -1335,7 +1335,7 @@ Public Class SKYD079F1
                     Or (chk料理.Checked = False And chk食品.Checked = False And Pint処理区分 = Enm処理区分.献立 And Pdtt献立 IsNot Nothing) _
                     Or (chk献立.Checked = False And chk料理.Checked = False And chk食品.Checked = False And Pint処理区分 = Enm処理区分.献立スケジュール) Then
                     '追加動作実行中の通知表示
-                    SysMsg.MessageID = CType(2903, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.W2903
                     ' The condition above matches only when the level just confirmed is the lowest
                     ' one still checked. While a lower kind is still checked, the press only
                     ' switches the list to that kind, and nothing is written to the database.
@@ -1371,7 +1371,7 @@ Public Class SKYD079F1
                         ' folder under WORK rather than inside the last one.
                         PstrZip解凍先 = PstrWorkPath
 
-                        SysMsg.MessageID = CType(5901, SysMsg.ID) '処理が正常に終了しました。'
+                        SysMsg.MessageID = SysMsg.ID.E5901 '処理が正常に終了しました。'
                         SysMsg.MessageItem1 = "正常に終了しました。" '二行目中央メッセージ
                         SysMsg.MessageItem2 = CstrTitleText
                         Call SysMsg.MessageDsp()
@@ -1422,7 +1422,7 @@ Public Class SKYD079F1
             Case Else
                 '読込失敗
                 '-- 読込に失敗しました
-                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.F2013
                 SysMsg.MessageItem1 = "読込"
                 Call SysMsg.MessageDsp()
                 Exit Sub
@@ -1465,7 +1465,7 @@ Public Class SKYD079F1
             Case Else
                 '読込失敗
                 '-- 読込に失敗しました
-                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.F2013
                 SysMsg.MessageItem1 = "読込"
                 Call SysMsg.MessageDsp()
                 Exit Sub
@@ -1495,7 +1495,7 @@ Public Class SKYD079F1
             Case Else
                 '読込失敗
                 '-- 読込に失敗しました
-                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.F2013
                 SysMsg.MessageItem1 = "読込"
                 Call SysMsg.MessageDsp()
                 Exit Sub
@@ -1717,7 +1717,7 @@ Public Class SKYD079F1
         'ファイル名のチェック
         If strCSV出力先 = String.Empty OrElse strFileName = String.Empty Then
             gctファイル名.Focus()
-            SysMsg.MessageID = CType(1002, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.I1002
             SysMsg.MessageItem1 = "ファイル名を入力してください。"
             SysMsg.MessageItem2 = CstrTitleText
             Call SysMsg.MessageDsp()
@@ -1732,7 +1732,7 @@ Public Class SKYD079F1
         'ディレクトリのチェック
         Using zip As New ItsV8Zip.Zip
             If zip.Check_Directory(ItsV8Zip.Zip.ConditionFlg.ディレクトリ, strDirectoryName) <> SysConst.Returns.OK Then
-                SysMsg.MessageID = CType(1002, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.I1002
                 SysMsg.MessageItem1 = "指定されたファイルへのパスが見つかりません。"
                 SysMsg.MessageItem2 = CstrTitleText
                 Call SysMsg.MessageDsp()
@@ -1742,7 +1742,7 @@ Public Class SKYD079F1
 
         '出力データを取得・設定
         If Fnc_DB_Get抽出データ(int食品, int料理, int献立, int献立スケジュール, objDA) <> SysConst.Returns.OK Then
-            SysMsg.MessageID = CType(2013, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.F2013
             SysMsg.MessageItem1 = "データ取得"
             Call SysMsg.MessageDsp()
             Return SysConst.Returns.NG
@@ -2045,7 +2045,7 @@ Public Class SKYD079F1
         If strCSV入力元 = String.Empty Then
             Call Sub_CLR_Body(False)
             gctファイル名.Focus()
-            SysMsg.MessageID = CType(1002, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.I1002
             SysMsg.MessageItem1 = "ファイル名を入力してください。"
             SysMsg.MessageItem2 = Me.Text
             Call SysMsg.MessageDsp()
@@ -2097,7 +2097,7 @@ Public Class SKYD079F1
             Call Sub_ACT_読込()
         Else
             Call Sub_CLR_Body(False)
-            SysMsg.MessageID = CType(1903, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.C1903
             SysMsg.MessageItem2 = "エラー"
             Call SysMsg.MessageDsp()
             Return SysConst.Returns.NG
@@ -2163,7 +2163,7 @@ Public Class SKYD079F1
 
         ' An empty list stops the run with message 1903 before any row check.
         If 0 >= gmrGrid.Rows.Count Then
-            SysMsg.MessageID = CType(1903, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.C1903
             SysMsg.MessageItem2 = CstrTitleText
             Call SysMsg.MessageDsp()
             Return SysConst.Returns.NG
@@ -2219,7 +2219,7 @@ Public Class SKYD079F1
            Or CBool(gmrGrid.Rows(intRow)(GridCell名.置換).Value) Then
             Return SysConst.Returns.OK
         Else
-            SysMsg.MessageID = CType(1006, SysMsg.ID)
+            SysMsg.MessageID = SysMsg.ID.E1006
             SysMsg.MessageItem1 = "追加・中止・置換のいずれかにチェックをつけてください。"
             SysMsg.MessageItem2 = CstrTitleText
             Call SysMsg.MessageDsp()
@@ -2249,7 +2249,7 @@ Public Class SKYD079F1
                 ' are exempt because they are checked through auto-numbering below.
                 If Pint処理区分 <> Enm処理区分.食品 AndAlso (strCODE <> String.Empty And Not Integer.TryParse(strCODE, intCODE)) Then
                     '数値のみ入力可能です。
-                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.E1006
                     SysMsg.MessageItem1 = "数値のみ入力可能です。"
                     SysMsg.MessageItem2 = CstrTitleText
                     Call SysMsg.MessageDsp()
@@ -2281,14 +2281,14 @@ Public Class SKYD079F1
             If blnTotal = True AndAlso (CBool(.Rows(intRow)(GridCell名.追加).Value) And Not SysValope.ObjToStr(.Rows(intRow)(GridCell名.コード).Value) = String.Empty And Not SysValope.ObjToStr(.Rows(intRow)(GridCell名.DBコード).Value) = String.Empty) Then
                 If SysValope.ObjToStr(.Rows(intRow)(GridCell名.新コード).Value) = String.Empty Then
                     '入力有コメント
-                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.E1006
                     SysMsg.MessageItem1 = "新コードを入力してください。"
                     SysMsg.MessageItem2 = CstrTitleText
                     Call SysMsg.MessageDsp()
                     Return SysConst.Returns.NG
                 ElseIf (Not Pint処理区分 = Enm処理区分.食品 And Not Integer.TryParse(strCODE, intCODE)) AndAlso (strCODE <> String.Empty And Not Integer.TryParse(strCODE, intCODE)) Then '食品の時は採番するので数字じゃない
                     'コードが数字じゃないとき
-                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.E1006
                     SysMsg.MessageItem1 = "数値のみ入力可能です。"
                     SysMsg.MessageItem2 = CstrTitleText
                     Call SysMsg.MessageDsp()
@@ -2342,7 +2342,7 @@ Public Class SKYD079F1
             For i As Integer = intRow + 1 To .RowCount - 1
                 If SysValope.ObjToStr(.Rows(i).Cells(GridCell名.新コード).Value) = strコード Then
                     '重複しているコメント
-                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                    SysMsg.MessageID = SysMsg.ID.E1006
                     SysMsg.MessageItem1 = "コードが重複しています。"
                     SysMsg.MessageItem2 = CstrTitleText
                     Call SysMsg.MessageDsp()
@@ -2373,7 +2373,7 @@ Public Class SKYD079F1
                             Select Case DA.SP_GetData("SKYD079SJ00Check試案コード", SqlParams, dttCheck)
                                 Case SysConst.Returns.OK
                                     'マスタに存在しているコードは指定できません。
-                                    SysMsg.MessageID = CType(1006, SysMsg.ID)
+                                    SysMsg.MessageID = SysMsg.ID.E1006
                                     SysMsg.MessageItem1 = "マスタに存在しているコードは指定できません。"
                                     SysMsg.MessageItem2 = CstrTitleText
                                     Call SysMsg.MessageDsp()
@@ -2383,7 +2383,7 @@ Public Class SKYD079F1
 
                                 Case Else
                                     '読込失敗
-                                    SysMsg.MessageID = CType(2013, SysMsg.ID)
+                                    SysMsg.MessageID = SysMsg.ID.F2013
                                     SysMsg.MessageItem1 = "読込"
                                     Call SysMsg.MessageDsp()
 
@@ -2401,7 +2401,7 @@ Public Class SKYD079F1
 
                             Case SysConst.Returns.OK
                                 'マスタに存在しているコードは指定できません。
-                                SysMsg.MessageID = CType(1006, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.E1006
                                 SysMsg.MessageItem1 = "マスタに存在しているコードは指定できません。"
                                 SysMsg.MessageItem2 = CstrTitleText
                                 Call SysMsg.MessageDsp()
@@ -2411,7 +2411,7 @@ Public Class SKYD079F1
 
                             Case Else
                                 '読込失敗
-                                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.F2013
                                 SysMsg.MessageItem1 = "読込"
                                 Call SysMsg.MessageDsp()
                         End Select
@@ -2427,7 +2427,7 @@ Public Class SKYD079F1
 
                             Case SysConst.Returns.OK
                                 'マスタに存在しているコードは指定できません。
-                                SysMsg.MessageID = CType(1006, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.E1006
                                 SysMsg.MessageItem1 = "マスタに存在しているコードは指定できません。"
                                 SysMsg.MessageItem2 = CstrTitleText
                                 Call SysMsg.MessageDsp()
@@ -2437,7 +2437,7 @@ Public Class SKYD079F1
 
                             Case Else
                                 '読込失敗
-                                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.F2013
                                 SysMsg.MessageItem1 = "読込"
                                 Call SysMsg.MessageDsp()
                         End Select
@@ -2452,7 +2452,7 @@ Public Class SKYD079F1
                         Select Case master.GetFDFODMST(strコード, fdfodmst)
                             Case SysConst.Returns.OK
                                 'マスタに存在しているコードは指定できません。
-                                SysMsg.MessageID = CType(1006, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.E1006
                                 SysMsg.MessageItem1 = "マスタに存在しているコードは指定できません。"
                                 SysMsg.MessageItem2 = CstrTitleText
                                 Call SysMsg.MessageDsp()
@@ -2462,7 +2462,7 @@ Public Class SKYD079F1
 
                             Case Else
                                 '読込失敗
-                                SysMsg.MessageID = CType(2013, SysMsg.ID)
+                                SysMsg.MessageID = SysMsg.ID.F2013
                                 SysMsg.MessageItem1 = "読込"
                                 Call SysMsg.MessageDsp()
                         End Select
@@ -2487,7 +2487,7 @@ Public Class SKYD079F1
             ' The "nothing to update" message is shown only at the last row, after every row
             ' before it had neither 追加 nor 置換.
             If intRow = gmrGrid.Rows.Count - 1 Then
-                SysMsg.MessageID = CType(1903, SysMsg.ID)
+                SysMsg.MessageID = SysMsg.ID.C1903
                 SysMsg.MessageItem2 = CstrTitleText
                 Call SysMsg.MessageDsp()
                 Return SysConst.Returns.NG
