@@ -3282,7 +3282,7 @@ Public Class SKYD079F1
         ' ExportCsv receives the comma delimiter. The four enum arguments are passed as 0.
         Using csv As New ItsEditFile.Csv
             '出力処理を行う
-            If csv.ExportCsv(strFileName, dttCsvData, CstrDelimiter, CType(0, ItsEditFile.Csv.DoubleQuotation), CType(0, ItsEditFile.Csv.FirstLine), CType(0, ItsEditFile.Csv.MsgDsp), CType(0, ItsEditFile.Csv.SaveMode)) <> SysConst.Returns.OK Then
+            If csv.ExportCsv(strFileName, dttCsvData, CstrDelimiter, ItsEditFile.Csv.DoubleQuotation.Off, ItsEditFile.Csv.FirstLine.ColumnName, ItsEditFile.Csv.MsgDsp.Off, ItsEditFile.Csv.SaveMode.OverWrite) <> SysConst.Returns.OK Then
                 Return SysConst.Returns.NG
             End If
 
