@@ -502,7 +502,7 @@ Public Class NGSM018NAF0
 
     Private Sub Sub_ACT_検索()
         ' The code is written back only when the search returns Search.
-        Dim [type] As SysConst.Returns_Search = 1
+        Dim [type] As SysConst.Returns_Search = SysConst.Returns_Search.Cancel
         Dim int献立試案コード As Integer
 
         'Focusがスケジュール№にある時

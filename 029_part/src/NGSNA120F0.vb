@@ -590,7 +590,7 @@ Public Class NGSNA120F0
     ''' </remarks>
     Private Sub Sub_ACT_検索()
 
-        Dim return_Search As SysConst.Returns_Search = 1
+        Dim return_Search As SysConst.Returns_Search = SysConst.Returns_Search.Cancel
 
         If Object.ReferenceEquals(Me.ActiveControl, gcn学校コード) Then
             Using objSearch As New FDSCHOOLHD()
