@@ -502,7 +502,7 @@ Public Class NGSM018NAF0
 
     Private Sub Sub_ACT_検索()
         ' The code is written back only when the search returns Search.
-        Dim [type] As SysConst.Returns_Search = SysConst.Returns_Search.Cancel
+        Dim return_Search As SysConst.Returns_Search = SysConst.Returns_Search.Cancel
         Dim int献立試案コード As Integer
 
         'Focusがスケジュール№にある時
@@ -513,12 +513,12 @@ Public Class NGSM018NAF0
 
             Using objSearch As New Search
 
-                [type] = objSearch.search献立試案一覧(0, 0, int献立試案コード, in納品日FR, in納品日TO)
+                return_Search = objSearch.search献立試案一覧(0, 0, int献立試案コード, in納品日FR, in納品日TO)
 
             End Using
 
             'Focus：試案コード
-            If [type] = SysConst.Returns_Search.Search Then
+            If return_Search = SysConst.Returns_Search.Search Then
                 gcnスケジュールNo.Value = int献立試案コード
                 ' Re-runs the check in date-fetch mode so the print range is filled from the
                 ' chosen plan. Its result does not stop the focus move.
