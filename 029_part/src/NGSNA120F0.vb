@@ -1070,8 +1070,7 @@ Public Class NGSNA120F0
         Using db As New DataAccess(DataAccess.DBConnection.SELECTAcsess)
             Using objParam As New DataParam_SQLServer()
                 ' パラメーター設定
-                Dim objParam_SQLServer As DataParam_SQLServer = objParam
-                Call Sub_DB_SetParam(objParam_SQLServer)
+                Call Sub_DB_SetParam(objParam)
                 ' NoData is kept apart from other failures so the caller can show "no data"
                 ' instead of the error message.
                 Select Case db.SP_GetData("NGSNA120S000Get対象データ", objParam, dttData)
