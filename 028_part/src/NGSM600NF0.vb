@@ -184,10 +184,9 @@ Partial Public Class NGSM600NF0
             End Using
         End Using
 
-        Dim strExePath As String = Common.TpPath
         ' The parts are joined by plain concatenation, so TpPath must end with a path separator
         ' for this to name a file inside it.
-        Pstrファイル名初期値 = strExePath & CstrTempFileName & CstrExtension
+        Pstrファイル名初期値 = Common.TpPath & CstrTempFileName & CstrExtension
         ' This is only a starting value; each extraction replaces it with a subfolder.
         PstrZip解凍先 = Common.TpPath
         Return SysConst.Returns.Success
