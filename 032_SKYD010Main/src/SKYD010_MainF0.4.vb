@@ -691,7 +691,7 @@ Partial Public Class SKYD010_MainF0
                 gmrGrid1_食品一覧.SuspendLayout()
                 Wtbl = CType(gmrGrid1_食品一覧.DataSource, DataTable)
                 '選択行データ取得
-                Wdrw = CType(Wtbl.NewRow, DataRow)
+                Wdrw = Wtbl.NewRow
                 Wdrw.ItemArray = Wtbl.Rows(PintMoveSelectRow).ItemArray
 
                 '行挿入
@@ -826,8 +826,7 @@ Partial Public Class SKYD010_MainF0
 
         Using entDetail As New SKYD010_MainF1
             ' The grid's own DataTable object is handed to the allergen form.
-            Dim add As DataTable = CType(gmrGrid1_食品一覧.DataSource, DataTable)
-            entDetail.食品一覧データ = add
+            entDetail.食品一覧データ = CType(gmrGrid1_食品一覧.DataSource, DataTable)
             entDetail.ShowDialog()
         End Using
 

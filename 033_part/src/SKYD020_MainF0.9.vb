@@ -104,7 +104,7 @@ Partial Public Class SKYD020_MainF0
 
                 ' The dish names are filled from the food only for rows with KONRSKBN 0, outside
                 ' 修正 mode, and while FLG_コード上書き is off.
-                If ObjToInt(dr("KONRSKBN")) = 0 AndAlso
+                If ObjToInt(dr("KONRSKBN")) = Enm料理区分.食品 AndAlso
                     (Penm処理区分 <> Enm処理区分.修正) _
                     And (FLG_コード上書き = False) Then
                     If Wstr規格略名 <> String.Empty Then
@@ -217,7 +217,7 @@ Partial Public Class SKYD020_MainF0
                 Dim dr As DataRow = dt.Rows(intRIndex)
                 ' Only rows with KONRSKBN 0 are looked up. Other rows just record the new value in
                 ' Tag.
-                If ObjToInt(dr("KONRSKBN")) = 0 Then
+                If ObjToInt(dr("KONRSKBN")) = Enm料理区分.食品 Then
                     Try
                         dr.BeginEdit()
                         ' The -9 marker works like the food-code error marker. It is left in Tag
@@ -505,7 +505,7 @@ END_SEARCH:
             Using dt As DataTable = CType(.DataSource, DataTable)
                 Dim dr As DataRow = dt.Rows(intRIndex)
                 Dim strKONSCD As String = ObjToStr(dr("KONSCD"))
-                Dim strKOSU As Decimal = ObjToDec(dr("KONKOSU" & Wstr2))
+                Dim decKOSU As Decimal = ObjToDec(dr("KONKOSU" & Wstr2))
                 Dim decGRAM As Decimal
 
                 Using MCADDDFL As New ItsCustom.Master
@@ -513,8 +513,8 @@ END_SEARCH:
                     ' The spec is found by the amount per piece, rounded to 7 places. For example,
                     ' 150 / 3 = 50 and 100 / 3 = 33.3333333. When the count or the amount is 0,
                     ' the amount itself is looked up.
-                    If strKOSU <> 0 AndAlso WDec使用量 <> 0 Then
-                        decGRAM = NumRound(WDec使用量 / strKOSU, 7)
+                    If decKOSU <> 0 AndAlso WDec使用量 <> 0 Then
+                        decGRAM = NumRound(WDec使用量 / decKOSU, 7)
                     Else
                         decGRAM = WDec使用量
                     End If
