@@ -756,29 +756,29 @@ Public Class ELRENOR230C_EC0
     End Sub
 
     Private Sub Sub_Set_シート(ByVal objSheets As Object, ByVal listデータ As List(Of cls出力情報))
-        Dim objRange As Object
+        Dim objSheetOrg As Object
         Dim objSheetP As Object
         Dim objSheet As Object
         Dim sdkymd As Date
         Try
             ' The template sheet is still present here. Export deletes it only after all groups
             ' are written, so every group copies the untouched template.
-            objRange = objSheets.Item(v8ExcelSheetName)                          'シートは未選択のはず．
+            objSheetOrg = objSheets.Item(v8ExcelSheetName)                       'シートは未選択のはず．
             objSheetP = objSheets.Item(objSheets.Count)                          'シートは未選択のはず．
             ' Copying after the last sheet makes the copy the new last sheet, which the
             ' Item(Count) lookup below relies on. The template keeps its position.
-            objRange.Copy(After:=objSheetP)      '最終シートの後ろにコピーすることで，オリジナルのシート位置は維持しようとする．
+            objSheetOrg.Copy(After:=objSheetP)   '最終シートの後ろにコピーすることで，オリジナルのシート位置は維持しようとする．
 
 
             For i As Integer = 0 To listデータ.Count - 1
-                Dim hoge As cls出力情報 = listデータ(i)
+                Dim cls出力情報 As cls出力情報 = listデータ(i)
 
                 If i = 0 Then
                     objSheet = objSheets.Item(objSheets.Count)                           'シートは未選択のはず．
                     Dim sheetName As String = String.Empty
-                    If ObjTryToDate(hoge.ヘッダー情報("SDKYMD"), sdkymd) <> Returns.Success Then sdkymd = CdtmErr_日付
-                    Dim lng食事区分 As Long = ObjToLng(hoge.ヘッダー情報("SDKSYOKB"))
-                    Dim str献立区分 As String = ObjToStr(hoge.ヘッダー情報("SDKKONKB"))
+                    If ObjTryToDate(cls出力情報.ヘッダー情報("SDKYMD"), sdkymd) <> Returns.Success Then sdkymd = CdtmErr_日付
+                    Dim lng食事区分 As Long = ObjToLng(cls出力情報.ヘッダー情報("SDKSYOKB"))
+                    Dim str献立区分 As String = ObjToStr(cls出力情報.ヘッダー情報("SDKKONKB"))
                     Sub_Set_シート名(lng食事区分, str献立区分, sheetName)
                     ' The name is yyyyMMdd from page 0's header plus the meal suffix. Excel
                     ' rejects a name already used by another sheet in the book.
@@ -787,13 +787,13 @@ Public Class ELRENOR230C_EC0
                 End If
                 ' Pages are written in ascending order because each later page copies rows 1:43 of
                 ' this sheet.
-                Sub_Set_ページ(objSheet, hoge.ページ番号, hoge.ヘッダー情報)
-                Sub_Set_明細データ(objSheet, hoge.ページ番号, hoge.列番号, hoge.出力データ)
+                Sub_Set_ページ(objSheet, cls出力情報.ページ番号, cls出力情報.ヘッダー情報)
+                Sub_Set_明細データ(objSheet, cls出力情報.ページ番号, cls出力情報.列番号, cls出力情報.出力データ)
 
             Next
         Finally
             Try
-                PobjEXCEL.Fnc_Release_Object(objRange, Excel.ReleaseCOM.FinalRelease)
+                PobjEXCEL.Fnc_Release_Object(objSheetOrg, Excel.ReleaseCOM.FinalRelease)
             Catch pException As Exception
             End Try
             Try
