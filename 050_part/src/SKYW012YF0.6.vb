@@ -703,7 +703,7 @@ Partial Public Class SKYW012YF0
         Dim drwData As DataRow
         Dim dtm使用日 As Date
         Dim dtm納入日 As Date
-        Dim tim阿保 As Date
+        Dim dtm納入時間 As Date
 
         ' Rows of the copy are read by grid row index, so the copy must hold the grid rows in the
         ' same order and count. This loop must run before delete rows are appended below.
@@ -728,8 +728,8 @@ Partial Public Class SKYW012YF0
                 dtm納入日 = Pdtm最小日付
             End If
 
-            If ObjTryToDate(drwData("納入時間"), tim阿保) <> Returns.SUCCESS Then
-                tim阿保 = Pdtm最小日付
+            If ObjTryToDate(drwData("納入時間"), dtm納入時間) <> Returns.SUCCESS Then
+                dtm納入時間 = Pdtm最小日付
             End If
 
 
@@ -755,8 +755,8 @@ Partial Public Class SKYW012YF0
                 ' 納入時間 is rebuilt as the 納入日 date plus the hour and minute of the stored time, so
                 ' seconds and any other date part are dropped. For example, a 納入日 with a stored
                 ' 10:30:45 becomes that 納入日 at 10:30.
-                ObjTryToDate(dtm納入日.ToString("yyyy/MM/dd") & " " & tim阿保.ToString("HH:mm"), tim阿保) 'DBに不要な時刻を含ませない　
-                drwData("納入時間") = tim阿保
+                ObjTryToDate(dtm納入日.ToString("yyyy/MM/dd") & " " & dtm納入時間.ToString("HH:mm"), dtm納入時間) 'DBに不要な時刻を含ませない　
+                drwData("納入時間") = dtm納入時間
 
                 'KEYマスタ
                 If ObjToInt(drwData("行ステータス")) = 0 Then
