@@ -454,8 +454,8 @@ Public Class ELRENOR230C_EC0
         ' this page.
         If Not intPage = 0 Then
             Try
-                objRange = objSheet.Rows(CStr("1:" & CintPageRowNum.ToString))
-                objRows2 = objSheet.Rows(CStr(intRowSplit.ToString & ":" & intRowSplit.ToString))
+                objRange = objSheet.Rows("1:" & CintPageRowNum.ToString)
+                objRows2 = objSheet.Rows(intRowSplit.ToString & ":" & intRowSplit.ToString)
                 objRange.Copy(objRows2)
             Finally
                 Try
@@ -476,7 +476,7 @@ Public Class ELRENOR230C_EC0
         intRowSplit = CintPageRowNum * intPage + 8
         intRown = CintPageRowNum * intPage + CintPageRowNum
         Try
-            objRange = objSheet.Rows(CStr(intRowSplit.ToString & ":" & intRown.ToString))
+            objRange = objSheet.Rows(intRowSplit.ToString & ":" & intRown.ToString)
             objRange.ClearContents()
         Finally
             Try
@@ -488,7 +488,7 @@ Public Class ELRENOR230C_EC0
         intRowSplit = CintPageRowNum * intPage
         intRow = intRowSplit + 1
         Try
-            objRange = objSheet.Range(CStr("R" & intRow.ToString))
+            objRange = objSheet.Range("R" & intRow.ToString)
             ' This is the day of export, not the serving date.
             objRange.Value = Date.Today.ToString("yyyy/MM/dd")
         Finally
@@ -498,7 +498,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("U" & intRow.ToString))
+            objRange = objSheet.Range("U" & intRow.ToString)
             objRange.Value = CStr(intPage + 1) & "　頁"
         Finally
             Try
@@ -510,7 +510,7 @@ Public Class ELRENOR230C_EC0
         intRow2 = intRowSplit + 3
         '算定日（年月日）
         Try
-            objRange = objSheet.Range(CStr("D" & intRow2.ToString))
+            objRange = objSheet.Range("D" & intRow2.ToString)
             ' As in the grouping code, an SDKYMD that is not a date falls back to CdtmErr_日付.
             Dim dtmSDKYMD As Date
             If ObjTryToDate(dtrDR("SDKYMD"), dtmSDKYMD) <> Returns.Success Then dtmSDKYMD = CdtmErr_日付
@@ -523,7 +523,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '成人1
         Try
-            objRange = objSheet.Range(CStr("N" & intRow2.ToString))
+            objRange = objSheet.Range("N" & intRow2.ToString)
             ' A zero count is shown as a blank cell rather than 0. The same rule applies to every
             ' count below.
             If ObjToInt(dtrDR("SEITO1")) = 0 Then
@@ -539,7 +539,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '成人2(1)
         Try
-            objRange = objSheet.Range(CStr("O" & intRow2.ToString))
+            objRange = objSheet.Range("O" & intRow2.ToString)
             If ObjToInt(dtrDR("SEITO21")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -553,7 +553,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '成人2(2)
         Try
-            objRange = objSheet.Range(CStr("P" & intRow2.ToString))
+            objRange = objSheet.Range("P" & intRow2.ToString)
             If ObjToInt(dtrDR("SEITO22")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -567,7 +567,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '成人2(3)
         Try
-            objRange = objSheet.Range(CStr("Q" & intRow2.ToString))
+            objRange = objSheet.Range("Q" & intRow2.ToString)
             If ObjToInt(dtrDR("SEITO23")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -581,7 +581,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '小学生
         Try
-            objRange = objSheet.Range(CStr("S" & intRow2.ToString))
+            objRange = objSheet.Range("S" & intRow2.ToString)
             If ObjToInt(dtrDR("SEITO3")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -595,7 +595,7 @@ Public Class ELRENOR230C_EC0
         End Try
         '幼児
         Try
-            objRange = objSheet.Range(CStr("T" & intRow2.ToString))
+            objRange = objSheet.Range("T" & intRow2.ToString)
             If ObjToInt(dtrDR("SEITO4")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -611,7 +611,7 @@ Public Class ELRENOR230C_EC0
         '献立名称．
         Dim intRow3 As Integer = intRowSplit + 4
         Try
-            objRange = objSheet.Range(CStr("C" & intRow3.ToString))
+            objRange = objSheet.Range("C" & intRow3.ToString)
             objRange.Value = ObjToStr(dtrDR("SDKKONNM"))
         Finally
             Try
@@ -621,7 +621,7 @@ Public Class ELRENOR230C_EC0
         End Try
 
         Try
-            objRange = objSheet.Range(CStr("N" & intRow3.ToString))
+            objRange = objSheet.Range("N" & intRow3.ToString)
             If ObjToInt(dtrDR("SYOKU1")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -634,7 +634,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("O" & intRow3.ToString))
+            objRange = objSheet.Range("O" & intRow3.ToString)
             ' Columns O and P of the second header row are always blanked.
             objRange.Value = String.Empty
         Finally
@@ -644,7 +644,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("P" & intRow3.ToString))
+            objRange = objSheet.Range("P" & intRow3.ToString)
             objRange.Value = String.Empty
         Finally
             Try
@@ -653,7 +653,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("Q" & intRow3.ToString))
+            objRange = objSheet.Range("Q" & intRow3.ToString)
             If ObjToInt(dtrDR("SYOKU2")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -666,7 +666,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("S" & intRow3.ToString))
+            objRange = objSheet.Range("S" & intRow3.ToString)
             If ObjToInt(dtrDR("SYOKU3")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -679,7 +679,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("S" & intRow3.ToString))
+            objRange = objSheet.Range("S" & intRow3.ToString)
             If ObjToInt(dtrDR("SYOKU3")) = 0 Then
                 objRange.Value = String.Empty
             Else
@@ -692,7 +692,7 @@ Public Class ELRENOR230C_EC0
             End Try
         End Try
         Try
-            objRange = objSheet.Range(CStr("T" & intRow3.ToString))
+            objRange = objSheet.Range("T" & intRow3.ToString)
             If ObjToInt(dtrDR("SYOKU4")) = 0 Then
                 objRange.Value = String.Empty
             Else
