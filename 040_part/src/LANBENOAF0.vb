@@ -477,7 +477,7 @@ Public Class LANBENOAF0
             Call Sub_Enabled_Control(実行モード.初期状態)
 
             ''選択項目のフォーカス〜ESC処理の設定
-            SelectText(DirectCast(Me, Form))
+            SelectText(Me)
 
         Catch ex As Exception
             ErrMsgDsp(ex)
@@ -684,7 +684,7 @@ Public Class LANBENOAF0
 
                 Finally
                     '選択項目のフォーカス〜ESC処理の設定
-                    SelectText(DirectCast(Me, Form))
+                    SelectText(Me)
                 End Try
             End If
         Catch ex As Exception
@@ -805,7 +805,7 @@ Public Class LANBENOAF0
         End If
         '呼出元に戻る(元画面に値を戻す)
         '選択項目のフォーカス〜ESC処理の設定
-        SelectText(DirectCast(Me, Form))
+        SelectText(Me)
     End Sub
 #End Region
 #Region "取消処理()"
@@ -833,7 +833,7 @@ Public Class LANBENOAF0
 
         End If
         '選択項目のフォーカス〜ESC処理の設定
-        SelectText(DirectCast(Me, Form))
+        SelectText(Me)
     End Sub
 #End Region
 #Region "終了処理()"
@@ -906,7 +906,7 @@ Public Class LANBENOAF0
             End With
         End If
         '選択項目のフォーカス〜ESC処理の設定
-        SelectText(DirectCast(Me, Form))
+        SelectText(Me)
     End Sub
 
     ''' <summary>
