@@ -921,7 +921,7 @@ Public Class LANBENOAF0
                 strレポートファイル = obj帳票管理.レポートファイル
             Else
                 'Error
-                MessageID = CType(2014, ItsAppBase.SysMsg.ID)
+                MessageID = ItsAppBase.SysMsg.ID.DB_SystemError2014
                 MessageItem1 = "帳票管理マスタが登録されていません。[" & ItsAppBase.Common.ProgramID & "]"
                 MessageItem2 = "システム環境エラー"
                 MessageDsp()
@@ -933,7 +933,7 @@ Public Class LANBENOAF0
         Dim strFullFileName As String = System.IO.Path.Combine(ItsAppBase.Common.ReportFilePath, strレポートファイル)
         If Not System.IO.File.Exists(strFullFileName) Then
             'Error
-            MessageID = CType(2014, ItsAppBase.SysMsg.ID)
+            MessageID = ItsAppBase.SysMsg.ID.DB_SystemError2014
             MessageItem1 = "レポートファイル[" & strレポートファイル & "]が存在しません。" & Chars.CrLf & "指定フォルダ[" & ItsAppBase.Common.ReportFilePath & "]"
             MessageItem2 = "エラー"
             MessageDsp()
