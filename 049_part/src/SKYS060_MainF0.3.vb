@@ -358,7 +358,7 @@ Partial Public Class SKYS060_MainF0
     Private Sub Head_Controls_KeyDown(sender As Object, e As KeyEventArgs) _
             Handles gctH食品コード.KeyDown
         Try
-            If (CType(e.KeyCode, Keys) = Keys.Enter) And
+            If (e.KeyCode = Keys.Enter) And
                (e.Alt = False) And (e.Control = False) And (e.Shift = False) Then
                 ' 続けてキー処理を行わせる（これがないと既定の処理である音が鳴ったり
                 ' フォーカスが移動しない旨を教えてくれるダイアログが表示される）
@@ -401,7 +401,7 @@ Partial Public Class SKYS060_MainF0
                     gcnB個数1.KeyDown, gcnB個数2.KeyDown, gcnB個数3.KeyDown, gcnB個数4.KeyDown, gcnB個数5.KeyDown, gcnB個数6.KeyDown,
                     gcnB小麦粉重量1.KeyDown, gcnB小麦粉重量2.KeyDown, gcnB小麦粉重量3.KeyDown, gcnB小麦粉重量4.KeyDown, gcnB小麦粉重量5.KeyDown, gcnB小麦粉重量6.KeyDown
         Try
-            If (CType(e.KeyCode, Keys) = Keys.Enter) And
+            If (e.KeyCode = Keys.Enter) And
                 (e.Alt = False) And (e.Control = False) And (e.Shift = False) Then
                 ' 続けてキー処理を行わせる（これがないと既定の処理である音が鳴ったり
                 ' フォーカスが移動しない旨を教えてくれるダイアログが表示される）
