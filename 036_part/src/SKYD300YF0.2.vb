@@ -364,7 +364,7 @@ Partial Public Class SKYD300YF0
                     If Fnc_CHK_G水F(G_No) Then
                         ' Cancelling keeps focus in the 水F cell until its value passes
                         ' Fnc_CHK_G水F.
-                        CType(e, ComponentModel.CancelEventArgs).Cancel = True
+                        e.Cancel = True
                         SelectText(Me)
                         Exit Sub
                     End If
