@@ -86,10 +86,8 @@ Partial Public Class SKYD100F0
                 ' reset to white only when it holds the selection colour, and other colours stay.
                 For i2 As Integer = 0 To 8
 
-                    If CType(.Rows(i1), GrapeCity.Win.MultiRow.Section) _
-                                    .Cells(i2).Style.BackColor = ItsAppBase.SysColor.SelectionItemBackColorG Then
-                        CType(.Rows(i1), GrapeCity.Win.MultiRow.Section) _
-                                    .Cells(i2).Style.BackColor = Color.White
+                    If .Rows(i1).Cells(i2).Style.BackColor = ItsAppBase.SysColor.SelectionItemBackColorG Then
+                        .Rows(i1).Cells(i2).Style.BackColor = Color.White
                     End If
                 Next
             Next
