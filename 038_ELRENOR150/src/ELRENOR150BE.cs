@@ -47,8 +47,7 @@ namespace ELRENOR150
             }
             catch (Exception ex)
             {
-                Exception ex_1 = ex;
-                Common.ErrMsgDsp(ex_1);
+                Common.ErrMsgDsp(ex);
             }
         }
     }

@@ -394,8 +394,7 @@ namespace ELRENOR150
                 prmCom.Add_In("@i配合内訳", gccはい1.Checked ? 1 : 0);
                 prmCom.Add_In("@i略名", gccはい2.Checked ? 1 : 0);
                 prmCom.Add_Out("@s件数", 0, SqlDbType.Int);
-                DataTable dtt = dttData;
-                Returns rtn = dacCom.SP_GetData("ELRENOR150S100Get帳票データ", prmCom, ref dtt);
+                Returns rtn = dacCom.SP_GetData("ELRENOR150S100Get帳票データ", prmCom, ref dttData);
                 if (rtn == Returns.Normal && SysValope.ObjToInt(prmCom.Item["@s件数"].Value) == 0) return Returns.NoData;
                 return rtn;
             }
