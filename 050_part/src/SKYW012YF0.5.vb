@@ -294,8 +294,7 @@ Partial Public Class SKYW012YF0
                         If blnセル変更 Then
 
                             Using CstFDKIKKFL As New ItsEntity.FDKIKKFL
-                                Dim strFODCODE1 As String = strFODCODE
-                                intReturn = Fnc_DB_Get食品主規格(strFODCODE1, CstFDKIKKFL)
+                                intReturn = Fnc_DB_Get食品主規格(strFODCODE, CstFDKIKKFL)
                                 If intReturn = SysConst.Returns.NomalEnd Then
                                     gmrGrid.Rows(intRowIndex).Cells("gcn規格容量").Value = CstFDKIKKFL.KIKIKOSURYO
                                 Else
