@@ -728,11 +728,11 @@ Partial Public Class SKYD300YF0
                 End If
 
                 ' Clamped to ±9999.99 so the value fits the kg column.
-                If dec残菜量 > 9999.99D OrElse dec残菜量 < -9999.99D Then
+                If dec残菜量 > CdecMax_残菜量 OrElse dec残菜量 < -CdecMax_残菜量 Then
                     If dec残菜量 < 0 Then
-                        dec残菜量 = -9999.99D
+                        dec残菜量 = -CdecMax_残菜量
                     Else
-                        dec残菜量 = 9999.99D
+                        dec残菜量 = CdecMax_残菜量
                     End If
                 End If
 
@@ -812,11 +812,11 @@ Partial Public Class SKYD300YF0
                     dec一人量 = ItsAppBase.SysValope.NumRound((dec残菜量 * 1000) / Pint実施人員, 2)
                 End If
                 ' Clamped to ±999.99 to fit the per-person column.
-                If dec一人量 > 999.99D OrElse dec一人量 < -999.99D Then
+                If dec一人量 > CdecMax_一人量 OrElse dec一人量 < -CdecMax_一人量 Then
                     If dec一人量 < 0 Then
-                        dec一人量 = -999.99D
+                        dec一人量 = -CdecMax_一人量
                     Else
-                        dec一人量 = 999.99D
+                        dec一人量 = CdecMax_一人量
                     End If
                 End If
             End If

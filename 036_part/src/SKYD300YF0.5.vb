@@ -33,11 +33,11 @@ Partial Public Class SKYD300YF0
                 ' Example: 一人当配給量 50 at rate 30 gives 50 × 30 / 100 = 15.00.
                 calc = NumRound(amt1 * (rate / 100), 2)
                 ' Results beyond ±999.99 are clamped to that bound, so 1234.5 becomes 999.99.
-                If calc > 999.99D OrElse calc < -999.99D Then
+                If calc > CdecMax_一人量 OrElse calc < -CdecMax_一人量 Then
                     If calc < 0 Then
-                        calc = -999.99D
+                        calc = -CdecMax_一人量
                     Else
-                        calc = 999.99D
+                        calc = CdecMax_一人量
                     End If
                 End If
             End If
@@ -67,11 +67,11 @@ Partial Public Class SKYD300YF0
                 ' people = 5000, and a leftover of 1.5 gives 1.5 × 1000 × 100 / 5000 = 30.00.
                 calc = NumRound(amt2 * 1000 * 100 / amt3, 2)
             End If
-            If calc > 999.99D OrElse calc < -999.99D Then
+            If calc > CdecMax_率 OrElse calc < -CdecMax_率 Then
                 If calc < 0 Then
-                    calc = -999.99D
+                    calc = -CdecMax_率
                 Else
-                    calc = 999.99D
+                    calc = CdecMax_率
                 End If
             End If
             dr.BeginEdit()
