@@ -336,7 +336,7 @@ Partial Public Class SKYD300YF0
                     ' The tag is set to -9 before the row is touched. If anything below throws,
                     ' the tag then matches no flag value, so the next check sees a mismatch and
                     ' applies the amount again.
-                    celCurrent.Style.Tag = -9
+                    celCurrent.Style.Tag = CintTagErr_数値コード
                     ' For a row whose 単独食品F is 1, any water flag is forced back to 0 and written
                     ' into the cell, so such rows always use the no-water amount.
                     If intSingleFlgValue = 1 Then

@@ -545,7 +545,7 @@ Partial Public Class SKYD300YF0
                     If bln初期値 Then
                         ' When initialising, -9 is stored; otherwise the cell's current value is
                         ' kept as a snapshot.
-                        .Style.Tag = -9
+                        .Style.Tag = CintTagErr_数値コード
                     Else
                         .Style.Tag = .Value
                     End If
