@@ -180,7 +180,7 @@ Partial Public Class SKYW012YF0
             End If
             ' Only rows with 行ステータス 1 have their keys kept for deletion on save; other rows are
             ' just removed from the table.
-            If ItsAppBase.SysValope.ObjToInt(objRow("行ステータス")) = 1 Then
+            If ItsAppBase.SysValope.ObjToInt(objRow("行ステータス")) = Cint行ステータス_既存 Then
                 Dim objKey As New strc削除行KEY
                 objKey.発注月 = ItsAppBase.SysValope.ObjToInt(objRow("KEY_発注月"))
                 objKey.伝票番号 = ItsAppBase.SysValope.ObjToInt(objRow("KEY_伝票番号"))

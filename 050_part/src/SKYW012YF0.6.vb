@@ -759,7 +759,7 @@ Partial Public Class SKYW012YF0
                 drwData("納入時間") = dtm納入時間
 
                 'KEYマスタ
-                If ObjToInt(drwData("行ステータス")) = 0 Then
+                If ObjToInt(drwData("行ステータス")) = Cint行ステータス_新規 Then
 
                     drwData("KEY_発注月") = drwData("発注月")
                     drwData("KEY_伝票番号") = 0
@@ -796,7 +796,7 @@ Partial Public Class SKYW012YF0
                 drwData2("KEY_伝票枝番") = strc.伝票枝番
                 drwData2("KEY_使用日") = strc.使用日
                 drwData2("KEY_食品コード") = strc.食品コード
-                drwData2("行ステータス") = 9
+                drwData2("行ステータス") = Cint行ステータス_削除
 
             Finally
                 drwData2.EndEdit()
