@@ -368,10 +368,10 @@ Partial Public Class SKYW012YF0
             If bln直接入力 Then '直接入力時
 
                 If decKIKIKOSURYO = 1 Then
-                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = 1
+                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = Cint入数_規定値
                     gmrGrid.Rows(intRowIndex).Cells("gct規格名称").Value = Cstr規格名称_規定値1
                 ElseIf decKIKIKOSURYO = 1000 Then
-                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = 1
+                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = Cint入数_規定値
                     gmrGrid.Rows(intRowIndex).Cells("gct規格名称").Value = Cstr規格名称_規定値2
                 Else
                     '規格容量が一個当りの場合のみ戻す
@@ -383,12 +383,12 @@ Partial Public Class SKYW012YF0
                 ' Outside direct entry, 1 and 1000 skip the lookup; any other size must exist in
                 ' FDKIKKFL for this food code, which supplies the count and size name.
                 If decKIKIKOSURYO = 1 Then
-                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = 1
+                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = Cint入数_規定値
                     gmrGrid.Rows(intRowIndex).Cells("gct規格名称").Value = Cstr規格名称_規定値1
                     Return SysConst.Returns.NomalEnd
 
                 ElseIf decKIKIKOSURYO = 1000 Then
-                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = 1
+                    gmrGrid.Rows(intRowIndex).Cells("gcn入数").Value = Cint入数_規定値
                     gmrGrid.Rows(intRowIndex).Cells("gct規格名称").Value = Cstr規格名称_規定値2
                     Return SysConst.Returns.NomalEnd
                 End If
