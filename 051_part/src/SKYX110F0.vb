@@ -252,7 +252,7 @@ Public Class SKYX110F0
 
         'キーDownイベントはフォーカスがないと発生しないため、ProcessKeyPreviewオーバーライドメソッドにて実装
 
-        If m.WParam = CType(&H79, IntPtr) AndAlso '// F10キーの場合
+        If m.WParam = CType(Keys.F10, IntPtr) AndAlso '// F10キーの場合
             isF10_Processed = False AndAlso '// 処理実施直後ではない場合
             m.Msg = &H104 Then '// WM_SYSKEYDOWNイベントの場合
 
