@@ -363,6 +363,35 @@ Public Class SKYD020Tests
         End Using
     End Sub
 
+    ''' <summary>An unknown food code typed into an inserted row (Enter, the food list cancelled) is checked again when
+    ''' another cell is chosen: the food list opens once more, and the food picked there (鶏卵) takes the row.</summary>
+    <Fact>
+    Public Sub 未登録食品コード_一覧を取り消して他のセルへ移ると再び一覧を出し選んだ食品を入れる()
+        Dim int一覧 As Integer = 0
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As SKYD020_MainF0 = 画面(1)
+            dlg.操作 = Sub(f As Form)
+                           If Not TypeOf f Is ItsSearch.SearchListF0 Then Return
+                           int一覧 += 1
+                           If int一覧 = 1 Then f.DialogResult = DialogResult.Cancel : Return
+                           Dim dgv As DataGridView = 部品(Of DataGridView)(f, "dgv一覧")
+                           For Each r As DataGridViewRow In dgv.Rows
+                               If CStr(r.Cells(0).Value) = "0000004" Then dgv.CurrentCell = r.Cells(0)
+                           Next
+                       End Sub
+            Dim grd As GcMultiRow = 部品(Of GcMultiRow)(frm, "gmrGrid1_料理食品一覧")
+            明細へ(frm, 7)
+            押す(frm, "gcb行挿入_S2")
+            grd.BeginEdit(True)
+            grd.EditingControl.Text = "9999999"
+            呼ぶ(frm, "editingControl_KeyDown", grd.EditingControl, New KeyEventArgs(Keys.Enter))
+            grd.CurrentCellPosition = New CellPosition(2, "gct料理名")
+            Application.DoEvents()
+            Assert.Equal({"食品一覧", "食品一覧"}, dlg.表示.ToArray)
+            Assert.Equal("0000004", 明細(frm).Rows(7)("KONSCD"))
+            Assert.Equal("鶏卵", 明細(frm).Rows(7)("FODNAME"))
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -324,6 +324,13 @@ Namespace GrapeCity.Win.MultiRow
             End If
             ctl.Text = If(initialFormattedValue Is Nothing, "", initialFormattedValue.ToString())
         End Sub
+        ''' <summary>The value of an edit whose CellValidating handler ended it leaves the handler's value in the cell.</summary>
+        Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
+            Dim g As GcMultiRow = TryCast(DataGridView, GcMultiRow)
+            If g Is Nothing OrElse g._残すセル IsNot Me Then Return MyBase.SetValue(rowIndex, value)
+            g._残すセル = Nothing
+            Return True
+        End Function
         ''' <summary>An edit ended or cancelled while its editing control has the focus leaves the focus on the grid (Mono
         ''' would pass it to the form's next control as the editing control goes).</summary>
         Public Overrides Sub DetachEditingControl()
@@ -1191,12 +1198,23 @@ Namespace GrapeCity.Win.MultiRow
 
 #Region "events"
         Protected Overrides Sub OnCellValidating(e As DataGridViewCellValidatingEventArgs)
-            If 編集の行が消えた() OrElse _committing Then Return
+            If 編集の行が消えた() OrElse _committing OrElse _検証中 Then Return
             MyBase.OnCellValidating(e)
             Dim a As New CellValidatingEventArgs(Me, e)
-            RaiseEvent CellValidating(Me, a)
+            _検証中 = True : _検証中に終えた = False
+            Try
+                RaiseEvent CellValidating(Me, a)
+            Finally
+                _検証中 = False
+            End Try
             e.Cancel = e.Cancel OrElse a.Cancel
+            _残すセル = If(_検証中に終えた AndAlso Not e.Cancel, MyBase.CurrentCell, Nothing)
         End Sub
+        ' While the cell is validated: an EndEdit from a CellValidating handler (the screens end the edit there to show a
+        ' search list, and begin it again) ends the edit without validating the cell again, as in MultiRow; the value
+        ' the validated edit held (Mono commits it after the handler) then leaves what the handler put in the cell.
+        Private _検証中, _検証中に終えた As Boolean
+        Friend _残すセル As DataGridViewCell
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
             Dim a As New CellBeginEditEventArgs(Me, e, _editReason)
@@ -1212,6 +1230,7 @@ Namespace GrapeCity.Win.MultiRow
             Return True
         End Function
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            _検証中に終えた = _検証中に終えた OrElse _検証中
             MyBase.OnCellEndEdit(e)
             RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(Me, e))
         End Sub
