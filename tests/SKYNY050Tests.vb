@@ -27,13 +27,13 @@ Public Class SKYNY050Tests
         Return 部品(Of GrapeCity.Win.MultiRow.GcMultiRow)(frm, "gmrGrid")
     End Function
 
-    ''' <summary>A mouse click on a bidder's check box (down, up, click on its box).</summary>
+    ''' <summary>A mouse click on a bidder's check box (down, click, up on its box: Mono raises the click before the up).</summary>
     Private Shared Sub 押下(ByVal frm As SKYNY050F0, ByVal intRow As Integer, ByVal strNN As String)
         Dim dg As DataGridView = 明細(frm)
         Dim c As DataGridViewCell = dg.Rows(intRow).Cells("chkチェック" & strNN)
         Dim r As Rectangle = dg.GetCellDisplayRectangle(c.ColumnIndex, intRow, False)
         Dim a As New MouseEventArgs(MouseButtons.Left, 1, r.X + c.ContentBounds.X + 3, r.Y + c.ContentBounds.Y + 3, 0)
-        For Each strOn As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+        For Each strOn As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
             GetType(Control).GetMethod(strOn, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dg, {a})
         Next
     End Sub
@@ -107,6 +107,27 @@ Public Class SKYNY050Tests
                 Assert.Equal("1", 落札者(intSeq))
             Next
             Assert.True(部品(Of Control)(frm, "cntHead").Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>In bulk selection a tick on row 1 answered Cancel at the save prompt saves nothing and reads the category
+    ''' again: the lines show the stored award (bidder 2) and bulk selection ends.</summary>
+    <Fact>
+    Public Sub 一括選定取消_登録を取り消すと保存せず読み直して一括選定を終える()
+        Using bk As New 退避("FDKAIJI"), frm As SKYNY050F0 = 画面()
+            Using dlg As New ダイアログ応答(DialogResult.OK)
+                見積分類(frm, 3)
+                部品(Of Button)(frm, "gcb一括選定処理").PerformClick()
+            End Using
+            Using dlg As New ダイアログ応答(DialogResult.Cancel)
+                押下(frm, 0, "01")
+                Assert.Contains("登録します。", dlg.最後)
+            End Using
+            Assert.Equal("2", 落札者(1))
+            Assert.Equal(4, 明細(frm).RowCount)
+            Assert.False(CBool(明細(frm).Rows(0).Cells("chkチェック01").Value))
+            Assert.True(CBool(明細(frm).Rows(0).Cells("chkチェック02").Value))
+            Assert.True(部品(Of Control)(frm, "gcb一括選定処理").Enabled)
         End Using
     End Sub
 

@@ -766,6 +766,9 @@ Namespace GrapeCity.Win.MultiRow
                     h.Editor.Dispose() : h.Editor = Nothing
                 Next
                 _見出し入力.Clear() : _見出し上段.Clear() : _見出し跨ぎ.Clear() : _セル毎.Clear()
+                ' Mono removes the columns before the rows, whose current cell then leaves without its column (a check
+                ' box cell's leave throws, and the grid draws no more): it leaves while its column is there.
+                MyBase.CurrentCell = Nothing
                 Columns.Clear()
                 If value Is Nothing Then Return
                 Dim headers As New List(Of Cell)
