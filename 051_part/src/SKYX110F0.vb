@@ -1241,8 +1241,9 @@ Public Class SKYX110F0
                         Exit Sub
                     End If
 
-                Catch
-
+                Catch ex As Exception
+                    Common.ErrMsgDsp(ex)
+                    Exit Sub
                 End Try
             End Using
 
