@@ -26,7 +26,7 @@ Partial Public Class LANBENOF0
 
         ' A code of all zeros selects every row of the same SIMRCODE except the all-zero row
         ' itself; any other code must match SIMSCODE, SIMRCODE, type and 食品順 exactly. Only the
-        ' first row found is used.
+        ' first row found is used; with none found this type's columns stay blank.
         If strSIMSCODE = "0000000" Then
             dtv.RowFilter = "SIMRCODE = " & intSIMRCODE & " AND SIMSCODE <> '0000000' " _
                                          & " AND SIMTAIKB = " & intTAIKB
@@ -39,6 +39,7 @@ Partial Public Class LANBENOF0
         If dtb.Rows.Count > 0 Then
             dr = dtb.Rows(0)
         End If
+        If dr Is Nothing Then Exit Sub
 
         Dim strFODNAME As String
         Dim strSIRRYAKUNM As String

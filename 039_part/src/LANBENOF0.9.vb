@@ -173,10 +173,11 @@ Partial Public Class LANBENOF0
         End If
 
         dttFODDAI = dvFODDAI.ToTable
-        ' Only the first matching row is used, and the reads below need at least one match.
+        ' Only the first matching row is used; with no match this target's columns stay blank.
         If dttFODDAI.Rows.Count > 0 Then
             drFODDAI = dttFODDAI.Rows(0)
         End If
+        If drFODDAI Is Nothing Then Exit Sub
 
         '食品名
         Dim strFODNAME As String = ItsAppBase.SysValope.ObjToStr(drFODDAI("FODNAME"))
