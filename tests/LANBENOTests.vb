@@ -161,6 +161,26 @@ Public Class LANBENOTests
         End Using
     End Sub
 
+    ''' <summary>Print: bread served alone (食パン, 1 枚 of 40 g for 小学校) differs from the grade supply (1 x 60 g), so
+    ''' its figures go straight into the 小学校 columns of the 小学校・中学校 page: 390 枚 for 14,040 (36.00 x 390).</summary>
+    <Fact>
+    Public Sub 印刷_学年別供給に合わない食品は数量をそのまま出す()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日FR").Value = 13
+            数値(frm, "gcn印刷範囲日TO").Value = 13
+            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
+            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
+            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
+            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
+            Dim rows As DataRow() = CType(args(2), DataTable).Select("FODNM = '食パン'", "PAGENO")
+            Assert.Equal("36.00", rows(1)("TANKA_1").ToString)
+            Assert.Equal("390.00", rows(1)("SOSIYO_1").ToString)
+            Assert.Equal("14,040", rows(1)("SOKINGK_1").ToString)
+        End Using
+    End Sub
+
     ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
     ''' target (kg) and the amount.</summary>
     <Fact>

@@ -114,26 +114,25 @@ Partial Public Class LANBENOF0
         If intSIMKIKAK <> 0 Then
 
             If intTAIKB = 2 Then
-                ' The grade-based supply layout is used only when SIMGNBKB is nonzero and the
-                ' display switch converts to 0. Otherwise the figures are written directly.
-                If intSIMGNBKB <> 0 And ObjToInt(m_ptn_KBN) = 0 Then
-                    ' The per-serving count must equal KYOKOSUU3, and the quantity must equal
-                    ' KYOKOSUU3 × KYOKIKSU3. For example, 2 × 25 = 50.
-                    If decSIMKOSU = ObjToDec(dr("KYOKOSUU3")) And decSIMGSUU = ObjToDec(dr("KYOKOSUU3")) * ObjToDec(dr("KYOKIKSU3")) Then
-                        ' Records the first row written by the grade-based supply routine. The
-                        ' flag stays set on the form, so it affects later calls: it changes the
-                        ' usage format and suppresses the totals below.
-                        PintKYOKYU_STT = int明細位置
-                        PblnKYOKYU = True
+                ' The grade-based supply layout is used only when SIMGNBKB is nonzero, the
+                ' display switch converts to 0, the per-serving count equals KYOKOSUU3 and the
+                ' quantity equals KYOKOSUU3 × KYOKIKSU3 (for example, 2 × 25 = 50). Otherwise the
+                ' figures are written directly.
+                If intSIMGNBKB <> 0 And ObjToInt(m_ptn_KBN) = 0 _
+                   And decSIMKOSU = ObjToDec(dr("KYOKOSUU3")) And decSIMGSUU = ObjToDec(dr("KYOKOSUU3")) * ObjToDec(dr("KYOKIKSU3")) Then
+                    ' Records the first row written by the grade-based supply routine. The
+                    ' flag stays set on the form, so it affects later calls: it changes the
+                    ' usage format and suppresses the totals below.
+                    PintKYOKYU_STT = int明細位置
+                    PblnKYOKYU = True
 
-                        Call Sub_Set_食品詳細_学年別供給(int食数, int明細位置, dr, obj明細, intKyokeitai, obj明細計)
-                        ' Only rice and bread advance to a new row. ReDim Preserve can grow only
-                        ' the last dimension, so every row keeps its 17 columns (0–16).
-                        If intKyokeitai = 1 Or intKyokeitai = 2 Then
-                            int明細位置 += 1
+                    Call Sub_Set_食品詳細_学年別供給(int食数, int明細位置, dr, obj明細, intKyokeitai, obj明細計)
+                    ' Only rice and bread advance to a new row. ReDim Preserve can grow only
+                    ' the last dimension, so every row keeps its 17 columns (0–16).
+                    If intKyokeitai = 1 Or intKyokeitai = 2 Then
+                        int明細位置 += 1
 
-                            ReDim Preserve obj明細(16, int明細位置)
-                        End If
+                        ReDim Preserve obj明細(16, int明細位置)
                     End If
                 Else
                     strSiyonm = ObjToStr(dr("TANI1")) '使用量単位
@@ -318,18 +317,17 @@ Partial Public Class LANBENOF0
         If intSIMKIKAK <> 0 Then
 
             If intTAIKB = 2 Then
-                ' Same test as the food-level routine: the flag must be nonzero and the display
-                ' switch must convert to 0.
-                If intSIMGNBKB <> 0 And ObjToInt(m_ptn_KBN) = 0 Then
-                    If decSIMKOSU = ObjToDec(drRow("KYOKOSUU3")) And decSIMGSUU = ObjToDec(drRow("KYOKOSUU3")) * ObjToDec(drRow("KYOKIKSU3")) Then
-                        PintKYOKYU_STT = int明細位置
-                        PblnKYOKYU = True
+                ' Same test as the food-level routine: the flag must be nonzero, the display
+                ' switch must convert to 0, and the count and quantity must match the supply figures.
+                If intSIMGNBKB <> 0 And ObjToInt(m_ptn_KBN) = 0 _
+                   And decSIMKOSU = ObjToDec(drRow("KYOKOSUU3")) And decSIMGSUU = ObjToDec(drRow("KYOKOSUU3")) * ObjToDec(drRow("KYOKIKSU3")) Then
+                    PintKYOKYU_STT = int明細位置
+                    PblnKYOKYU = True
 
-                        Call Sub_Set_食品詳細_学年別供給(int食数, int明細位置, drRow, obj明細, intKyokeitai, obj明細計)
-                        ' Returns to the first supply row so that the dish's remaining foods are
-                        ' written into the rows already laid out, not below them.
-                        int明細位置 = PintKYOKYU_STT '料理の食品は入れ直す必要がある
-                    End If
+                    Call Sub_Set_食品詳細_学年別供給(int食数, int明細位置, drRow, obj明細, intKyokeitai, obj明細計)
+                    ' Returns to the first supply row so that the dish's remaining foods are
+                    ' written into the rows already laid out, not below them.
+                    int明細位置 = PintKYOKYU_STT '料理の食品は入れ直す必要がある
                 Else
                     strSiyonm = ObjToStr(drRow("TANI1")) '使用量単位
                     decSiyoryo = ObjToDec(drRow("SIYORYO1")) 'SIYORYO1
