@@ -196,6 +196,45 @@ Public Class SKYD079Tests
         Directory.Delete(strDir, True)
     End Sub
 
+    ''' <summary>F1: a trial whose lines are dishes only, with foods the next level: the food list from it is empty, the
+    ''' list stays on the schedules and the next 開始 adds the trial alone under its new code (3, which a menu holds).</summary>
+    <Fact>
+    Public Sub 取込_食品の無い試案から食品へ切り替わらなければ次の開始で試案だけを新コードで追加する()
+        Dim strDir As String = 作業フォルダ()
+        Dim strZip As String = Path.Combine(strDir, "CSdl.zip")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "samples", "CSdl.zip"), strZip, True)
+        Using zip As ZipArchive = ZipFile.Open(strZip, ZipArchiveMode.Update)
+            Dim 行() As String
+            Using r As New StreamReader(zip.GetEntry("FDSIANTR.csv").Open)
+                行 = r.ReadToEnd.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            End Using
+            zip.GetEntry("FDSIANTR.csv").Delete()
+            Using w As New StreamWriter(zip.CreateEntry("FDSIANTR.csv").Open)
+                w.Write(String.Join(vbCrLf, 行.Where(Function(s, i) i = 0 OrElse s.Split(","c)(6) = "0000000")) & vbCrLf)
+            End Using
+        End Using
+        Using bk As New 退避("FDSIANF", "FDSIANTR", "FDSIANMEI", "FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK)
+            Using frm As SKYD079F1 = 画面(Of SKYD079F1)("1")
+                Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+                部品(Of Control)(frm, "gctファイル名").Text = strZip
+                呼ぶ(frm, "Body_Controls_KeyDown", 部品(Of Control)(frm, "gctファイル名"), New KeyEventArgs(Keys.Enter))
+                For Each strChk As String In {"chk献立", "chk料理"}
+                    クリック(部品(Of Control)(frm, strChk))
+                Next
+                grd.Rows(0).Cells("gct新コード").Value = "3"
+                チェック(frm, 0, "chk追加")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.False(部品(Of CheckBox)(frm, "chk食品").Checked)
+                Assert.Equal("2027011", grd.Rows(0).Cells("gctコード").Value)
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("正常に終了しました。", dlg.最後)
+            End Using
+            Assert.Equal(10L, CLng(SQL("SELECT COUNT(*) FROM FDSIANF WHERE SIACODE = 3")))
+            Assert.Equal("さばの塩焼き", SQL("SELECT KONMEISYO1 FROM FDKONFLHD WHERE KONKCODE = 3"))
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
     ''' <summary>F1: the zip read into emptied tables at every level (each list comes ticked 追加) gives back the foods
     ''' with egg, which only bread's blend uses (the export adds the parts of blends).</summary>
     <Fact>

@@ -1413,9 +1413,9 @@ Public Class SKYD079F1
                     Exit Sub
                 Else
                     chk食品.Checked = False
-                    ' With no food rows to list, the level is set to 献立 even when the list was
-                    ' switched from schedules.
-                    Pint処理区分 = Enm処理区分.献立
+                    ' With no food rows to list, the level follows the list still on screen: 献立
+                    ' when switched from menus, 献立スケジュール when switched from schedules.
+                    If Pint処理区分 <> Enm処理区分.献立スケジュール Then Pint処理区分 = Enm処理区分.献立
                     Exit Sub
                 End If
 
