@@ -235,6 +235,36 @@ Public Class SKYD079Tests
         Directory.Delete(strDir, True)
     End Sub
 
+    ''' <summary>F1: after the schedules are taken in, the menus of the same zip, read once, are taken in too (the
+    ''' screen invites it): menu 1, renamed in the database, comes back as the file has it.</summary>
+    <Fact>
+    Public Sub 取込_試案を取り込んだ後に同じzipから献立も取り込める()
+        Dim strDir As String = 作業フォルダ()
+        Using bk As New 退避("FDSIANF", "FDSIANTR", "FDSIANMEI", "FDKONFLHD", "FDKONFLMS"), dlg As New ダイアログ応答(DialogResult.OK)
+            SQL("UPDATE FDKONFLHD SET KONMEISYO1 = @p0 WHERE KONKCODE = 1", "変更後")
+            Using frm As SKYD079F1 = 取込画面(Path.Combine(strDir, "CSdl.zip"))
+                Dim grd As GrapeCity.Win.MultiRow.GcMultiRow = 明細(frm)
+                For Each strChk As String In {"chk献立", "chk料理", "chk食品"}
+                    クリック(部品(Of Control)(frm, strChk))
+                Next
+                チェック(frm, 0, "chk置換")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("正常に終了しました。", dlg.最後)
+
+                For Each strChk As String In {"chk献立スケジュール", "chk献立"}
+                    クリック(部品(Of Control)(frm, strChk))
+                Next
+                Assert.Equal(2, grd.RowCount)
+                チェック(frm, 0, "chk置換")
+                チェック(frm, 1, "chk中止")
+                部品(Of Button)(frm, "gcb開始").PerformClick()
+                Assert.Contains("正常に終了しました。", dlg.最後)
+            End Using
+            Assert.Equal("ごはん　肉じゃが", SQL("SELECT KONMEISYO1 FROM FDKONFLHD WHERE KONKCODE = 1"))
+        End Using
+        Directory.Delete(strDir, True)
+    End Sub
+
     ''' <summary>F1: the zip read into emptied tables at every level (each list comes ticked 追加) gives back the foods
     ''' with egg, which only bread's blend uses (the export adds the parts of blends).</summary>
     <Fact>

@@ -1348,9 +1348,9 @@ Public Class SKYD079F1
                         End If
                         'チェックリストボックス消去
                         If 0 < gmrGrid.RowCount Then
-                            ' After a successful update, the grid rows, the four selection tables
-                            ' and the extraction root are reset. The imported CSV tables stay
-                            ' loaded, so another kind can be processed from the same zip.
+                            ' After a successful update, the grid rows and the four selection tables
+                            ' are reset. The imported CSV tables and their extraction folder stay,
+                            ' so another kind can be processed from the same zip.
                             Using dtt = CType(gmrGrid.DataSource, DataTable)
                                 dtt.Rows.Clear()
                             End Using
@@ -1366,10 +1366,6 @@ Public Class SKYD079F1
                         Pdtt献立 = Nothing
                         Pdtt料理 = Nothing
                         Pdtt食品 = Nothing
-
-                        ' This resets the extraction root, so the next Fnc_ACT_解凍 builds its
-                        ' folder under WORK rather than inside the last one.
-                        PstrZip解凍先 = PstrWorkPath
 
                         SysMsg.MessageID = SysMsg.ID.E5901 '処理が正常に終了しました。'
                         SysMsg.MessageItem1 = "正常に終了しました。" '二行目中央メッセージ
@@ -2070,10 +2066,9 @@ Public Class SKYD079F1
         chk料理.Enabled = True
         chk食品.Enabled = True
 
-        ' The folder is WORK\<ProgramID>\<zip name without extension>. It is built on the current
-        ' PstrZip解凍先, so that path must be reset to PstrWorkPath first. Sub_CLR_Body and a
-        ' finished update both do this; otherwise a second extraction would nest inside the first.
-        PstrZip解凍先 = System.IO.Path.Combine(System.IO.Path.Combine(PstrZip解凍先, ItsAppBase.Common.ProgramID), strFileName)
+        ' The folder is WORK\<ProgramID>\<zip name without extension>, built on PstrWorkPath so a
+        ' second extraction does not nest inside the first.
+        PstrZip解凍先 = System.IO.Path.Combine(System.IO.Path.Combine(PstrWorkPath, ItsAppBase.Common.ProgramID), strFileName)
 
         Using zip As New ItsV8Zip.Zip
 
@@ -3056,8 +3051,7 @@ Public Class SKYD079F1
         gctファイル名.Focus()
         gcf操作案内1.Text = OpeGuide.CST_MSG8
         gcf操作案内2.Text = ""
-        ' This resets the extraction root, so the next extraction does not nest inside the
-        ' previous folder.
+        ' With no zip loaded, the extraction folder goes back to WORK.
         PstrZip解凍先 = PstrWorkPath
     End Sub
 
