@@ -39,6 +39,39 @@ Public Class ELRENOR100Tests
     End Function
 
     Private Shared ReadOnly 印刷先 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "print")
+
+    ''' <summary>The print rows of school 1 on 12 January, after 変更 has changed the food rows read (as other rows in the
+    ''' database would give them).</summary>
+    Private Shared Function 帳票データ(ByVal 変更 As Action(Of DataTable)) As DataTable
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As ELRENOR100F0 = 画面()
+            数値(frm, "gcn学校コードTO").Value = 1
+            数値(frm, "gcn期間日TO").Value = 12
+            Dim dtMain As New DataTable, dtSub As New DataTable
+            Dim t As Type = frm.GetType
+            Const flg As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+            Dim args1 As Object() = {dtMain}
+            t.GetMethod("Fnc_DB_Get対象データ", flg).Invoke(frm, args1)
+            Dim args2 As Object() = {dtSub}
+            t.GetMethod("Fnc_DB_Get対象データ_詳細", flg).Invoke(frm, args2)
+            変更(CType(args2(0), DataTable))
+            Dim args3 As Object() = {args1(0), args2(0), t.GetMethod("Fnc_Create_PrintDT", flg).Invoke(frm, Nothing)}
+            t.GetMethod("Sub_Creat_帳票データ", flg).Invoke(frm, args3)
+            Return CType(args3(2), DataTable)
+        End Using
+    End Function
+
+    ''' <summary>The food rows read for 食品コード (one a menu line).</summary>
+    Private Shared Function 食品行(ByVal dt As DataTable, ByVal 食品コード As String) As DataRow()
+        Return dt.Select("SDMSCODE = '" & 食品コード & "'")
+    End Function
+
+    ''' <summary>The print rows of milk (0000003, grade supply): its first row and the group rows after it.</summary>
+    Private Shared Function 牛乳の行(ByVal dtPrint As DataTable, ByVal 行数 As Integer) As DataRow()
+        Dim rows As List(Of DataRow) = dtPrint.Rows.Cast(Of DataRow).ToList
+        Dim i As Integer = rows.FindIndex(Function(r) r("CODE").ToString.Trim = "0000003")
+        Assert.True(i >= 0)
+        Return rows.Skip(i).Take(行数).ToArray
+    End Function
 #End Region
 
     ''' <summary>The form opens on the trial's first and last school day of the processing month; preview shows the pages
@@ -81,6 +114,15 @@ Public Class ELRENOR100Tests
             Assert.Equal("中央第一小学校", dtPrint.Rows(0)("SCHNM"))
             Assert.Equal("火", dtPrint.Rows(0)("YOUBI"))
         End Using
+    End Sub
+
+    ''' <summary>A food row that fails while it is built (here a one-character food code) stops the list with the error,
+    ''' instead of dropping the food and printing the rest as if all were well.</summary>
+    <Fact>
+    Public Sub リスト_食品行の作成に失敗すれば黙って落とさない()
+        Dim ex As Exception = Assert.ThrowsAny(Of Exception)(
+            Sub() 帳票データ(Sub(dt) 食品行(dt, "0000005")(0)("FODKEY") = "5"))
+        Assert.IsType(Of ArgumentOutOfRangeException)(ex.GetBaseException)
     End Sub
 
     ''' <summary>School From above To: the guide tells the school code is wrong and nothing is read; a range without menus

@@ -240,8 +240,7 @@ Partial Public Class ELRENOR100F0
 
     Private Sub Sub_Set_食品詳細(ByRef int明細数 As Integer, ByRef int料理位置 As Integer, _
                                  ByVal drFOD As DataRow, ByRef obj明細(,) As Object, ByRef obj明細計(,) As Object)
-        ' Any exception is swallowed. The row count is not advanced, the array keeps its size, and
-        ' cells already written stay in the current column.
+        ' Any exception is passed on to the caller, as in Sub_Set_食品詳細_学年別供給.
         Try
 
             Dim decGRSU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDMGSUU"))
@@ -424,7 +423,7 @@ Partial Public Class ELRENOR100F0
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
