@@ -125,6 +125,17 @@ Public Class ELRENOR100Tests
         Assert.IsType(Of ArgumentOutOfRangeException)(ex.GetBaseException)
     End Sub
 
+    ''' <summary>Milk by grade supply: layout 1 gives one row a grade and layout 3 one row for grades 1-3 and one for 4-6,
+    ''' each with the pieces for that group's pupils (teachers go with the last group).</summary>
+    <Fact>
+    Public Sub リスト_学年別供給の形態1と3は組の学年の人数分を出す()
+        Dim dt1 As DataTable = 帳票データ(Sub(dt) 食品行(dt, "0000003")(0)("KYOKEITAI") = 1)
+        Assert.Equal({"60.0本", "62.0本", "58.0本", "65.0本", "61.0本", "84.0本"},
+                     牛乳の行(dt1, 6).Select(Function(r) r("SOUSIYOU").ToString))
+        Dim dt3 As DataTable = 帳票データ(Sub(dt) 食品行(dt, "0000003")(0)("KYOKEITAI") = 3)
+        Assert.Equal({"180.0本", "210.0本"}, 牛乳の行(dt3, 2).Select(Function(r) r("SOUSIYOU").ToString))
+    End Sub
+
     ''' <summary>School From above To: the guide tells the school code is wrong and nothing is read; a range without menus
     ''' shows the no-data message.</summary>
     <Fact>

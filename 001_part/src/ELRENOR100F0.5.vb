@@ -46,10 +46,12 @@ Partial Public Class ELRENOR100F0
             ' intKEITAI. With intKEITAI 2, ik 0, 1 and 2 read suffixes 1, 3 and 5.
             Dim decKOSU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("KYOKOSUU" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1))))
             Dim decKIKAKU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("KYOKIKSU" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1))))
-            ' The headcount adds two adjacent columns, suffix n and n + 1. With intKEITAI 2 and ik
-            ' 1, that is SDKNINZU13 plus SDKNINZU14.
-            Dim decNINZU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1)))) + _
-                                      ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1) + 1)))
+            ' The headcount adds the group's intKEITAI columns, suffix n to n + intKEITAI - 1. With
+            ' intKEITAI 2 and ik 1, that is SDKNINZU13 plus SDKNINZU14.
+            Dim decNINZU As Decimal = 0
+            For ij As Integer = 0 To intKEITAI - 1
+                decNINZU = decNINZU + ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1) + ij)))
+            Next
 
             ' Only the last group also takes the SDKSYKIN1 headcount.
             If ik = INTCOUNT - 1 Then decNINZU = decNINZU + ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKSYKIN1"))
