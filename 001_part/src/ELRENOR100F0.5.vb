@@ -126,10 +126,9 @@ Partial Public Class ELRENOR100F0
                         If ItsAppBase.SysValope.ObjToStr(drFOD.Item("FODKEY")).Trim.Substring(0, 2) <> PstrShok90 Then
 
                             If dec歩留率 <> 0 And dec歩留率 <> 100 Then
-                                ' For example, KIKAKU 1000, yield 10 and KOSU 2 give 1000 - 100 x
-                                ' 2 = 800. The next step scales this to 800 / 90 x 100, about
-                                ' 888.89.
-                                dec料理重量 = decKIKAKU - ((decKIKAKU * (dec歩留率 / 100)) * decKOSU)
+                                ' For example, KIKAKU 1000, yield 10 and KOSU 2 give 2000 - 100 x
+                                ' 2 = 1800. The next step scales this to 1800 / 90 x 100 = 2000.
+                                dec料理重量 = (decKIKAKU * decKOSU) - ((decKIKAKU * (dec歩留率 / 100)) * decKOSU)
                             Else
                                 dec料理重量 = decKIKAKU * decKOSU
                             End If
