@@ -136,6 +136,25 @@ Public Class ELRENOR100Tests
         Assert.Equal({"180.0本", "210.0本"}, 牛乳の行(dt3, 2).Select(Function(r) r("SOUSIYOU").ToString))
     End Sub
 
+    ''' <summary>Milk by grade supply at 2 pieces a pupil (200 ml each, 10 % waste, taxed at the sample's 8 %): each group row
+    ''' shows 2 × 200 = 400 and the price of 2 pieces, 2 × 44 × 1.08 = 95.04.</summary>
+    <Fact>
+    Public Sub リスト_学年別供給の個数が2なら分量と単価は2個分()
+        Dim dtPrint As DataTable = 帳票データ(
+            Sub(dt)
+                Dim dr As DataRow = 食品行(dt, "0000003")(0)
+                For n As Integer = 1 To 6
+                    dr("KYOKOSUU" & n) = 2
+                Next
+                dr("SDMKOSU") = 2
+                dr("SDMGSUU") = 400
+                dr("FODSEIBN23") = 10
+            End Sub)
+        Dim rows As DataRow() = 牛乳の行(dtPrint, 3)
+        Assert.Equal({"400.00", "400.00"}, rows.Skip(1).Select(Function(r) r("SHOMIJURYO").ToString))
+        Assert.Equal({"95.04", "95.04"}, rows.Skip(1).Select(Function(r) r("TANKA").ToString))
+    End Sub
+
     ''' <summary>School From above To: the guide tells the school code is wrong and nothing is read; a range without menus
     ''' shows the no-data message.</summary>
     <Fact>

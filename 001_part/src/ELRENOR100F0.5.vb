@@ -569,7 +569,7 @@ Partial Public Class ELRENOR100F0
         If strKIKKBN <> "" Then
             If intKIKSZEIKBN = 0 Then
                 '課税
-                decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * (1 + (Pdec税率 * 0.01)))
+                decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * (1 + (Pdec税率 * 0.01)) * decKYOKOSUU)
             Else
                 '非課税
                 decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * decKYOKOSUU)
