@@ -575,9 +575,9 @@ Partial Public Class ELRENOR100F0
                 decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * decKYOKOSUU)
             End If
 
-        ElseIf decKIKSURYO <> 0 Then
-            ' decGSUU must be non-zero here, because Decimal division by zero throws. For example,
-            ' KIKSURYO 10, SDMYOTEI 500, GSUU 50 and KYOKOSUU 3 give 10 x 500 / 50 x 3 = 300.
+        ElseIf decKIKSURYO <> 0 And decGSUU <> 0 Then
+            ' For example, KIKSURYO 10, SDMYOTEI 500, GSUU 50 and KYOKOSUU 3 give 10 x 500 / 50 x 3
+            ' = 300. A zero GSUU gives no price, as a zero KIKSURYO does.
             decTANKA = ((decKIKSURYO * decSDMYOTEI) / decGSUU) * decKYOKOSUU
         Else
             decTANKA = 0
