@@ -42,7 +42,7 @@ Public Class ELRENOR100Tests
 
     ''' <summary>The print rows of school 1 on 12 January, after 変更 has changed the food rows read (as other rows in the
     ''' database would give them).</summary>
-    Private Shared Function 帳票データ(ByVal 変更 As Action(Of DataTable)) As DataTable
+    Private Shared Function 帳票データ(Optional ByVal 変更 As Action(Of DataTable) = Nothing) As DataTable
         Using dlg As New ダイアログ応答(DialogResult.OK), frm As ELRENOR100F0 = 画面()
             数値(frm, "gcn学校コードTO").Value = 1
             数値(frm, "gcn期間日TO").Value = 12
@@ -53,7 +53,7 @@ Public Class ELRENOR100Tests
             t.GetMethod("Fnc_DB_Get対象データ", flg).Invoke(frm, args1)
             Dim args2 As Object() = {dtSub}
             t.GetMethod("Fnc_DB_Get対象データ_詳細", flg).Invoke(frm, args2)
-            変更(CType(args2(0), DataTable))
+            If 変更 IsNot Nothing Then 変更(CType(args2(0), DataTable))
             Dim args3 As Object() = {args1(0), args2(0), t.GetMethod("Fnc_Create_PrintDT", flg).Invoke(frm, Nothing)}
             t.GetMethod("Sub_Creat_帳票データ", flg).Invoke(frm, args3)
             Return CType(args3(2), DataTable)
@@ -153,6 +153,16 @@ Public Class ELRENOR100Tests
         Dim rows As DataRow() = 牛乳の行(dtPrint, 3)
         Assert.Equal({"400.00", "400.00"}, rows.Skip(1).Select(Function(r) r("SHOMIJURYO").ToString))
         Assert.Equal({"95.04", "95.04"}, rows.Skip(1).Select(Function(r) r("TANKA").ToString))
+    End Sub
+
+    ''' <summary>Milk on its own (no dish) by grade supply, layout 2: its first row is grades 1-2 alone, 200 ml at 47.52
+    ''' with the energy of 200 ml, like the other two group rows; the group of grade 3 is not added to it.</summary>
+    <Fact>
+    Public Sub リスト_単品の学年別供給の先頭行はその組の分だけ()
+        Dim rows As DataRow() = 牛乳の行(帳票データ(), 3)
+        Assert.Equal({"200.00", "200.00", "200.00"}, rows.Select(Function(r) r("SHOMIJURYO").ToString))
+        Assert.Equal({"47.52", "47.52", "47.52"}, rows.Select(Function(r) r("TANKA").ToString))
+        Assert.Equal(rows(1)("EIYO1"), rows(0)("EIYO1"))
     End Sub
 
     ''' <summary>School From above To: the guide tells the school code is wrong and nothing is read; a range without menus

@@ -19,6 +19,7 @@ Partial Public Class ELRENOR100F0
 
         Dim INTCOUNT As Integer
         Dim intHIHYOUJISU As Integer
+        Dim int食品位置 As Integer = int明細数 '食品の先頭行（単品ならint料理位置と同じ）
 
         ' Each layout covers six columns: 6 x 1, 3 x 2 and 2 x 3. Any other intKEITAI leaves
         ' INTCOUNT at 0, so no row is written and the counters stay unchanged.
@@ -142,7 +143,7 @@ Partial Public Class ELRENOR100F0
                             ' group rows are shown but not summed.
                             If ik = intHIHYOUJISU - 1 Then
                                 '最終行小計合計処理
-                                If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + dec料理重量
+                                If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + dec料理重量
                                 obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + dec料理重量
                             End If
 
@@ -157,7 +158,7 @@ Partial Public Class ELRENOR100F0
                         obj明細(i, int明細数) = decTANKA.ToString("#,0.00; ; ; ")
                         If ik = intHIHYOUJISU - 1 Then
                             '最終行小計合計処理
-                            If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decTANKA
+                            If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decTANKA
                             obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + decTANKA
                         End If
 
@@ -204,7 +205,7 @@ Partial Public Class ELRENOR100F0
                         obj明細(i, int明細数) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int明細数)) + decFODSEIBN
                         If ik = intHIHYOUJISU - 1 Then
                             '最終行小計合計処理
-                            If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decFODSEIBN
+                            If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decFODSEIBN
                             obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + decFODSEIBN
                         End If
 
