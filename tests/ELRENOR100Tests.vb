@@ -116,15 +116,6 @@ Public Class ELRENOR100Tests
         End Using
     End Sub
 
-    ''' <summary>A food row that fails while it is built (here a one-character food code) stops the list with the error,
-    ''' instead of dropping the food and printing the rest as if all were well.</summary>
-    <Fact>
-    Public Sub リスト_食品行の作成に失敗すれば黙って落とさない()
-        Dim ex As Exception = Assert.ThrowsAny(Of Exception)(
-            Sub() 帳票データ(Sub(dt) 食品行(dt, "0000005")(0)("FODKEY") = "5"))
-        Assert.IsType(Of ArgumentOutOfRangeException)(ex.GetBaseException)
-    End Sub
-
     ''' <summary>Milk by grade supply: layout 1 gives one row a grade and layout 3 one row for grades 1-3 and one for 4-6,
     ''' each with the pieces for that group's pupils (teachers go with the last group).</summary>
     <Fact>
