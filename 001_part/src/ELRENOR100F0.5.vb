@@ -19,6 +19,7 @@ Partial Public Class ELRENOR100F0
 
         Dim INTCOUNT As Integer
         Dim intHIHYOUJISU As Integer
+        Dim int食品位置 As Integer = int明細数 '食品の先頭行（単品ならint料理位置と同じ）
 
         ' Each layout covers six columns: 6 x 1, 3 x 2 and 2 x 3. Any other intKEITAI leaves
         ' INTCOUNT at 0, so no row is written and the counters stay unchanged.
@@ -46,10 +47,12 @@ Partial Public Class ELRENOR100F0
             ' intKEITAI. With intKEITAI 2, ik 0, 1 and 2 read suffixes 1, 3 and 5.
             Dim decKOSU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("KYOKOSUU" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1))))
             Dim decKIKAKU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("KYOKIKSU" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1))))
-            ' The headcount adds two adjacent columns, suffix n and n + 1. With intKEITAI 2 and ik
-            ' 1, that is SDKNINZU13 plus SDKNINZU14.
-            Dim decNINZU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1)))) + _
-                                      ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1) + 1)))
+            ' The headcount adds the group's intKEITAI columns, suffix n to n + intKEITAI - 1. With
+            ' intKEITAI 2 and ik 1, that is SDKNINZU13 plus SDKNINZU14.
+            Dim decNINZU As Decimal = 0
+            For ij As Integer = 0 To intKEITAI - 1
+                decNINZU = decNINZU + ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKNINZU1" & CStr((ik + 1) * intKEITAI - (intKEITAI - 1) + ij)))
+            Next
 
             ' Only the last group also takes the SDKSYKIN1 headcount.
             If ik = INTCOUNT - 1 Then decNINZU = decNINZU + ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDKSYKIN1"))
@@ -124,10 +127,9 @@ Partial Public Class ELRENOR100F0
                         If ItsAppBase.SysValope.ObjToStr(drFOD.Item("FODKEY")).Trim.Substring(0, 2) <> PstrShok90 Then
 
                             If dec歩留率 <> 0 And dec歩留率 <> 100 Then
-                                ' For example, KIKAKU 1000, yield 10 and KOSU 2 give 1000 - 100 x
-                                ' 2 = 800. The next step scales this to 800 / 90 x 100, about
-                                ' 888.89.
-                                dec料理重量 = decKIKAKU - ((decKIKAKU * (dec歩留率 / 100)) * decKOSU)
+                                ' For example, KIKAKU 1000, yield 10 and KOSU 2 give 2000 - 100 x
+                                ' 2 = 1800. The next step scales this to 1800 / 90 x 100 = 2000.
+                                dec料理重量 = (decKIKAKU * decKOSU) - ((decKIKAKU * (dec歩留率 / 100)) * decKOSU)
                             Else
                                 dec料理重量 = decKIKAKU * decKOSU
                             End If
@@ -141,7 +143,7 @@ Partial Public Class ELRENOR100F0
                             ' group rows are shown but not summed.
                             If ik = intHIHYOUJISU - 1 Then
                                 '最終行小計合計処理
-                                If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + dec料理重量
+                                If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + dec料理重量
                                 obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + dec料理重量
                             End If
 
@@ -156,7 +158,7 @@ Partial Public Class ELRENOR100F0
                         obj明細(i, int明細数) = decTANKA.ToString("#,0.00; ; ; ")
                         If ik = intHIHYOUJISU - 1 Then
                             '最終行小計合計処理
-                            If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decTANKA
+                            If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decTANKA
                             obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + decTANKA
                         End If
 
@@ -203,7 +205,7 @@ Partial Public Class ELRENOR100F0
                         obj明細(i, int明細数) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int明細数)) + decFODSEIBN
                         If ik = intHIHYOUJISU - 1 Then
                             '最終行小計合計処理
-                            If int料理位置 <> int明細数 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decFODSEIBN
+                            If int料理位置 <> int食品位置 Then obj明細(i, int料理位置) = ItsAppBase.SysValope.ObjToDec(obj明細(i, int料理位置)) + decFODSEIBN
                             obj明細計(i, 0) = ItsAppBase.SysValope.ObjToDec(obj明細計(i, 0)) + decFODSEIBN
                         End If
 
@@ -240,8 +242,7 @@ Partial Public Class ELRENOR100F0
 
     Private Sub Sub_Set_食品詳細(ByRef int明細数 As Integer, ByRef int料理位置 As Integer, _
                                  ByVal drFOD As DataRow, ByRef obj明細(,) As Object, ByRef obj明細計(,) As Object)
-        ' Any exception is swallowed. The row count is not advanced, the array keeps its size, and
-        ' cells already written stay in the current column.
+        ' Any exception is passed on to the caller, as in Sub_Set_食品詳細_学年別供給.
         Try
 
             Dim decGRSU As Decimal = ItsAppBase.SysValope.ObjToDec(drFOD.Item("SDMGSUU"))
@@ -424,7 +425,7 @@ Partial Public Class ELRENOR100F0
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -569,15 +570,15 @@ Partial Public Class ELRENOR100F0
         If strKIKKBN <> "" Then
             If intKIKSZEIKBN = 0 Then
                 '課税
-                decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * (1 + (Pdec税率 * 0.01)))
+                decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * (1 + (Pdec税率 * 0.01)) * decKYOKOSUU)
             Else
                 '非課税
                 decTANKA = ItsAppBase.SysValope.ObjToDec(decKIKTANKA * decKYOKOSUU)
             End If
 
-        ElseIf decKIKSURYO <> 0 Then
-            ' decGSUU must be non-zero here, because Decimal division by zero throws. For example,
-            ' KIKSURYO 10, SDMYOTEI 500, GSUU 50 and KYOKOSUU 3 give 10 x 500 / 50 x 3 = 300.
+        ElseIf decKIKSURYO <> 0 And decGSUU <> 0 Then
+            ' For example, KIKSURYO 10, SDMYOTEI 500, GSUU 50 and KYOKOSUU 3 give 10 x 500 / 50 x 3
+            ' = 300. A zero GSUU gives no price, as a zero KIKSURYO does.
             decTANKA = ((decKIKSURYO * decSDMYOTEI) / decGSUU) * decKYOKOSUU
         Else
             decTANKA = 0
