@@ -1398,7 +1398,7 @@ Public Class SKYHI020_EC0
 
         If strKIKKBN <> "" Then
             If int税区分 = 0 Then
-                dec食品単価 = ObjToDec(dec規格単価 * (1 + ((Pdec税率) * 0.01)))
+                dec食品単価 = ObjToDec(dec規格単価 * (1 + ((Pdec税率) * 0.01)) * decTANKA3)
             Else
                 dec食品単価 = ObjToDec(dec規格単価 * decTANKA3)
             End If
