@@ -1404,9 +1404,9 @@ Public Class SKYHI020_EC0
             End If
 
         Else
-            If dec規格数量 <> 0 Then
-                ' Example: (2 × 300 / 50) × 1.5 = 18. A decGSUU of 0 makes the Decimal division
-                ' throw.
+            If dec規格数量 <> 0 And decGSUU <> 0 Then
+                ' Example: (2 × 300 / 50) × 1.5 = 18. A decGSUU of 0 gives no price, as a
+                ' dec規格数量 of 0 does.
                 dec食品単価 = (dec規格数量 * decTANKA4 / decGSUU) * decTANKA3
             Else
                 dec食品単価 = 0
