@@ -181,6 +181,28 @@ Public Class LANBENOTests
         End Using
     End Sub
 
+    ''' <summary>Print by grade supply: milk of 2 本 (taxable, 44 a 本 at 8 %) for grades 1-2 (60 + 62 pupils) gets the price
+    ''' of both 本, 95.04, and 244 本 for 11,595.</summary>
+    <Fact>
+    Public Sub 印刷_学年別供給の課税の単価は本数分を出す()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日TO").Value = 12
+            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
+            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
+            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
+            For Each dr As DataRow In CType(args(1), DataTable).Select("FODKEY = '0000003'")
+                dr("KYOKOSUU1") = 2
+            Next
+            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
+            Dim row As DataRow = CType(args(2), DataTable).Select("FODNM = '牛乳' AND PTNNM1 = '児童'")(0)
+            Assert.Equal("95.04", row("TANKA_1").ToString)
+            Assert.Equal("244.00", row("SOSIYO_1").ToString)
+            Assert.Equal("11,595", row("SOKINGK_1").ToString)
+        End Using
+    End Sub
+
     ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
     ''' target (kg) and the amount.</summary>
     <Fact>

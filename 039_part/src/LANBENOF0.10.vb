@@ -311,7 +311,7 @@ Partial Public Class LANBENOF0
         If strKIKKBN1 <> "" Then    '有り
             If intKIKSZEIKBN1 = 0 Then    ' 0：外税・無し
                 ' m_税率 is a percentage, so 100 at a rate of 10 gives 110.
-                dec学年別単価 = ItsAppBase.SysValope.ObjToDec(decKIKTANKA1 * (1 + (m_税率 * 0.01)))
+                dec学年別単価 = ItsAppBase.SysValope.ObjToDec(decKIKTANKA1 * (1 + (m_税率 * 0.01)) * int確定数量1)
             Else
                 dec学年別単価 = ItsAppBase.SysValope.ObjToDec(decKIKTANKA1 * int確定数量1)
             End If
