@@ -316,9 +316,9 @@ Partial Public Class LANBENOF0
                 dec学年別単価 = ItsAppBase.SysValope.ObjToDec(decKIKTANKA1 * int確定数量1)
             End If
         Else
-            If decKIKSURYO1 <> 0 Then
-                ' Decimal division throws DivideByZeroException when decGSUU is 0 and KIKSURYO is
-                ' not. For example, 2 × 300 / 6 × 3 = 300.
+            If decKIKSURYO1 <> 0 And decGSUU <> 0 Then
+                ' For example, 2 × 300 / 6 × 3 = 300. A zero decGSUU gives no price, as a zero
+                ' KIKSURYO does.
                 dec学年別単価 = ((decKIKSURYO1 * dec単価 / decGSUU) * int確定数量1)
             Else
                 dec学年別単価 = 0
