@@ -203,6 +203,27 @@ Public Class LANBENOTests
         End Using
     End Sub
 
+    ''' <summary>Print by grade supply in two groups (低高): milk for grades 4-6 takes the 20 staff too, as the last group of
+    ''' the other layouts does: 180 本 for grades 1-3 and 210 本 for grades 4-6 and staff, 390 in all.</summary>
+    <Fact>
+    Public Sub 印刷_学年別供給の低高は高学年に教員数を足す()
+        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日TO").Value = 12
+            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
+            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
+            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
+            For Each dr As DataRow In CType(args(1), DataTable).Select("FODKEY = '0000003'")
+                dr("KYOKEITAI") = 3
+            Next
+            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
+            Dim rows As DataRow() = CType(args(2), DataTable).Select("PTNNM1 = '児童' AND NO >= 11 AND NO <= 12", "NO")
+            Assert.Equal("牛乳", rows(0)("FODNM").ToString)
+            Assert.Equal({"180.00", "210.00"}, rows.Select(Function(r) r("SOSIYO_1").ToString))
+        End Using
+    End Sub
+
     ''' <summary>Excel: the sheet gets the targets and counts, then per day the dishes and their foods with the use per
     ''' target (kg) and the amount.</summary>
     <Fact>

@@ -58,7 +58,7 @@ Partial Public Class LANBENOF0
                 intLOOP1 = 2
                 ReDim obj_対象数(intLOOP1 - 1)
                 obj_対象数(0) = ItsAppBase.SysValope.ObjToInt(gcn予定数量0_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量1_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量2_2.Value)
-                obj_対象数(1) = ItsAppBase.SysValope.ObjToInt(gcn予定数量3_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量4_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量5_2.Value)
+                obj_対象数(1) = ItsAppBase.SysValope.ObjToInt(gcn予定数量3_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量4_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn予定数量5_2.Value) + ItsAppBase.SysValope.ObjToInt(gcn教員数2.Value)
         End Select
 
         '食品名
