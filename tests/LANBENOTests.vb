@@ -53,6 +53,24 @@ Public Class LANBENOTests
         数値(frm, "gcn対象数4").Value = 120
         呼ぶ(frm, "Body2_Controls_Leave", 数値(frm, "gcn対象数4"), EventArgs.Empty)
     End Sub
+
+    ''' <summary>The print rows of pattern 0 or 1 for the days FR-TO, with the pupils of 人数, after 変更 has changed the
+    ''' detail rows read (as other rows in the database would give them).</summary>
+    Private Shared Function 帳票データ(ByVal intKBN As Integer, ByVal intFR As Integer, ByVal intTO As Integer,
+                                  Optional ByVal 変更 As Action(Of DataTable) = Nothing) As DataTable
+        Using frm As LANBENOF0 = 画面()
+            Enter(frm, "gcnスケジュールNo")
+            人数(frm)
+            数値(frm, "gcn印刷範囲日FR").Value = intFR
+            数値(frm, "gcn印刷範囲日TO").Value = intTO
+            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
+            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
+            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
+            If 変更 IsNot Nothing Then 変更(CType(args(1), DataTable))
+            呼ぶ(frm, "Sub_Creat_帳票データ_" & intKBN, args)
+            Return CType(args(2), DataTable)
+        End Using
+    End Function
 #End Region
 
     ''' <summary>The proposed trial is the processing month's; Enter fixes it with the first and last day; the search
@@ -145,19 +163,10 @@ Public Class LANBENOTests
     Public Sub 印刷_対象の組の版で単品の食品を対象の列に出す()
         Using bk As New 退避("FDPARAF"), dlg As New ダイアログ応答(DialogResult.OK)
             SQL("UPDATE FDPARAF SET PARTAISYOKBN = 1")
-            Using frm As LANBENOF0 = 画面()
-                Enter(frm, "gcnスケジュールNo")
-                人数(frm)
-                数値(frm, "gcn印刷範囲日TO").Value = 12
-                Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
-                呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
-                呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
-                呼ぶ(frm, "Sub_Creat_帳票データ_1", args)
-                Dim rows As DataRow() = CType(args(2), DataTable).Select("FODNM = '牛乳'", "PAGENO")
-                Assert.Equal("", rows(0)("SOSIYO_1").ToString.Trim)
-                Assert.Equal("123.00", rows(0)("SOSIYO_2"))
-                Assert.Equal("145.00", rows(1)("SOSIYO_1"))
-            End Using
+            Dim rows As DataRow() = 帳票データ(1, 12, 12).Select("FODNM = '牛乳'", "PAGENO")
+            Assert.Equal("", rows(0)("SOSIYO_1").ToString.Trim)
+            Assert.Equal("123.00", rows(0)("SOSIYO_2"))
+            Assert.Equal("145.00", rows(1)("SOSIYO_1"))
         End Using
     End Sub
 
@@ -165,16 +174,8 @@ Public Class LANBENOTests
     ''' its figures go straight into the 小学校 columns of the 小学校・中学校 page: 390 枚 for 14,040 (36.00 x 390).</summary>
     <Fact>
     Public Sub 印刷_学年別供給に合わない食品は数量をそのまま出す()
-        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
-            Enter(frm, "gcnスケジュールNo")
-            人数(frm)
-            数値(frm, "gcn印刷範囲日FR").Value = 13
-            数値(frm, "gcn印刷範囲日TO").Value = 13
-            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
-            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
-            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
-            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
-            Dim rows As DataRow() = CType(args(2), DataTable).Select("FODNM = '食パン'", "PAGENO")
+        Using dlg As New ダイアログ応答(DialogResult.OK)
+            Dim rows As DataRow() = 帳票データ(0, 13, 13).Select("FODNM = '食パン'", "PAGENO")
             Assert.Equal("36.00", rows(1)("TANKA_1").ToString)
             Assert.Equal("390.00", rows(1)("SOSIYO_1").ToString)
             Assert.Equal("14,040", rows(1)("SOKINGK_1").ToString)
@@ -185,18 +186,14 @@ Public Class LANBENOTests
     ''' of both 本, 95.04, and 244 本 for 11,595.</summary>
     <Fact>
     Public Sub 印刷_学年別供給の課税の単価は本数分を出す()
-        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
-            Enter(frm, "gcnスケジュールNo")
-            人数(frm)
-            数値(frm, "gcn印刷範囲日TO").Value = 12
-            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
-            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
-            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
-            For Each dr As DataRow In CType(args(1), DataTable).Select("FODKEY = '0000003'")
-                dr("KYOKOSUU1") = 2
-            Next
-            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
-            Dim row As DataRow = CType(args(2), DataTable).Select("FODNM = '牛乳' AND PTNNM1 = '児童'")(0)
+        Using dlg As New ダイアログ応答(DialogResult.OK)
+            Dim dtp As DataTable = 帳票データ(0, 12, 12,
+                Sub(dt)
+                    For Each dr As DataRow In dt.Select("FODKEY = '0000003'")
+                        dr("KYOKOSUU1") = 2
+                    Next
+                End Sub)
+            Dim row As DataRow = dtp.Select("FODNM = '牛乳' AND PTNNM1 = '児童'")(0)
             Assert.Equal("95.04", row("TANKA_1").ToString)
             Assert.Equal("244.00", row("SOSIYO_1").ToString)
             Assert.Equal("11,595", row("SOKINGK_1").ToString)
@@ -207,18 +204,14 @@ Public Class LANBENOTests
     ''' the other layouts does: 180 本 for grades 1-3 and 210 本 for grades 4-6 and staff, 390 in all.</summary>
     <Fact>
     Public Sub 印刷_学年別供給の低高は高学年に教員数を足す()
-        Using dlg As New ダイアログ応答(DialogResult.OK), frm As LANBENOF0 = 画面()
-            Enter(frm, "gcnスケジュールNo")
-            人数(frm)
-            数値(frm, "gcn印刷範囲日TO").Value = 12
-            Dim args As Object() = {New DataTable, New DataTable, 呼ぶ(frm, "Fnc_Create_PrintDT")}
-            呼ぶ(frm, "Fnc_DB_Get対象データ", args(0))
-            呼ぶ(frm, "Fnc_DB_Get対象データ_詳細", args(1))
-            For Each dr As DataRow In CType(args(1), DataTable).Select("FODKEY = '0000003'")
-                dr("KYOKEITAI") = 3
-            Next
-            呼ぶ(frm, "Sub_Creat_帳票データ_0", args)
-            Dim rows As DataRow() = CType(args(2), DataTable).Select("PTNNM1 = '児童' AND NO >= 11 AND NO <= 12", "NO")
+        Using dlg As New ダイアログ応答(DialogResult.OK)
+            Dim dtp As DataTable = 帳票データ(0, 12, 12,
+                Sub(dt)
+                    For Each dr As DataRow In dt.Select("FODKEY = '0000003'")
+                        dr("KYOKEITAI") = 3
+                    Next
+                End Sub)
+            Dim rows As DataRow() = dtp.Select("PTNNM1 = '児童' AND NO >= 11 AND NO <= 12", "NO")
             Assert.Equal("牛乳", rows(0)("FODNM").ToString)
             Assert.Equal({"180.00", "210.00"}, rows.Select(Function(r) r("SOSIYO_1").ToString))
         End Using
